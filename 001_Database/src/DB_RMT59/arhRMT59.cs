@@ -1,0 +1,4237 @@
+using System;
+using System.IO;
+using System.Collections;
+using DBTree;
+
+namespace DB_RMT59
+{
+	/// <summary>
+	/// Summary description for arhRMT59.
+	/// </summary>
+	internal partial class arhRMT59
+	{
+		#region Private Fields
+		const string filenamePen="pen.txt";
+		const string filenameUst="ust.txt";
+		const string filenameTrend="trend.txt";
+		const string fileextPen=".pen";
+		const string fileextUst=".ust";
+		const string fileextTrend=".trd";
+		const string fileextEvent=".evt";
+		const string fileextRele=".rel";
+		/// <summary>
+		/// Pen records are 15 bytes; set, trend, event and relay records are 7 bytes. All offsets
+		/// below are multiples of these.
+		/// </summary>
+		const byte	 L_pen=15;
+		const byte   L_set=7;
+        /// <summary>
+        /// The archive's subdirectories, sorted by name. They are filled by AddArhive and read by
+        /// SetInfo.
+        /// </summary>
+        private string[] arD;
+		#endregion
+		#region Public Fields
+		public string Name="";
+		/// <summary>
+		/// Cancels long operations. Most methods stop and return true (the flag's value) when it is
+		/// set.
+		/// </summary>
+		public bool BreakFlag=false;
+		public bool AbortFlag=false;
+		public bool StopCopy=false;
+		/// <summary>
+		/// The byte count Search measures progress against, set at the start of each new search.
+		/// </summary>
+		public long SearchSize=0;
+		private long SearchCount=0;
+		#endregion
+		#region Конструктор
+		public arhRMT59(){}
+		#endregion
+		#region Методы
+
+        /// <summary>
+        /// Builds a device from the "DB" folder under SelectedPath. Every subdirectory is scanned
+        /// for .pen, .evt and .rel files, each name is recorded once, and all names are sorted.
+        /// Returns null when the folder is missing or empty, when no file is found, or on any
+        /// exception.
+        /// </summary>
+        public Device_Variables AddArhive(string SelectedPath)
+        {
+            int k = 0;
+            int j = 0;
+            string s = SelectedPath + "\\DB";
+            Name = s;
+            try
+            {
+                if (!Directory.Exists(s))
+                    return null;
+                arD = Directory.GetDirectories(s);
+                if (arD.Length == 0)
+                    return null;
+                // The sort orders directories by name. SetInfo later reorders each item's
+                // directories by first timestamp.
+                Array.Sort(arD);
+                ArrayList arrayList = new ArrayList();
+                string[] arPens;
+                ArrayList arrayList2 = new ArrayList();
+                string[] arEvts;
+                ArrayList arrayList3 = new ArrayList();
+                string[] arRels;
+                for (int i = 0; i < arD.Length; i++)
+                {
+                    arPens = Directory.GetFiles(arD[i], "*" + fileextPen);
+                    foreach (string arPenPath in arPens)
+                    {
+                        string arPen = arPenPath;
+                        // The directory part and the extension are stripped from the path.
+                        // Example: "...\\01\\T1.pen" gives "T1".
+                        k = arPen.LastIndexOf("\\");
+                        j = arPen.LastIndexOf(".");
+                        if (arPen.Length > k + 1)
+                            arPen = arPen.Substring(k + 1, j - k - 1);
+                        if (arrayList.IndexOf(arPen) == -1)
+                            arrayList.Add(arPen);
+                    }
+                    arEvts = Directory.GetFiles(arD[i], "*" + fileextEvent);
+                    foreach (string arEvtPath in arEvts)
+                    {
+                        string arEvt = arEvtPath;
+                        k = arEvt.LastIndexOf("\\");
+                        j = arEvt.LastIndexOf(".");
+                        if (arEvt.Length > k + 1)
+                            arEvt = arEvt.Substring(k + 1, j - k - 1);
+                        if (arrayList2.IndexOf(arEvt) == -1)
+                            arrayList2.Add(arEvt);
+                    }
+                    arRels = Directory.GetFiles(arD[i], "*" + fileextRele);
+                    foreach (string arRelPath in arRels)
+                    {
+                        string arRel = arRelPath;
+                        k = arRel.LastIndexOf("\\");
+                        j = arRel.LastIndexOf(".");
+                        if (arRel.Length > k + 1)
+                            arRel = arRel.Substring(k + 1, j - k - 1);
+                        if (arrayList3.IndexOf(arRel) == -1)
+                            arrayList3.Add(arRel);
+                    }
+                }
+                arrayList.Sort();
+                arrayList2.Sort();
+                arrayList3.Sort();
+                if (arrayList.Count == 0 && arrayList2.Count == 0 && arrayList3.Count == 0)
+                    return null;
+                Device_Variables device = new Device_Variables("");
+                string s2 = "";
+                string s3 = "";
+                k = SelectedPath.LastIndexOf("\\");
+                if (Name.Length > k + 1)
+                    s2 = SelectedPath.Substring(k + 1);
+                s3 = SelectedPath.Substring(0, k);
+                k = s3.LastIndexOf("\\");
+                if (s3.Length > k + 1)
+                    s3 = s3.Substring(k + 1);
+                device.Name = s3 + " - " + s2;
+                string pathdirpen = "";
+                string[] arUst;
+                string[] arTrd;
+                ArrayList arrayList4 = new ArrayList();
+                ArrayList pentrend = new ArrayList();
+                // Set and trend names are collected from the pen's subfolder in every directory,
+                // and the pen's time data is loaded afterwards.
+                foreach (string pen in arrayList)
+                {
+                    Pen_Class pCl = device.AddPen(pen);
+                    for (int i = 0; i < arD.Length; i++)
+                    {
+                        pathdirpen = arD[i] + "\\" + pen;
+                        if (Directory.Exists(pathdirpen))
+                        {
+                            arUst = Directory.GetFiles(pathdirpen, "*" + fileextUst);
+                            foreach (string ustPath in arUst)
+                            {
+                                string s4 = ustPath;
+                                k = s4.LastIndexOf("\\");
+                                j = s4.LastIndexOf(".");
+                                if (s4.Length > k + 1)
+                                    s4 = s4.Substring(k + 1, j - k - 1);
+                                if (arrayList4.IndexOf(s4) == -1)
+                                    arrayList4.Add(s4);
+                            }
+                            arTrd = Directory.GetFiles(pathdirpen, "*" + fileextTrend);
+                            foreach (string trdPath in arTrd)
+                            {
+                                string s5 = trdPath;
+                                k = s5.LastIndexOf("\\");
+                                j = s5.LastIndexOf(".");
+                                if (s5.Length > k + 1)
+                                    s5 = s5.Substring(k + 1, j - k - 1);
+                                if (pentrend.IndexOf(s5) == -1)
+                                    pentrend.Add(s5);
+                            }
+                        }
+                    }
+                    arrayList4.Sort();
+                    pentrend.Sort();
+                    foreach (string s6 in arrayList4)
+                        pCl.AddUst(s6);
+                    foreach (string s7 in pentrend)
+                        pCl.AddTrend(s7);
+                    // The lists are shared across pens, so they are cleared to keep one pen's sets
+                    // and trends out of the next.
+                    arrayList4.Clear();
+                    pentrend.Clear();
+                    SetInfo(pCl);
+                }
+                Event_Class evt = null;
+                foreach (string evt3 in arrayList2)
+                {
+                    evt = device.AddEvent(evt3);
+                    SetInfo(evt);
+                }
+                Relay_Class rele = null;
+                foreach (string rele2 in arrayList3)
+                {
+                    rele = device.AddRelay(rele2);
+                    SetInfo(rele);
+                }
+                return device;
+            }
+            catch (Exception)
+            {
+                return null;
+            }
+        }
+
+		/// <summary>
+		/// Установить тот (ближайший) индекс booking файла, к DT_index, где линейные данные, а не intg/event/fail или отсутствие данных.
+		/// </summary>
+		/// <param name="myPen">Данные, содержащие имя файла и DT_index</param>
+		/// <param name="DT_index">Время, к которому нужно позиционированность</param>
+		/// <param name="IndexType">Тип индекса : -1 - ближний индекс налева, 0 - ближний индекс направо, > 0 - соответствующий индекс</param>
+		/// <returns></returns>
+        public bool SetIndex(Pen_Class myPen, DateTime DT_index, int IndexType)
+        {
+            // A set BreakFlag makes every cancel exit return true, not false, so callers have to
+            // check BreakFlag themselves to tell a cancel from success.
+            if (BreakFlag)
+                return BreakFlag;
+            lock (this)
+            {
+                FileStream readStream = null;
+                try
+                {
+                    // IndexType picks the record relative to DT_index: -1 is the nearest record at
+                    // or before it, 0 requires an exact timestamp match, and 1 is the nearest
+                    // record at or after it.
+                    if (IndexType < -1 || IndexType > 1)
+                        return false;
+                    int num = -1;
+                    switch (IndexType)
+                    {
+                        // Directories are ordered by start time, so the last directory starting at
+                        // or before DT_index wins.
+                        case -1:
+                            {
+                                for (int i = 0; i < myPen.ar_iW.Length; i++)
+                                    if (myPen.ar_iW[i] != -1L && DT_index >= myPen.arDT1[i])
+                                        num = i;
+                                break;
+                            }
+                        // An exact match can only be found inside a directory whose time range
+                        // covers DT_index.
+                        case 0:
+                            {
+                                for (int j = 0; j < myPen.ar_iW.Length; j++)
+                                    if (myPen.ar_iW[j] != -1L && DT_index >= myPen.arDT1[j] && DT_index <= myPen.arDT2[j])
+                                    {
+                                        num = j;
+                                        break;
+                                    }
+                                break;
+                            }
+                        // The loop runs backward, so the earliest directory whose range ends at or
+                        // after DT_index wins.
+                        case 1:
+                            {
+                                for (int k = myPen.ar_iW.Length - 1; k >= 0; k--)
+                                    if (myPen.ar_iW[k] != -1L && DT_index <= myPen.arDT2[k])
+                                        num = k;
+                                break;
+                            }
+                    }
+                    if (num == -1)
+                        return false;
+                    string s = myPen.arD[num] + "\\" + myPen.Name + fileextPen;
+                    if (!File.Exists(s))
+                        return false;
+                    // The FileStream constructor throws rather than returning null, so the null
+                    // check after it never fires.
+                    readStream = new FileStream(s, FileMode.Open, FileAccess.Read);
+                    if (readStream == null)
+                        return false;
+                    if (BreakFlag)
+                    {
+                        readStream.Close();
+                        return false;
+                    }
+                    long num2 = 0L;
+                    long num3 = readStream.Length;
+                    myPen.iW = myPen.ar_iW[num];
+                    long iW = myPen.iW;
+                    // The file is treated as a ring buffer. iW is the write position: the newest
+                    // record ends just before iW, and the older records run from iW to the end of
+                    // the file. The two-segment checks below are done only when more than one
+                    // record lies before iW.
+                    if (iW - L_pen - num2 >= L_pen)
+                    {
+                        if (BreakFlag)
+                        {
+                            readStream.Close();
+                            return BreakFlag;
+                        }
+                        if (!GetDT(readStream, num2, out DateTime DT_index2))
+                        {
+                            readStream.Close();
+                            return false;
+                        }
+                        if (BreakFlag)
+                        {
+                            readStream.Close();
+                            return BreakFlag;
+                        }
+                        if (!GetDT(readStream, iW - L_pen, out DateTime DT_index3))
+                        {
+                            readStream.Close();
+                            return false;
+                        }
+                        if (BreakFlag)
+                        {
+                            readStream.Close();
+                            return BreakFlag;
+                        }
+                        // Later than the newest record: -1 gets the newest record, 1 gets the
+                        // write position (past the data), and 0 fails.
+                        if (DT_index > DT_index3)
+                        {
+                            bool flag = true;
+                            switch (IndexType)
+                            {
+                                case -1:
+                                    myPen.iR = iW - L_pen;
+                                    break;
+                                case 0:
+                                    flag = false;
+                                    break;
+                                default:
+                                    myPen.iR = iW;
+                                    break;
+                            }
+                            readStream.Close();
+                            myPen.iD = num;
+                            return flag;
+                        }
+                        // Earlier than the record at offset 0: if the file has wrapped, the older
+                        // segment from iW to the end is checked. Otherwise the time is before all
+                        // the data, and the else branch handles it.
+                        if (DT_index < DT_index2 && num3 - iW >= L_pen)
+                        {
+                            if (BreakFlag)
+                            {
+                                readStream.Close();
+                                return BreakFlag;
+                            }
+                            if (!GetDT(readStream, iW, out DT_index2))
+                            {
+                                readStream.Close();
+                                return false;
+                            }
+                            if (BreakFlag)
+                            {
+                                readStream.Close();
+                                return BreakFlag;
+                            }
+                            if (!GetDT(readStream, num3 - L_pen, out DT_index3))
+                            {
+                                readStream.Close();
+                                return false;
+                            }
+                            if (BreakFlag)
+                            {
+                                readStream.Close();
+                                return BreakFlag;
+                            }
+                            // Earlier than the oldest record: -1 has nothing before it (-1), and 1
+                            // gets the oldest record, at iW.
+                            if (DT_index < DT_index2)
+                            {
+                                bool flag = true;
+                                switch (IndexType)
+                                {
+                                    case -1:
+                                        myPen.iR = -1L;
+                                        break;
+                                    case 0:
+                                        flag = false;
+                                        break;
+                                    default:
+                                        myPen.iR = iW;
+                                        break;
+                                }
+                                readStream.Close();
+                                myPen.iD = num;
+                                return flag;
+                            }
+                            // Later than the end of the older segment, yet earlier than offset 0:
+                            // the time falls in the seam, so -1 gets the last record of the file
+                            // and 1 gets offset 0.
+                            if (DT_index > DT_index3)
+                            {
+                                bool flag = true;
+                                switch (IndexType)
+                                {
+                                    case -1:
+                                        myPen.iR = num3 - L_pen;
+                                        break;
+                                    case 0:
+                                        flag = false;
+                                        break;
+                                    default:
+                                        myPen.iR = num2;
+                                        break;
+                                }
+                                readStream.Close();
+                                myPen.iD = num;
+                                return flag;
+                            }
+                            // The time lies inside the older segment, so the search range becomes
+                            // [iW, Length).
+                            num2 = iW;
+                        }
+                        else
+                        {
+                            bool flag = true;
+                            switch (IndexType)
+                            {
+                                case -1:
+                                    myPen.iR = -1L;
+                                    break;
+                                case 0:
+                                    flag = false;
+                                    break;
+                                default:
+                                    myPen.iR = 0L;
+                                    break;
+                            }
+                            readStream.Close();
+                            myPen.iD = num;
+                            return flag;
+                        }
+                        // Otherwise the time lies inside the newer segment, so the search range
+                        // becomes [0, iW).
+                        if (num2 != iW)
+                            num3 = iW;
+                    }
+                    double num4 = (double)(num3 - num2);
+                    // The first probe is the last record of the range. When the range length is
+                    // not a multiple of L_pen, 8 bytes (L_pen / 2 + 1) are added.
+                    long num5 = num3 - L_pen;
+                    if (Math.Floor(num4 / (double)L_pen) != (double)(num4 / (double)L_pen))
+                        num5 += (int)Math.Floor(L_pen / 2d) + 1;
+                    byte b = 1;
+                    byte b2 = 0;
+                    while (b != 0)
+                    {
+                        if (BreakFlag)
+                        {
+                            readStream.Close();
+                            return BreakFlag;
+                        }
+                        if (!GetDT(readStream, num5, L_pen, out DateTime dT, out b2))
+                        {
+                            readStream.Close();
+                            return false;
+                        }
+                        if (BreakFlag)
+                        {
+                            readStream.Close();
+                            return BreakFlag;
+                        }
+                        // b: 0 means the probe equals DT_index, 1 means the probe is later (lower
+                        // the upper bound), and 2 means the probe is earlier (raise the lower
+                        // bound).
+                        b = ((DT_index != dT) ? ((byte)(Convert.ToByte(DT_index > dT) + 1)) : ((byte)0));
+                        switch (b)
+                        {
+                            case 0:
+                                // An exact match on a record with error code 190 or 191 pulls the
+                                // upper bound down but ends the loop all the same, because b is 0.
+                                if (b2 == 190 || b2 == 191)
+                                    num3 = num5;
+                                break;
+                            case 1:
+                                num3 = num5;
+                                break;
+                            case 2:
+                                num2 = num5;
+                                break;
+                        }
+                        if (b != 0)
+                        {
+                            // Bisection step. Example with L_pen = 15 and a range of 45 bytes: the
+                            // half is 22.5, so the probe is num2 + 22 + 8 = num2 + 30, a record
+                            // start. A 60-byte range gives num2 + 30 directly.
+                            num4 = (double)(num3 - num2);
+                            num4 /= 2d;
+                            // The loop stops once the range is under one record wide, leaving num5
+                            // on the last probe.
+                            if (Math.Abs(num4) < L_pen)
+                                break;
+                            num5 = num2 + (long)Math.Floor(Math.Abs(num4));
+                            if (Math.Floor(num4) != num4)
+                                num5 += (int)Math.Floor(L_pen / 2d) + 1;
+                        }
+                    }
+                    switch (b)
+                    {
+                        case 0:
+                            myPen.iR = num5;
+                            break;
+                        case 1:
+                            // With no exact match, the last probe was later than DT_index. -1
+                            // steps back one record, and an offset below 0 becomes -1, meaning no
+                            // record.
+                            if (IndexType == -1)
+                                num5 -= L_pen;
+                            if (num5 < 0)
+                                num5 = -1L;
+                            myPen.iR = num5;
+                            break;
+                        case 2:
+                            // The last probe was earlier than DT_index, so 1 steps forward one
+                            // record.
+                            if (IndexType == 1)
+                                num5 += L_pen;
+                            myPen.iR = num5;
+                            break;
+                    }
+                    readStream.Close();
+                    myPen.iD = num;
+                    // Exact mode (0) succeeds only on an exact timestamp match. The other modes
+                    // succeed with the nearest record found.
+                    return (byte)0 == b || IndexType != 0;
+
+                }
+                catch (Exception)
+                {
+                    if (readStream != null)
+                        readStream.Close();
+                    return false;
+                }
+            }
+        }
+
+		/// <summary>
+		/// Установить тот (ближайший) индекс booking файла, к DT_index, где линейные данные, а не intg/event/fail или отсутствие данных.
+		/// </summary>
+		/// <param name="readStream">Поток чтения файла букинга</param>
+		/// <param name="DT_index">Время, к которому нужно позиционированность</param>
+		/// <param name="IndexType">Тип индекса : -1 - ближний индекс налева, 0 - ближний индекс направо, > 0 - соответствующий индекс</param>
+		/// <param name="iW">Индекс верхней границы в файле букинга</param>
+		/// <param name="L_rec">Длина записи в файле букинга</param>
+		/// <param name="Index">Найденный индекс</param>
+		/// <returns></returns>
+        public bool GetIndex(FileStream readStream, DateTime DT_index, int IndexType, long iW, byte L_rec, out long Index)
+        {
+            lock (this)
+            {
+                long num = 0L;
+                long num2 = 0L;
+                long num3 = 0L;
+                DateTime dT;
+                Index = 0L;
+                try
+                {
+                    if (IndexType < -1 || IndexType > 1)
+                        return false;
+                    num = 0L;
+                    num2 = readStream.Length;
+                    // A write position outside the file is recomputed by scanning the stream.
+                    if (iW < 0L || iW > readStream.Length)
+                    {
+                        if (!GetIndex(readStream, L_rec, out num3))
+                            return false;
+                        iW = num3;
+                    }
+                    long num4 = iW;
+                    if (num4 - L_rec - num >= (long)L_rec)
+                    {
+                        if (BreakFlag)
+                            return BreakFlag;
+                        if (!GetDT(readStream, num, out DateTime DT_index2))
+                            return false;
+                        if (BreakFlag)
+                            return BreakFlag;
+                        if (!GetDT(readStream, num4 - L_rec, out DateTime DT_index3))
+                            return false;
+                        if (BreakFlag)
+                            return BreakFlag;
+                        if (DT_index > DT_index3)
+                        {
+                            bool result = true;
+                            switch (IndexType)
+                            {
+                                case -1:
+                                    Index = num4 - L_rec;
+                                    break;
+                                case 0:
+                                    result = false;
+                                    break;
+                                default:
+                                    Index = num4;
+                                    break;
+                            }
+                            return result;
+                        }
+                        if (DT_index < DT_index2 && num2 - num4 >= (long)L_rec)
+                        {
+                            if (BreakFlag)
+                                return BreakFlag;
+                            if (!GetDT(readStream, num4, out DT_index2))
+                            {
+                                // Only these two failure paths close the caller's stream; the
+                                // other returns leave it open for the caller.
+                                readStream.Close();
+                                return false;
+                            }
+                            if (BreakFlag)
+                                return BreakFlag;
+                            if (!GetDT(readStream, num2 - L_rec, out DT_index3))
+                            {
+                                readStream.Close();
+                                return false;
+                            }
+                            if (BreakFlag)
+                                return BreakFlag;
+                            if (DT_index < DT_index2)
+                            {
+                                bool result = true;
+                                switch (IndexType)
+                                {
+                                    case -1:
+                                        Index = -1L;
+                                        break;
+                                    case 0:
+                                        result = false;
+                                        break;
+                                    default:
+                                        Index = num4;
+                                        break;
+                                }
+                                return result;
+                            }
+                            if (DT_index > DT_index3)
+                            {
+                                bool result = true;
+                                switch (IndexType)
+                                {
+                                    case -1:
+                                        Index = num2 - L_rec;
+                                        break;
+                                    case 0:
+                                        result = false;
+                                        break;
+                                    default:
+                                        Index = num;
+                                        break;
+                                }
+                                return result;
+                            }
+                            num = num4;
+                        }
+                        else
+                        {
+                            bool result = true;
+                            switch (IndexType)
+                            {
+                                case -1:
+                                    Index = -1L;
+                                    break;
+                                case 0:
+                                    result = false;
+                                    break;
+                                default:
+                                    Index = 0L;
+                                    break;
+                            }
+                            return result;
+                        }
+                        if (num != num4)
+                            num2 = num4;
+                    }
+                    double num6 = (double)(num2 - num);
+                    long num5 = num2 - L_rec;
+                    if (Math.Floor(num6 / L_rec) != num6 / L_rec)
+                        num5 += (int)Math.Floor((double)L_rec / 2.0) + 1;
+                    byte b = 1;
+                    byte b2 = 0;
+                    // Unlike SetIndex, an exact match on a record with code 190 or 191 keeps the
+                    // search going, with the upper bound moved onto that record.
+                    while (b != 0 || b2 == 190 || b2 == 191)
+                    {
+                        if (BreakFlag)
+                            return BreakFlag;
+                        if (!GetDT(readStream, num5, L_rec, out dT, out b2))
+                            return false;
+                        if (BreakFlag)
+                            return BreakFlag;
+                        b = ((DT_index != dT) ? ((byte)(Convert.ToByte(DT_index > dT) + 1)) : ((byte)0));
+                        switch (b)
+                        {
+                            case 0:
+                                if (b2 == 190 || b2 == 191)
+                                    num2 = num5;
+                                break;
+                            case 1:
+                                num2 = num5;
+                                break;
+                            case 2:
+                                num = num5;
+                                break;
+                        }
+                        if (b != 0 || b2 == 190 || b2 == 191)
+                        {
+                            num6 = (double)(num2 - num);
+                            num6 /= 2.0;
+                            if (Math.Abs(num6) < L_rec)
+                                break;
+                            num5 = num + (long)Math.Floor(Math.Abs(num6));
+                            if (Math.Floor(num6) != num6)
+                                num5 += (int)Math.Floor((double)L_rec / 2.0) + 1;
+                        }
+                    }
+                    switch (b)
+                    {
+                        case 0:
+                            switch (b2)
+                            {
+                                // A 190 or 191 record never becomes the result; the method returns
+                                // false for it below.
+                                default:
+                                    Index = num5;
+                                    break;
+                                case 190:
+                                case 191:
+                                    break;
+                            }
+                            break;
+                        case 1:
+                            if (IndexType == -1)
+                                num5 -= L_rec;
+                            if (num5 < 0)
+                                num5 = -1L;
+                            Index = num5;
+                            break;
+                        case 2:
+                            if (IndexType == 1)
+                                num5 += L_rec;
+                            Index = num5;
+                            break;
+                    }
+                    if (b2 == 190 || b2 == 191)
+                        return false;
+                    return (byte)0 == b || IndexType != 0;
+                }
+                catch (Exception)
+                {
+                    return false;
+                }
+            }
+        }
+
+		/// <summary>
+		/// Установить тот (ближайший) индекс booking файла, к DT_index, где линейные данные, а не intg/event/fail или отсутствие данных.
+		/// </summary>
+		/// <param name="mySet">Данные, содержащие имя файла и DT_index</param>
+		/// <param name="DT_index">Время, к которому нужно позиционированность</param>
+		/// <param name="IndexType">Тип индекса : -1 - ближний индекс налева, 0 - ближний индекс направо, > 0 - соответствующий индекс</param>
+		/// <returns></returns>
+        public bool SetIndex(Ust_Class mySet, DateTime DT_index, int IndexType)
+        {
+            if (BreakFlag)
+                return BreakFlag;
+            lock (this)
+            {
+                FileStream readStream = null;
+                try
+                {
+                    if (IndexType < -1 || IndexType > 1)
+                        return false;
+                    int num = -1;
+                    switch (IndexType)
+                    {
+                        case -1:
+                            {
+                                for (int i = 0; i < mySet.ar_iW.Length; i++)
+                                    if (mySet.ar_iW[i] != -1L && DT_index >= mySet.ParentPen.arDT1[i])
+                                        num = i;
+                                break;
+                            }
+                        case 0:
+                            {
+                                for (int j = 0; j < mySet.ar_iW.Length; j++)
+                                    if (mySet.ar_iW[j] != -1L && DT_index >= mySet.ParentPen.arDT1[j] && DT_index <= mySet.ParentPen.arDT2[j])
+                                    {
+                                        num = j;
+                                        break;
+                                    }
+                                break;
+                            }
+                        case 1:
+                            {
+                                for (int k = mySet.ar_iW.Length - 1; k >= 0; k--)
+                                    if (mySet.ar_iW[k] != -1L && DT_index <= mySet.ParentPen.arDT2[k])
+                                        num = k;
+                                break;
+                            }
+                    }
+                    if (num == -1)
+                        return false;
+                    string s = mySet.ParentPen.arD[num] + "\\" + mySet.ParentPen.Name + "\\" + mySet.Name + fileextUst;
+                    if (!File.Exists(s))
+                        return false;
+                    readStream = new FileStream(s, FileMode.Open, FileAccess.Read);
+                    if (readStream == null)
+                        return false;
+                    if (BreakFlag)
+                    {
+                        readStream.Close();
+                        return false;
+                    }
+                    long num2 = 0L;
+                    long num3 = readStream.Length;
+                    mySet.iW = mySet.ar_iW[num];
+                    long iW = mySet.iW;
+                    if (iW - L_set - num2 >= L_set)
+                    {
+                        if (BreakFlag)
+                        {
+                            readStream.Close();
+                            return BreakFlag;
+                        }
+                        if (!GetDT(readStream, num2, out DateTime DT_index2))
+                        {
+                            readStream.Close();
+                            return false;
+                        }
+                        if (BreakFlag)
+                        {
+                            readStream.Close();
+                            return BreakFlag;
+                        }
+                        if (!GetDT(readStream, iW - L_set, out DateTime DT_index3))
+                        {
+                            readStream.Close();
+                            return false;
+                        }
+                        if (BreakFlag)
+                        {
+                            readStream.Close();
+                            return BreakFlag;
+                        }
+                        if (DT_index > DT_index3)
+                        {
+                            bool flag = true;
+                            switch (IndexType)
+                            {
+                                case -1:
+                                    mySet.iR = iW - L_set;
+                                    break;
+                                case 0:
+                                    flag = false;
+                                    break;
+                                default:
+                                    mySet.iR = iW;
+                                    break;
+                            }
+                            readStream.Close();
+                            mySet.iD = num;
+                            return flag;
+                        }
+                        if (DT_index < DT_index2 && num3 - iW >= L_set)
+                        {
+                            if (BreakFlag)
+                            {
+                                readStream.Close();
+                                return BreakFlag;
+                            }
+                            if (!GetDT(readStream, iW, out DT_index2))
+                            {
+                                readStream.Close();
+                                return false;
+                            }
+                            if (BreakFlag)
+                            {
+                                readStream.Close();
+                                return BreakFlag;
+                            }
+                            if (!GetDT(readStream, num3 - L_set, out DT_index3))
+                            {
+                                readStream.Close();
+                                return false;
+                            }
+                            if (BreakFlag)
+                            {
+                                readStream.Close();
+                                return BreakFlag;
+                            }
+                            if (DT_index < DT_index2)
+                            {
+                                bool flag = true;
+                                switch (IndexType)
+                                {
+                                    case -1:
+                                        mySet.iR = -1L;
+                                        break;
+                                    case 0:
+                                        flag = false;
+                                        break;
+                                    default:
+                                        mySet.iR = iW;
+                                        break;
+                                }
+                                readStream.Close();
+                                mySet.iD = num;
+                                return flag;
+                            }
+                            if (DT_index > DT_index3)
+                            {
+                                bool flag = true;
+                                switch (IndexType)
+                                {
+                                    case -1:
+                                        mySet.iR = num3 - L_set;
+                                        break;
+                                    case 0:
+                                        flag = false;
+                                        break;
+                                    default:
+                                        mySet.iR = num2;
+                                        break;
+                                }
+                                readStream.Close();
+                                mySet.iD = num;
+                                return flag;
+                            }
+                            num2 = iW;
+                        }
+                        else
+                        {
+                            bool flag = true;
+                            switch (IndexType)
+                            {
+                                case -1:
+                                    mySet.iR = -1L;
+                                    break;
+                                case 0:
+                                    flag = false;
+                                    break;
+                                default:
+                                    mySet.iR = 0L;
+                                    break;
+                            }
+                            readStream.Close();
+                            mySet.iD = num;
+                            return flag;
+                        }
+                        if (num2 != iW)
+                            num3 = iW;
+                    }
+                    double num4 = (double)(num3 - num2);
+                    long num5 = num3 - L_set;
+                    // L_set is 7, so the adjustment is 3 + 1 = 4. Example: a 21-byte range halves
+                    // to 10.5, and the probe is num2 + 10 + 4 = num2 + 14, the third record.
+                    if (Math.Floor(num4 / L_set) != num4 / L_set)
+                        num5 += (int)Math.Floor(3.0) + 1;
+                    byte b = 1;
+                    byte b2 = 0;
+                    while (b != 0)
+                    {
+                        if (BreakFlag)
+                        {
+                            readStream.Close();
+                            return BreakFlag;
+                        }
+                        if (!GetDT(readStream, num5, L_set, out DateTime dT, out b2))
+                        {
+                            readStream.Close();
+                            return false;
+                        }
+                        if (BreakFlag)
+                        {
+                            readStream.Close();
+                            return BreakFlag;
+                        }
+                        b = ((DT_index != dT) ? ((byte)(Convert.ToByte(DT_index > dT) + 1)) : ((byte)0));
+                        switch (b)
+                        {
+                            case 0:
+                                if (b2 == 190 || b2 == 191)
+                                    num3 = num5;
+                                break;
+                            case 1:
+                                num3 = num5;
+                                break;
+                            case 2:
+                                num2 = num5;
+                                break;
+                        }
+                        if (b != 0)
+                        {
+                            num4 = (double)(num3 - num2);
+                            num4 /= 2d;
+                            if (Math.Abs(num4) < L_set)
+                                break;
+                            num5 = num2 + (long)Math.Floor(Math.Abs(num4));
+                            if (Math.Floor(num4) != num4)
+                                num5 += (int)Math.Floor(3.0) + 1;
+                        }
+                    }
+                    switch (b)
+                    {
+                        case 0:
+                            mySet.iR = num5;
+                            break;
+                        case 1:
+                            if (IndexType == -1)
+                                num5 -= L_set;
+                            if (num5 < 0)
+                                num5 = -1L;
+                            mySet.iR = num5;
+                            break;
+                        case 2:
+                            if (IndexType == 1)
+                                num5 += L_set;
+                            mySet.iR = num5;
+                            break;
+                    }
+                    readStream.Close();
+                    mySet.iD = num;
+                    return (byte)0 == b || IndexType != 0;
+                }
+                catch (Exception)
+                {
+                    if (readStream != null)
+                        readStream.Close();
+                    return false;
+                }
+            }
+        }
+
+		/// <summary>
+		/// Установить тот (ближайший) индекс booking файла, к DT_index, где линейные данные, а не intg/event/fail или отсутствие данных.
+		/// </summary>
+		/// <param name="mySet">Данные, содержащие имя файла и DT_index</param>
+		/// <param name="DT_index">Время, к которому нужно позиционированность</param>
+		/// <param name="IndexType">Тип индекса : -1 - ближний индекс налева, 0 - ближний индекс направо, > 0 - соответствующий индекс</param>
+		/// <returns></returns>
+        public bool SetIndex(Trend_Class mySet, DateTime DT_index, int IndexType)
+        {
+            if (BreakFlag)
+                return BreakFlag;
+            lock (this)
+            {
+                FileStream readStream = null;
+                try
+                {
+                    if (IndexType < -1 || IndexType > 1)
+                        return false;
+                    int num = -1;
+                    switch (IndexType)
+                    {
+                        case -1:
+                            {
+                                for (int i = 0; i < mySet.ar_iW.Length; i++)
+                                    if (mySet.ar_iW[i] != -1L && DT_index >= mySet.ParentPen.arDT1[i])
+                                        num = i;
+                                break;
+                            }
+                        case 0:
+                            {
+                                for (int j = 0; j < mySet.ar_iW.Length; j++)
+                                    if (mySet.ar_iW[j] != -1L && DT_index >= mySet.ParentPen.arDT1[j] && DT_index <= mySet.ParentPen.arDT2[j])
+                                    {
+                                        num = j;
+                                        break;
+                                    }
+                                break;
+                            }
+                        case 1:
+                            {
+                                for (int k = mySet.ar_iW.Length - 1; k >= 0; k--)
+                                    if (mySet.ar_iW[k] != -1L && DT_index <= mySet.ParentPen.arDT2[k])
+                                        num = k;
+                                break;
+                            }
+                    }
+                    if (num == -1)
+                        return false;
+                    string s = mySet.ParentPen.arD[num] + "\\" + mySet.ParentPen.Name + "\\" + mySet.Name + fileextTrend;
+                    if (!File.Exists(s))
+                        return false;
+                    readStream = new FileStream(s, FileMode.Open, FileAccess.Read);
+                    if (readStream == null)
+                        return false;
+                    if (BreakFlag)
+                    {
+                        readStream.Close();
+                        return false;
+                    }
+                    long num2 = 0L;
+                    long num3 = readStream.Length;
+                    mySet.iW = mySet.ar_iW[num];
+                    long iW = mySet.iW;
+                    if (iW - L_set - num2 >= L_set)
+                    {
+                        if (BreakFlag)
+                        {
+                            readStream.Close();
+                            return BreakFlag;
+                        }
+                        if (!GetDT(readStream, num2, out DateTime DT_index2))
+                        {
+                            readStream.Close();
+                            return false;
+                        }
+                        if (BreakFlag)
+                        {
+                            readStream.Close();
+                            return BreakFlag;
+                        }
+                        if (!GetDT(readStream, iW - L_set, out DateTime DT_index3))
+                        {
+                            readStream.Close();
+                            return false;
+                        }
+                        if (BreakFlag)
+                        {
+                            readStream.Close();
+                            return BreakFlag;
+                        }
+                        if (DT_index > DT_index3)
+                        {
+                            bool flag = true;
+                            switch (IndexType)
+                            {
+                                case -1:
+                                    mySet.iR = iW - L_set;
+                                    break;
+                                case 0:
+                                    flag = false;
+                                    break;
+                                default:
+                                    mySet.iR = iW;
+                                    break;
+                            }
+                            readStream.Close();
+                            mySet.iD = num;
+                            return flag;
+                        }
+                        if (DT_index < DT_index2 && num3 - iW >= L_set)
+                        {
+                            if (BreakFlag)
+                            {
+                                readStream.Close();
+                                return BreakFlag;
+                            }
+                            if (!GetDT(readStream, iW, out DT_index2))
+                            {
+                                readStream.Close();
+                                return false;
+                            }
+                            if (BreakFlag)
+                            {
+                                readStream.Close();
+                                return BreakFlag;
+                            }
+                            if (!GetDT(readStream, num3 - L_set, out DT_index3))
+                            {
+                                readStream.Close();
+                                return false;
+                            }
+                            if (BreakFlag)
+                            {
+                                readStream.Close();
+                                return BreakFlag;
+                            }
+                            if (DT_index < DT_index2)
+                            {
+                                bool flag = true;
+                                switch (IndexType)
+                                {
+                                    case -1:
+                                        mySet.iR = -1L;
+                                        break;
+                                    case 0:
+                                        flag = false;
+                                        break;
+                                    default:
+                                        mySet.iR = iW;
+                                        break;
+                                }
+                                readStream.Close();
+                                mySet.iD = num;
+                                return flag;
+                            }
+                            if (DT_index > DT_index3)
+                            {
+                                bool flag = true;
+                                switch (IndexType)
+                                {
+                                    case -1:
+                                        mySet.iR = num3 - L_set;
+                                        break;
+                                    case 0:
+                                        flag = false;
+                                        break;
+                                    default:
+                                        mySet.iR = num2;
+                                        break;
+                                }
+                                readStream.Close();
+                                mySet.iD = num;
+                                return flag;
+                            }
+                            num2 = iW;
+                        }
+                        else
+                        {
+                            bool flag = true;
+                            switch (IndexType)
+                            {
+                                case -1:
+                                    mySet.iR = -1L;
+                                    break;
+                                case 0:
+                                    flag = false;
+                                    break;
+                                default:
+                                    mySet.iR = 0L;
+                                    break;
+                            }
+                            readStream.Close();
+                            mySet.iD = num;
+                            return flag;
+                        }
+                        if (num2 != iW)
+                            num3 = iW;
+                    }
+                    double num4 = (double)(num3 - num2);
+                    long num5 = num3 - L_set;
+                    if (Math.Floor(num4 / L_set) != num4 / L_set)
+                        num5 += (int)Math.Floor(3.0) + 1;
+                    byte b = 1;
+                    byte b2 = 0;
+                    while (b != 0)
+                    {
+                        if (BreakFlag)
+                        {
+                            readStream.Close();
+                            return BreakFlag;
+                        }
+                        if (!GetDT(readStream, num5, L_set, out DateTime dT, out b2))
+                        {
+                            readStream.Close();
+                            return false;
+                        }
+                        if (BreakFlag)
+                        {
+                            readStream.Close();
+                            return BreakFlag;
+                        }
+                        b = ((DT_index != dT) ? ((byte)(Convert.ToByte(DT_index > dT) + 1)) : ((byte)0));
+                        switch (b)
+                        {
+                            case 0:
+                                if (b2 == 190 || b2 == 191)
+                                    num3 = num5;
+                                break;
+                            case 1:
+                                num3 = num5;
+                                break;
+                            case 2:
+                                num2 = num5;
+                                break;
+                        }
+                        if (b != 0)
+                        {
+                            num4 = (double)(num3 - num2);
+                            num4 /= 2d;
+                            if (Math.Abs(num4) < L_set)
+                                break;
+                            num5 = num2 + (long)Math.Floor(Math.Abs(num4));
+                            if (Math.Floor(num4) != num4)
+                                num5 += (int)Math.Floor(3.0) + 1;
+                        }
+                    }
+                    switch (b)
+                    {
+                        case 0:
+                            mySet.iR = num5;
+                            break;
+                        case 1:
+                            if (IndexType == -1)
+                                num5 -= L_set;
+                            if (num5 < 0)
+                                num5 = -1L;
+                            mySet.iR = num5;
+                            break;
+                        case 2:
+                            if (IndexType == 1)
+                                num5 += L_set;
+                            mySet.iR = num5;
+                            break;
+                    }
+                    readStream.Close();
+                    mySet.iD = num;
+                    return (byte)0 == b || IndexType != 0;
+                }
+                catch (Exception)
+                {
+                    if (readStream != null)
+                        readStream.Close();
+                    return false;
+                }
+            }
+        }
+
+		/// <summary>
+		/// Установить тот (ближайший) индекс booking файла, к DT_index, где линейные данные, а не intg/event/fail или отсутствие данных.
+		/// </summary>
+		/// <param name="mySet">Данные, содержащие имя файла и DT_index</param>
+		/// <param name="DT_index">Время, к которому нужно позиционированность</param>
+		/// <param name="IndexType">Тип индекса : -1 - ближний индекс налева, 0 - ближний индекс направо, > 0 - соответствующий индекс</param>
+		/// <returns></returns>
+        public bool SetIndex(Event_Class mySet, DateTime DT_index, int IndexType)
+        {
+            if (BreakFlag)
+                return BreakFlag;
+            lock (this)
+            {
+                FileStream readStream = null;
+                try
+                {
+                    if (IndexType < -1 || IndexType > 1)
+                        return false;
+                    int num = -1;
+                    switch (IndexType)
+                    {
+                        case -1:
+                            {
+                                for (int i = 0; i < mySet.ar_iW.Length; i++)
+                                    if (mySet.ar_iW[i] != -1L && DT_index >= mySet.arDT1[i])
+                                        num = i;
+                                break;
+                            }
+                        case 0:
+                            {
+                                for (int j = 0; j < mySet.ar_iW.Length; j++)
+                                    if (mySet.ar_iW[j] != -1L && DT_index >= mySet.arDT1[j] && DT_index <= mySet.arDT2[j])
+                                    {
+                                        num = j;
+                                        break;
+                                    }
+                                break;
+                            }
+                        case 1:
+                            {
+                                for (int k = mySet.ar_iW.Length - 1; k >= 0; k--)
+                                    if (mySet.ar_iW[k] != -1L && DT_index <= mySet.arDT2[k])
+                                        num = k;
+                                break;
+                            }
+                    }
+                    if (num == -1)
+                        return false;
+                    string s = mySet.arD[num] + "\\" + mySet.Name + fileextEvent;
+                    if (!File.Exists(s))
+                        return false;
+                    readStream = new FileStream(s, FileMode.Open, FileAccess.Read);
+                    if (readStream == null)
+                        return false;
+                    if (BreakFlag)
+                    {
+                        readStream.Close();
+                        return false;
+                    }
+                    long num2 = 0L;
+                    long num3 = readStream.Length;
+                    mySet.iW = mySet.ar_iW[num];
+                    long iW = mySet.iW;
+                    if (iW - L_set - num2 >= L_set)
+                    {
+                        if (BreakFlag)
+                        {
+                            readStream.Close();
+                            return BreakFlag;
+                        }
+                        if (!GetDT(readStream, num2, out DateTime DT_index2))
+                        {
+                            readStream.Close();
+                            return false;
+                        }
+                        if (BreakFlag)
+                        {
+                            readStream.Close();
+                            return BreakFlag;
+                        }
+                        if (!GetDT(readStream, iW - L_set, out DateTime DT_index3))
+                        {
+                            readStream.Close();
+                            return false;
+                        }
+                        if (BreakFlag)
+                        {
+                            readStream.Close();
+                            return BreakFlag;
+                        }
+                        if (DT_index > DT_index3)
+                        {
+                            bool flag = true;
+                            switch (IndexType)
+                            {
+                                case -1:
+                                    mySet.iR = iW - L_set;
+                                    break;
+                                case 0:
+                                    flag = false;
+                                    break;
+                                default:
+                                    mySet.iR = iW;
+                                    break;
+                            }
+                            readStream.Close();
+                            mySet.iD = num;
+                            return flag;
+                        }
+                        if (DT_index < DT_index2 && num3 - iW >= L_set)
+                        {
+                            if (BreakFlag)
+                            {
+                                readStream.Close();
+                                return BreakFlag;
+                            }
+                            if (!GetDT(readStream, iW, out DT_index2))
+                            {
+                                readStream.Close();
+                                return false;
+                            }
+                            if (BreakFlag)
+                            {
+                                readStream.Close();
+                                return BreakFlag;
+                            }
+                            if (!GetDT(readStream, num3 - L_set, out DT_index3))
+                            {
+                                readStream.Close();
+                                return false;
+                            }
+                            if (BreakFlag)
+                            {
+                                readStream.Close();
+                                return BreakFlag;
+                            }
+                            if (DT_index < DT_index2)
+                            {
+                                bool flag = true;
+                                switch (IndexType)
+                                {
+                                    case -1:
+                                        mySet.iR = -1L;
+                                        break;
+                                    case 0:
+                                        flag = false;
+                                        break;
+                                    default:
+                                        mySet.iR = iW;
+                                        break;
+                                }
+                                readStream.Close();
+                                mySet.iD = num;
+                                return flag;
+                            }
+                            if (DT_index > DT_index3)
+                            {
+                                bool flag = true;
+                                switch (IndexType)
+                                {
+                                    case -1:
+                                        mySet.iR = num3 - L_set;
+                                        break;
+                                    case 0:
+                                        flag = false;
+                                        break;
+                                    default:
+                                        mySet.iR = num2;
+                                        break;
+                                }
+                                readStream.Close();
+                                mySet.iD = num;
+                                return flag;
+                            }
+                            num2 = iW;
+                        }
+                        else
+                        {
+                            bool flag = true;
+                            switch (IndexType)
+                            {
+                                case -1:
+                                    mySet.iR = -1L;
+                                    break;
+                                case 0:
+                                    flag = false;
+                                    break;
+                                default:
+                                    mySet.iR = 0L;
+                                    break;
+                            }
+                            readStream.Close();
+                            mySet.iD = num;
+                            return flag;
+                        }
+                        if (num2 != iW)
+                            num3 = iW;
+                    }
+                    double num4 = (double)(num3 - num2);
+                    long num5 = num3 - L_set;
+                    if (Math.Floor(num4 / L_set) != num4 / L_set)
+                        num5 += (int)Math.Floor(3.0) + 1;
+                    byte b = 1;
+                    byte b2 = 0;
+                    while (b != 0)
+                    {
+                        if (BreakFlag)
+                        {
+                            readStream.Close();
+                            return BreakFlag;
+                        }
+                        if (!GetDT(readStream, num5, L_set, out DateTime dT, out b2))
+                        {
+                            readStream.Close();
+                            return false;
+                        }
+                        if (BreakFlag)
+                        {
+                            readStream.Close();
+                            return BreakFlag;
+                        }
+                        b = ((DT_index != dT) ? ((byte)(Convert.ToByte(DT_index > dT) + 1)) : ((byte)0));
+                        switch (b)
+                        {
+                            case 0:
+                                if (b2 == 190 || b2 == 191)
+                                    num3 = num5;
+                                break;
+                            case 1:
+                                num3 = num5;
+                                break;
+                            case 2:
+                                num2 = num5;
+                                break;
+                        }
+                        if (b != 0)
+                        {
+                            num4 = (double)(num3 - num2);
+                            num4 /= 2d;
+                            if (Math.Abs(num4) < L_set)
+                                break;
+                            num5 = num2 + (long)Math.Floor(Math.Abs(num4));
+                            if (Math.Floor(num4) != num4)
+                                num5 += (int)Math.Floor(3.0) + 1;
+                        }
+                    }
+                    switch (b)
+                    {
+                        case 0:
+                            mySet.iR = num5;
+                            break;
+                        case 1:
+                            if (IndexType == -1)
+                                num5 -= L_set;
+                            if (num5 < 0)
+                                num5 = -1L;
+                            mySet.iR = num5;
+                            break;
+                        case 2:
+                            if (IndexType == 1)
+                                num5 += L_set;
+                            mySet.iR = num5;
+                            break;
+                    }
+                    readStream.Close();
+                    mySet.iD = num;
+                    return (byte)0 == b || IndexType != 0;
+                }
+                catch (Exception)
+                {
+                    if (readStream != null)
+                        readStream.Close();
+                    return false;
+                }
+            }
+        }
+
+		/// <summary>
+		/// Установить тот (ближайший) индекс booking файла, к DT_index, где линейные данные, а не intg/event/fail или отсутствие данных.
+		/// </summary>
+		/// <param name="mySet">Данные, содержащие имя файла и DT_index</param>
+		/// <param name="DT_index">Время, к которому нужно позиционированность</param>
+		/// <param name="IndexType">Тип индекса : -1 - ближний индекс налева, 0 - ближний индекс направо, > 0 - соответствующий индекс</param>
+		/// <returns></returns>
+        public bool SetIndex(Relay_Class mySet, DateTime DT_index, int IndexType)
+        {
+            if (BreakFlag)
+                return BreakFlag;
+            lock (this)
+            {
+                FileStream readStream = null;
+                try
+                {
+                    if (IndexType < -1 || IndexType > 1)
+                        return false;
+                    int num = -1;
+                    switch (IndexType)
+                    {
+                        case -1:
+                            {
+                                for (int i = 0; i < mySet.ar_iW.Length; i++)
+                                    if (mySet.ar_iW[i] != -1L && DT_index >= mySet.arDT1[i])
+                                        num = i;
+                                break;
+                            }
+                        case 0:
+                            {
+                                for (int j = 0; j < mySet.ar_iW.Length; j++)
+                                    if (mySet.ar_iW[j] != -1L && DT_index >= mySet.arDT1[j] && DT_index <= mySet.arDT2[j])
+                                    {
+                                        num = j;
+                                        break;
+                                    }
+                                break;
+                            }
+                        case 1:
+                            {
+                                for (int k = mySet.ar_iW.Length - 1; k >= 0; k--)
+                                    if (mySet.ar_iW[k] != -1L && DT_index <= mySet.arDT2[k])
+                                        num = k;
+                                break;
+                            }
+                    }
+                    if (num == -1)
+                        return false;
+                    string s = mySet.arD[num] + "\\" + mySet.Name + fileextRele;
+                    if (!File.Exists(s))
+                        return false;
+                    readStream = new FileStream(s, FileMode.Open, FileAccess.Read);
+                    if (readStream == null)
+                        return false;
+                    if (BreakFlag)
+                    {
+                        readStream.Close();
+                        return false;
+                    }
+                    long num2 = 0L;
+                    long num3 = readStream.Length;
+                    mySet.iW = mySet.ar_iW[num];
+                    long iW = mySet.iW;
+                    if (iW - L_set - num2 >= L_set)
+                    {
+                        if (BreakFlag)
+                        {
+                            readStream.Close();
+                            return BreakFlag;
+                        }
+                        if (!GetDT(readStream, num2, out DateTime DT_index2))
+                        {
+                            readStream.Close();
+                            return false;
+                        }
+                        if (BreakFlag)
+                        {
+                            readStream.Close();
+                            return BreakFlag;
+                        }
+                        if (!GetDT(readStream, iW - L_set, out DateTime DT_index3))
+                        {
+                            readStream.Close();
+                            return false;
+                        }
+                        if (BreakFlag)
+                        {
+                            readStream.Close();
+                            return BreakFlag;
+                        }
+                        if (DT_index > DT_index3)
+                        {
+                            bool flag = true;
+                            switch (IndexType)
+                            {
+                                case -1:
+                                    mySet.iR = iW - L_set;
+                                    break;
+                                case 0:
+                                    flag = false;
+                                    break;
+                                default:
+                                    mySet.iR = iW;
+                                    break;
+                            }
+                            readStream.Close();
+                            mySet.iD = num;
+                            return flag;
+                        }
+                        if (DT_index < DT_index2 && num3 - iW >= L_set)
+                        {
+                            if (BreakFlag)
+                            {
+                                readStream.Close();
+                                return BreakFlag;
+                            }
+                            if (!GetDT(readStream, iW, out DT_index2))
+                            {
+                                readStream.Close();
+                                return false;
+                            }
+                            if (BreakFlag)
+                            {
+                                readStream.Close();
+                                return BreakFlag;
+                            }
+                            if (!GetDT(readStream, num3 - L_set, out DT_index3))
+                            {
+                                readStream.Close();
+                                return false;
+                            }
+                            if (BreakFlag)
+                            {
+                                readStream.Close();
+                                return BreakFlag;
+                            }
+                            if (DT_index < DT_index2)
+                            {
+                                bool flag = true;
+                                switch (IndexType)
+                                {
+                                    case -1:
+                                        mySet.iR = -1L;
+                                        break;
+                                    case 0:
+                                        flag = false;
+                                        break;
+                                    default:
+                                        mySet.iR = iW;
+                                        break;
+                                }
+                                readStream.Close();
+                                mySet.iD = num;
+                                return flag;
+                            }
+                            if (DT_index > DT_index3)
+                            {
+                                bool flag = true;
+                                switch (IndexType)
+                                {
+                                    case -1:
+                                        mySet.iR = num3 - L_set;
+                                        break;
+                                    case 0:
+                                        flag = false;
+                                        break;
+                                    default:
+                                        mySet.iR = num2;
+                                        break;
+                                }
+                                readStream.Close();
+                                mySet.iD = num;
+                                return flag;
+                            }
+                            num2 = iW;
+                        }
+                        else
+                        {
+                            bool flag = true;
+                            switch (IndexType)
+                            {
+                                case -1:
+                                    mySet.iR = -1L;
+                                    break;
+                                case 0:
+                                    flag = false;
+                                    break;
+                                default:
+                                    mySet.iR = 0L;
+                                    break;
+                            }
+                            readStream.Close();
+                            mySet.iD = num;
+                            return flag;
+                        }
+                        if (num2 != iW)
+                            num3 = iW;
+                    }
+                    double num4 = (double)(num3 - num2);
+                    long num5 = num3 - L_set;
+                    if (Math.Floor(num4 / L_set) != num4 / L_set)
+                        num5 += (int)Math.Floor(3.0) + 1;
+                    byte b = 1;
+                    byte b2 = 0;
+                    while (b != 0)
+                    {
+                        if (BreakFlag)
+                        {
+                            readStream.Close();
+                            return BreakFlag;
+                        }
+                        if (!GetDT(readStream, num5, L_set, out DateTime dT, out b2))
+                        {
+                            readStream.Close();
+                            return false;
+                        }
+                        if (BreakFlag)
+                        {
+                            readStream.Close();
+                            return BreakFlag;
+                        }
+                        b = ((DT_index != dT) ? ((byte)(Convert.ToByte(DT_index > dT) + 1)) : ((byte)0));
+                        switch (b)
+                        {
+                            case 0:
+                                if (b2 == 190 || b2 == 191)
+                                    num3 = num5;
+                                break;
+                            case 1:
+                                num3 = num5;
+                                break;
+                            case 2:
+                                num2 = num5;
+                                break;
+                        }
+                        if (b != 0)
+                        {
+                            num4 = (double)(num3 - num2);
+                            num4 /= 2d;
+                            if (Math.Abs(num4) < L_set)
+                                break;
+                            num5 = num2 + (long)Math.Floor(Math.Abs(num4));
+                            if (Math.Floor(num4) != num4)
+                                num5 += (int)Math.Floor(3.0) + 1;
+                        }
+                    }
+                    switch (b)
+                    {
+                        case 0:
+                            mySet.iR = num5;
+                            break;
+                        case 1:
+                            if (IndexType == -1)
+                                num5 -= L_set;
+                            if (num5 < 0)
+                                num5 = -1L;
+                            mySet.iR = num5;
+                            break;
+                        case 2:
+                            if (IndexType == 1)
+                                num5 += L_set;
+                            mySet.iR = num5;
+                            break;
+                    }
+                    readStream.Close();
+                    mySet.iD = num;
+                    return (byte)0 == b || IndexType != 0;
+                }
+                catch (Exception)
+                {
+                    if (readStream != null)
+                        readStream.Close();
+                    return false;
+                }
+            }
+        }
+
+		/// <summary>
+		/// Определение индекса в файле входа файла, где DT меньше или равно максимальной даты, содержащейся в бук
+		/// </summary>
+		/// <param name="myPen">Параметр с именем файла</param>
+		/// <param name="Index">Найденный индекс</param>
+		/// <returns></returns>
+        public bool GetIndex(Pen_Class myPen, out long Index)
+        {
+            lock (this)
+            {
+                FileStream readStream = null;
+                Index = 0L;
+                try
+                {
+                    // The path here is built from Name, not from a per-directory entry of the pen,
+                    // so only a file directly under Name is examined.
+                    string str = Name + "\\" + myPen.Name + fileextPen;
+                    if (!File.Exists(str))
+                        return false;
+                    readStream = new FileStream(str, FileMode.Open, FileAccess.Read);
+                    long num = 0L;
+                    long num2 = readStream.Length;
+                    // A file shorter than one record has no write position to find, so false is
+                    // returned rather than Index = 0.
+                    if (num2 - num < L_pen)
+                        return false;
+                    if (!GetDT(readStream, num, out DateTime DT))
+                        return false;
+                    double num3 = (double)(num2 - num);
+                    long num4 = num2 - L_pen;
+                    if (Math.Floor(num3 / L_pen) != num3 / L_pen)
+                        num4 += (int)Math.Floor((double)L_pen / 2.0) + 1;
+                    // Bisection for the write position: the first record's time is the reference,
+                    // and each probe after it replaces the reference and raises the lower bound.
+                    byte checkResult = 1;
+                    while (checkResult != 0)
+                    {
+                        if (!CheckDT(readStream, num4, DT, out DateTime toCheckDT, out checkResult))
+                            return false;
+                        switch (checkResult)
+                        {
+                            case 0:
+                                num = num4;
+                                DT = toCheckDT;
+                                break;
+                            case 1:
+                                num = num4;
+                                DT = toCheckDT;
+                                break;
+                            case 2:
+                                num2 = num4;
+                                break;
+                        }
+                        // On an exact match the range is not narrowed and the loop condition ends
+                        // the search, so num4 keeps the matched offset.
+                        if (checkResult == (byte)0)
+                            continue;
+                        num3 = (double)(num2 - num);
+                        num3 /= 2.0;
+                        if (Math.Abs(num3) < L_pen)
+                            break;
+                        num4 = num + (long)Math.Floor(Math.Abs(num3));
+                        if (Math.Floor(num3) != num3)
+                            num4 += (int)Math.Floor((double)L_pen / 2.0) + 1;
+                    }
+                    readStream.Close();
+                    // When the probe was not past the boundary, the write position is taken as the
+                    // record after it.
+                    if (checkResult != 2)
+                        Index = num4 + L_pen;
+                    else
+                        Index = num4;
+                    return true;
+                }
+                catch (Exception)
+                {
+                    if (readStream != null)
+                        readStream.Close();
+                    return false;
+                }
+            }
+        }
+
+		/// <summary>
+		/// Определение индекса в файле букинга файла, где DT меньше или равно максимальной даты, содержащейся в нем
+		/// </summary>
+		/// <param name="readStream">Поток чтения файла</param>
+		/// <param name="L_rec">Длина записи в файле</param>
+		/// <param name="Index">Найденный индекс</param>
+		/// <returns></returns>
+        public bool GetIndex(FileStream readStream, byte L_rec, out long Index)
+        {
+            lock (this)
+            {
+                long num = 0L;
+                long num2 = 0L;
+                Index = 0L;
+                try
+                {
+                    num = 0L;
+                    num2 = readStream.Length;
+                    // A stream shorter than one record returns false with Index = 0.
+                    if (num2 - num < L_rec)
+                        return false;
+                    if (!GetDT(readStream, num, out DateTime DT))
+                        return false;
+                    double num3 = (double)(num2 - num);
+                    long num4 = num2 - L_rec;
+                    if (Math.Floor(num3 / L_rec) != num3 / L_rec)
+                        num4 += (int)Math.Floor((double)L_rec / 2.0) + 1;
+                    byte checkResult = 1;
+                    while (checkResult != 0)
+                    {
+                        if (!CheckDT(readStream, num4, DT, out DateTime toCheckDT, out checkResult))
+                            return false;
+                        switch (checkResult)
+                        {
+                            case 0:
+                                num = num4;
+                                DT = toCheckDT;
+                                break;
+                            case 1:
+                                num = num4;
+                                DT = toCheckDT;
+                                break;
+                            case 2:
+                                num2 = num4;
+                                break;
+                        }
+                        // Unlike the pen overload, this loop also recomputes the range after an
+                        // exact match. It leaves only when the range is under one record wide or
+                        // the result is 0.
+                        num3 = (double)(num2 - num);
+                        num3 /= 2.0;
+                        if (Math.Abs(num3) < L_rec)
+                            break;
+                        num4 = num + (long)Math.Floor(Math.Abs(num3));
+                        if (Math.Floor(num3) != num3)
+                            num4 += (int)Math.Floor((double)L_rec / 2.0) + 1;
+                    }
+                    if (checkResult != 2)
+                        Index = num4 + L_rec;
+                    else
+                        Index = num4;
+                    return true;
+                }
+                catch (Exception)
+                {
+                    return false;
+                }
+            }
+        }
+
+		/// <summary>
+		/// Чтение блока данных для параметра
+		/// </summary>
+		/// <param name="myPen">Параметр с именем файла, индексами и указанием прочитанности</param>
+		/// <param name="Count">Число точек, которые нужно прочитать (если число < 0, то назад от значения индекса)</param>
+		/// <returns></returns>
+        public bool GetBlock(Pen_Class myPen, long Count, out ArrayList arDB)
+        {
+            lock (this)
+            {
+                ArrayList arDB_db = new ArrayList();
+                arDB = arDB_db;
+                FileStream readStream = null;
+                try
+                {
+                    long i = myPen.iD;
+                    long num = 0L;
+                    // The buffer is sized for the whole request up front. Count = 0 gives an empty
+                    // buffer, and the loop does not run.
+                    byte[] array = new byte[Math.Abs(Count) * L_pen];
+                    while (i >= 0L && i < myPen.arD.Length && num < Math.Abs(Count))
+                    {
+                        // A cancel or an exhausted position returns true with whatever was
+                        // collected so far, which is nothing, because decoding happens only after
+                        // the loop.
+                        if (BreakFlag || myPen.iR == -1)
+                            return true;
+                        string text = myPen.arD[i] + "\\" + myPen.Name + fileextPen;
+                        if (File.Exists(text))
+                        {
+                            readStream = new FileStream(text, FileMode.Open, FileAccess.Read);
+                            if (readStream == null)
+                            {
+                                arDB = arDB_db;
+                                return false;
+                            }
+                            // A read position past the file end means the pen state belongs to
+                            // another file, so no data is read.
+                            if (myPen.iR > readStream.Length)
+                            {
+                                readStream?.Close();
+                                arDB = arDB_db;
+                                return false;
+                            }
+                            myPen.iW = myPen.ar_iW[i];
+                            // A stored write position outside the file is recomputed by scanning
+                            // the file, instead of trusting ar_iW.
+                            if (myPen.iW < 0 || myPen.iW > readStream.Length)
+                            {
+                                if (!GetIndex(readStream, L_pen, out long Index))
+                                {
+                                    readStream.Close();
+                                    return false;
+                                }
+                                myPen.iW = Index;
+                            }
+                            long num2 = Math.Abs(Count) - num;
+                            long num3 = 0L;
+                            long num4 = 0L;
+                            if (Count >= 0L)
+                            {
+                                // Read position before the write position: the data ends at the
+                                // write position, so no more than (iW - iR) / L_pen records are
+                                // read. Example: iR = 30, iW = 75 gives 3 records.
+                                if (myPen.iR < myPen.iW)
+                                {
+                                    if (myPen.iR + (Count - 1 - num) * L_pen > myPen.iW)
+                                        num2 = (long)Math.Floor((double)((myPen.iW - myPen.iR) / L_pen));
+                                }
+                                else if (myPen.iR + (Count - 1 - num) * L_pen > readStream.Length)
+                                {
+                                    // Read position at or after the write position: read to the
+                                    // end of the file, then take the remainder from offset 0, but
+                                    // never past the write position.
+                                    num2 = (long)Math.Floor((double)((readStream.Length - myPen.iR) / L_pen));
+                                    num3 = Count - num - num2;
+                                    if (num3 * L_pen > myPen.iW)
+                                        num3 = (long)Math.Floor((double)(myPen.iW / L_pen));
+                                }
+                                readStream.Seek(myPen.iR, SeekOrigin.Begin);
+                            }
+                            else
+                            {
+                                long num5;
+                                if (myPen.iR < myPen.iW)
+                                {
+                                    // Backward read start, computed as iR + (Count + num + 1) *
+                                    // L_pen. Example: iR = 150, Count = -3, num = 0 gives 150 - 30
+                                    // = 120, so records 120, 135 and 150 are read.
+                                    num5 = myPen.iR + (Count + num + 1) * L_pen;
+                                    // The start would fall before offset 0. The records from
+                                    // offset 0 through iR are taken here, and the rest come from
+                                    // the file's tail, stopping at the write position.
+                                    if (num5 < 0)
+                                    {
+                                        num5 = 0L;
+                                        num2 = myPen.iR / L_pen + 1;
+                                        num3 = Math.Abs(Count + num) - num2;
+                                        if (readStream.Length - num3 * L_pen < myPen.iW)
+                                            num3 = (long)Math.Floor((double)((readStream.Length - myPen.iW) / L_pen));
+                                        num4 = readStream.Length - num3 * L_pen;
+                                    }
+                                }
+                                else if (num2 * L_pen > myPen.iR - myPen.iW)
+                                {
+                                    num2 = (long)Math.Floor((double)((myPen.iR - myPen.iW) / L_pen));
+                                    num5 = myPen.iW;
+                                }
+                                else
+                                    num5 = myPen.iR - num2 * L_pen;
+                                readStream.Seek(num5, SeekOrigin.Begin);
+                            }
+                            // For a backward read the bytes go at the tail of the array, so the
+                            // earlier chunk ends up before the later one. The decoded list is
+                            // therefore always in file (time) order whichever way Count points.
+                            if (Count >= 0)
+                                readStream.Read(array, (int)(num * L_pen), (int)(num2 * L_pen));
+                            else
+                                readStream.Read(array, (int)((Math.Abs(Count) - num - num2) * L_pen), (int)(num2 * L_pen));
+                            // The read position moves by whole records in the direction of Count.
+                            // Count / Math.Abs(Count) is +1 or -1; the division would throw for
+                            // zero, hence the separate branch.
+                            if (Count != 0L)
+                                myPen.iR += (Count / Math.Abs(Count)) * num2 * L_pen;
+                            else
+                                myPen.iR += L_pen;
+                            num += num2;
+                            // The wrapped part of a ring-buffer file: after reading up to one end
+                            // of the file, the rest is read from the other end. num4 is 0 for a
+                            // forward read and Length - num3 * L_pen for a backward one.
+                            if (num3 > 0L && !BreakFlag)
+                            {
+                                readStream.Seek(num4, SeekOrigin.Begin);
+                                if (Count >= 0)
+                                    readStream.Read(array, (int)(num * L_pen), (int)(num3 * L_pen));
+                                else
+                                    readStream.Read(array, (int)((Math.Abs(Count) - num - num3) * L_pen), (int)(num3 * L_pen));
+                                if (Count > 0)
+                                    myPen.iR = num4 + Count / Math.Abs(Count) * num3 * L_pen;
+                                if (Count < 0)
+                                    myPen.iR = readStream.Length + Count / Math.Abs(Count) * num3 * L_pen;
+                                if (Count == 0L)
+                                    myPen.iR = num4 + L_pen;
+                                num += num3;
+                            }
+                        }
+                        // Fewer records than asked for means the current file has run out. The
+                        // next step either wraps inside the same file, or moves to the
+                        // neighbouring directory in the direction of Count.
+                        if (num < Math.Abs(Count) || myPen.iR == -L_pen)
+                        {
+                            // The file is a ring (the write position is not at its end) and the
+                            // read position has not yet met it, so the read continues from the
+                            // other end of the same file instead of leaving it.
+                            if (myPen.iW != readStream.Length && myPen.iR != myPen.iW)
+                            {
+                                if (Count > 0)
+                                    myPen.iR = 0L;
+                                else
+                                    myPen.iR = readStream.Length - L_pen;
+                                continue;
+                            }
+                            i += Math.Abs(Count) / Count;
+                            if (i >= 0 && i < myPen.arD.Length)
+                            {
+                                if (Count > 0)
+                                {
+                                    if (File.Exists(myPen.arD[i] + "\\" + myPen.Name + fileextPen))
+                                    {
+                                        FileInfo fileInfo = new FileInfo(myPen.arD[i] + "\\" + myPen.Name + fileextPen);
+                                        // When the next file's write position is not at its end,
+                                        // the file has wrapped, and its oldest record sits at the
+                                        // write position rather than at offset 0.
+                                        if (fileInfo.Length != myPen.ar_iW[i])
+                                            myPen.iR = myPen.ar_iW[i];
+                                        else
+                                            myPen.iR = 0L;
+                                    }
+                                }
+                                else
+                                    myPen.iR = myPen.ar_iW[i] - L_pen;
+                                myPen.iD = i;
+                                continue;
+                            }
+                            // -1 marks the read position as exhausted; every later GetBlock call
+                            // then returns true at once with no data.
+                            myPen.iR = -1L;
+                            break;
+                        }
+                    }
+                    readStream.Close();
+                    double num6 = 0.0;
+                    long num7;
+                    // For a backward read only the last num records of the array were filled, so
+                    // decoding starts at that offset. Example: Count = -10 with 4 records found
+                    // decodes array slots 6 to 9.
+                    if (Count >= 0)
+                        num7 = 0L;
+                    else
+                        num7 = Math.Abs(Count) - num;
+                    for (int j = 1; j <= num; j++)
+                    {
+                        if (BreakFlag)
+                            break;
+                        // Record layout is 15 bytes. Bytes 0 to 5 hold the year from 2000, month,
+                        // day, hour, minute and second; bytes 6 to 9 hold a float; byte 14 holds
+                        // the error code. A byte that is not a valid date part makes the
+                        // constructor throw, and the outer catch then returns false with the
+                        // records decoded so far.
+                        DateTime dB_dt = new DateTime(2000 + array[(num7 + j - 1) * L_pen], (int)array[(num7 + j - 1) * L_pen + 1], (int)array[(num7 + j - 1) * L_pen + 2], (int)array[(num7 + j - 1) * L_pen + 3], (int)array[(num7 + j - 1) * L_pen + 4], (int)array[(num7 + j - 1) * L_pen + 5]);
+                        unsafe
+                        {
+                            // The float is reinterpreted in the machine's byte order, so the file
+                            // bytes are read as little-endian on x86/x64.
+                            fixed (byte* ptr = &array[(num7 + j - 1) * L_pen + 6])
+                                num6 = *(float*)ptr;
+                        }
+                        byte pd_error = array[(num7 + j - 1) * L_pen + 14];
+                        arDB_db.Add(new DB.PenData(dB_dt, num6, pd_error));
+                    }
+                    arDB = arDB_db;
+                    return true;
+                }
+                catch (Exception)
+                {
+                    if (readStream != null)
+                        readStream.Close();
+                    arDB = arDB_db;
+                    return false;
+                }
+            }
+        }
+
+		/// <summary>
+		/// Чтение блока данных для уставки
+		/// </summary>
+		/// <param name="mySet">Уставка с именем файла, индексами и указанием прочитанности</param>
+		/// <param name="Count">Число точек, которые нужно прочитать (если число < 0, то назад от значения индекса)</param>
+		/// <returns></returns>
+        public bool GetBlock(Ust_Class mySet, long Count, out ArrayList arDB)
+        {
+            lock (this)
+            {
+                ArrayList arDB_db = new ArrayList();
+                arDB = arDB_db;
+                FileStream readStream = null;
+                try
+                {
+                    long i = mySet.iD;
+                    long num = 0L;
+                    byte[] array = new byte[Math.Abs(Count) * L_set];
+                    while (i >= 0L && i < mySet.ParentPen.arD.Length && num < Math.Abs(Count))
+                    {
+                        if (BreakFlag || mySet.iR == -1L)
+                            return true;
+                        string text = mySet.ParentPen.arD[i] + "\\" + mySet.ParentPen.Name + "\\" + mySet.Name + fileextUst;
+                        if (File.Exists(text))
+                        {
+                            readStream = new FileStream(text, FileMode.Open, FileAccess.Read);
+                            if (readStream == null)
+                            {
+                                arDB = arDB_db;
+                                return false;
+                            }
+                            if (mySet.iR > readStream.Length)
+                            {
+                                readStream?.Close();
+                                arDB = arDB_db;
+                                return false;
+                            }
+                            mySet.iW = mySet.ar_iW[i];
+                            if (mySet.iW < 0 || mySet.iW > readStream.Length)
+                            {
+                                if (!GetIndex(readStream, L_set, out long Index))
+                                {
+                                    readStream.Close();
+                                    return false;
+                                }
+                                mySet.iW = Index;
+                            }
+                            long num2 = Math.Abs(Count) - num;
+                            long num3 = 0L;
+                            long num4 = 0L;
+                            if (Count >= 0L)
+                            {
+                                if (mySet.iR < mySet.iW)
+                                {
+                                    if (mySet.iR + (Count - 1 - num) * L_set > mySet.iW)
+                                        num2 = (long)Math.Floor((double)((mySet.iW - mySet.iR) / L_set));
+                                }
+                                else if (mySet.iR == mySet.iW && mySet.iW == readStream.Length)
+                                {
+                                    num2 = 0L;
+                                    num3 = 0L;
+                                }
+                                else if (mySet.iR + (Count - 1 - num) * L_set > readStream.Length)
+                                {
+                                    num2 = (long)Math.Floor((double)((readStream.Length - mySet.iR) / L_set));
+                                    num3 = Count - num - num2;
+                                    if (num3 * L_set > mySet.iW)
+                                        num3 = (long)Math.Floor((double)(mySet.iW / L_set));
+                                }
+                                readStream.Seek(mySet.iR, SeekOrigin.Begin);
+                            }
+                            else
+                            {
+                                long num5;
+                                if (mySet.iR < mySet.iW)
+                                {
+                                    num5 = mySet.iR + (Count + num + 1) * L_set;
+                                    if (num5 < 0)
+                                    {
+                                        num5 = 0L;
+                                        num2 = mySet.iR / L_set + 1;
+                                        num3 = Math.Abs(Count + num) - num2;
+                                        if (readStream.Length - num3 * L_set < mySet.iW)
+                                            num3 = (long)Math.Floor((double)((readStream.Length - mySet.iW) / L_set));
+                                        num4 = readStream.Length - num3 * L_set;
+                                    }
+                                }
+                                else if (num2 * L_set > mySet.iR - mySet.iW)
+                                {
+                                    num2 = (long)Math.Floor((double)((mySet.iR - mySet.iW) / L_set));
+                                    num5 = mySet.iW;
+                                }
+                                else
+                                    num5 = mySet.iR - num2 * L_set;
+                                readStream.Seek(num5, SeekOrigin.Begin);
+                            }
+                            if (Count >= 0L)
+                                readStream.Read(array, (int)(num * L_set), (int)(num2 * L_set));
+                            else
+                                readStream.Read(array, (int)((Math.Abs(Count) - num - num2) * L_set), (int)(num2 * L_set));
+                            if (Count != 0L)
+                                mySet.iR += (Count / Math.Abs(Count)) * num2 * L_set;
+                            else
+                                mySet.iR += L_set;
+                            num += num2;
+                            if (num3 > 0L && !BreakFlag)
+                            {
+                                readStream.Seek(num4, SeekOrigin.Begin);
+                                if (Count >= 0L)
+                                    readStream.Read(array, (int)(num * L_set), (int)(num3 * L_set));
+                                else
+                                    readStream.Read(array, (int)((Math.Abs(Count) - num - num3) * L_set), (int)(num3 * L_set));
+                                if (Count > 0L)
+                                    mySet.iR = num4 + Count / Math.Abs(Count) * num3 * L_set;
+                                if (Count < 0L)
+                                    mySet.iR = readStream.Length + Count / Math.Abs(Count) * num3 * L_set;
+                                if (Count == 0L)
+                                    mySet.iR = num4 + L_set;
+                                num += num3;
+                            }
+                        }
+                        if (num < Math.Abs(Count) || mySet.iR == -L_set)
+                        {
+                            if (mySet.iW != readStream.Length && mySet.iR != mySet.iW)
+                            {
+                                if (Count > 0L)
+                                    mySet.iR = 0L;
+                                else
+                                    mySet.iR = readStream.Length - L_set;
+                                continue;
+                            }
+                            i += Math.Abs(Count) / Count;
+                            if (i >= 0L && i < mySet.ParentPen.arD.Length)
+                            {
+                                if (Count > 0L)
+                                {
+                                    if (File.Exists(mySet.ParentPen.arD[i] + "\\" + mySet.ParentPen.Name + "\\" + mySet.Name + fileextUst))
+                                    {
+                                        FileInfo fileInfo = new FileInfo(mySet.ParentPen.arD[i] + "\\" + mySet.ParentPen.Name + "\\" + mySet.Name + fileextUst);
+                                        if (fileInfo.Length != mySet.ar_iW[i])
+                                            mySet.iR = mySet.ar_iW[i];
+                                        else
+                                            mySet.iR = 0L;
+                                    }
+                                }
+                                else
+                                    mySet.iR = mySet.ar_iW[i] - L_set;
+                                mySet.iD = i;
+                                continue;
+                            }
+                            mySet.iR = -1L;
+                            break;
+                        }
+                    }
+                    readStream.Close();
+                    long num6;
+                    if (Count >= 0L)
+                        num6 = 0L;
+                    else
+                        num6 = Math.Abs(Count) - num;
+                    for (int j = 1; j <= num; j++)
+                    {
+                        try
+                        {
+                            if (BreakFlag)
+                                break;
+                            // Set, trend, event and relay records are 7 bytes: six date bytes as
+                            // in pen records, then one state byte read as a boolean.
+                            DateTime dB_dt = new DateTime(2000 + array[(num6 + j - 1) * L_set], (int)array[(num6 + j - 1) * L_set + 1], (int)array[(num6 + j - 1) * L_set + 2], (int)array[(num6 + j - 1) * L_set + 3], (int)array[(num6 + j - 1) * L_set + 4], (int)array[(num6 + j - 1) * L_set + 5]);
+                            byte sd_value = array[(num6 + j - 1) * L_set + 6];
+                            // A record with a bad date is skipped and num is lowered, so the count
+                            // no longer matches the records added.
+                            arDB_db.Add(new DB.SetData(dB_dt, Convert.ToBoolean(sd_value)));
+                        }
+                        catch (Exception)
+                        {
+                            num--;
+                        }
+                    }
+                    arDB = arDB_db;
+                    return true;
+                }
+                catch (Exception)
+                {
+                    if (readStream != null)
+                        readStream.Close();
+                    arDB = arDB_db;
+                    return false;
+                }
+            }
+        }
+
+		/// <summary>
+		/// Чтение блока данных для уставки
+		/// </summary>
+		/// <param name="mySet">Уставка с именем файла, индексами и указанием прочитанности</param>
+		/// <param name="Count">Число точек, которые нужно прочитать (если число < 0, то назад от значения индекса)</param>
+		/// <returns></returns>
+        public bool GetBlock(Trend_Class mySet, long Count, out ArrayList arDB)
+        {
+            lock (this)
+            {
+                ArrayList arDB_db = new ArrayList();
+                arDB = arDB_db;
+                FileStream readStream = null;
+                try
+                {
+                    long i = mySet.iD;
+                    long num = 0L;
+                    byte[] array = new byte[Math.Abs(Count) * L_set];
+                    while (i >= 0L && i < mySet.ParentPen.arD.Length && num < Math.Abs(Count))
+                    {
+                        if (BreakFlag || mySet.iR == -1L)
+                            return true;
+                        string path = mySet.ParentPen.arD[i] + "\\" + mySet.ParentPen.Name + "\\" + mySet.Name + fileextTrend;
+                        if (File.Exists(path))
+                        {
+                            readStream = new FileStream(path, FileMode.Open, FileAccess.Read);
+                            if (readStream == null)
+                            {
+                                arDB = arDB_db;
+                                return false;
+                            }
+                            if (mySet.iR > readStream.Length)
+                            {
+                                readStream?.Close();
+                                arDB = arDB_db;
+                                return false;
+                            }
+                            mySet.iW = mySet.ar_iW[i];
+                            if (mySet.iW < 0 || mySet.iW > readStream.Length)
+                            {
+                                if (!GetIndex(readStream, L_set, out long Index))
+                                {
+                                    readStream.Close();
+                                    return false;
+                                }
+                                mySet.iW = Index;
+                            }
+                            long num2 = Math.Abs(Count) - num;
+                            long num3 = 0L;
+                            long num4 = 0L;
+                            if (Count >= 0L)
+                            {
+                                if (mySet.iR < mySet.iW)
+                                {
+                                    if (mySet.iR + (Count - 1 - num) * L_set > mySet.iW)
+                                        num2 = (long)Math.Floor((double)((mySet.iW - mySet.iR) / L_set));
+                                }
+                                else if (mySet.iR == mySet.iW && mySet.iW == readStream.Length)
+                                {
+                                    num2 = 0L;
+                                    num3 = 0L;
+                                }
+                                else if (mySet.iR + (Count - 1 - num) * L_set > readStream.Length)
+                                {
+                                    num2 = (long)Math.Floor((double)((readStream.Length - mySet.iR) / L_set));
+                                    num3 = Count - num - num2;
+                                    if (num3 * L_set > mySet.iW)
+                                        num3 = (long)Math.Floor((double)(mySet.iW / L_set));
+                                }
+                                readStream.Seek(mySet.iR, SeekOrigin.Begin);
+                            }
+                            else
+                            {
+                                long num5;
+                                if (mySet.iR < mySet.iW)
+                                {
+                                    num5 = mySet.iR + (Count + num + 1) * L_set;
+                                    if (num5 < 0)
+                                    {
+                                        num5 = 0L;
+                                        num2 = mySet.iR / L_set + 1;
+                                        num3 = Math.Abs(Count + num) - num2;
+                                        if (readStream.Length - num3 * L_set < mySet.iW)
+                                            num3 = (long)Math.Floor((double)((readStream.Length - mySet.iW) / L_set));
+                                        num4 = readStream.Length - num3 * L_set;
+                                    }
+                                }
+                                else if (num2 * L_set > mySet.iR - mySet.iW)
+                                {
+                                    num2 = (long)Math.Floor((double)((mySet.iR - mySet.iW) / L_set));
+                                    num5 = mySet.iW;
+                                }
+                                else
+                                    num5 = mySet.iR - num2 * L_set;
+                                readStream.Seek(num5, SeekOrigin.Begin);
+                            }
+                            if (Count >= 0L)
+                                readStream.Read(array, (int)(num * L_set), (int)(num2 * L_set));
+                            else
+                                readStream.Read(array, (int)((Math.Abs(Count) - num - num2) * L_set), (int)(num2 * L_set));
+                            if (Count != 0L)
+                                mySet.iR += (Count / Math.Abs(Count)) * num2 * L_set;
+                            else
+                                mySet.iR += L_set;
+                            num += num2;
+                            if (num3 > 0L && !BreakFlag)
+                            {
+                                readStream.Seek(num4, SeekOrigin.Begin);
+                                if (Count >= 0L)
+                                    readStream.Read(array, (int)(num * L_set), (int)(num3 * L_set));
+                                else
+                                    readStream.Read(array, (int)((Math.Abs(Count) - num - num3) * L_set), (int)(num3 * L_set));
+                                if (Count > 0L)
+                                    mySet.iR = num4 + Count / Math.Abs(Count) * num3 * L_set;
+                                if (Count < 0L)
+                                    mySet.iR = readStream.Length + Count / Math.Abs(Count) * num3 * L_set;
+                                if (Count == 0L)
+                                    mySet.iR = num4 + L_set;
+                                num += num3;
+                            }
+                        }
+                        if (num < Math.Abs(Count) || mySet.iR == -L_set)
+                        {
+                            if (mySet.iW != readStream.Length && mySet.iR != mySet.iW)
+                            {
+                                if (Count > 0L)
+                                    mySet.iR = 0L;
+                                else
+                                    mySet.iR = readStream.Length - L_set;
+                                continue;
+                            }
+                            i += Math.Abs(Count) / Count;
+                            if (i >= 0L && i < mySet.ParentPen.arD.Length)
+                            {
+                                if (Count > 0L)
+                                {
+                                    if (File.Exists(mySet.ParentPen.arD[i] + "\\" + mySet.ParentPen.Name + "\\" + mySet.Name + fileextTrend))
+                                    {
+                                        FileInfo fileInfo = new FileInfo(mySet.ParentPen.arD[i] + "\\" + mySet.ParentPen.Name + "\\" + mySet.Name + fileextTrend);
+                                        if (fileInfo.Length != mySet.ar_iW[i])
+                                            mySet.iR = mySet.ar_iW[i];
+                                        else
+                                            mySet.iR = 0L;
+                                    }
+                                }
+                                else
+                                    mySet.iR = mySet.ar_iW[i] - L_set;
+                                mySet.iD = i;
+                                continue;
+                            }
+                            mySet.iR = -1L;
+                            break;
+                        }
+                    }
+                    readStream.Close();
+                    double num6 = 0.0;
+                    long num7;
+                    if (Count >= 0L)
+                        num7 = 0L;
+                    else
+                        num7 = Math.Abs(Count) - num;
+                    for (int j = 1; j <= num; j++)
+                    {
+                        if (BreakFlag)
+                            break;
+                        DateTime dB_dt = new DateTime(2000 + array[(num7 + j - 1) * L_set], (int)array[(num7 + j - 1) * L_set + 1], (int)array[(num7 + j - 1) * L_set + 2], (int)array[(num7 + j - 1) * L_set + 3], (int)array[(num7 + j - 1) * L_set + 4], (int)array[(num7 + j - 1) * L_set + 5]);
+                        byte sd_value = array[(num7 + j - 1) * L_set + 6];
+                        arDB_db.Add(new DB.SetData(dB_dt, Convert.ToBoolean(sd_value)));
+                    }
+                    arDB = arDB_db;
+                    return true;
+                }
+                catch (Exception)
+                {
+                    if (readStream != null)
+                        readStream.Close();
+                    arDB = arDB_db;
+                    return false;
+                }
+            }
+        }
+
+		/// <summary>
+		/// Чтение блока данных для уставки
+		/// </summary>
+		/// <param name="mySet">Уставка с именем файла, индексами и указанием прочитанности</param>
+		/// <param name="Count">Число точек, которые нужно прочитать (если число < 0, то назад от значения индекса)</param>
+		/// <returns></returns>
+        public bool GetBlock(Event_Class mySet, long Count, out ArrayList arDB)
+        {
+            lock (this)
+            {
+                ArrayList arDB_db = new ArrayList();
+                arDB = arDB_db;
+                FileStream readStream = null;
+                try
+                {
+                    long i = mySet.iD;
+                    long num = 0L;
+                    byte[] array = new byte[Math.Abs(Count) * L_set];
+                    while (i >= 0L && i < mySet.arD.Length && num < Math.Abs(Count))
+                    {
+                        if (BreakFlag || mySet.iR == -1L)
+                            return true;
+                        string text = mySet.arD[i] + "\\" + mySet.Name + fileextEvent;
+                        if (File.Exists(text))
+                        {
+                            readStream = new FileStream(text, FileMode.Open, FileAccess.Read);
+                            if (readStream == null)
+                            {
+                                arDB = arDB_db;
+                                return false;
+                            }
+                            if (mySet.iR > readStream.Length)
+                            {
+                                readStream?.Close();
+                                arDB = arDB_db;
+                                return false;
+                            }
+                            mySet.iW = mySet.ar_iW[i];
+                            if (mySet.iW < 0 || mySet.iW > readStream.Length)
+                            {
+                                if (!GetIndex(readStream, L_set, out long Index))
+                                {
+                                    readStream.Close();
+                                    return false;
+                                }
+                                mySet.iW = Index;
+                            }
+                            long num2 = Math.Abs(Count) - num;
+                            long num3 = 0L;
+                            long num4 = 0L;
+                            if (Count >= 0L)
+                            {
+                                if (mySet.iR < mySet.iW)
+                                {
+                                    if (mySet.iR + (Count - 1 - num) * L_set > mySet.iW)
+                                        num2 = (long)Math.Floor((double)((mySet.iW - mySet.iR) / L_set));
+                                }
+                                else if (mySet.iR + (Count - 1 - num) * L_set > readStream.Length)
+                                {
+                                    num2 = (long)Math.Floor((double)((readStream.Length - mySet.iR) / L_set));
+                                    num3 = Count - num - num2;
+                                    if (num3 * L_set > mySet.iW)
+                                        num3 = (long)Math.Floor((double)(mySet.iW / L_set));
+                                }
+                                readStream.Seek(mySet.iR, SeekOrigin.Begin);
+                            }
+                            else
+                            {
+                                long num5;
+                                if (mySet.iR < mySet.iW)
+                                {
+                                    num5 = mySet.iR + (Count + num + 1) * L_set;
+                                    if (num5 < 0)
+                                    {
+                                        num5 = 0L;
+                                        num2 = mySet.iR / L_set + 1;
+                                        num3 = Math.Abs(Count + num) - num2;
+                                        if (readStream.Length - num3 * L_set < mySet.iW)
+                                            num3 = (long)Math.Floor((double)((readStream.Length - mySet.iW) / L_set));
+                                        num4 = readStream.Length - num3 * L_set;
+                                    }
+                                }
+                                else if (num2 * L_set > mySet.iR - mySet.iW)
+                                {
+                                    num2 = (long)Math.Floor((double)((mySet.iR - mySet.iW) / L_set));
+                                    num5 = mySet.iW;
+                                }
+                                else
+                                    num5 = mySet.iR - num2 * L_set;
+                                readStream.Seek(num5, SeekOrigin.Begin);
+                            }
+                            if (Count >= 0L)
+                                readStream.Read(array, (int)(num * L_set), (int)(num2 * L_set));
+                            else
+                                readStream.Read(array, (int)((Math.Abs(Count) - num - num2) * L_set), (int)(num2 * L_set));
+                            if (Count != 0L)
+                                mySet.iR += (Count / Math.Abs(Count)) * num2 * L_set;
+                            else
+                                mySet.iR += L_set;
+                            num += num2;
+                            if (num3 > 0L && !BreakFlag)
+                            {
+                                readStream.Seek(num4, SeekOrigin.Begin);
+                                if (Count >= 0L)
+                                    readStream.Read(array, (int)(num * L_set), (int)(num3 * L_set));
+                                else
+                                    readStream.Read(array, (int)((Math.Abs(Count) - num - num3) * L_set), (int)(num3 * L_set));
+                                if (Count > 0L)
+                                    mySet.iR = num4 + Count / Math.Abs(Count) * num3 * L_set;
+                                if (Count < 0L)
+                                    mySet.iR = readStream.Length + Count / Math.Abs(Count) * num3 * L_set;
+                                if (Count == 0L)
+                                    mySet.iR = num4 + L_set;
+                                num += num3;
+                            }
+                        }
+                        if (num < Math.Abs(Count) || mySet.iR == -L_set)
+                        {
+                            if (mySet.iW != readStream.Length && mySet.iR != mySet.iW)
+                            {
+                                if (Count > 0L)
+                                    mySet.iR = 0L;
+                                else
+                                    mySet.iR = readStream.Length - L_set;
+                                continue;
+                            }
+                            i += Math.Abs(Count) / Count;
+                            if (i >= 0L && i < mySet.arD.Length)
+                            {
+                                if (Count > 0L)
+                                {
+                                    if (File.Exists(mySet.arD[i] + "\\" + mySet.Name + fileextEvent))
+                                    {
+                                        FileInfo fileInfo = new FileInfo(mySet.arD[i] + "\\" + mySet.Name + fileextEvent);
+                                        if (fileInfo.Length != mySet.ar_iW[i])
+                                            mySet.iR = mySet.ar_iW[i];
+                                        else
+                                            mySet.iR = 0L;
+                                    }
+                                }
+                                else
+                                    mySet.iR = mySet.ar_iW[i] - L_set;
+                                mySet.iD = i;
+                                continue;
+                            }
+                            mySet.iR = -1L;
+                            break;
+                        }
+                    }
+                    readStream.Close();
+                    long num6;
+                    if (Count >= 0L)
+                        num6 = 0L;
+                    else
+                        num6 = Math.Abs(Count) - num;
+                    for (int j = 1; j <= num; j++)
+                    {
+                        if (BreakFlag)
+                            break;
+                        DateTime dB_dt = new DateTime(2000 + array[(num6 + j - 1) * L_set], (int)array[(num6 + j - 1) * L_set + 1], (int)array[(num6 + j - 1) * L_set + 2], (int)array[(num6 + j - 1) * L_set + 3], (int)array[(num6 + j - 1) * L_set + 4], (int)array[(num6 + j - 1) * L_set + 5]);
+                        byte sd_value = array[(num6 + j - 1) * L_set + 6];
+                        arDB_db.Add(new DB.SetData(dB_dt, Convert.ToBoolean(sd_value)));
+                    }
+                    arDB = arDB_db;
+                    return true;
+                }
+                catch (Exception)
+                {
+                    if (readStream != null)
+                        readStream.Close();
+                    arDB = arDB_db;
+                    return false;
+                }
+            }
+        }
+
+		/// <summary>
+		/// Чтение блока данных для уставки
+		/// </summary>
+		/// <param name="mySet">Уставка с именем файла, индексами и указанием прочитанности</param>
+		/// <param name="Count">Число точек, которые нужно прочитать (если число < 0, то назад от значения индекса)</param>
+		/// <returns></returns>
+        public bool GetBlock(Relay_Class mySet, long Count, out ArrayList arDB)
+        {
+            lock (this)
+            {
+                ArrayList arDB_db = new ArrayList();
+                arDB = arDB_db;
+                FileStream readStream = null;
+                try
+                {
+                    long i = mySet.iD;
+                    long num = 0L;
+                    byte[] array = new byte[Math.Abs(Count) * L_set];
+                    while (i >= 0L && i < mySet.arD.Length && num < Math.Abs(Count))
+                    {
+                        if (BreakFlag || mySet.iR == -1L)
+                            return true;
+                        string text = mySet.arD[i] + "\\" + mySet.Name + fileextRele;
+                        if (File.Exists(text))
+                        {
+                            readStream = new FileStream(text, FileMode.Open, FileAccess.Read);
+                            if (readStream == null)
+                            {
+                                arDB = arDB_db;
+                                return false;
+                            }
+                            if (mySet.iR > readStream.Length)
+                            {
+                                readStream?.Close();
+                                arDB = arDB_db;
+                                return false;
+                            }
+                            mySet.iW = mySet.ar_iW[i];
+                            if (mySet.iW < 0 || mySet.iW > readStream.Length)
+                            {
+                                if (!GetIndex(readStream, L_set, out long Index))
+                                {
+                                    readStream.Close();
+                                    return false;
+                                }
+                                mySet.iW = Index;
+                            }
+                            long num2 = Math.Abs(Count) - num;
+                            long num3 = 0L;
+                            long num4 = 0L;
+                            if (Count >= 0L)
+                            {
+                                if (mySet.iR < mySet.iW)
+                                {
+                                    if (mySet.iR + (Count - 1 - num) * L_set > mySet.iW)
+                                        num2 = (long)Math.Floor((double)((mySet.iW - mySet.iR) / L_set));
+                                }
+                                else if (mySet.iR + (Count - 1 - num) * L_set > readStream.Length)
+                                {
+                                    num2 = (long)Math.Floor((double)((readStream.Length - mySet.iR) / L_set));
+                                    num3 = Count - num - num2;
+                                    if (num3 * L_set > mySet.iW)
+                                        num3 = (long)Math.Floor((double)(mySet.iW / L_set));
+                                }
+                                readStream.Seek(mySet.iR, SeekOrigin.Begin);
+                            }
+                            else
+                            {
+                                long num5;
+                                if (mySet.iR < mySet.iW)
+                                {
+                                    num5 = mySet.iR + (Count + num + 1) * L_set;
+                                    if (num5 < 0)
+                                    {
+                                        num5 = 0L;
+                                        num2 = mySet.iR / L_set + 1;
+                                        num3 = Math.Abs(Count + num) - num2;
+                                        if (readStream.Length - num3 * L_set < mySet.iW)
+                                            num3 = (long)Math.Floor((double)((readStream.Length - mySet.iW) / L_set));
+                                        num4 = readStream.Length - num3 * L_set;
+                                    }
+                                }
+                                else if (num2 * L_set > mySet.iR - mySet.iW)
+                                {
+                                    num2 = (long)Math.Floor((double)((mySet.iR - mySet.iW) / L_set));
+                                    num5 = mySet.iW;
+                                }
+                                else
+                                    num5 = mySet.iR - num2 * L_set;
+                                readStream.Seek(num5, SeekOrigin.Begin);
+                            }
+                            if (Count >= 0L)
+                                readStream.Read(array, (int)(num * L_set), (int)(num2 * L_set));
+                            else
+                                readStream.Read(array, (int)((Math.Abs(Count) - num - num2) * L_set), (int)(num2 * L_set));
+                            if (Count != 0L)
+                                mySet.iR += (Count / Math.Abs(Count)) * num2 * L_set;
+                            else
+                                mySet.iR += L_set;
+                            num += num2;
+                            if (num3 > 0L && !BreakFlag)
+                            {
+                                readStream.Seek(num4, SeekOrigin.Begin);
+                                if (Count >= 0L)
+                                    readStream.Read(array, (int)(num * L_set), (int)(num3 * L_set));
+                                else
+                                    readStream.Read(array, (int)((Math.Abs(Count) - num - num3) * L_set), (int)(num3 * L_set));
+                                if (Count > 0L)
+                                    mySet.iR = num4 + Count / Math.Abs(Count) * num3 * L_set;
+                                if (Count < 0L)
+                                    mySet.iR = readStream.Length + Count / Math.Abs(Count) * num3 * L_set;
+                                if (Count == 0L)
+                                    mySet.iR = num4 + L_set;
+                                num += num3;
+                            }
+                        }
+                        if (num < Math.Abs(Count) || mySet.iR == -L_set)
+                        {
+                            if (mySet.iW != readStream.Length && mySet.iR != mySet.iW)
+                            {
+                                if (Count > 0L)
+                                    mySet.iR = 0L;
+                                else
+                                    mySet.iR = readStream.Length - L_set;
+                                continue;
+                            }
+                            i += Math.Abs(Count) / Count;
+                            if (i >= 0L && i < mySet.arD.Length)
+                            {
+                                if (Count > 0L)
+                                {
+                                    if (File.Exists(mySet.arD[i] + "\\" + mySet.Name + fileextRele))
+                                    {
+                                        FileInfo fileInfo = new FileInfo(mySet.arD[i] + "\\" + mySet.Name + fileextRele);
+                                        if (fileInfo.Length != mySet.ar_iW[i])
+                                            mySet.iR = mySet.ar_iW[i];
+                                        else
+                                            mySet.iR = 0L;
+                                    }
+                                }
+                                else
+                                    mySet.iR = mySet.ar_iW[i] - L_set;
+                                mySet.iD = i;
+                                continue;
+                            }
+                            mySet.iR = -1L;
+                            break;
+                        }
+                    }
+                    readStream.Close();
+                    long num6;
+                    if (Count >= 0L)
+                        num6 = 0L;
+                    else
+                        num6 = Math.Abs(Count) - num;
+                    for (int j = 1; j <= num; j++)
+                    {
+                        if (BreakFlag)
+                            break;
+                        DateTime dB_dt = new DateTime(2000 + array[(num6 + j - 1) * L_set], (int)array[(num6 + j - 1) * L_set + 1], (int)array[(num6 + j - 1) * L_set + 2], (int)array[(num6 + j - 1) * L_set + 3], (int)array[(num6 + j - 1) * L_set + 4], (int)array[(num6 + j - 1) * L_set + 5]);
+                        byte sd_value = array[(num6 + j - 1) * L_set + 6];
+                        arDB_db.Add(new DB.SetData(dB_dt, Convert.ToBoolean(sd_value)));
+                    }
+                    arDB = arDB_db;
+                    return true;
+                }
+                catch (Exception)
+                {
+                    if (readStream != null)
+                        readStream.Close();
+                    arDB = arDB_db;
+                    return false;
+                }
+            }
+        }
+
+		/// <summary>
+		/// Чтение очередной строки настроек из потока
+		/// </summary>
+		/// <param name="readStream">Поток чтения</param>
+        public bool ReadSets(FileStream readStream, string sName, out string strRazm)
+        {
+            lock (this)
+            {
+                strRazm = "";
+                if (readStream == null)
+                    return false;
+                // Closing the StreamReader also closes the FileStream it wraps, so the stream
+                // cannot be reused after this call.
+                StreamReader streamReader = new StreamReader(readStream);
+                try
+                {
+                    string text;
+                    while ((text = streamReader.ReadLine()) != null)
+                    {
+                        if (BreakFlag)
+                        {
+                            streamReader.Close();
+                            return BreakFlag;
+                        }
+                        // Entries are two lines each: a "{name}" header followed by a value line.
+                        // A non-matching header skips its value line.
+                        if (text.IndexOf("{" + sName + "}") == 0)
+                        {
+                            text = streamReader.ReadLine();
+                            break;
+                        }
+                        streamReader.ReadLine();
+                    }
+                    // The trimmed value line becomes strRazm. A missing name returns false with an
+                    // empty string.
+                    if (text != null)
+                        strRazm = text.Trim();
+                    streamReader?.Close();
+                    return !(null == text);
+                }
+                catch (Exception)
+                {
+                    streamReader?.Close();
+                    return false;
+                }
+            }
+        }
+
+		/// <summary>
+		/// Чтение параметров уставки из потока
+		/// </summary>
+		/// <param name="readStream">Поток чтения</param>
+        public bool ReadSets(FileStream readStream, string sName, string sParentName, out float Value, out float Gister, out byte Type, out byte Major, out int TimeOut)
+        {
+            lock (this)
+            {
+                Value = 0f;
+                Gister = 0f;
+                Type = 0;
+                Major = 0;
+                TimeOut = 0;
+                if (readStream == null)
+                    return false;
+                StreamReader streamReader = new StreamReader(readStream);
+                try
+                {
+                    string text;
+                    while ((text = streamReader.ReadLine()) != null)
+                    {
+                        if (BreakFlag)
+                        {
+                            streamReader.Close();
+                            return BreakFlag;
+                        }
+                        // Set entries are six lines: a "{pen|set}" header, Value, Gister, Type
+                        // (hex), Major (hex) and TimeOut. Non-matching entries skip five lines.
+                        if (text.IndexOf("{" + sParentName + "|" + sName + "}") == 0)
+                        {
+                            text = streamReader.ReadLine();
+                            byte[] array = new byte[4];
+                            for (int i = 0; i < array.Length; i++)
+                            {
+                                if (BreakFlag)
+                                {
+                                    streamReader.Close();
+                                    readStream.Close();
+                                    return BreakFlag;
+                                }
+                                // Each four-byte number is written as four three-digit decimal
+                                // byte values. Example: "000000128063" becomes bytes 0, 0, 128,
+                                // 63.
+                                string s = text.Substring(i * 3, 3);
+                                array[i] = Convert.ToByte(s);
+                            }
+                            unsafe
+                            {
+                                // The bytes are reinterpreted in machine byte order, giving a
+                                // little-endian float on x86/x64.
+                                fixed (byte* numPtr = &array[0])
+                                    Value = *(float*)numPtr;
+                            }
+                            text = streamReader.ReadLine();
+                            for (int i = 0; i < array.Length; i++)
+                            {
+                                if (BreakFlag)
+                                {
+                                    streamReader.Close();
+                                    readStream.Close();
+                                    return BreakFlag;
+                                }
+                                string s = text.Substring(i * 3, 3);
+                                array[i] = Convert.ToByte(s);
+                            }
+                            unsafe
+                            {
+                                fixed (byte* numPtr = &array[0])
+                                    Gister = *(float*)numPtr;
+                            }
+                            text = streamReader.ReadLine();
+                            text = text.Trim();
+                            // Type and Major are hex text, for example "1F" is 31.
+                            Type = Convert.ToByte(text, 16);
+                            text = streamReader.ReadLine();
+                            text = text.Trim();
+                            Major = Convert.ToByte(text, 16);
+                            text = streamReader.ReadLine();
+                            for (int i = 0; i < array.Length; i++)
+                            {
+                                if (BreakFlag)
+                                {
+                                    streamReader.Close();
+                                    readStream.Close();
+                                    return BreakFlag;
+                                }
+                                string s = text.Substring(i * 3, 3);
+                                array[i] = Convert.ToByte(s);
+                            }
+                            unsafe
+                            {
+                                fixed (byte* numPtr = &array[0])
+                                    TimeOut = *(int*)numPtr;
+                            }
+                            break;
+                        }
+                        // This skips the remaining five lines of a non-matching set entry, keeping
+                        // the reader aligned on headers.
+                        for (int j = 1; j <= 5; j++)
+                            streamReader.ReadLine();
+                    }
+                    streamReader?.Close();
+                    return !(null == text);
+                }
+                catch (Exception)
+                {
+                    streamReader?.Close();
+                    return false;
+                }
+            }
+        }
+
+		/// <summary>
+		/// Чтение параметров тренда из потока
+		/// </summary>
+		/// <param name="readStream">Поток чтения</param>
+        public bool ReadSets(FileStream readStream, string sName, string sParentName, out float Value, out byte Type, out int TimeTrend)
+        {
+            lock (this)
+            {
+                Value = 0f;
+                Type = 0;
+                TimeTrend = 0;
+                if (readStream == null)
+                    return false;
+                StreamReader streamReader = new StreamReader(readStream);
+                try
+                {
+                    string text;
+                    while ((text = streamReader.ReadLine()) != null)
+                    {
+                        if (BreakFlag)
+                        {
+                            streamReader.Close();
+                            return BreakFlag;
+                        }
+                        // Trend entries are four lines: a "{pen|trend}" header, Value as four
+                        // decimal bytes, Type in hex, and TimeTrend as four decimal bytes.
+                        if (text.IndexOf("{" + sParentName + "|" + sName + "}") == 0)
+                        {
+                            text = streamReader.ReadLine();
+                            byte[] array = new byte[4];
+                            for (int i = 0; i < array.Length; i++)
+                            {
+                                if (BreakFlag)
+                                {
+                                    streamReader.Close();
+                                    readStream.Close();
+                                    return BreakFlag;
+                                }
+                                string s = text.Substring(i * 3, 3);
+                                array[i] = Convert.ToByte(s);
+                            }
+                            unsafe
+                            {
+                                fixed (byte* numPtr = &array[0])
+                                    Value = *(float*)numPtr;
+                            }
+                            text = streamReader.ReadLine();
+                            text = text.Trim();
+                            Type = Convert.ToByte(text, 16);
+                            text = streamReader.ReadLine();
+                            for (int i = 0; i < array.Length; i++)
+                            {
+                                if (BreakFlag)
+                                {
+                                    streamReader.Close();
+                                    readStream.Close();
+                                    return BreakFlag;
+                                }
+                                string s = text.Substring(i * 3, 3);
+                                array[i] = Convert.ToByte(s);
+                            }
+                            unsafe
+                            {
+                                fixed (byte* numPtr = &array[0])
+                                    TimeTrend = *(int*)numPtr;
+                            }
+                            break;
+                        }
+                        // This skips the three remaining lines of a non-matching trend entry.
+                        for (int j = 1; j <= 3; j++)
+                            streamReader.ReadLine();
+                    }
+                    streamReader?.Close();
+                    return !(null == text);
+                }
+                catch (Exception)
+                {
+                    streamReader?.Close();
+                    return false;
+                }
+            }
+        }
+
+
+
+		/// <summary>
+		/// Поиск значения параметра строго между DT и между значениями дробей
+		/// (необеходимо, чтобы выполнялись условия
+		///		myPen.iD > 0
+		///		mayPen.iS = 0 || mayPen.iS = myPen.ar_iW[myPen.iD]
+		///	)
+		/// </summary>
+		/// <param name="myPen">Параметр, в котором будет производиться поиск</param>
+		/// <param name="DT_Start">Минимальное время вхождения параметра</param>
+		/// <param name="DT_Finish">Максимальное время вхождения параметра</param>
+		/// <param name="Value_Start">Минимальное значение параметра</param>
+		/// <param name="Value_Finish">Максимальное значение параметра</param>
+		/// <param name="Err">Тип данных параметра : 0 - линейный, 1 - trend, > 1 - любой</param>
+		/// <param name="Next">1 - продолжение прерванного поиска, 0 - новый поиск</param>
+		/// <param name="PD">Найденное значение параметра</param>
+		/// <returns></returns>
+        public bool Search(Pen_Class myPen, DateTime DT_start, DateTime DT_finish, double Value_start, double Value_finish, byte Err, bool Next, out DB.PenData PD)
+        {
+            lock (this)
+            {
+                FileStream readStream = null;
+                // A new search resets the progress and the record counter. Next = true carries on
+                // from the saved iDS and iS.
+                if (!Next)
+                {
+                    myPen.ParentDevice.CopyValue = 0;
+                    SearchCount = 0L;
+                }
+                PD = new DB.PenData(DateTime.MinValue, double.MinValue, 0);
+                // Err 0 matches only records with code 0. Err 1 matches any non-zero code except
+                // 190 and 191. Anything higher returns false at once.
+                if (Err > 1)
+                    return false;
+                try
+                {
+                    if (!Next)
+                    {
+                        long num = -1L;
+                        long num2 = -1L;
+                        long iS = -1L;
+                        long num3 = -1L;
+                        // A start time inside the archive is placed with GetIndex mode 1, which
+                        // gives the first record at or after DT_start.
+                        if (DT_start != DateTime.MinValue && DT_start > myPen.StartTime)
+                        {
+                            int i;
+                            for (i = 0; i < myPen.arD.Length; i++)
+                            {
+                                if (DT_start >= myPen.arDT1[i] && DT_start <= myPen.arDT2[i])
+                                {
+                                    string s = myPen.arD[i] + "\\" + myPen.Name + fileextPen;
+                                    if (File.Exists(s))
+                                    {
+                                        readStream = new FileStream(s, FileMode.Open, FileAccess.Read);
+                                        if (GetIndex(readStream, DT_start, 1, myPen.ar_iW[i], L_pen, out num))
+                                        {
+                                            readStream.Close();
+                                            iS = i;
+                                            break;
+                                        }
+                                        readStream?.Close();
+                                    }
+                                }
+                            }
+                            // No directory covers DT_start, so progress is set to 100 and the
+                            // search ends.
+                            if (i >= myPen.arD.Length)
+                            {
+                                myPen.ParentDevice.CopyValue = 100;
+                                return false;
+                            }
+                        }
+                        else
+                        {
+                            // With no start bound, the search starts at the oldest record of the
+                            // first directory that has data: the write position if the file has
+                            // wrapped, or 0 if it has not.
+                            for (int j = 0; j < myPen.ar_iW.Length; j++)
+                            {
+                                if (myPen.ar_iW[j] == -1L)
+                                    continue;
+                                string s = myPen.arD[j] + "\\" + myPen.Name + fileextPen;
+                                if (File.Exists(s))
+                                {
+                                    FileInfo fileInfo = new FileInfo(s);
+                                    if (myPen.ar_iW[j] != fileInfo.Length)
+                                        num = myPen.ar_iW[j];
+                                    else
+                                        num = 0L;
+                                    iS = j;
+                                    break;
+                                }
+                            }
+                        }
+                        // With no end bound, the end is the write position of the last directory
+                        // that has data.
+                        if (DT_finish == DateTime.MinValue || DT_finish >= myPen.EndTime)
+                        {
+                            for (int k = myPen.ar_iW.Length - 1; k >= 0; k--)
+                            {
+                                if (myPen.ar_iW[k] == -1L)
+                                    continue;
+                                string s = myPen.arD[k] + "\\" + myPen.Name + fileextPen;
+                                if (File.Exists(s))
+                                {
+                                    FileInfo fileInfo = new FileInfo(s);
+                                    if (myPen.ar_iW[k] != fileInfo.Length)
+                                        num2 = myPen.ar_iW[k];
+                                    else
+                                        num2 = 0L;
+                                    num3 = k;
+                                    break;
+                                }
+                            }
+                        }
+                        else
+                        {
+                            int i;
+                            for (i = 0; i < myPen.arD.Length; i++)
+                            {
+                                if (DT_finish >= myPen.arDT1[i] && DT_finish <= myPen.arDT2[i])
+                                {
+                                    string s = myPen.arD[i] + "\\" + myPen.Name + fileextPen;
+                                    if (File.Exists(s))
+                                    {
+                                        readStream = new FileStream(s, FileMode.Open, FileAccess.Read);
+                                        if (GetIndex(readStream, DT_finish, -1, myPen.ar_iW[i], L_pen, out num2))
+                                        {
+                                            readStream.Close();
+                                            // The end offset is moved just past the last record at
+                                            // or before DT_finish.
+                                            num2 += L_pen;
+                                            num3 = i;
+                                            break;
+                                        }
+                                        readStream?.Close();
+                                    }
+                                }
+                            }
+                            if (i >= myPen.arD.Length)
+                            {
+                                myPen.ParentDevice.CopyValue = 100;
+                                return false;
+                            }
+                        }
+                        // SearchSize is the byte count the progress percentage is measured
+                        // against. Example: 40 records read of 6000 bytes gives 100 * 40 * 15 /
+                        // 6000 = 10 percent.
+                        if ((DT_start == DateTime.MinValue || DT_start >= myPen.StartTime) && (DT_finish == DateTime.MinValue || DT_finish <= myPen.EndTime))
+                            SearchSize = myPen.PointCount * L_pen;
+                        else if (iS == num3)
+                            if (num <= num2)
+                                SearchSize = num2 - num;
+                            else
+                            {
+                                string s = myPen.arD[iS] + "\\" + myPen.Name + fileextPen;
+                                if (File.Exists(s))
+                                {
+                                    FileInfo fileInfo = new FileInfo(s);
+                                    SearchSize = fileInfo.Length - num + num2;
+                                }
+                            }
+                        else
+                        {
+                            SearchSize = 0L;
+                            // The range spans several files. The first file counts from the start
+                            // to its write position (wrapping if needed), the last file counts up
+                            // to the end offset, and files in between count in full.
+                            for (int k = (int)iS; k <= num3; k++)
+                            {
+                                if (k == iS)
+                                    if (num < myPen.ar_iW[k])
+                                        SearchSize += myPen.ar_iW[k] - num;
+                                    else
+                                    {
+                                        string s = myPen.arD[k] + "\\" + myPen.Name + fileextPen;
+                                        if (File.Exists(s))
+                                        {
+                                            FileInfo fileInfo = new FileInfo(s);
+                                            SearchSize += fileInfo.Length - num + myPen.ar_iW[k];
+                                        }
+                                    }
+                                if (k == num3)
+                                    if (num2 > myPen.ar_iW[k])
+                                        SearchSize += num2 - myPen.ar_iW[k];
+                                    else
+                                    {
+                                        string s = myPen.arD[k] + "\\" + myPen.Name + fileextPen;
+                                        if (File.Exists(s))
+                                        {
+                                            FileInfo fileInfo = new FileInfo(s);
+                                            SearchSize += fileInfo.Length - myPen.ar_iW[k] + num2;
+                                        }
+                                    }
+                                if (k != iS && k != num3)
+                                {
+                                    string s = myPen.arD[k] + "\\" + myPen.Name + fileextPen;
+                                    if (File.Exists(s))
+                                    {
+                                        FileInfo fileInfo = new FileInfo(s);
+                                        SearchSize += fileInfo.Length;
+                                    }
+                                }
+                            }
+                        }
+                        myPen.iDS = iS;
+                        myPen.iS = num;
+                    }
+                    // double.MinValue as the upper value bound means no upper bound.
+                    if (Value_finish == double.MinValue)
+                        Value_finish = double.MaxValue;
+                    bool flag = false;
+                    if (BreakFlag)
+                        return BreakFlag;
+                    byte[] array = new byte[L_pen];
+                    while (!flag)
+                    {
+                        string s = myPen.arD[myPen.iDS] + "\\" + myPen.Name + fileextPen;
+                        if (File.Exists(s))
+                        {
+                            readStream = new FileStream(s, FileMode.Open, FileAccess.Read);
+                            readStream.Seek(myPen.iS, SeekOrigin.Begin);
+                            while (!flag)
+                            {
+                                if (BreakFlag)
+                                {
+                                    readStream.Close();
+                                    return BreakFlag;
+                                }
+                                readStream.Read(array, 0, array.Length);
+                                DateTime value_DT = new DateTime(2000 + array[0], (int)array[1], (int)array[2], (int)array[3], (int)array[4], (int)array[5]);
+                                double num4;
+                                unsafe
+                                {
+                                    fixed (byte* numPtr = &array[6])
+                                        num4 = *(float*)numPtr;
+                                }
+                                if (num4 >= Value_start && num4 <= Value_finish)
+                                {
+                                    byte b = array[14];
+                                    if ((b == Err && Err == (byte)0) || (b > 0 && Err == 1 && b != 190 && b != 191))
+                                    {
+                                        PD.DT = value_DT;
+                                        PD.Value = num4;
+                                        PD.Error = b;
+                                        flag = true;
+                                    }
+                                }
+                                SearchCount++;
+                                if (SearchSize != 0L)
+                                    myPen.ParentDevice.CopyValue = (byte)Math.Round((double)(100L * SearchCount * L_pen / SearchSize));
+                                myPen.iS += L_pen;
+                                // On reaching the end of a wrapped file, reading goes on from
+                                // offset 0. Reaching the write position ends this file.
+                                if (myPen.ar_iW[myPen.iDS] != readStream.Length && myPen.iS == readStream.Length)
+                                    myPen.iS = 0L;
+                                if (myPen.iS == myPen.ar_iW[myPen.iDS])
+                                    break;
+                            }
+                            readStream.Close();
+                            if (!flag)
+                            {
+                                // No hit in this file: the search moves to the next directory,
+                                // starting at its oldest record. After the last directory the
+                                // search ends without a hit.
+                                if (myPen.iDS + 1 < myPen.arD.Length)
+                                {
+                                    myPen.iDS++;
+                                    if (File.Exists(myPen.arD[myPen.iDS] + "\\" + myPen.Name + fileextPen))
+                                    {
+                                        FileInfo fileInfo = new FileInfo(myPen.arD[myPen.iDS] + "\\" + myPen.Name + fileextPen);
+                                        if (fileInfo.Length != myPen.ar_iW[myPen.iDS])
+                                            myPen.iS = myPen.ar_iW[myPen.iDS];
+                                        else
+                                            myPen.iS = 0L;
+                                    }
+                                    else
+                                        continue;
+                                }
+                                else
+                                    break;
+                            }
+                        }
+                        else
+                            break;
+                    }
+                    // Progress is set to 100 when the search ends without a hit, so a progress
+                    // display can finish.
+                    if (!flag)
+                        myPen.ParentDevice.CopyValue = 100;
+                    return flag;
+                }
+                catch (Exception)
+                {
+                    if (readStream != null)
+                        readStream.Close();
+                    return false;
+                }
+            }
+        }
+
+		/// <summary>
+		/// Определение размера архива в файловой системе /байт/
+		/// </summary>
+		/// <param name="Size">Найденный размер</param>
+		/// <returns></returns>
+        public bool GetSize(out long Size)
+        {
+            // Only files in Name and its immediate subdirectories are counted; deeper levels are
+            // not. A missing directory reports size 0 with true.
+            lock (this)
+            {
+                string path = Name;
+                Size = 0L;
+                try
+                {
+                    DirectoryInfo directoryInfo = new DirectoryInfo(path);
+                    if (!directoryInfo.Exists)
+                        return true;
+                    FileInfo[] files = directoryInfo.GetFiles();
+                    for (int i = 0; i < files.Length; i++)
+                        Size += files[i].Length;
+                    foreach (DirectoryInfo directoryInfo2 in directoryInfo.GetDirectories())
+                    {
+                        files = directoryInfo2.GetFiles();
+                        for (int i = 0; i < files.Length; i++)
+                            Size += files[i].Length;
+                    }
+                    return true;
+                }
+                catch (Exception)
+                {
+                    return false;
+                }
+            }
+        }
+
+		/// <summary>
+		/// Определение размера данных в файловой системе /байт/
+		/// </summary>
+		/// <param name="Size">Найденный размер</param>
+		/// <returns></returns>
+        public bool GetSize(string sName, bool Old, out long Size)
+        {
+            lock (this)
+            {
+                string path;
+                // Both branches use sName as it is, so Old has no effect on the path.
+                if (Old)
+                    path = sName;
+                else
+                    path = sName;
+                Size = 0L;
+                try
+                {
+                    DirectoryInfo directoryInfo = new DirectoryInfo(path);
+                    if (!directoryInfo.Exists)
+                        return true;
+                    FileInfo[] files = directoryInfo.GetFiles();
+                    for (int i = 0; i < files.Length; i++)
+                        Size += files[i].Length;
+                    foreach (DirectoryInfo directoryInfo2 in directoryInfo.GetDirectories())
+                    {
+                        files = directoryInfo2.GetFiles();
+                        for (int i = 0; i < files.Length; i++)
+                            Size += files[i].Length;
+                    }
+                    return true;
+                }
+                catch (Exception)
+                {
+                    return false;
+                }
+            }
+        }
+
+		/// <summary>
+		/// Определение начального и конечного значения временной метки в базе архива
+		/// </summary>
+		/// <param name="myPen">Параметр, в котором будет производиться поиск</param>
+		/// <param name="StartT">Начальное значение временной метки</param>
+		/// <param name="EndT">Конечное значение временной метки</param>
+		/// <returns></returns>
+        public bool GetPenDataTime(Pen_Class myPen, out DateTime StartT, out DateTime EndT)
+        {
+            // Each failed step is ignored, and the method always returns true. StartT and EndT
+            // stay DateTime.MinValue when their block read comes back empty.
+            ArrayList arPD = new ArrayList();
+            StartT = DateTime.MinValue;
+            EndT = DateTime.MinValue;
+            // Mode 1 with DateTime.MinValue puts the read position on the oldest record.
+            if (!SetIndex(myPen, DateTime.MinValue, 1))
+            {
+
+            }
+            if (!GetBlock(myPen, 1L, out arPD))
+            {
+
+            }
+            if (arPD.Count > 0)
+                StartT = ((DB.PenData)arPD[0]).DT;
+            arPD.Clear();
+            // Mode -1 with DateTime.MaxValue puts the read position on the newest record.
+            if (!SetIndex(myPen, DateTime.MaxValue, -1))
+            {
+
+            }
+            if (!GetBlock(myPen, 1L, out arPD))
+            {
+
+            }
+            if (arPD.Count > 0)
+                EndT = ((DB.PenData)arPD[0]).DT;
+            return true;
+        }
+
+		/// <summary>
+		/// Начитка информации об параметре
+		/// </summary>
+		/// <param name="myPen">Параметр с именем файла</param>
+        public bool SetInfo(Pen_Class myPen)
+        {
+            lock (this)
+            {
+                DateTime dateTime = DateTime.MinValue;
+                DateTime dateTime2 = DateTime.MinValue;
+                long num = 0L;
+                FileStream readStream = null;
+                try
+                {
+                    // arD comes from AddArhive, so SetInfo must run after it. Before that, arD is
+                    // null and the exception returns false.
+                    if (!Directory.Exists(Name))
+                        return false;
+                    if (arD.Length == 0)
+                        return false;
+                    long num2 = 0L;
+                    DateTime dateTime3 = DateTime.MinValue;
+                    long[] array = new long[arD.Length];
+                    DateTime[] array2 = new DateTime[arD.Length];
+                    DateTime[] array3 = new DateTime[arD.Length];
+                    DateTime dateTime4 = DateTime.MinValue;
+                    int num3 = 0;
+                    for (int i = 0; i < arD.Length; i++)
+                    {
+                        array[i] = -1L;
+                        array2[i] = DateTime.MinValue;
+                        array3[i] = DateTime.MinValue;
+                        string text = arD[i] + "\\" + myPen.Name + fileextPen;
+                        if (File.Exists(text))
+                        {
+                            readStream = new FileStream(text, FileMode.Open, FileAccess.Read);
+                            // A file shorter than one record, or one whose write position cannot
+                            // be found, leaves this directory marked -1, with no time range.
+                            if (readStream != null && readStream.Length >= L_pen && GetIndex(readStream, L_pen, out long Index))
+                            {
+                                myPen.iW = Index;
+                                if (BreakFlag)
+                                    return BreakFlag;
+                                long num4;
+                                long num5;
+                                // When the write position is at the file end, the file has not
+                                // wrapped: the oldest record is at 0 and the newest is the last
+                                // one. Otherwise the oldest is at iW and the newest just before
+                                // it.
+                                if (myPen.iW == readStream.Length || myPen.iW == readStream.Length)
+                                {
+                                    num4 = 0L;
+                                    num5 = readStream.Length - L_pen;
+                                }
+                                else
+                                {
+                                    num4 = myPen.iW;
+                                    num5 = myPen.iW - L_pen;
+                                }
+                                bool flag = GetDT(readStream, num4, out dateTime4);
+                                if (flag)
+                                    flag = GetDT(readStream, num5, out dateTime3);
+                                if (flag)
+                                    num2 = (long)Math.Floor((double)(readStream.Length / L_pen));
+                                if (flag)
+                                {
+                                    if (dateTime == DateTime.MinValue || dateTime > dateTime4)
+                                        dateTime = dateTime4;
+                                    if (dateTime2 == DateTime.MinValue || dateTime2 < dateTime3)
+                                        dateTime2 = dateTime3;
+                                    num += num2;
+                                    array[i] = Index;
+                                    array2[i] = dateTime4;
+                                    array3[i] = dateTime3;
+                                    num3++;
+                                }
+                            }
+                            readStream?.Close();
+                        }
+                    }
+                    ArrayList arrayList = new ArrayList();
+                    ArrayList arrayList2 = new ArrayList();
+                    ArrayList arrayList3 = new ArrayList();
+                    for (int i = 0; i < arD.Length; i++)
+                    {
+                        if (array[i] != -1L)
+                            arrayList.Add(array2[i]);
+                        arrayList2.Add(array2[i]);
+                    }
+                    num2 = 0L;
+                    // Directories that have data are ordered by their first timestamp, through
+                    // repeated minimum selection. arrayList3 collects their original indexes, and
+                    // directories without data are left out.
+                    while (arrayList.Count > 0)
+                    {
+                        DateTime dateTime5 = DateTime.MaxValue;
+                        for (int j = 0; j < arrayList.Count; j++)
+                            if ((DateTime)arrayList[j] < dateTime5)
+                                dateTime5 = (DateTime)arrayList[j];
+                        arrayList3.Add(arrayList2.IndexOf(dateTime5));
+                        num2 += 1L;
+                        arrayList.Remove(dateTime5);
+                    }
+                    arrayList.Clear();
+                    arrayList.TrimToSize();
+                    arrayList2.Clear();
+                    arrayList2.TrimToSize();
+                    // arD, arDT1, arDT2 and ar_iW are rebuilt in matching order, so any index into
+                    // one is valid for the others.
+                    myPen.arD = new string[arrayList3.Count];
+                    myPen.arDT1 = new DateTime[arrayList3.Count];
+                    myPen.arDT2 = new DateTime[arrayList3.Count];
+                    myPen.ar_iW = new long[arrayList3.Count];
+                    for (int i = 0; i < arrayList3.Count; i++)
+                    {
+                        myPen.arD[i] = arD[(int)arrayList3[i]];
+                        myPen.arDT1[i] = array2[(int)arrayList3[i]];
+                        myPen.arDT2[i] = array3[(int)arrayList3[i]];
+                        myPen.ar_iW[i] = array[(int)arrayList3[i]];
+                    }
+                    myPen.StartTime = dateTime;
+                    myPen.EndTime = dateTime2;
+                    myPen.PointCount = num;
+                    // Settings files are searched from the newest directory back, so the most
+                    // recent description wins.
+                    for (int j = myPen.arD.Length - 1; j >= 0; j--)
+                    {
+                        if (File.Exists(myPen.arD[j] + "\\" + filenamePen))
+                        {
+                            readStream = new FileStream(myPen.arD[j] + "\\" + filenamePen, FileMode.Open, FileAccess.Read);
+                            if (ReadSets(readStream, myPen.Name, out string strin))
+                            {
+                                myPen.StrRazm = strin;
+                                readStream.Close();
+                                break;
+                            }
+                            readStream?.Close();
+                        }
+                    }
+                    // The per-set and per-trend ar_iW arrays are sized to the pen's sorted
+                    // directory list and filled in the same order below, so index m matches the
+                    // pen's directory m.
+                    for (int k = 0; k < myPen.Ust.Count; k++)
+                    {
+                        ((Ust_Class)myPen.Ust[k]).ar_iW = new long[myPen.arD.Length];
+                        for (int ii = myPen.arD.Length - 1; ii >= 0; ii--)
+                        {
+                            string s = myPen.arD[ii] + "\\" + filenameUst;
+                            if (File.Exists(s))
+                            {
+                                readStream = new FileStream(s, FileMode.Open, FileAccess.Read);
+                                if (ReadSets(readStream, ((Ust_Class)myPen.Ust[k]).Name, ((Ust_Class)myPen.Ust[k]).ParentPen.Name, out float Value, out float Gister, out byte Type, out byte Major, out int num5))
+                                {
+                                    ((Ust_Class)myPen.Ust[k]).Value = Value;
+                                    ((Ust_Class)myPen.Ust[k]).Gister = Gister;
+                                    ((Ust_Class)myPen.Ust[k]).Type = Type;
+                                    ((Ust_Class)myPen.Ust[k]).Major = Major;
+                                    ((Ust_Class)myPen.Ust[k]).TimeOut = num5;
+                                    readStream.Close();
+                                    break;
+                                }
+                                readStream?.Close();
+                            }
+                        }
+                    }
+                    for (int l = 0; l < myPen.Trend.Count; l++)
+                    {
+                        ((Trend_Class)myPen.Trend[l]).ar_iW = new long[myPen.arD.Length];
+                        for (int ii = myPen.arD.Length - 1; ii >= 0; ii--)
+                        {
+                            string s = myPen.arD[ii] + "\\" + filenameTrend;
+                            if (File.Exists(s))
+                            {
+                                readStream = new FileStream(s, FileMode.Open, FileAccess.Read);
+                                if (ReadSets(readStream, ((Trend_Class)myPen.Trend[l]).Name, ((Trend_Class)myPen.Trend[l]).ParentPen.Name, out float Value, out byte Type, out int num5))
+                                {
+                                    ((Trend_Class)myPen.Trend[l]).Value = Value;
+                                    ((Trend_Class)myPen.Trend[l]).Type = Type;
+                                    ((Trend_Class)myPen.Trend[l]).TimeTrend = num5;
+                                    readStream.Close();
+                                    break;
+                                }
+                                readStream?.Close();
+                            }
+                        }
+                    }
+                    for (int m = 0; m < myPen.arD.Length; m++)
+                    {
+                        for (int ii = 0; ii < myPen.Ust.Count; ii++)
+                        {
+                            ((Ust_Class)myPen.Ust[ii]).ar_iW[m] = -1L;
+                            string s = myPen.arD[m] + "\\" + myPen.Name + "\\" + ((Ust_Class)myPen.Ust[ii]).Name + fileextUst;
+                            if (File.Exists(s))
+                            {
+                                readStream = new FileStream(s, FileMode.Open, FileAccess.Read);
+                                if (readStream != null && readStream.Length >= L_set && GetIndex(readStream, L_set, out long Index))
+                                    ((Ust_Class)myPen.Ust[ii]).ar_iW[m] = Index;
+                                readStream?.Close();
+                            }
+                        }
+                        for (int ii = 0; ii < myPen.Trend.Count; ii++)
+                        {
+                            ((Trend_Class)myPen.Trend[ii]).ar_iW[m] = -1L;
+                            string s = myPen.arD[m] + "\\" + myPen.Name + "\\" + ((Trend_Class)myPen.Trend[ii]).Name + fileextTrend;
+                            if (File.Exists(s))
+                            {
+                                readStream = new FileStream(s, FileMode.Open, FileAccess.Read);
+                                if (readStream != null && readStream.Length >= L_set && GetIndex(readStream, L_set, out long Index))
+                                    ((Trend_Class)myPen.Trend[ii]).ar_iW[m] = Index;
+                                readStream?.Close();
+                            }
+                        }
+                    }
+                    return true;
+                }
+                catch (Exception)
+                {
+                    if (readStream != null)
+                        readStream.Close();
+                    return false;
+                }
+            }
+        }
+
+		/// <summary>
+		/// Начитка информации об параметре
+		/// </summary>
+		/// <param name="myEvent">Событие с именем файла</param>
+        public bool SetInfo(Event_Class myEvent)
+        {
+            lock (this)
+            {
+                DateTime dateTime = DateTime.MinValue;
+                DateTime dateTime2 = DateTime.MinValue;
+                long num = 0L;
+                FileStream readStream = null;
+                try
+                {
+                    if (!Directory.Exists(Name))
+                        return false;
+                    if (arD.Length == 0)
+                        return false;
+                    long num2 = 0L;
+                    DateTime dateTime3 = DateTime.MinValue;
+                    long[] array = new long[arD.Length];
+                    DateTime[] array2 = new DateTime[arD.Length];
+                    DateTime[] array3 = new DateTime[arD.Length];
+                    DateTime dateTime4 = DateTime.MinValue;
+                    int num3 = 0;
+                    for (int i = 0; i < arD.Length; i++)
+                    {
+                        array[i] = -1L;
+                        array2[i] = DateTime.MinValue;
+                        array3[i] = DateTime.MinValue;
+                        string text = arD[i] + "\\" + myEvent.Name + fileextEvent;
+                        if (File.Exists(text))
+                        {
+                            readStream = new FileStream(text, FileMode.Open, FileAccess.Read);
+                            if (readStream != null && readStream.Length >= L_set && GetIndex(readStream, L_set, out long Index))
+                            {
+                                myEvent.iW = Index;
+                                if (BreakFlag)
+                                    return BreakFlag;
+                                long num4;
+                                long num5;
+                                if (myEvent.iW == readStream.Length || myEvent.iW == readStream.Length)
+                                {
+                                    num4 = 0L;
+                                    num5 = readStream.Length - L_set;
+                                }
+                                else
+                                {
+                                    num4 = myEvent.iW;
+                                    num5 = myEvent.iW - L_set;
+                                }
+                                bool flag = GetDT(readStream, num4, out dateTime4);
+                                if (flag)
+                                    flag = GetDT(readStream, num5, out dateTime3);
+                                if (flag)
+                                    num2 = (long)Math.Floor((double)(readStream.Length / L_set));
+                                if (flag)
+                                {
+                                    if (dateTime == DateTime.MinValue || dateTime > dateTime4)
+                                        dateTime = dateTime4;
+                                    if (dateTime2 == DateTime.MinValue || dateTime2 < dateTime3)
+                                        dateTime2 = dateTime3;
+                                    num += num2;
+                                    array[i] = Index;
+                                    array2[i] = dateTime4;
+                                    array3[i] = dateTime3;
+                                    num3++;
+                                }
+                            }
+                            readStream?.Close();
+                        }
+                    }
+                    ArrayList arrayList = new ArrayList();
+                    ArrayList arrayList2 = new ArrayList();
+                    ArrayList arrayList3 = new ArrayList();
+                    for (int i = 0; i < arD.Length; i++)
+                    {
+                        if (array[i] != -1L)
+                            arrayList.Add(array2[i]);
+                        arrayList2.Add(array2[i]);
+                    }
+                    num2 = 0L;
+                    while (arrayList.Count > 0)
+                    {
+                        DateTime dateTime5 = DateTime.MaxValue;
+                        for (int j = 0; j < arrayList.Count; j++)
+                            if ((DateTime)arrayList[j] < dateTime5)
+                                dateTime5 = (DateTime)arrayList[j];
+                        arrayList3.Add(arrayList2.IndexOf(dateTime5));
+                        num2 += 1L;
+                        arrayList.Remove(dateTime5);
+                    }
+                    arrayList.Clear();
+                    arrayList.TrimToSize();
+                    arrayList2.Clear();
+                    arrayList2.TrimToSize();
+                    myEvent.arD = new string[arrayList3.Count];
+                    myEvent.arDT1 = new DateTime[arrayList3.Count];
+                    myEvent.arDT2 = new DateTime[arrayList3.Count];
+                    myEvent.ar_iW = new long[arrayList3.Count];
+                    for (int i = 0; i < arrayList3.Count; i++)
+                    {
+                        myEvent.arD[i] = arD[(int)arrayList3[i]];
+                        myEvent.arDT1[i] = array2[(int)arrayList3[i]];
+                        myEvent.arDT2[i] = array3[(int)arrayList3[i]];
+                        myEvent.ar_iW[i] = array[(int)arrayList3[i]];
+                    }
+                    return true;
+                }
+                catch (Exception)
+                {
+                    if (readStream != null)
+                        readStream.Close();
+                    return false;
+                }
+            }
+        }
+
+		/// <summary>
+		/// Начитка информации об параметре
+		/// </summary>
+		/// <param name="myRele">Событие с именем файла</param>
+        public bool SetInfo(Relay_Class myRele)
+        {
+            lock (this)
+            {
+                DateTime dateTime = DateTime.MinValue;
+                DateTime dateTime2 = DateTime.MinValue;
+                long num = 0L;
+                FileStream readStream = null;
+                try
+                {
+                    if (!Directory.Exists(Name))
+                        return false;
+                    if (arD.Length == 0)
+                        return false;
+                    long num2 = 0L;
+                    DateTime dateTime3 = DateTime.MinValue;
+                    long[] array = new long[arD.Length];
+                    DateTime[] array2 = new DateTime[arD.Length];
+                    DateTime[] array3 = new DateTime[arD.Length];
+                    DateTime dateTime4 = DateTime.MinValue;
+                    int num3 = 0;
+                    for (int i = 0; i < arD.Length; i++)
+                    {
+                        array[i] = -1L;
+                        array2[i] = DateTime.MinValue;
+                        array3[i] = DateTime.MinValue;
+                        string text = arD[i] + "\\" + myRele.Name + fileextRele;
+                        if (File.Exists(text))
+                        {
+                            readStream = new FileStream(text, FileMode.Open, FileAccess.Read);
+                            if (readStream != null && readStream.Length >= L_set && GetIndex(readStream, L_set, out long Index))
+                            {
+                                myRele.iW = Index;
+                                if (BreakFlag)
+                                    return BreakFlag;
+                                long num4;
+                                long num5;
+                                if (myRele.iW == readStream.Length || myRele.iW == readStream.Length)
+                                {
+                                    num4 = 0L;
+                                    num5 = readStream.Length - L_set;
+                                }
+                                else
+                                {
+                                    num4 = myRele.iW;
+                                    num5 = myRele.iW - L_set;
+                                }
+                                bool flag = GetDT(readStream, num4, out dateTime4);
+                                if (flag)
+                                    flag = GetDT(readStream, num5, out dateTime3);
+                                if (flag)
+                                    num2 = (long)Math.Floor((double)(readStream.Length / L_set));
+                                if (flag)
+                                {
+                                    if (dateTime == DateTime.MinValue || dateTime > dateTime4)
+                                        dateTime = dateTime4;
+                                    if (dateTime2 == DateTime.MinValue || dateTime2 < dateTime3)
+                                        dateTime2 = dateTime3;
+                                    num += num2;
+                                    array[i] = Index;
+                                    array2[i] = dateTime4;
+                                    array3[i] = dateTime3;
+                                    num3++;
+                                }
+                            }
+                            readStream?.Close();
+                        }
+                    }
+                    ArrayList arrayList = new ArrayList();
+                    ArrayList arrayList2 = new ArrayList();
+                    ArrayList arrayList3 = new ArrayList();
+                    for (int i = 0; i < arD.Length; i++)
+                    {
+                        if (array[i] != -1L)
+                            arrayList.Add(array2[i]);
+                        arrayList2.Add(array2[i]);
+                    }
+                    num2 = 0L;
+                    while (arrayList.Count > 0)
+                    {
+                        DateTime dateTime5 = DateTime.MaxValue;
+                        for (int j = 0; j < arrayList.Count; j++)
+                            if ((DateTime)arrayList[j] < dateTime5)
+                                dateTime5 = (DateTime)arrayList[j];
+                        arrayList3.Add(arrayList2.IndexOf(dateTime5));
+                        num2 += 1L;
+                        arrayList.Remove(dateTime5);
+                    }
+                    arrayList.Clear();
+                    arrayList.TrimToSize();
+                    arrayList2.Clear();
+                    arrayList2.TrimToSize();
+                    myRele.arD = new string[arrayList3.Count];
+                    myRele.arDT1 = new DateTime[arrayList3.Count];
+                    myRele.arDT2 = new DateTime[arrayList3.Count];
+                    myRele.ar_iW = new long[arrayList3.Count];
+                    for (int i = 0; i < arrayList3.Count; i++)
+                    {
+                        myRele.arD[i] = arD[(int)arrayList3[i]];
+                        myRele.arDT1[i] = array2[(int)arrayList3[i]];
+                        myRele.arDT2[i] = array3[(int)arrayList3[i]];
+                        myRele.ar_iW[i] = array[(int)arrayList3[i]];
+                    }
+                    return true;
+                }
+                catch (Exception)
+                {
+                    if (readStream != null)
+                        readStream.Close();
+                    return false;
+                }
+            }
+        }
+
+		/// <summary>
+		/// Получение количества точек в заданном интервале
+		/// </summary>
+		/// <param name="myPen">Параметр с именем файла</param>
+		/// <param name="DTmin">Начало интервала</param>
+		/// <param name="DTmax">Конец интервала</param>
+		/// <returns></returns>
+        public uint GetPointCount(Pen_Class myPen, DateTime DTmin, DateTime DTmax)
+        {
+            lock (this)
+            {
+                if (DTmax < DTmin)
+                    return 0u;
+                FileStream readStream = null;
+                uint num = 0u;
+                try
+                {
+                    for (int i = 0; i < myPen.ar_iW.Length; i++)
+                    {
+                        // The directory lies wholly inside the interval, so all its records count.
+                        if (myPen.arDT1[i] >= DTmin && myPen.arDT2[i] <= DTmax)
+                        {
+                            string path = myPen.arD[i] + "\\" + myPen.Name + fileextPen;
+                            if (File.Exists(path))
+                                num += (uint)Math.Floor((double)(new FileInfo(path).Length / L_pen));
+                        }
+                        // The directory starts inside the interval but ends after it, so the
+                        // records up to DTmax count, following the ring from the write position.
+                        if (myPen.arDT1[i] >= DTmin && myPen.arDT2[i] > DTmax && myPen.arDT1[i] <= DTmax)
+                        {
+                            string path = myPen.arD[i] + "\\" + myPen.Name + fileextPen;
+                            if (File.Exists(path))
+                            {
+                                readStream = new FileStream(path, FileMode.Open, FileAccess.Read);
+                                if (GetIndex(readStream, DTmax, -1, myPen.ar_iW[i], L_pen, out long Index))
+                                    if (myPen.ar_iW[i] != -1)
+                                        if (Index >= myPen.ar_iW[i])
+                                            num += (uint)Math.Floor((double)((Index - myPen.ar_iW[i] + L_pen) / L_pen));
+                                        else
+                                            num += (uint)Math.Floor((double)((readStream.Length - myPen.ar_iW[i] + Index + L_pen) / L_pen));
+                                    else
+                                        num += (uint)Math.Floor((double)((Index + L_pen) / L_pen));
+                                readStream.Close();
+                            }
+                        }
+                        // The directory starts before the interval and ends inside it, so the
+                        // records from the first one at or after DTmin up to the newest count.
+                        if (myPen.arDT1[i] < DTmin && myPen.arDT2[i] <= DTmax && myPen.arDT2[i] >= DTmin)
+                        {
+                            string path = myPen.arD[i] + "\\" + myPen.Name + fileextPen;
+                            if (File.Exists(path))
+                            {
+                                readStream = new FileStream(path, FileMode.Open, FileAccess.Read);
+                                if (GetIndex(readStream, DTmin, 1, myPen.ar_iW[i], L_pen, out long Index))
+                                    if (myPen.ar_iW[i] != -1)
+                                        if (Index >= myPen.ar_iW[i])
+                                            num += (uint)Math.Floor((double)((readStream.Length - Index + myPen.ar_iW[i]) / L_pen));
+                                        else
+                                            num += (uint)Math.Floor((double)((myPen.ar_iW[i] - Index) / L_pen));
+                                    else
+                                        num += (uint)Math.Floor((double)((readStream.Length - Index) / L_pen));
+                                readStream.Close();
+                            }
+                        }
+                        // The interval lies inside one directory, so the count is between the
+                        // first record at or after DTmin and the last one at or before DTmax.
+                        if (myPen.arDT1[i] < DTmin && myPen.arDT2[i] > DTmax)
+                        {
+                            string path = myPen.arD[i] + "\\" + myPen.Name + fileextPen;
+                            if (File.Exists(path))
+                            {
+                                readStream = new FileStream(path, FileMode.Open, FileAccess.Read);
+                                if (GetIndex(readStream, DTmin, 1, myPen.ar_iW[i], L_pen, out long Index2) && GetIndex(readStream, DTmax, -1, myPen.ar_iW[i], L_pen, out long Index))
+                                    if (myPen.ar_iW[i] != -1)
+                                        if (Index >= Index2)
+                                            num += (uint)Math.Floor((double)((Index - Index2) / L_pen));
+                                        else
+                                            num += (uint)Math.Floor((double)((readStream.Length - Index2 + Index) / L_pen));
+                                    else
+                                        num += (uint)Math.Floor((double)((Index - Index2) / L_pen));
+                                readStream.Close();
+                            }
+                        }
+                    }
+                    return num;
+                }
+                catch (Exception)
+                {
+                    if (readStream != null)
+                        readStream.Close();
+                    return 0u;
+                }
+            }
+        }
+
+		/// <summary>
+		/// Проверка даты в файле в точке k с датой DT
+		/// </summary>
+		/// <param name="readStream">Поток проверямого файла</param>
+		/// <param name="k">Индекс проверяемой позиции</param>
+		/// <param name="DT">Проверяемая дата</param>
+		/// <param name="r">Результат проверки</param>
+		/// <returns></returns>
+        private bool CheckDT(FileStream readStream, long k, DateTime DT, out byte r)
+        {
+            byte[] array;
+            lock (this)
+            {
+                r = 0;
+                try
+                {
+                    readStream.Seek(k, SeekOrigin.Begin);
+                    array = new byte[6];
+                    readStream.Read(array, 0, array.Length);
+                    // The record date is compared field by field, from year to minute. r = 2 means
+                    // DT is later than the record, r = 1 means it is earlier, and 0 means the
+                    // fields are equal.
+                    if (2000 + array[0] != DT.Year)
+                        r = (byte)(Convert.ToByte(DT.Year > 2000 + array[0]) + 1);
+                    if (array[1] != DT.Month && r == 0)
+                        r = (byte)(Convert.ToByte(DT.Month > array[1]) + 1);
+                    if (array[2] != DT.Day && r == 0)
+                        r = (byte)(Convert.ToByte(DT.Day > array[2]) + 1);
+                    if (array[3] != DT.Hour && r == 0)
+                        r = (byte)(Convert.ToByte(DT.Hour > array[3]) + 1);
+                    if (array[4] != DT.Minute && r == 0)
+                        r = (byte)(Convert.ToByte(DT.Minute > array[4]) + 1);
+                    // The seconds comparison does not depend on r, so a seconds difference
+                    // overrides the result of the higher fields.
+                    if (array[5] != DT.Second)
+                        r = (byte)(Convert.ToByte(DT.Second > array[5]) + 1);
+                    return true;
+                }
+                catch (Exception)
+                {
+                    return false;
+                }
+            }
+        }
+		#endregion
+	}
+}

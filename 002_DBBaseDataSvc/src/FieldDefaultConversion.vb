@@ -1,0 +1,5 @@
+Public Enum FieldDefaultConversion
+    fdCurValue = 0
+    fdNull = 1
+    fdDBDefault = 2
+End Enum

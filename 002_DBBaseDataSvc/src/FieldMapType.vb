@@ -1,0 +1,4 @@
+Public Enum FieldMapType
+    IsMap = 0
+    NoMap = 1
+End Enum

@@ -1,0 +1,5 @@
+Imports System
+
+Public Interface IDataOperCollection
+    ReadOnly Property Count() As Integer
+End Interface

@@ -1,0 +1,146 @@
+Imports DB.His.EMR.CTL.Client
+Imports DB.His.EMR.ENT.Client
+Imports DB.HIS.AppGlobal.Client
+Imports DB.Base.AppGlobal.Client
+Imports modEMR
+
+''' <summary>
+''' Defines common phrases under three fixed tree headings: 全院, 本科 and 个人. Each phrase's items are
+''' stored as XML bytes.
+''' </summary>
+Public Class DefElements
+    Private elements As EmrElementsCollection
+    Dim mRules As modEMR.enumModelType
+
+
+    ''' <summary>
+    ''' A node is saved only if it is selected, has a non-empty NodeID, and QueryData returns True.
+    ''' A phrase must therefore already exist; tlsbNew_Click creates it.
+    ''' </summary>
+    Private Sub SaveElements()
+        If Not tvElements.CurNode Is Nothing AndAlso _
+        Not tvElements.CurNode.NodeID Is Nothing AndAlso _
+        tvElements.CurNode.NodeID.Length > 0 Then
+            Dim ee = New EnEmrElements
+            ee.NAME = tvElements.CurNode.Text
+            Dim str = tvElements.CurNode.ParentNode.Text
+            ' The parent heading sets the scope: "0" with an empty info id, "1" with the
+            ' department id, "2" with the employee id. Any other text leaves both unset.
+            Select Case str
+                Case "全院"
+                    ee.TYPE = "0"
+                    ee.TYPE_INFOID = ""
+                Case "本科"
+                    ee.TYPE = "1"
+                    ee.TYPE_INFOID = modEMR.LogInfo.DeptId
+                Case "个人"
+                    ee.TYPE = "2"
+                    ee.TYPE_INFOID = modEMR.LogInfo.EmpId
+            End Select
+            If ee.QueryData() Then
+                Dim myDoc = New Xml.XmlDocument
+                myDoc.LoadXml("<?xml version='1.0' encoding='utf-8' ?> " & _
+                              "<type>   <name></name>   <items>   </items> </type>")
+                myDoc.LastChild.SelectSingleNode("name").InnerText = ee.NAME
+                Dim rt = myDoc.LastChild.SelectSingleNode("items")
+                Dim items As String()
+                items = textElementsItems.Lines
+                Dim i As Integer = 0
+                Dim mtmp As String
+                Dim node As Xml.XmlNode
+                Dim childnode As Xml.XmlNode
+                ' Every textbox line, empty ones included, becomes an item with a name child.
+                ' Lines "a" and "b" give two items in that order.
+                While i < items.Length
+                    mtmp = items(i)
+                    node = myDoc.CreateNode(Xml.XmlNodeType.Element, "item", "")
+                    childnode = myDoc.CreateNode(Xml.XmlNodeType.Element, "name", "")
+                    node.AppendChild(childnode)
+                    rt.AppendChild(node)
+                    childnode.InnerText = IIf(mtmp Is Nothing Or mtmp.Length = 0, "", mtmp.ToString)
+                    i += 1
+                End While
+                ee.XML = GetByteFromXmlDoc(myDoc)
+                ee.Save()
+            End If
+        End If
+    End Sub
+
+    Private Sub DefElements_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        tvElements.GetStringPara = gHisApp.LocOrgID & ";" & gApp.gOperID
+        tvElements.Init()
+    End Sub
+
+    Private Sub tvElements_NodeSelected(ByVal sender As Object, ByVal e As DB.WinForm.Control.KFTreeNode) Handles tvElements.NodeSelected
+        Try
+            ' Fixed nodes are the headings and have no items.
+            If Not e.IsFixNode Then
+                textElementsItems.Clear()
+                Dim ee = New EnEmrElements
+                ee.NAME = e.Text
+                Dim str = e.ParentNode.Text
+                Select Case str
+                    Case "全院"
+                        ee.TYPE = "0"
+                        ee.TYPE_INFOID = ""
+                    Case "本科"
+                        ee.TYPE = "1"
+                        ee.TYPE_INFOID = modEMR.LogInfo.DeptId
+                    Case "个人"
+                        ee.TYPE = "2"
+                        ee.TYPE_INFOID = modEMR.LogInfo.EmpId
+                End Select
+                If ee.QueryData() Then
+                    If Not ee.XML Is Nothing Then
+                        Dim myDoc = GetXMLDocFromByte(ee.XML)
+                        Dim rt = myDoc.GetElementsByTagName("item")
+                        For Each nd As Xml.XmlNode In rt
+                            ' Reads the first child of each item, the name written by
+                            ' SaveElements, and puts one item on each line.
+                            textElementsItems.AppendText(nd.FirstChild.InnerText)
+                            textElementsItems.AppendText(vbCrLf)
+                        Next
+                    End If
+                End If
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub tlsbSave_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tlsbSave.Click
+        SaveElements()
+    End Sub
+
+    Private Sub tlsbNew_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tlsbNew.Click
+        Dim ee As New ENT.Client.EnEmrElements
+        ' '获取术语名称
+        Dim fic As New FrmInputName
+        fic.Caption = "元素名称"
+        If fic.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            ee.NAME = fic.InputName.ToString.Trim
+        Else
+            Return
+        End If
+        fic.Close()
+        ''获取术语类别
+        Dim str = tvElements.CurNode.Text
+        Select Case str
+            Case "全院"
+                ee.TYPE = "0"
+                ' A new phrase is saved with no items. They are added later through SaveElements.
+                ee.Save()
+            Case "本科"
+                ee.TYPE = "1"
+                ee.TYPE_INFOID = gHisApp.LocOrgID
+                ee.Save()
+            Case "个人"
+                ee.TYPE = "2"
+                ee.TYPE_INFOID = gApp.gOperID
+                ee.Save()
+        End Select
+        tvElements.Init()
+        tvElements.ExpFixSubNode()
+        tvElements.SelectNode(ee.NAME)
+    End Sub
+End Class
