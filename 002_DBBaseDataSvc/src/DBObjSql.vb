@@ -355,6 +355,8 @@ Public Class DBSqlSpecial
                 sql = "Values(Current timestamp)"
             Case DataBaseType.SQLServer
                 sql = "Select GetDate()"
+            Case DataBaseType.MySql
+                sql = "Select Now()"
             Case Else
                 mErrDes = "语句未定义"
                 Throw New SqlNotDefinedException(mErrDes)

@@ -151,7 +151,7 @@ Public Class DataManager
     End Function
 
     Public Function GetDBCommand() As DbCommand
-        ' For a non-OLEDB access type whose database type is neither SQL Server nor Oracle, this
+        ' For a non-OLEDB access type whose database type is not SQL Server, Oracle or MySql, this
         ' returns Nothing and leaves ErrDes unchanged. The two methods below behave the same way.
         Try
             If Me.DBAccessType = DBAccessType.OLEDB Then
@@ -162,6 +162,8 @@ Public Class DataManager
                         Return New SqlClient.SqlCommand
                     Case DataBaseType.Oracle
                         Return New OracleClient.OracleCommand
+                    Case DataBaseType.MySql
+                        Return New MySqlConnector.MySqlCommand
                     Case Else
 
                 End Select
@@ -183,6 +185,8 @@ Public Class DataManager
                         Return New SqlClient.SqlDataAdapter(comm)
                     Case DataBaseType.Oracle
                         Return New OracleClient.OracleDataAdapter(comm)
+                    Case DataBaseType.MySql
+                        Return New MySqlConnector.MySqlDataAdapter(comm)
                     Case Else
 
                 End Select
@@ -204,6 +208,8 @@ Public Class DataManager
                         Return New SqlClient.SqlCommandBuilder(da)
                     Case DataBaseType.Oracle
                         Return New OracleClient.OracleCommandBuilder(da)
+                    Case DataBaseType.MySql
+                        Return New MySqlConnector.MySqlCommandBuilder(da)
                     Case Else
 
                 End Select
@@ -229,6 +235,8 @@ Public Class DataManager
                         Return New SqlClient.SqlConnection
                     Case DataBaseType.Oracle
                         Return New OracleClient.OracleConnection
+                    Case DataBaseType.MySql
+                        Return New MySqlConnector.MySqlConnection
                     Case Else
 
                 End Select
@@ -318,7 +326,7 @@ Public Class DataManager
             Select Case Me.DBAccessType
                 Case DBAccessType.OLEDB
                     ConnStr = DbTypeRows(0).ConnStrOLEDB
-                Case DBAccessType.SqlClient
+                Case DBAccessType.Client
                     ConnStr = DbTypeRows(0).ConnStrClient
                 Case Else
                     ConnStr = DbTypeRows(0).ConnStrOLEDB
