@@ -8,7 +8,7 @@ if ! cmp -s "$here/his.cnf" /etc/mysql/mariadb.conf.d/60-his.cnf; then
   service mariadb stop >/dev/null 2>&1 || true
 fi
 service mariadb status >/dev/null 2>&1 || service mariadb start
-mariadb < "$here/schema.sql"
+for f in "$here"/schema*.sql; do mariadb < "$f"; done
 mariadb <<'SQL'
 CREATE USER IF NOT EXISTS 'his'@'localhost' IDENTIFIED BY 'his';
 CREATE USER IF NOT EXISTS 'his'@'127.0.0.1' IDENTIFIED BY 'his';
