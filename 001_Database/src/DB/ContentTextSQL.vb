@@ -187,7 +187,7 @@ Public Class ContentTextSQL
 				"( t1.startTime >= ? ) and ( t1.startTime < ? ) and (" & _
 				sVerField & " in (select max(" & sVerField & ") from " & sInTable & _
 					" as t2 where ( t1.contentID = t2.contentID ) and ( t1.charsetID = t2.charsetID ) and "  & _
-					"( t2.startTime >= ? ) and ( t1.startTime < ? ) ) )  order by t1.startTime desc "
+					"( t2.startTime >= ? ) and ( t2.startTime < ? ) ) )  order by t1.startTime desc "
 		Return sSQL
 	End Function
 	''' <summary>
@@ -199,7 +199,7 @@ Public Class ContentTextSQL
 				"( t1.expireTime >= ? ) and ( t1.expireTime < ? ) and (" & _
 				sVerField & " in (select max(" & sVerField & ") from " & sInTable & _
 					" as t2 where ( t1.contentID = t2.contentID ) and ( t1.charsetID = t2.charsetID ) and "  & _
-					"( t2.expireTime >= ? ) and ( t1.expireTime < ? ) ) )  order by t1.expireTime desc "
+					"( t2.expireTime >= ? ) and ( t2.expireTime < ? ) ) )  order by t1.expireTime desc "
 		Return sSQL
 	End Function
 	''' <summary>
