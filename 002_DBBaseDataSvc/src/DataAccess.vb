@@ -262,6 +262,7 @@ Public Class DataAccess
     Public Sub CommitTransaction(ByVal TransID As String)
         If TransactionID.CompareTo(TransID) = 0 Then
             objDbTransaction.Commit()
+            DB_Command.Transaction = Nothing
             mTransactionID = ""
             DB_Connection.Close()
         End If
@@ -274,6 +275,7 @@ Public Class DataAccess
             Catch ex As Exception
 
             Finally
+                DB_Command.Transaction = Nothing
                 mTransactionID = ""
                 DB_Connection.Close()
             End Try

@@ -321,7 +321,7 @@ Public Class DataManager
                 Return False
             End If
 
-            ' Only SqlClient selects the client template; every other access type, including an
+            ' Only Client selects the client template; every other access type, including an
             ' unparsable one, uses the OLEDB template.
             Select Case Me.DBAccessType
                 Case DBAccessType.OLEDB
