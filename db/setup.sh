@@ -8,7 +8,7 @@ if ! cmp -s "$here/his.cnf" /etc/mysql/mariadb.conf.d/60-his.cnf; then
   service mariadb stop >/dev/null 2>&1 || true
 fi
 service mariadb status >/dev/null 2>&1 || service mariadb start
-for f in "$here"/schema*.sql; do mariadb < "$f"; done
+for f in "$here"/schema-*.sql; do mariadb < "$f"; done
 mariadb <<'SQL'
 CREATE USER IF NOT EXISTS 'his'@'localhost' IDENTIFIED BY 'his';
 CREATE USER IF NOT EXISTS 'his'@'127.0.0.1' IDENTIFIED BY 'his';
@@ -19,3 +19,12 @@ GRANT SELECT, INSERT, UPDATE ON his.dbentry TO 'entryadmin'@'localhost', 'entrya
 INSERT IGNORE INTO his.dbentry (UserID, Password) VALUES ('his', TO_BASE64('his'));
 SQL
 cp "$here/DBType.xml" "$here/DataConnection.xml" /
+
+# ---------------------------------------------------------------------------------------------
+# PostgreSQL (part 001): the server behind stubs/Oracle.DataAccess, which Starts.Mitetor.DB uses.
+# Account and database mitetor/mitetor on this machine (appSettings OracleConnectString).
+# ---------------------------------------------------------------------------------------------
+service postgresql status >/dev/null 2>&1 || service postgresql start
+pg() { su postgres -c "psql -qtAX -c \"$1\""; }
+[ "$(pg "SELECT 1 FROM pg_roles WHERE rolname = 'mitetor'")" = 1 ] || pg "CREATE ROLE mitetor LOGIN PASSWORD 'mitetor'"
+[ "$(pg "SELECT 1 FROM pg_database WHERE datname = 'mitetor'")" = 1 ] || pg "CREATE DATABASE mitetor OWNER mitetor"

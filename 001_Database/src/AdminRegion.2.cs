@@ -9,8 +9,8 @@ namespace Database
     /// properties are serialized, under their property names. Renaming SuperiorId, gldwid or
     /// last_modified breaks the contract even though the backing fields are private.
     /// </summary>
-    [DataContract]
-    public class AdminRegion
+    [DataContract(Name = "AdminRegion")]
+    public class AdminRegion2
     {
         /// <summary>
         /// SuperiorId starts at the shared integer default, not necessarily zero. Compare against
@@ -51,7 +51,7 @@ namespace Database
         private string _reporterIdCardNo = string.Empty;
 
         #region 构造函数
-        public AdminRegion()
+        public AdminRegion2()
         { }
         #endregion
         #region Public Properties

@@ -1,6 +1,6 @@
 namespace Database
 {
-    using brinoDorComm;
+    using eroStandComm;
     using System;
     using System.Runtime.Serialization;
 

@@ -11,8 +11,8 @@ namespace Database
 /// present. Each member is serialized under its property name, so renaming a property changes the
 /// wire contract for every peer that reads it.
 /// </summary>
-[DataContract]
-public class AssessmentRecord
+[DataContract(Name = "AssessmentRecord")]
+public class AssessmentRecord4
 {
         string _recordId = string.Empty;
         string _personId = string.Empty;

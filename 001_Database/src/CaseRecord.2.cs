@@ -8,8 +8,8 @@ namespace Database
 	/// in alphabetical order, so reordering fields here leaves the wire shape alone, but renaming a
 	/// property changes the element name existing clients and stored payloads expect.
 	/// </summary>
-	[DataContractAttribute]
-	public class CaseRecord
+	[DataContractAttribute(Name = "CaseRecord")]
+	public class CaseRecord4
 	{
 		/// <summary>
 		/// DataContractSerializer builds instances without running the constructor or these
@@ -99,7 +99,7 @@ namespace Database
 		/// percentage such as 85 is set by whoever writes it.
 		/// </summary>
 		private decimal _treatmentCompletionRate=DefaultValue.DefaultValueForDecimal;
-		public CaseRecord()
+		public CaseRecord4()
 		{}
 		[DataMember]
 		public string CaseId

@@ -8,8 +8,8 @@ namespace Database
     /// Serialized by DataContractSerializer, which matches members by property name, so renaming a
     /// property breaks any peer still using the old name even if the backing field is unchanged.
     /// </summary>
-    [DataContract]
-    public class ConsultationRecord
+    [DataContract(Name = "ConsultationRecord")]
+    public class ConsultationRecord3
     {
 		/// <summary>
 		/// Every string field starts as string.Empty, so a freshly built record serializes empty

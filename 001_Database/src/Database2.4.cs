@@ -4,8 +4,8 @@ using System.Runtime.Serialization;
 namespace Database
 {
 //预约检查 
-[DataContract]
-public class AppointmentRecord
+[DataContract(Name = "AppointmentRecord")]
+public class AppointmentRecord3
 {
 		/// <summary>
 		/// DataContractSerializer does not run this constructor or any field initializer when it
@@ -13,7 +13,7 @@ public class AppointmentRecord
 		/// default(DateTime), instead of the defaults below. Defaults set here only apply to
 		/// records created with new.
 		/// </summary>
-		public AppointmentRecord ()
+		public AppointmentRecord3 ()
 		{
 		}
 		/// <summary>

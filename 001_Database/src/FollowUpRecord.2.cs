@@ -8,8 +8,8 @@ namespace Database
     /// property changes its serialized name and breaks exchange with peers that still use the old
     /// name.
     /// </summary>
-    [DataContract]
-    public class FollowUpRecord
+    [DataContract(Name = "FollowUpRecord")]
+    public class FollowUpRecord8
     {
         /// <summary>
         /// String fields start as string.Empty rather than null, so a freshly built record reads as

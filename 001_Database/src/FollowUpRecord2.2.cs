@@ -8,8 +8,8 @@ namespace Database
 	/// Serialized through the data contract, so only the properties marked as data members travel.
 	/// The private fields are not serialized by their own names.
 	/// </summary>
-	[DataContractAttribute()]
-	public class FollowUpRecord2 
+	[DataContractAttribute(Name = "FollowUpRecord2")]
+	public class FollowUpRecord9 
 	{
 		
 		/// <summary>
@@ -100,7 +100,7 @@ namespace Database
 		/// The empty constructor lets code build a blank record with every field at its default.
 		/// Deserialization does not call it.
 		/// </summary>
-		public FollowUpRecord2()
+		public FollowUpRecord9()
 		{
 		}
 		

@@ -8,8 +8,8 @@ namespace Database {
 	/// names, members are written in alphabetical order, and on deserialization field initializers
 	/// do not run, so missing members come back as CLR defaults.
 	/// </summary>
-	[DataContract]
-	public class FollowUpRecord3{ 
+	[DataContract(Name = "FollowUpRecord3")]
+	public class FollowUpRecord10{ 
 		#region 成员变量
 
 		/// <summary>
@@ -159,7 +159,7 @@ namespace Database {
 		/// <summary>
 		/// No initialization beyond the field defaults. A deserialized instance skips even those.
 		/// </summary>
-		public FollowUpRecord3(){}
+		public FollowUpRecord10(){}
 		#endregion
 
 		#region 属性

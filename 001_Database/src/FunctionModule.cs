@@ -1,6 +1,6 @@
 using System;
 using System.Runtime.Serialization;
-using peltaVel;
+using eroStandComm;
 namespace Database
 {
 	/// <summary>

@@ -11,7 +11,7 @@ namespace Database
 	/// names, so a change here has to be mirrored there to keep the shapes aligned.
 	/// </summary>
 	[DataContract]
-    public class MenuItem
+    public partial class MenuItem
 	{
         #region "表列定义"
         private string _yhid = string.Empty;    //yhid

@@ -6,7 +6,7 @@ using eroStandComm;
 namespace Database
 {
     [DataContract]
-    public class ObjectCategory
+    public partial class ObjectCategory
     {
         public ObjectCategory()
         {

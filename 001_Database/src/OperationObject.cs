@@ -7,7 +7,7 @@ namespace Database {
     /// 操作对象
     /// </summary>
     [DataContract] /* 说明可将类序列化 */
-    public class OperationObject {
+    public partial class OperationObject {
 
         #region 字段
 

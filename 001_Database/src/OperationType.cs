@@ -7,7 +7,7 @@ namespace Database {
     /// 操作类型
     /// </summary>
     [DataContract] /* 说明可将类序列化 */
-    public class OperationType {
+    public partial class OperationType {
 
         #region 字段
 

@@ -8,8 +8,8 @@ namespace Database
     /// Serializable contract for one physical-exam summary: vital signs, measurements, guidance,
     /// residence and work areas, and audit fields. All members are unvalidated pass-through values.
     /// </summary>
-    [DataContract]
-    public class PhysicalExamRecord
+    [DataContract(Name = "PhysicalExamRecord")]
+    public class PhysicalExamRecord3
     {
         /// <summary>
         /// The version field is a DateTime, not a number, so ordering versions means comparing

@@ -8,8 +8,8 @@ namespace Database
 	/// Serialized through the data contract, like the follow-up record. Only the marked properties
 	/// are sent, under their property names and in alphabetical order.
 	/// </summary>
-	[DataContractAttribute()]
-	public class PhysicalExamRecord2 
+	[DataContractAttribute(Name = "PhysicalExamRecord2")]
+	public class PhysicalExamRecord4 
 	{
 		
 		/// <summary>
@@ -116,7 +116,7 @@ namespace Database
 		/// <summary>
 		/// The empty constructor is for building records in code. Deserialization skips it.
 		/// </summary>
-		public PhysicalExamRecord2()
+		public PhysicalExamRecord4()
 		{
 		}
 		

@@ -9,8 +9,8 @@ namespace Database
     /// receiving side, consultation and cancellation, and none of these flags or dates are
     /// cross-checked against each other.
     /// </summary>
-    [DataContract]
-    public class ReferralRecord
+    [DataContract(Name = "ReferralRecord")]
+    public class ReferralRecord3
     {
         /// <summary>
         /// Booleans start as false, so an unsent flag reads the same as an explicit "no". There is

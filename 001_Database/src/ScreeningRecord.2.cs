@@ -8,8 +8,8 @@ namespace Database
     /// FollowUpRecord, and because the names are serialized, a change to one class does not carry
     /// over to the other.
     /// </summary>
-    [DataContract]
-    public class ScreeningRecord
+    [DataContract(Name = "ScreeningRecord")]
+    public class ScreeningRecord3
     {
         /// <summary>
         /// Strings start as string.Empty rather than null.

@@ -7,8 +7,8 @@ namespace Database
 	/// <summary>
 	/// 数据库rz_bbtj_ycfdjtz_tjjl表的数据模型
 	/// </summary>
-	[DataContract]
-	public class StatisticsRecord
+	[DataContract(Name = "StatisticsRecord")]
+	public class StatisticsRecord3
 	{
 		private string _sjid = string.Empty;
 		private string _tzid = string.Empty;
@@ -31,7 +31,7 @@ namespace Database
 		private DateTime _last_modified = DefaultValue.DefaultValueForNullDate;
 		private string _ioname = string.Empty;
 
-		public StatisticsRecord()
+		public StatisticsRecord3()
 		{
 		}
 		[DataMember]

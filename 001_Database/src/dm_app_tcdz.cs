@@ -1,5 +1,5 @@
 using System.Runtime.Serialization;
-using peltaVel;
+using eroStandComm;
 namespace Database
 {
 	/// <summary>

@@ -9,8 +9,8 @@ namespace Database
 	/// field initializers when it deserializes. A member missing from the payload therefore comes
 	/// back as null, zero or DateTime.MinValue, not as the defaults set below.
 	/// </summary>
-	[DataContract]
-	public class ReferralRecord2
+	[DataContract(Name = "ReferralRecord2")]
+	public class ReferralRecord4
 	{
 		/// <summary>
 		/// These initializers only apply to objects built with new. Callers that read deserialized
@@ -128,7 +128,7 @@ namespace Database
 		/// <summary>
 		/// Parameterless constructor for callers using new. Deserialization bypasses it.
 		/// </summary>
-		public ReferralRecord2()
+		public ReferralRecord4()
 		{}
 
 		/// <summary>

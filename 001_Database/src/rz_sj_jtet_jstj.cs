@@ -1,7 +1,7 @@
 using System;
 using System.Data.SqlClient;
 using System.Runtime.Serialization;
-using peltaVel;
+using eroStandComm;
 
 namespace Database
 {
