@@ -10,4 +10,10 @@ Public Enum DataBaseType
     Access = 5
     SysBase = 6
     MySql = 7
+    '其他写法
+    MSSQL = SQLServer
+    MSSqlServer = SQLServer
+    SqlClient = SQLServer
+    'EnMeStSub 的通用 SQL 分支(Case When)
+    OLEDB = MySql
 End Enum

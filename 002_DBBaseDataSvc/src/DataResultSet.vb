@@ -159,6 +159,21 @@ Public Class DataResultSet
     End Property
 
     ''' <summary>
+    ''' 当前行按列名取值, 同 Item(columnName)
+    ''' </summary>
+    Public ReadOnly Property ItemByNameEx(ByVal columnName As String) As Object
+        Get
+            Return Item(columnName)
+        End Get
+    End Property
+
+    Public ReadOnly Property Fields(ByVal columnName As String) As Object
+        Get
+            Return Item(columnName)
+        End Get
+    End Property
+
+    ''' <summary>
     ''' These indexers read by absolute row and ignore the cursor.
     ''' </summary>
     Default Public ReadOnly Property Item(ByVal rowIndex As Integer, ByVal columnIndex As Integer) As Object

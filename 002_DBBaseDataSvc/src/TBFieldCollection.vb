@@ -25,7 +25,7 @@ Public Class TBFieldCollection
         Fields = New Dictionary(Of String, TBField)
     End Sub
 
-    Public Sub AddField(ByVal FieldName As String, ByVal FieldValue As Object, ByVal IgnoreValueForInsert As Object, ByVal IgnoreValueForUpdate As Object, Optional ByVal FieldDfConversion As FieldDefaultConversion = FieldDefaultConversion.fdCurValue, Optional ByVal SelectOp As SelectStyle = SelectStyle.lmEquel, Optional ByVal MaxValueForMaxbetween As Object = Nothing)
+    Public Sub AddField(ByVal FieldName As String, ByVal FieldValue As Object, Optional ByVal IgnoreValueForInsert As Object = Nothing, Optional ByVal IgnoreValueForUpdate As Object = Nothing, Optional ByVal FieldDfConversion As FieldDefaultConversion = FieldDefaultConversion.fdCurValue, Optional ByVal SelectOp As SelectStyle = SelectStyle.lmEquel, Optional ByVal MaxValueForMaxbetween As Object = Nothing)
         Dim field As New TBField
         With field
             .FieldName = FieldName
@@ -124,7 +124,7 @@ Public Class TBFieldCollection
         Dim mstrFields As String = ""
         mstrSql = "UPDATE " & mTableName & " SET "
         For Each field In Fields.Values
-            If field.IgnoreValueForUpdate Is Nothing Then
+            If field.IgnoreValueForUpdate Is Nothing AndAlso field.FieldValue IsNot Nothing Then
                 Select Case field.FieldValue.GetType.Name
                     Case "String", "DateTime", "Char"
                         field.IgnoreValueForUpdate = ""

@@ -30,9 +30,11 @@ Public Class EnPaRelTranInv
         ReDim PKAry(2)
         PKAry(0) = "InvTypeID"
         PKAry(1) = "TranID"
+        PKAry(2) = "InvID"
         ReDim SelFieldAry(2)
         SelFieldAry(0) = "InvTypeID"
         SelFieldAry(1) = "TranID"
+        SelFieldAry(2) = "InvID"
     End Sub
     '备份数据
     Public Overrides Sub Backup()

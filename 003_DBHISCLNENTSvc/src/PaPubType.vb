@@ -763,8 +763,7 @@ Again:
 
     ''' <summary>
     ''' Counts receipts in a list of the same form. An empty string gives 0. "0001-0010" gives 9
-    ''' from its difference plus the final 1, so 10. A single number met in the list returns at once
-    ''' with the count so far plus 1.
+    ''' from its difference plus 1, so 10, and each single number counts 1.
     ''' </summary>
     Public Shared Function GetInvoiceCount(ByVal strInvStr As String) As Int64
 
@@ -777,12 +776,11 @@ Again:
                 invoiceArr = invListStr.GetValue(i).split("-")
                 If invoiceArr.Length = 1 Then
                     invoiceCount = invoiceCount + 1
-                    GetInvoiceCount = invoiceCount
-                    Exit Function
+                    Continue For
                 End If
                 For iicount = 0 To invoiceArr.Length - 1
                     If iicount <> 0 Then
-                        invoiceCount = invoiceCount + (Convert.ToInt64(invoiceArr.GetValue(iicount)) - Convert.ToInt64(invoiceArr.GetValue(iicount - 1)))
+                        invoiceCount = invoiceCount + (Convert.ToInt64(invoiceArr.GetValue(iicount)) - Convert.ToInt64(invoiceArr.GetValue(iicount - 1))) + 1
                     End If
                 Next
             Next
@@ -791,11 +789,6 @@ Again:
             ' points to over-long input.
             Throw New Exception("取票据张数出错:" + ex.Message + "(可能输入位数超长)!")
         End Try
-        If invoiceCount = 0 Then
-            invoiceCount = 1
-        Else
-            invoiceCount = invoiceCount + 1
-        End If
         Return invoiceCount
     End Function
 
@@ -1063,7 +1056,7 @@ Again:
             strNowDate = DA.GetServerTime("yyyyMMdd")
             Dim strSelect = "Select Max(InPatiID) From Pai_Visit Where InPatiID Like '" & strNowDate & "%' "
             Dim invoiceID = DA.GetScalar(strSelect)
-            If invoiceID Is DBNull.Value Then
+            If invoiceID Is Nothing Then
                 strNewID = strNowDate + "0001"
             Else
                 strNewID = StrGetNextID(invoiceID.ToString, False)
