@@ -212,7 +212,7 @@ Public Class DefModel
 
         ' Every type in this assembly that implements IModel becomes one section. The members are
         ' late bound, and each type needs a parameterless constructor.
-        Dim strFileName As String = My.Application.Info.DirectoryPath & "\DB.HIS.EMR.WordControls.dll"
+        Dim strFileName As String = AppDomain.CurrentDomain.BaseDirectory & "\DB.HIS.EMR.WordControls.dll"
         Dim asm As System.Reflection.Assembly = System.Reflection.Assembly.LoadFile(strFileName)
         For Each t As Type In asm.GetTypes
             If Not t.GetInterface("IModel") Is Nothing Then
@@ -340,7 +340,10 @@ Public Class DefModel
     End Sub
 
     Private Sub tlsbOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlsbOpen.Click
-        Dim temp As CEmrTemp = Nothing
-        Open(temp)
+        Dim frm As New FrmSelectTemplate
+        If frm.ShowDialog <> Windows.Forms.DialogResult.OK Then Exit Sub
+        Dim temp As New CEmrTemp
+        temp.objEnEmrTemp.EMR_T_ID = frm.ObjEnEmrTemp.EMR_T_ID
+        If temp.QueryData Then Open(temp)
     End Sub
 End Class

@@ -4,6 +4,7 @@ Imports DB.HIS.EMR.ENT.Client
 
 Public Class FromEmr
     Dim ObjEnEmrRecordsHistory As New EnEmrRecordsHistory
+    Dim ObjEnEmrPreviousRecords As EnEmrPreviousRecords
     Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlspExit.Click
         Me.Close()
     End Sub
@@ -24,6 +25,7 @@ Public Class FromEmr
             modEMR.TempFilePath = modEMR.GetDocFromByte(frm.ObjEnEmrPreviousRecords.DOC)
 
             WinWordControl1.LoadDocument(modEMR.TempFilePath)
+            ObjEnEmrPreviousRecords = frm.ObjEnEmrPreviousRecords
             tlspSave.Visible = True
             tlspPrint.Visible = True
             tlspExit.Visible = True
@@ -70,15 +72,13 @@ Public Class FromEmr
     ''' </summary>
     Private Sub tlspSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlspSave.Click
         Try
-            Dim frm As New FrmSelectTemplate
             WinWordControl1.SaveAs(modEMR.TempFilePath)
 
             '保存文档到EnEmrPreviousRecords表
-            frm.ObjEnEmrPreviousRecords.Clear()
             ' DOC receives the file bytes through the ByRef parameter. The return value is not
             ' checked.
-            GetByteFromDoc(frm.ObjEnEmrPreviousRecords.DOC, modEMR.TempFilePath)
-            frm.ObjEnEmrPreviousRecords.Save()
+            GetByteFromDoc(ObjEnEmrPreviousRecords.DOC, modEMR.TempFilePath)
+            ObjEnEmrPreviousRecords.Save()
 
             ObjEnEmrRecordsHistory.Clear()
 
@@ -116,6 +116,7 @@ Public Class FromEmr
             modEMR.TempFilePath = modEMR.GetDocFromByte(frm.ObjEnEmrPreviousRecords.DOC)
 
             WinWordControl1.LoadDocument(modEMR.TempFilePath)
+            ObjEnEmrPreviousRecords = frm.ObjEnEmrPreviousRecords
             tlspSave.Visible = True
             tlspPrint.Visible = True
             tlspExit.Visible = True

@@ -57,6 +57,15 @@ Public Class WordContainer
         document.SaveAs(filePath)
     End Sub
 
+    ''' <summary>
+    ''' Opens the file as the control's document, in the Word application started on first use.
+    ''' </summary>
+    Public Sub LoadDocument(ByVal t_filename As String)
+        filename = t_filename
+        If wd Is Nothing Then wd = New Word.ApplicationClass
+        document = wd.Documents.Open(filename)
+    End Sub
+
     Public Sub CloseControl()
         Try
             deactivateevents = True

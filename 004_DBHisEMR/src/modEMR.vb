@@ -16,6 +16,9 @@ Public Module modEMR
         All = 0
         Dept = 1
         Emp = 2
+        There_Asda_All = All
+        There_Asda_Dept = Dept
+        There_Asda_Psn = Emp
     End Enum
 
     Public Enum enumShowType
@@ -83,9 +86,9 @@ Public Module modEMR
     ''' Close deletes it.
     ''' </summary>
     Public Function GetDocFromByte(ByVal DocByte As Byte()) As String
-        ' With four digits the path looks like "C:\Program Files\3071.doc". Only digits are used,
-        ' so names can repeat, and FileMode.Create then overwrites the existing file.
-        Dim FileTempPath As String = "C:\Program Files\" & MakeRandomString(4) & ".doc"
+        ' With four digits the path looks like "/tmp/3071.doc", in the user's temporary folder. Only
+        ' digits are used, so names can repeat, and FileMode.Create then overwrites the existing file.
+        Dim FileTempPath As String = IO.Path.Combine(IO.Path.GetTempPath(), MakeRandomString(4) & ".doc")
         Dim fsWrite As FileStream = New FileStream(FileTempPath, FileMode.Create)
         Dim bw As BinaryWriter = New BinaryWriter(fsWrite)
         bw.Write(DocByte)
