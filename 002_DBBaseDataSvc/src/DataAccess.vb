@@ -402,11 +402,20 @@ Public Class DataAccess
 #Region "获取结果集"
 
     ''' <summary>
+    ''' 第 i 个参数在 SQL 中的名字
+    ''' </summary>
+    Public Function ParamName(ByVal i As Integer) As String
+        If DBType = DataBaseType.Oracle Then Return ":p" & i
+        Return "@p" & i
+    End Function
+
+    ''' <summary>
     ''' 获取结果集
     ''' </summary>
     ''' <param name="strSql"></param>
     ''' <param name="DataRs"></param>
-    Public Function GetRs(ByVal strSql As String, ByVal DataRs As DataResultSet) As Boolean
+    ''' <param name="values">参数值, 依次对应 ParamName(0), ParamName(1)...</param>
+    Public Function GetRs(ByVal strSql As String, ByVal DataRs As DataResultSet, ByVal ParamArray values() As Object) As Boolean
         Dim ret As Boolean = False
         ErrDes = ""
         Dim myDataAdapter As Common.DbDataAdapter = Nothing
@@ -416,6 +425,12 @@ Public Class DataAccess
             objTmpCommand.CommandType = CommandType.Text
             objTmpCommand.CommandTimeout = 480
             objTmpCommand.CommandText = strSql
+            For i As Integer = 0 To values.Length - 1
+                Dim p As Common.DbParameter = objTmpCommand.CreateParameter()
+                p.ParameterName = ParamName(i)
+                p.Value = If(values(i), DBNull.Value)
+                objTmpCommand.Parameters.Add(p)
+            Next
             myDataAdapter = objDataManager.GetDBDataAdapter(objTmpCommand) '打开新的dataadapter
 
             '事务

@@ -26,9 +26,9 @@ Namespace Global.DB.Base.AppGlobal.Svc
         Public Function GetClientAppData(ByVal ClientID As String) As ClientAppData
             Dim da As DataAccess = DataAccess.NewInstance("")
             Dim objData As New ClientAppData
-            Dim dt As DataTable = GetParamTable(da, "Select OperID From SYS_CLIENT Where ClientID=" & ParamName(da, 0), ClientID & "")
+            Dim dt As DataTable = GetParamTable(da, "Select OperID From SYS_CLIENT Where ClientID=" & da.ParamName(0), ClientID & "")
             If dt.Rows.Count > 0 Then objData.gOperID = dt.Rows(0)(0) & ""
-            objData.LocalConfigs = ConfigItem.Load("Select CfgID, CfgValue From SYS_CLIENT_CONFIG Where ClientID=" & ParamName(da, 0), ClientID & "")
+            objData.LocalConfigs = ConfigItem.Load("Select CfgID, CfgValue From SYS_CLIENT_CONFIG Where ClientID=" & da.ParamName(0), ClientID & "")
             Return objData
         End Function
 
@@ -100,7 +100,7 @@ Namespace Global.DB.Base.AppGlobal.Svc
             Get
                 Dim da As DataAccess = DataAccess.NewInstance("")
                 Dim dic As New Dictionary(Of String, IDTCode)
-                For Each dr As DataRow In GetParamTable(da, "Select CodeID, CodeName, CtrValue0 From DT_CODE Where CodeTypeID=" & ParamName(da, 0), CodeTypeID).Rows
+                For Each dr As DataRow In GetParamTable(da, "Select CodeID, CodeName, CtrValue0 From DT_CODE Where CodeTypeID=" & da.ParamName(0), CodeTypeID).Rows
                     dic(dr("CodeID") & "") = New DTCode(dr)
                 Next
                 Return dic

@@ -14,7 +14,7 @@ Namespace Global.DB.HIS.AppGlobal.Svc
     Public Class HisAppGlobalData
         Public Function GetOrgName(ByVal OrgID As String) As String
             Dim da As DataAccess = DataAccess.NewInstance("")
-            Dim dt As DataTable = GetParamTable(da, "Select OrgName From DT_ORG Where OrgID=" & ParamName(da, 0), OrgID & "")
+            Dim dt As DataTable = GetParamTable(da, "Select OrgName From DT_ORG Where OrgID=" & da.ParamName(0), OrgID & "")
             If dt.Rows.Count = 0 Then Return ""
             Return dt.Rows(0)(0) & ""
         End Function

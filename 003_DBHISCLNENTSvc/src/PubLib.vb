@@ -40,8 +40,8 @@ Namespace Global.DB.Base.Pub
         ''' </summary>
         Public Function StrGetSerialNo(ByVal strTable As String, ByVal strColumn As String, ByVal strPrefix As String, ByVal iWidth As Integer) As String
             Dim da As DataAccess = DataAccess.NewInstance("")
-            Dim sql As String = "Select Max(" & strColumn & ") From " & strTable & " Where " & strColumn & " Like " & ParamName(da, 0) & _
-                                " And " & LenFunc(da) & "(" & strColumn & ")=" & ParamName(da, 1)
+            Dim sql As String = "Select Max(" & strColumn & ") From " & strTable & " Where " & strColumn & " Like " & da.ParamName(0) & _
+                                " And " & LenFunc(da) & "(" & strColumn & ")=" & da.ParamName(1)
             Dim dt As DataTable = GetParamTable(da, sql, strPrefix.Replace("%", "\%").Replace("_", "\_") & "%", strPrefix.Length + iWidth)
             Dim objMax As Object = dt.Rows(0)(0)
             If IsDBNull(objMax) OrElse CStr(objMax) = "" Then Return strPrefix & "1".PadLeft(iWidth, "0"c)
@@ -95,11 +95,6 @@ Namespace Global.DB.Base.Pub
             End Select
         End Function
 
-        Friend Function ParamName(ByVal da As DataAccess, ByVal i As Integer) As String
-            If da.DBType = DataBaseType.Oracle Then Return ":p" & i
-            Return "@p" & i
-        End Function
-
         Private Function LenFunc(ByVal da As DataAccess) As String
             If da.DBType = DataBaseType.SQLServer Then Return "Len"
             If da.DBType = DataBaseType.MySql Then Return "Char_Length"
@@ -107,34 +102,13 @@ Namespace Global.DB.Base.Pub
         End Function
 
         ''' <summary>
-        ''' 带参数的查询(参数名由 ParamName 给出), 在 da 的事务内时随事务执行
+        ''' 带参数的查询(参数名由 DataAccess.ParamName 给出), 在 da 的事务内时随事务执行
         ''' </summary>
         Friend Function GetParamTable(ByVal da As DataAccess, ByVal sql As String, ByVal ParamArray values() As Object) As DataTable
             If da Is Nothing Then Throw New InvalidOperationException(ModPub.gErr.ErrDes)
-            Dim dt As New DataTable
-            Using cmd As Common.DbCommand = da.DB_Connection.CreateCommand()
-                cmd.CommandText = sql
-                cmd.CommandTimeout = c_SelTimeout
-                For i As Integer = 0 To values.Length - 1
-                    Dim p As Common.DbParameter = cmd.CreateParameter()
-                    p.ParameterName = ParamName(da, i)
-                    p.Value = If(values(i), DBNull.Value)
-                    cmd.Parameters.Add(p)
-                Next
-                If da.InTransactionScope Then
-                    cmd.Transaction = da.TransactionObj
-                ElseIf da.DB_Connection.State = ConnectionState.Closed Then
-                    da.DB_Connection.Open()
-                End If
-                Try
-                    Using rd As Common.DbDataReader = cmd.ExecuteReader()
-                        dt.Load(rd)
-                    End Using
-                Finally
-                    If Not da.InTransactionScope Then da.DB_Connection.Close()
-                End Try
-            End Using
-            Return dt
+            Dim rs As New DataResultSet
+            If Not da.GetRs(sql, rs, values) Then Throw New InvalidOperationException(da.ErrDes)
+            Return rs.InnerDataSet.Tables(0)
         End Function
     End Module
 End Namespace

@@ -33,7 +33,7 @@ Namespace Global.DB.WinForm.Control
                 Dim head As New KFTreeNode(def.Text, "", True)
                 Nodes.Add(head)
                 Dim aRS As New DataResultSet
-                If GetRs(gDataOper, def.Sql, aRS, paras) Then
+                If gDataOper.GetRs(def.Sql, aRS, paras) Then
                     For Each row As DataRow In aRS
                         head.Nodes.Add(New KFTreeNode(row(1).ToString, row(0).ToString, IsAllFixNode))
                     Next
