@@ -324,8 +324,7 @@ Private mRecord, mOldRecord As typDtPaoClinic 'Specific
                  "' AND DT_PAO_CLINIC.StopFlag=0 "
 
         ObjVal = Val(DataObj.GetScalar(stmSql))
-        ' Only a result of exactly 0 is refused here.
-        If ObjVal = 0 Then
+        If ObjVal < intReqrAmount Then
             SetErr("所选号别已没有可预约数量!")
             Return False
         Else
@@ -360,7 +359,7 @@ Private mRecord, mOldRecord As typDtPaoClinic 'Specific
 
         ObjVal = Val(DataObj.GetScalar(stmSql))
 
-        If ObjVal = 0 Then
+        If ObjVal < intReqrAmount Then
             SetErr("所选号别已没有可预约数量!")
             Return False
         Else

@@ -485,6 +485,7 @@ Public Class EnMeStCur
                 If Not DataObj.ExecSql(strSql) Then
                     StrErr = DataObj.ErrDes
                     SetErr(StrErr)
+                    Return False
                 End If
                 '保证没有新产生库存记录出错
                 If DataObj.RowAffected <= 0 Then
@@ -494,6 +495,7 @@ Public Class EnMeStCur
                     If Not DataObj.ExecSql(strSql) Then
                         StrErr = DataObj.ErrDes
                         SetErr(StrErr)
+                        Return False
                     End If
                 End If
             End If

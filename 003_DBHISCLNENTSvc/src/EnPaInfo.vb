@@ -797,7 +797,7 @@ Public Class EnPaInfo
                     strPatiLen = " Where Len(PatiID)=" & strLen
                 Case DataBaseType.ORACLE
                     strPatiLen = " Where Length(PatiID)=" & strLen
-                Case DataBaseType.DB2
+                Case DataBaseType.DB2, DataBaseType.MySql
                     strPatiLen = " Where Length(PatiID)=" & strLen
             End Select
         End If
@@ -813,9 +813,9 @@ Public Class EnPaInfo
                 strCurrentTime = PaPubType.GetOperDateTimeString(ClientID)
                 Return strCurrentTime
             Case "2"
-                ' Takes the largest PatiID across all of Pa_Info and derives the next number
-                ' from it.
-                strSQL = "Select Max(PatiID) From Pa_Info "
+                ' Takes the largest PatiID of strLen characters in Pa_Info and derives the
+                ' next number from it.
+                strSQL = "Select Max(PatiID) From Pa_Info " & strPatiLen
                 objValue = DataObj.GetScalar(strSQL)
                 ' An empty table gives no maximum, so the first number comes from PatiIDBegin,
                 ' or "" if that setting is absent.

@@ -238,9 +238,8 @@ Public Class DefModel
         If EditText.TextLength > 0 Then
             TextSave()
         End If
-        ' Buttons get TabIndex in the order they were added, and this maps them to the collection
-        ' in reverse. With 3 models, TabIndex 0 gives index 2 and TabIndex 2 gives index 0.
-        mModelSelectedIndex = mCurrEmrTemp.objEmrModelCollection.Count - DirectCast(sender, Button).TabIndex - 1
+        ' Buttons get TabIndex in the order they were added, so TabIndex is the collection index.
+        mModelSelectedIndex = DirectCast(sender, Button).TabIndex
 
         TextShow(mCurrEmrTemp.objEmrModelCollection.Item(mModelSelectedIndex))
         EditText.Focus()
@@ -342,6 +341,8 @@ Public Class DefModel
     Private Sub tlsbOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlsbOpen.Click
         Dim frm As New FrmSelectTemplate
         If frm.ShowDialog <> Windows.Forms.DialogResult.OK Then Exit Sub
+        Me.pModelList.Controls.Clear()
+        EditText.Clear()
         Dim temp As New CEmrTemp
         temp.objEnEmrTemp.EMR_T_ID = frm.ObjEnEmrTemp.EMR_T_ID
         If temp.QueryData Then Open(temp)

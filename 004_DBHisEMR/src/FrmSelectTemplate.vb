@@ -36,8 +36,8 @@ Public Class FrmSelectTemplate
             For I As Integer = 0 To ObjEmrTempCollection.Count - 1
                 Dim ObjEmrTempItem As New ListViewItem
                 ObjEmrTempItem.Text = ObjEmrTempCollection(I).EMR_T_NAME
-                ObjEmrTempItem.SubItems.Add(ObjEmrTempCollection(I).CREATEDATETIME)
                 ObjEmrTempItem.SubItems.Add(ObjEmrTempCollection(I).CREATERNAME)
+                ObjEmrTempItem.SubItems.Add(ObjEmrTempCollection(I).CREATEDATETIME)
                 ObjEmrTempItem.Tag = ObjEmrTempCollection(I)
                 ListEmrTemplate.Items.Add(ObjEmrTempItem)
             Next
@@ -65,8 +65,8 @@ Public Class FrmSelectTemplate
             For I As Integer = 0 To ObjEmrTempCollection.Count - 1
                 Dim ObjEmrTempItem As New ListViewItem
                 ObjEmrTempItem.Text = ObjEmrTempCollection(I).EMR_T_NAME
-                ObjEmrTempItem.SubItems.Add(ObjEmrTempCollection(I).CREATEDATETIME)
                 ObjEmrTempItem.SubItems.Add(ObjEmrTempCollection(I).CREATERNAME)
+                ObjEmrTempItem.SubItems.Add(ObjEmrTempCollection(I).CREATEDATETIME)
                 ObjEmrTempItem.Tag = ObjEmrTempCollection(I)
                 ListEmrTemplate.Items.Add(ObjEmrTempItem)
             Next

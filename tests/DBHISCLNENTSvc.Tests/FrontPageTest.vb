@@ -8,7 +8,7 @@ Imports Xunit
 Public Class FrontPageTest
     <Fact>
     Public Sub SelectDataFillsFromVisitPatientAndTransfers()
-        Exec("DELETE FROM Pa_Info WHERE PatiID='T3FP01'", "DELETE FROM Pa_Visit WHERE PatiID='T3FP01'",
+        Exec("DELETE FROM Pa_Info WHERE PatiID='T3FP01'", "DELETE FROM Pa_Visit WHERE PatiID='T3FP01'", "DELETE FROM Emr_Infirstpage_Main WHERE SerialNo='T3FPS1'",
              "DELETE FROM Pai_Visit WHERE SerialNo='T3FPS1'", "DELETE FROM Pai_TransOrgAndBed WHERE SerialNo='T3FPS1'",
              "INSERT INTO Pa_Info (PatiID, PatiName, BirthDate, IDCard) VALUES ('T3FP01', '李四', '1990-03-07', '110101199003071234')",
              "INSERT INTO Pa_Visit (PatiID, OrgID_Hosp) VALUES ('T3FP01', 'T3H')",
@@ -30,6 +30,8 @@ Public Class FrontPageTest
         Assert.Equal("D2", fp.OrgID_TransDiag)
         Assert.NotEqual("", fp.Date_Trans)
         Assert.Equal("D3", fp.OrgID_TransAgainDiag)
+        Assert.True(fp.Save(), fp.ErrDes)
+        Assert.Equal(New Date(1990, 3, 7), CDate(Scalar("SELECT BirthDate FROM Emr_Infirstpage_Main WHERE SerialNo='T3FPS1'")))
 
         fp.SerialNo = "T3NONE"
         Assert.False(fp.SelectData())

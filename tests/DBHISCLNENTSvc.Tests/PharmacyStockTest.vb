@@ -36,6 +36,13 @@ Public Class PharmacyStockTest
     End Sub
 
     <Fact>
+    Public Sub IssueThatWritesNothingFails()
+        Dim st As EnMeStCur = NewStock()
+        Assert.False(st.StorageSave("T3O1", "T3ST" & New String("9"c, 100), "B1", -1, 1D, 0D, 0D, 0D))
+        Assert.Contains("ItemID", st.DataObj.ErrDes)
+    End Sub
+
+    <Fact>
     Public Sub StorageFromPatiTakesAmountsFromItemPrices()
         Dim st As EnMeStCur = NewStock()
         Exec("INSERT INTO DT_ITEM (ItemID, CostPrice, WholesalesPrice, SalesPrice, RetailFactor) VALUES ('T3ST02', 2.5, 3, 4, 5)")

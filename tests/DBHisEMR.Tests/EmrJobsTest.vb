@@ -41,6 +41,7 @@ Public Class EmrJobsTest
         t.EMR_T_NAME = name
         t.TYPE = "2"
         t.TYPE_INFOID = Emp
+        t.CREATERNAME = "测试医生"
         t.DOC = doc
         Assert.True(t.Save(), t.ErrDes)
         Return t.EMR_T_ID
@@ -53,7 +54,9 @@ Public Class EmrJobsTest
                 Dim tv As TreeView = Ctl(Of TreeView)(f, "tvEmrType")
                 tv.SelectedNode = tv.Nodes(2)
                 Dim lv As ListView = Ctl(Of ListView)(f, "ListEmrTemplate")
-                lv.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = name).Selected = True
+                Dim item As ListViewItem = lv.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = name)
+                Assert.Equal("测试医生", item.SubItems(1).Text) ' 所有者
+                item.Selected = True
                 Raise(lv, "OnDoubleClick", EventArgs.Empty)
             End Sub)
         Click(Main, "tslbNew")
@@ -170,6 +173,7 @@ Public Class EmrJobsTest
         Check()
         Dim temp As DataRow = Rows("Select * From Emr_Temp Where EMR_T_NAME=@p0 And TYPE='1' And TYPE_INFOID=@p1", name, Dept).Cast(Of DataRow)().Single()
         Assert.Equal(5, Rows("Select * From Emr_Model Where EMR_T_ID=@p0", temp("EMR_T_ID")).Count)
+        Assert.Contains("患者自述", Encoding.UTF8.GetString(CType(Rows("Select XML From Emr_Model Where EMR_T_ID=@p0 And NAME=@p1", temp("EMR_T_ID"), "主诉")(0)("XML"), Byte())))
 
         ' More text, kept by switching sections; Exit asks to save it.
         edit.AppendText("三天")
@@ -179,23 +183,27 @@ Public Class EmrJobsTest
         Check()
         Assert.True(dm.IsDisposed)
 
-        ' Open the saved template through the template picker.
+        ' Open the saved template through the template picker, twice in the same window.
         Dim dm2 As New DefModel
         dm2.Show()
-        OnDialog(Of FrmSelectTemplate)(
-            Sub(f)
-                Dim types As TreeView = Ctl(Of TreeView)(f, "tvEmrType")
-                types.SelectedNode = types.Nodes(1)
-                Dim lv As ListView = Ctl(Of ListView)(f, "ListEmrTemplate")
-                lv.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = name).Selected = True
-                Raise(lv, "OnDoubleClick", EventArgs.Empty)
-            End Sub)
-        Click(dm2, "tlsbOpen")
-        Check()
         Dim sections2 As Panel = Ctl(Of Panel)(dm2, "pModelList")
-        Assert.Equal(5, sections2.Controls.Count)
-        sections2.Controls.Cast(Of Button)().Single(Function(b) b.Text = "主诉").PerformClick()
-        Assert.Equal("患者自述[" & term.NAME & "]三天", Ctl(Of RichTextBox)(dm2, "EditText").Text)
+        Dim edit2 As RichTextBox = Ctl(Of RichTextBox)(dm2, "EditText")
+        For n As Integer = 1 To 2
+            OnDialog(Of FrmSelectTemplate)(
+                Sub(f)
+                    Dim types As TreeView = Ctl(Of TreeView)(f, "tvEmrType")
+                    types.SelectedNode = types.Nodes(1)
+                    Dim lv As ListView = Ctl(Of ListView)(f, "ListEmrTemplate")
+                    lv.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = name).Selected = True
+                    Raise(lv, "OnDoubleClick", EventArgs.Empty)
+                End Sub)
+            Click(dm2, "tlsbOpen")
+            Check()
+            Assert.Equal(5, sections2.Controls.Count)
+            Assert.Equal("", edit2.Text)
+            sections2.Controls.Cast(Of Button)().Single(Function(b) b.Text = "主诉").PerformClick()
+            Assert.Equal("患者自述[" & term.NAME & "]三天", edit2.Text)
+        Next
     End Sub
 
     <Fact>
