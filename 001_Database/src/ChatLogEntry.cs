@@ -3,16 +3,15 @@ using System;
 namespace Database
 {
     /// <summary>
-    /// Only members marked DataMemberAttribute are serialized. toclientaddmc and everything in the
-    /// region below have no attribute, so they are lost over the contract and come back null or
-    /// default.
+    /// Only members marked DataMemberAttribute are serialized. Everything in the region below has
+    /// no attribute, so it is lost over the contract and comes back null or default.
     /// </summary>
     [System.Runtime.Serialization.DataContractAttribute]
     public class ChatLogEntry
     {
         /// <summary>
-        /// When the contract is deserialized, initializers do not run. An unmarked string such as
-        /// _toclientaddmc is therefore null afterward, not empty.
+        /// When the contract is deserialized, initializers do not run. An unmarked string would
+        /// therefore be null afterward, not empty.
         /// </summary>
         private string _chatid = string.Empty;
         private bool _groupchat = false;
@@ -171,8 +170,8 @@ namespace Database
             get { return _clientaddmc; }
         }
         /// <summary>
-        /// The to-members mirror the sender members one for one. Only toclientaddmc lacks
-        /// DataMemberAttribute, so it is the only one that does not cross the contract.
+        /// The to-members mirror the sender members one for one, and all of them carry
+        /// DataMemberAttribute, so they cross the contract.
         /// </summary>
         [System.Runtime.Serialization.DataMemberAttribute()]
         public string touserid
@@ -222,6 +221,7 @@ namespace Database
         /// <summary>
         /// 对方的用户名
         /// </summary>		
+        [System.Runtime.Serialization.DataMemberAttribute()]
         public string toclientaddmc
         {
             set { _toclientaddmc = value; }
