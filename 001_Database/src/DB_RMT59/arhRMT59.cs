@@ -3265,7 +3265,7 @@ namespace DB_RMT59
                             int i;
                             for (i = 0; i < myPen.arD.Length; i++)
                             {
-                                if (DT_start >= myPen.arDT1[i] && DT_start <= myPen.arDT2[i])
+                                if (DT_start <= myPen.arDT2[i])
                                 {
                                     string s = myPen.arD[i] + "\\" + myPen.Name + fileextPen;
                                     if (File.Exists(s))
@@ -3281,8 +3281,8 @@ namespace DB_RMT59
                                     }
                                 }
                             }
-                            // No directory covers DT_start, so progress is set to 100 and the
-                            // search ends.
+                            // No directory ends at or after DT_start, so progress is set to 100
+                            // and the search ends.
                             if (i >= myPen.arD.Length)
                             {
                                 myPen.ParentDevice.CopyValue = 100;
@@ -3448,6 +3448,12 @@ namespace DB_RMT59
                                 }
                                 readStream.Read(array, 0, array.Length);
                                 DateTime value_DT = new DateTime(2000 + array[0], (int)array[1], (int)array[2], (int)array[3], (int)array[4], (int)array[5]);
+                                if (DT_finish != DateTime.MinValue && value_DT > DT_finish)
+                                {
+                                    readStream.Close();
+                                    myPen.ParentDevice.CopyValue = 100;
+                                    return false;
+                                }
                                 double num4;
                                 unsafe
                                 {
