@@ -154,13 +154,14 @@ namespace DB_RMT69
 								// For -1 the loop stops at the first file whose range contains the
 								// time. A file that ended before it is remembered and replaced by
 								// a later one, so the last file ending before the time wins.
-								while (d < arD.Length && (j == -1 || t == -1))
+								bool f = false;
+								while (d < arD.Length && !f)
 								{
 									for (int i1 = 0; i1 < arFN.Length; i1++)
 										if (ar_iW[i1][d] != -1)
 										if (DT_index <= arDT2[i1][d] && DT_index >= arDT1[i1][d])
 										{
-											j = d; t = i1;
+											j = d; t = i1; f = true;
 											break;
 										}
 										else if (DT_index > arDT2[i1][d])
@@ -383,7 +384,7 @@ namespace DB_RMT69
 
 					// For IndexType 1 the page is stepped back one more when possible, so the
 					// record search starts from the page that may still hold later records.
-					if (IndexType == 1 && i - L_page >= L_title) i -= L_page;
+					if (IndexType == 1 && r != 0 && i - L_page >= L_title) i -= L_page;
 
 					//если не нашли, то ищем хоть одну запись с требуемой датой
 					if (r != 0 && i != -1)
@@ -479,7 +480,7 @@ namespace DB_RMT69
 					{
 						case -1:
 							{
-								while (d < arD.Length && (j == -1 || t == -1))
+								while (d < arD.Length)
 								{
 									for (int i1 = 0; i1 < arFN.Length; i1++)
 										if (ar_iW[i1][d] != -1 && DT_index >= arDT1[i1][d])
@@ -567,7 +568,7 @@ namespace DB_RMT69
 					{
 						case -1:
 							{
-								while (d < arD.Length && (j == -1 || t == -1))
+								while (d < arD.Length)
 								{
 									for (int i1 = 0; i1 < arFN.Length; i1++)
 										if (ar_iW[i1][d] != -1 &&  DT_index >= arDT1[i1][d])
@@ -2182,7 +2183,7 @@ namespace DB_RMT69
 								for (int j = arFN.Length - 1; j >= 0; j--)
 									if (ar_iW[j][i1] >= 0)
 									//Если нашли в данном файле (i_T+j) необходимую дату (гдето между ними)
-									if (DT_start >= arDT1[j][i1] && DT_start <= arDT2[j][i1])
+									if (DT_start <= arDT2[j][i1])
 									{
 										string s4 = arD[i1] + @"\" + arFN[j];
 										if (File.Exists(s4))
@@ -2338,7 +2339,8 @@ namespace DB_RMT69
 						{
 							readStream = new FileStream(s4, FileMode.Open, FileAccess.Read);
 							readStream.Seek(iS, SeekOrigin.Begin);
-							while (br == false)
+							// Ends this file after its cached newest-record offset.
+							while (br == false && iS <= ar_iW[iT][iDS])
 							{
 								if (BreakFlag)
 								{
@@ -2357,7 +2359,7 @@ namespace DB_RMT69
 								fixed (byte* pb = farr)
 								{ float* p = (float*)pb; val = *p; }
 
-								if (val >= Value_start && val <= Value_finish)
+								if (val >= Value_start && val <= Value_finish && (DT_finish == DateTime.MinValue || DT <= DT_finish))
 								{
 									byte r = 0x00;
 									if (r == Err && Err == 0 || r > 0 && Err == 1)
@@ -2374,11 +2376,6 @@ namespace DB_RMT69
 								{
 									iS = iS + (L_page - 8 * L_rec);
 									readStream.Seek(iS, SeekOrigin.Begin);
-								}
-								// Ends this file at its cached newest-record offset.
-								if (iS >= ar_iW[iT][iDS])
-								{
-									break;
 								}
 							}
 							readStream.Close();
