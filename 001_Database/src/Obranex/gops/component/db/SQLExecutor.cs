@@ -146,12 +146,16 @@ namespace obranex.gops.component.db
 			if(trans	==	null)
 				throw	new	Exception("CommitTransaction－－GBaseTransaction为空！");
 			trans.Commit();
+			if(trans	==	latestTrans)
+				latestTrans	=	null;
 		}
 		public void RollbackTransaction(GBase.Data.GBaseClient.GBaseTransaction trans)
 		{
 			if(trans	==	null)
 				throw	new	Exception("CommitTransaction－－GBaseTransaction为空！");
 			trans.Rollback();
+			if(trans	==	latestTrans)
+				latestTrans	=	null;
 		}
 		//创建GBaseCommand
 		public	GBase.Data.GBaseClient.GBaseCommand CreateSQLCommand()
