@@ -142,7 +142,10 @@ namespace obranex.gops.component.db
             {
 
                 //rollback  transaction
-                se.RollbackTransaction(tran);
+                if (tran != null)
+                {
+                    se.RollbackTransaction(tran);
+                }
 
                 Console.Error.WriteLine(e.ToString());
             }
