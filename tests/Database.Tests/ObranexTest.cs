@@ -74,6 +74,31 @@ namespace Database.Tests
 		}
 
 		[Fact]
+		public void CommandsAndCloseWorkAfterTheTransactionEnds()
+		{
+			var error = new StringWriter();
+			TextWriter saved = Console.Error;
+			Console.SetError( error );
+			try
+			{
+				se.CommitTransaction( se.BeginSQLTransaction() );
+				Assert.Equal( 1, se.ExecuteNonQuery( "INSERT INTO t001_customer (id, name) VALUES ('C4', 'z')", "t001" ) );
+				se.Close();
+				se.Open();
+				se.RollbackTransaction( se.BeginSQLTransaction() );
+				se.Close();
+			}
+			finally
+			{
+				Console.SetError( saved );
+			}
+
+			Assert.Equal( "", error.ToString() );
+			se.Open();
+			Assert.Equal( "z", NameOf( "C4" ) );
+		}
+
+		[Fact]
 		public void FailedOpenDropsTheConnection()
 		{
 			se.Close();

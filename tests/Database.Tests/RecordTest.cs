@@ -59,6 +59,15 @@ namespace Database.Tests
 		}
 
 		[Fact]
+		public void ChatEntryCarriesBothNames()
+		{
+			ChatLogEntry back = RoundTrip( new ChatLogEntry { clientaddmc = "王芳", toclientaddmc = "李四" }, out _ );
+
+			Assert.Equal( "王芳", back.clientaddmc );
+			Assert.Equal( "李四", back.toclientaddmc );
+		}
+
+		[Fact]
 		public void LogRecordSerializesWithItsBase()
 		{
 			var log = new LogServiceItem { LogId = "L1", OperatorName = "李四" };
