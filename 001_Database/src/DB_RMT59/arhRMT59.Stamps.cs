@@ -27,10 +27,10 @@ namespace DB_RMT59
 				try
 				{
 					readStream.Seek(k, SeekOrigin.Begin);
-					byte[] array = new byte[L_rec];
-					readStream.Read(array, 0, array.Length);
-					DT = new DateTime(2000 + array[0], array[1], array[2], array[3], array[4], array[5]);
-					b = array[L_rec - 1];
+					byte[] rec = new byte[L_rec];
+					readStream.Read(rec, 0, rec.Length);
+					DT = new DateTime(2000 + rec[0], rec[1], rec[2], rec[3], rec[4], rec[5]);
+					b = rec[L_rec - 1];
 					return true;
 				}
 				catch (Exception)

@@ -45,10 +45,10 @@ namespace Obranex.LORRELIX.Common.Methods
                 productSort = LoadXml(configName, "productSort");
                 // LoadXml returns "" for an absent key, so int.Parse throws here and the empty
                 // catch keeps protoNum at its previous value.
-                string num = LoadXml(configName, "protoNum");
+                string protoNumText = LoadXml(configName, "protoNum");
                 try
                 {
-                    protoNum = int.Parse(num);
+                    protoNum = int.Parse(protoNumText);
                 }
                 catch { }
             }
