@@ -26,11 +26,11 @@ namespace Database
 		private string _certificateType = string.Empty;
 		private string _signature = string.Empty;
 		/// <summary>
-		/// The number, byte, decimal and date defaults come from DefaultValue. These are casts of
-		/// its members, so any test for "not yet set" must compare against the same DefaultValue
+		/// The number, byte, decimal and date defaults come from DefaultValue.
+		/// Any test for "not yet set" must compare against the same DefaultValue
 		/// member, not against 0 or DateTime.MinValue.
 		/// </summary>
-		private int _certificateNumber = (int) DefaultValue.DefaultValueForInt;
+		private int _certificateNumber = DefaultValue.DefaultValueForInt;
 		private string _householdHead = string.Empty;
 		private string _registrationNumber = string.Empty;
 		private string _personName = string.Empty;
@@ -40,7 +40,7 @@ namespace Database
 		/// DateTime cannot be null. The reissue, exchange, verification, void and print dates keep
 		/// this marker until that event happens.
 		/// </summary>
-		private DateTime _birthDate = (DateTime) DefaultValue.DefaultValueForNullDate;
+		private DateTime _birthDate = DefaultValue.DefaultValueForNullDate;
 		private string _birthPlaceRegionId = string.Empty;
 		private string _birthPlaceDistrictId = string.Empty;
 		private string _birthPlaceRegionName = string.Empty;
@@ -60,20 +60,20 @@ namespace Database
 		/// BirthOrderCode is a byte, so it holds 0 to 255. BirthOrder beside it is free text.
 		/// Nothing here keeps the two consistent.
 		/// </summary>
-		private byte _birthOrderCode = (byte) DefaultValue.DefaultValueForByte;
+		private byte _birthOrderCode = DefaultValue.DefaultValueForByte;
 		private string _healthStatus = string.Empty;
 		/// <summary>
 		/// Body length and weight are decimal, which keeps entered values exact. No unit or range
 		/// is enforced here.
 		/// </summary>
-		private decimal _bodyLength = (decimal) DefaultValue.DefaultValueForDecimal;
-		private decimal _bodyWeight = (decimal) DefaultValue.DefaultValueForDecimal;
+		private decimal _bodyLength = DefaultValue.DefaultValueForDecimal;
+		private decimal _bodyWeight = DefaultValue.DefaultValueForDecimal;
 		private string _homeRegionId = string.Empty;
 		private string _homeRegionName = string.Empty;
 		private string _homeAddress = string.Empty;
 		private string _homeDistrictId = string.Empty;
 		private string _motherName = string.Empty;
-		private DateTime _motherBirthDate = (DateTime) DefaultValue.DefaultValueForNullDate;
+		private DateTime _motherBirthDate = DefaultValue.DefaultValueForNullDate;
 		/// <summary>
 		/// Ages are strings and are stored apart from the birth dates. Nothing here derives one
 		/// from the other, so the two can disagree.
@@ -93,7 +93,7 @@ namespace Database
 		private string _motherResidenceRegionName = string.Empty;
 		private string _motherResidenceAddress = string.Empty;
 		private string _fatherName = string.Empty;
-		private DateTime _fatherBirthDate = (DateTime) DefaultValue.DefaultValueForNullDate;
+		private DateTime _fatherBirthDate = DefaultValue.DefaultValueForNullDate;
 		private string _fatherAge = string.Empty;
 		private string _fatherNationality = string.Empty;
 		private string _fatherEthnicity = string.Empty;
@@ -114,9 +114,9 @@ namespace Database
 		private string _issuingAuthorityId = string.Empty;
 		private string _issuer = string.Empty;
 		private string _qfrid = string.Empty;
-		private DateTime _issueDate = (DateTime) DefaultValue.DefaultValueForNullDate;
+		private DateTime _issueDate = DefaultValue.DefaultValueForNullDate;
 		private string _registrar = string.Empty;
-		private DateTime _registrationDate = (DateTime) DefaultValue.DefaultValueForNullDate;
+		private DateTime _registrationDate = DefaultValue.DefaultValueForNullDate;
 		private string _registrarPhone = string.Empty;
 		private string _registrarRelation = string.Empty;
 		private string _registrarIdType = string.Empty;
@@ -134,39 +134,39 @@ namespace Database
 		private bool _isReissued = false;
 		private string _reissueOriginalAuthorityName = string.Empty;
 		private string _reissueOriginalIssuer = string.Empty;
-		private DateTime _reissueOriginalIssueDate = (DateTime) DefaultValue.DefaultValueForNullDate;
+		private DateTime _reissueOriginalIssueDate = DefaultValue.DefaultValueForNullDate;
 		private string _reissueReason = string.Empty;
 		private string _reissueRemark = string.Empty;
 		private bool _isExchanged = false;
 		private string _exchangeResponsibility = string.Empty;
 		private string _exchangeReason = string.Empty;
 		private string _exchangeOriginalCertificateNumber = string.Empty;
-		private DateTime _exchangeOriginalIssueDate = (DateTime) DefaultValue.DefaultValueForNullDate;
+		private DateTime _exchangeOriginalIssueDate = DefaultValue.DefaultValueForNullDate;
 		private string _exchangeOriginalAuthorityName = string.Empty;
 		private string _exchangeOriginalIssuer = string.Empty;
 		private bool _isExchangeVerified = false;
-		private DateTime _exchangeVerificationDate = (DateTime) DefaultValue.DefaultValueForNullDate;
+		private DateTime _exchangeVerificationDate = DefaultValue.DefaultValueForNullDate;
 		private string _exchangeVerifierName = string.Empty;
 		private string _exchangeVerificationNote = string.Empty;
 		private string _exchangeRemark = string.Empty;
 		private bool _isVoided = false;
 		private string _voidReason = string.Empty;
-		private DateTime _voidDate = (DateTime) DefaultValue.DefaultValueForNullDate;
+		private DateTime _voidDate = DefaultValue.DefaultValueForNullDate;
 		private string _voidOperatorName = string.Empty;
 		private string _voidType = string.Empty;
 		private string _voidRemark = string.Empty;
 		private bool _isSuspended = false;
 		private bool _isPrinted = false;
 		private string _printType = string.Empty;
-		private DateTime _printDate = (DateTime) DefaultValue.DefaultValueForNullDate;
+		private DateTime _printDate = DefaultValue.DefaultValueForNullDate;
 		private string _printOperatorName = string.Empty;
 		/// <summary>
 		/// Status is a byte code separate from the bool flags above. Its values are not defined in
 		/// this class.
 		/// </summary>
-		private byte _status = (byte) DefaultValue.DefaultValueForByte;
+		private byte _status = DefaultValue.DefaultValueForByte;
 		private string _unitId = string.Empty;
-		private DateTime _last_modified = (DateTime) DefaultValue.DefaultValueForNullDate;
+		private DateTime _last_modified = DefaultValue.DefaultValueForNullDate;
 
 		/// <summary>
 		/// Parameterless constructor. It only matters for callers using new; the serializer

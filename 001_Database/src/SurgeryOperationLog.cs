@@ -19,7 +19,7 @@ namespace Database
 		/// LogDate and SurgeryDate start at the DefaultValue null-date marker, so "not set" is
 		/// detected by comparing against that marker.
 		/// </summary>
-		private DateTime _logDate = (DateTime) DefaultValue.DefaultValueForNullDate;
+		private DateTime _logDate = DefaultValue.DefaultValueForNullDate;
 		/// <summary>
 		/// status is a string, while State below is a byte. They are separate members, and nothing
 		/// here keeps them consistent.
@@ -29,7 +29,7 @@ namespace Database
 		private string _patientId = string.Empty;
 		private string _inpatientId = string.Empty;
 		private string _operatingRoomId = string.Empty;
-		private DateTime _surgeryDate = (DateTime) DefaultValue.DefaultValueForNullDate;
+		private DateTime _surgeryDate = DefaultValue.DefaultValueForNullDate;
 		private string _anesthesiaMethod = string.Empty;
 		private string _surgeryMethod = string.Empty;
 		private string _surgeonName = string.Empty;
@@ -39,9 +39,9 @@ namespace Database
 		private string _scrubNurseName = string.Empty;
 		private string _scrubNurseId = string.Empty;
 		private string _process = string.Empty;
-		private byte _state = (byte) DefaultValue.DefaultValueForByte;
+		private byte _state = DefaultValue.DefaultValueForByte;
 		private string _unitId = string.Empty;
-		private DateTime _last_modified = (DateTime) DefaultValue.DefaultValueForNullDate;
+		private DateTime _last_modified = DefaultValue.DefaultValueForNullDate;
 
 		/// <summary>
 		/// Used only by callers using new; deserialization does not call it.

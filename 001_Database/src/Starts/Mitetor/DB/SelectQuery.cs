@@ -164,7 +164,7 @@ namespace Starts.Mitetor.DB
 
 				try
 				{
-					string time= ((TimeSpan)(ed - st)).TotalMilliseconds.ToString();
+					string time= (ed - st).TotalMilliseconds.ToString();
 					log.Write( LogType.INFO, className, FUNC_NAME+"\tGetScalar 実行時間["+ time +"]msec" );
 				}
 				catch{/*dummy*/}
@@ -253,7 +253,7 @@ namespace Starts.Mitetor.DB
 
 				try
 				{
-					string time= ((TimeSpan)(ed - st)).TotalMilliseconds.ToString();
+					string time= (ed - st).TotalMilliseconds.ToString();
 					log.Write( LogType.INFO, className, FUNC_NAME+"\tFill 実行時間["+ time +"]msec" );
 				}
 				catch{/*dummy*/}
