@@ -123,7 +123,7 @@ namespace Database
             {
                 // The setter keeps null, so this can return null even though the field starts as
                 // the empty string.
-                return _rzid == null ? null : _rzid;
+                return _rzid;
             }
             set
             {
@@ -135,7 +135,7 @@ namespace Database
         {
             get
             {
-                return _czyid == null ? null : _czyid;
+                return _czyid;
             }
             set
             {
@@ -147,7 +147,7 @@ namespace Database
         {
             get
             {
-                return _czyxm == null ? null : _czyxm;
+                return _czyxm;
             }
             set
             {
@@ -175,7 +175,7 @@ namespace Database
         {
             get
             {
-                return _status == null ? null : _status;
+                return _status;
             }
             set
             {
@@ -187,7 +187,7 @@ namespace Database
         {
             get
             {
-                return _rzbz == null ? null : _rzbz;
+                return _rzbz;
             }
             set
             {
@@ -199,7 +199,7 @@ namespace Database
         {
             get
             {
-                return _yhid == null ? null : _yhid;
+                return _yhid;
             }
             set
             {
@@ -211,7 +211,7 @@ namespace Database
         {
             get
             {
-                return _daid == null ? null : _daid;
+                return _daid;
             }
             set
             {
@@ -223,7 +223,7 @@ namespace Database
         {
             get
             {
-                return _dabh == null ? null : _dabh;
+                return _dabh;
             }
             set
             {
@@ -235,7 +235,7 @@ namespace Database
         {
             get
             {
-                return _grid == null ? null : _grid;
+                return _grid;
             }
             set
             {
@@ -250,7 +250,7 @@ namespace Database
         {
             get
             {
-                return _lxdh == null ? null : _lxdh;
+                return _lxdh;
             }
             set
             {
@@ -266,7 +266,7 @@ namespace Database
         {
             get
             {
-                return _ar_grid == null ? null : _ar_grid;
+                return _ar_grid;
             }
             set
             {
@@ -278,7 +278,7 @@ namespace Database
         {
             get
             {
-                return _ar_lxdh == null ? null : _ar_lxdh;
+                return _ar_lxdh;
             }
             set
             {
@@ -305,7 +305,7 @@ namespace Database
         {
             get
             {
-                return _jdyyid == null ? null : _jdyyid;
+                return _jdyyid;
             }
             set
             {
@@ -317,7 +317,7 @@ namespace Database
         {
             get
             {
-                return _jdyy == null ? null : _jdyy;
+                return _jdyy;
             }
             set
             {
@@ -329,7 +329,7 @@ namespace Database
         {
             get
             {
-                return _jsys == null ? null : _jsys;
+                return _jsys;
             }
             set
             {
@@ -344,7 +344,7 @@ namespace Database
         {
             get
             {
-                return _jsysid == null ? null : _jsysid;
+                return _jsysid;
             }
             set
             {
@@ -356,7 +356,7 @@ namespace Database
         {
             get
             {
-                return _jdsm == null ? null : _jdsm;
+                return _jdsm;
             }
             set
             {
@@ -368,7 +368,7 @@ namespace Database
         {
             get
             {
-                return _dyb == null ? null : _dyb;
+                return _dyb;
             }
             set
             {
@@ -383,7 +383,7 @@ namespace Database
         {
             get
             {
-                return _dybid == null ? null : _dybid;
+                return _dybid;
             }
             set
             {
@@ -398,7 +398,7 @@ namespace Database
         {
             get
             {
-                return _hiv == null ? null : _hiv;
+                return _hiv;
             }
             set
             {
@@ -410,7 +410,7 @@ namespace Database
         {
             get
             {
-                return _tp == null ? null : _tp;
+                return _tp;
             }
             set
             {
@@ -422,7 +422,7 @@ namespace Database
         {
             get
             {
-                return _hbv == null ? null : _hbv;
+                return _hbv;
             }
             set
             {
@@ -450,7 +450,7 @@ namespace Database
         {
             get
             {
-                return _fyyw_sd == null ? null : _fyyw_sd;
+                return _fyyw_sd;
             }
             set
             {
@@ -462,7 +462,7 @@ namespace Database
         {
             get
             {
-                return _fyyw_mc == null ? null : _fyyw_mc;
+                return _fyyw_mc;
             }
             set
             {
@@ -474,7 +474,7 @@ namespace Database
         {
             get
             {
-                return _fyyw_gl == null ? null : _fyyw_gl;
+                return _fyyw_gl;
             }
             set
             {
@@ -490,7 +490,7 @@ namespace Database
         {
             get
             {
-                return _ar_hiv == null ? null : _ar_hiv;
+                return _ar_hiv;
             }
             set
             {
@@ -502,7 +502,7 @@ namespace Database
         {
             get
             {
-                return _ar_tp == null ? null : _ar_tp;
+                return _ar_tp;
             }
             set
             {
@@ -514,7 +514,7 @@ namespace Database
         {
             get
             {
-                return _ar_hbv == null ? null : _ar_hbv;
+                return _ar_hbv;
             }
             set
             {
@@ -538,7 +538,7 @@ namespace Database
         {
             get
             {
-                return _gldw == null ? null : _gldw;
+                return _gldw;
             }
             set
             {
@@ -554,7 +554,7 @@ namespace Database
         {
             get
             {
-                return _gldwid == null ? null : _gldwid;
+                return _gldwid;
             }
             set
             {
@@ -594,7 +594,7 @@ namespace Database
         {
             get
             {
-                return _ja_yy == null ? null : _ja_yy;
+                return _ja_yy;
             }
             set
             {
@@ -606,7 +606,7 @@ namespace Database
         {
             get
             {
-                return _dwid == null ? null : _dwid;
+                return _dwid;
             }
             set
             {

@@ -147,7 +147,7 @@ namespace Database
             {
                 // A null assigned through the setter is returned as null. Only a freshly
                 // constructed instance yields the empty string.
-                return _rzid == null ? null : _rzid;
+                return _rzid;
             }
             set
             {
@@ -159,7 +159,7 @@ namespace Database
         {
             get
             {
-                return _czyid == null ? null : _czyid;
+                return _czyid;
             }
             set
             {
@@ -171,7 +171,7 @@ namespace Database
         {
             get
             {
-                return _czyxm == null ? null : _czyxm;
+                return _czyxm;
             }
             set
             {
@@ -203,7 +203,7 @@ namespace Database
         {
             get
             {
-                return _status == null ? null : _status;
+                return _status;
             }
             set
             {
@@ -215,7 +215,7 @@ namespace Database
         {
             get
             {
-                return _rzbz == null ? null : _rzbz;
+                return _rzbz;
             }
             set
             {
@@ -227,7 +227,7 @@ namespace Database
         {
             get
             {
-                return _yhid == null ? null : _yhid;
+                return _yhid;
             }
             set
             {
@@ -239,7 +239,7 @@ namespace Database
         {
             get
             {
-                return _sjid == null ? null : _sjid;
+                return _sjid;
             }
             set
             {
@@ -251,7 +251,7 @@ namespace Database
         {
             get
             {
-                return _daid == null ? null : _daid;
+                return _daid;
             }
             set
             {
@@ -263,7 +263,7 @@ namespace Database
         {
             get
             {
-                return _jblx == null ? null : _jblx;
+                return _jblx;
             }
             set
             {
@@ -278,7 +278,7 @@ namespace Database
         {
             get
             {
-                return _zdfa == null ? null : _zdfa;
+                return _zdfa;
             }
             set
             {
@@ -290,7 +290,7 @@ namespace Database
         {
             get
             {
-                return _zdfaid == null ? null : _zdfaid;
+                return _zdfaid;
             }
             set
             {
@@ -302,7 +302,7 @@ namespace Database
         {
             get
             {
-                return _qrgr_sq == null ? null : _qrgr_sq;
+                return _qrgr_sq;
             }
             set
             {
@@ -360,7 +360,7 @@ namespace Database
         {
             get
             {
-                return _grtj == null ? null : _grtj;
+                return _grtj;
             }
             set
             {
@@ -372,7 +372,7 @@ namespace Database
         {
             get
             {
-                return _wxxw == null ? null : _wxxw;
+                return _wxxw;
             }
             set
             {
@@ -384,7 +384,7 @@ namespace Database
         {
             get
             {
-                return _dyb == null ? null : _dyb;
+                return _dyb;
             }
             set
             {
@@ -399,7 +399,7 @@ namespace Database
         {
             get
             {
-                return _dybid == null ? null : _dybid;
+                return _dybid;
             }
             set
             {
@@ -414,7 +414,7 @@ namespace Database
         {
             get
             {
-                return _dybid_1 == null ? null : _dybid_1;
+                return _dybid_1;
             }
             set
             {
@@ -430,7 +430,7 @@ namespace Database
         {
             get
             {
-                return _ar_jc == null ? null : _ar_jc;
+                return _ar_jc;
             }
             set
             {
@@ -442,7 +442,7 @@ namespace Database
         {
             get
             {
-                return _ar_jcjg == null ? null : _ar_jcjg;
+                return _ar_jcjg;
             }
             set
             {
@@ -466,7 +466,7 @@ namespace Database
         {
             get
             {
-                return _ar_grtj == null ? null : _ar_grtj;
+                return _ar_grtj;
             }
             set
             {
@@ -478,7 +478,7 @@ namespace Database
         {
             get
             {
-                return _ar_wxxw == null ? null : _ar_wxxw;
+                return _ar_wxxw;
             }
             set
             {
@@ -490,7 +490,7 @@ namespace Database
         {
             get
             {
-                return _fw_sd == null ? null : _fw_sd;
+                return _fw_sd;
             }
             set
             {
@@ -502,7 +502,7 @@ namespace Database
         {
             get
             {
-                return _fw_sd_jc == null ? null : _fw_sd_jc;
+                return _fw_sd_jc;
             }
             set
             {
@@ -514,7 +514,7 @@ namespace Database
         {
             get
             {
-                return _bzsm == null ? null : _bzsm;
+                return _bzsm;
             }
             set
             {
@@ -541,7 +541,7 @@ namespace Database
         {
             get
             {
-                return _tbyy == null ? null : _tbyy;
+                return _tbyy;
             }
             set
             {
@@ -553,7 +553,7 @@ namespace Database
         {
             get
             {
-                return _tbyyid == null ? null : _tbyyid;
+                return _tbyyid;
             }
             set
             {
@@ -565,7 +565,7 @@ namespace Database
         {
             get
             {
-                return _tbys == null ? null : _tbys;
+                return _tbys;
             }
             set
             {
@@ -580,7 +580,7 @@ namespace Database
         {
             get
             {
-                return _tbysid == null ? null : _tbysid;
+                return _tbysid;
             }
             set
             {
@@ -596,7 +596,7 @@ namespace Database
         {
             get
             {
-                return _zdjg == null ? null : _zdjg;
+                return _zdjg;
             }
             set
             {
@@ -608,7 +608,7 @@ namespace Database
         {
             get
             {
-                return _zdjg_sm == null ? null : _zdjg_sm;
+                return _zdjg_sm;
             }
             set
             {
@@ -635,7 +635,7 @@ namespace Database
         {
             get
             {
-                return _djr == null ? null : _djr;
+                return _djr;
             }
             set
             {
@@ -650,7 +650,7 @@ namespace Database
         {
             get
             {
-                return _djrid == null ? null : _djrid;
+                return _djrid;
             }
             set
             {
@@ -662,7 +662,7 @@ namespace Database
         {
             get
             {
-                return _dwid == null ? null : _dwid;
+                return _dwid;
             }
             set
             {

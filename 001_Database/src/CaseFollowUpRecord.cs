@@ -91,7 +91,7 @@ namespace Database
             {
                 // A null assigned here is returned as null. Only new instances start with the
                 // empty string.
-                return _rzid == null ? null : _rzid;
+                return _rzid;
             }
             set
             {
@@ -103,7 +103,7 @@ namespace Database
         {
             get
             {
-                return _czyid == null ? null : _czyid;
+                return _czyid;
             }
             set
             {
@@ -115,7 +115,7 @@ namespace Database
         {
             get
             {
-                return _czyxm == null ? null : _czyxm;
+                return _czyxm;
             }
             set
             {
@@ -143,7 +143,7 @@ namespace Database
         {
             get
             {
-                return _status == null ? null : _status;
+                return _status;
             }
             set
             {
@@ -155,7 +155,7 @@ namespace Database
         {
             get
             {
-                return _rzbz == null ? null : _rzbz;
+                return _rzbz;
             }
             set
             {
@@ -167,7 +167,7 @@ namespace Database
         {
             get
             {
-                return _yhid == null ? null : _yhid;
+                return _yhid;
             }
             set
             {
@@ -179,7 +179,7 @@ namespace Database
         {
             get
             {
-                return _sfid == null ? null : _sfid;
+                return _sfid;
             }
             set
             {
@@ -191,7 +191,7 @@ namespace Database
         {
             get
             {
-                return _daid == null ? null : _daid;
+                return _daid;
             }
             set
             {
@@ -203,7 +203,7 @@ namespace Database
         {
             get
             {
-                return _sfqk == null ? null : _sfqk;
+                return _sfqk;
             }
             set
             {
@@ -215,7 +215,7 @@ namespace Database
         {
             get
             {
-                return _sfqk_sm == null ? null : _sfqk_sm;
+                return _sfqk_sm;
             }
             set
             {
@@ -227,7 +227,7 @@ namespace Database
         {
             get
             {
-                return _sffs == null ? null : _sffs;
+                return _sffs;
             }
             set
             {
@@ -243,7 +243,7 @@ namespace Database
         {
             get
             {
-                return _chqk == null ? null : _chqk;
+                return _chqk;
             }
             set
             {
@@ -271,7 +271,7 @@ namespace Database
         {
             get
             {
-                return _chqk_swyy == null ? null : _chqk_swyy;
+                return _chqk_swyy;
             }
             set
             {
@@ -283,7 +283,7 @@ namespace Database
         {
             get
             {
-                return _zzfw == null ? null : _zzfw;
+                return _zzfw;
             }
             set
             {
@@ -295,7 +295,7 @@ namespace Database
         {
             get
             {
-                return _zzfw_yy == null ? null : _zzfw_yy;
+                return _zzfw_yy;
             }
             set
             {
@@ -307,7 +307,7 @@ namespace Database
         {
             get
             {
-                return _zzfw_jg == null ? null : _zzfw_jg;
+                return _zzfw_jg;
             }
             set
             {
@@ -319,7 +319,7 @@ namespace Database
         {
             get
             {
-                return _byqk == null ? null : _byqk;
+                return _byqk;
             }
             set
             {
@@ -346,7 +346,7 @@ namespace Database
         {
             get
             {
-                return _byqk_ff == null ? null : _byqk_ff;
+                return _byqk_ff;
             }
             set
             {
@@ -373,7 +373,7 @@ namespace Database
         {
             get
             {
-                return _sfyy == null ? null : _sfyy;
+                return _sfyy;
             }
             set
             {
@@ -388,7 +388,7 @@ namespace Database
         {
             get
             {
-                return _sfyyid == null ? null : _sfyyid;
+                return _sfyyid;
             }
             set
             {
@@ -400,7 +400,7 @@ namespace Database
         {
             get
             {
-                return _sfr == null ? null : _sfr;
+                return _sfr;
             }
             set
             {
@@ -416,7 +416,7 @@ namespace Database
         {
             get
             {
-                return _sfrid == null ? null : _sfrid;
+                return _sfrid;
             }
             set
             {
@@ -428,7 +428,7 @@ namespace Database
         {
             get
             {
-                return _dwid == null ? null : _dwid;
+                return _dwid;
             }
             set
             {

@@ -68,7 +68,7 @@ namespace Database
             {
                 // The setter stores null as given, so a null sent in comes back as null here, not
                 // as the empty string the field starts with.
-                return _rzid == null ? null : _rzid;
+                return _rzid;
             }
             set
             {
@@ -80,7 +80,7 @@ namespace Database
         {
             get
             {
-                return _czyid == null ? null : _czyid;
+                return _czyid;
             }
             set
             {
@@ -92,7 +92,7 @@ namespace Database
         {
             get
             {
-                return _czyxm == null ? null : _czyxm;
+                return _czyxm;
             }
             set
             {
@@ -124,7 +124,7 @@ namespace Database
         {
             get
             {
-                return _status == null ? null : _status;
+                return _status;
             }
             set
             {
@@ -136,7 +136,7 @@ namespace Database
         {
             get
             {
-                return _rzbz == null ? null : _rzbz;
+                return _rzbz;
             }
             set
             {
@@ -148,7 +148,7 @@ namespace Database
         {
             get
             {
-                return _yhid == null ? null : _yhid;
+                return _yhid;
             }
             set
             {
@@ -160,7 +160,7 @@ namespace Database
         {
             get
             {
-                return _sjid == null ? null : _sjid;
+                return _sjid;
             }
             set
             {
@@ -176,7 +176,7 @@ namespace Database
         {
             get
             {
-                return _dyb == null ? null : _dyb;
+                return _dyb;
             }
             set
             {
@@ -191,7 +191,7 @@ namespace Database
         {
             get
             {
-                return _dybid == null ? null : _dybid;
+                return _dybid;
             }
             set
             {
@@ -203,7 +203,7 @@ namespace Database
         {
             get
             {
-                return _daid == null ? null : _daid;
+                return _daid;
             }
             set
             {
@@ -215,7 +215,7 @@ namespace Database
         {
             get
             {
-                return _title == null ? null : _title;
+                return _title;
             }
             set
             {
@@ -227,7 +227,7 @@ namespace Database
         {
             get
             {
-                return _message == null ? null : _message;
+                return _message;
             }
             set
             {
@@ -299,7 +299,7 @@ namespace Database
         {
             get
             {
-                return _dwid == null ? null : _dwid;
+                return _dwid;
             }
             set
             {
@@ -311,7 +311,7 @@ namespace Database
         {
             get
             {
-                return _cjr == null ? null : _cjr;
+                return _cjr;
             }
             set
             {
@@ -326,7 +326,7 @@ namespace Database
         {
             get
             {
-                return _cjrid == null ? null : _cjrid;
+                return _cjrid;
             }
             set
             {

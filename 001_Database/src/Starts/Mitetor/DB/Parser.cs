@@ -50,8 +50,7 @@ namespace Starts.Mitetor.DB
 		{
 			StringBuilder buf = new StringBuilder("");
 			for( int i = 0; i < targetDs.Tables.Count; i++ ) buf.Append( ToStringDataTableValues( targetDs.Tables[i]) );
-			string sRtn = buf.ToString();
-			return sRtn;
+			return buf.ToString();
 		}
 
 		/// <summary>
@@ -76,8 +75,7 @@ namespace Starts.Mitetor.DB
 					buf.Append( dr[i].ToString() );
 				}
 			}
-			string sRtn = buf.ToString();
-			return sRtn;
+			return buf.ToString();
 		}
 	}
 }
