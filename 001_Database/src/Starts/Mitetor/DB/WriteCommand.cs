@@ -55,7 +55,7 @@ namespace Starts.Mitetor.DB
 		}
 		
 		// 処理の結果状態を保持するプロパティ
-        private int result = 0;
+        private int result = ResultExecute.NO_EXECUTE;
 
 
         /// <summary>

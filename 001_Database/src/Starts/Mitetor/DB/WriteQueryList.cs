@@ -120,9 +120,9 @@ namespace Starts.Mitetor.DB
                 for( int i = 0; i < wrCommands.Count; i++ )
 				{
                     WriteCommand tmpCmd = wrCommands[ i ];
-					// -1 is ResultExecute.ERROR; at most one command is marked, because the loop
+					// At most one command is marked ERROR, because the loop
 					// stops on the first failure.
-					if ( -1 == tmpCmd.Result )
+					if ( WriteCommand.ResultExecute.ERROR == tmpCmd.Result )
 						return tmpCmd;
 				}
 
@@ -165,7 +165,7 @@ namespace Starts.Mitetor.DB
 
 					// Only commands marked ERROR have an Exception set, so the message is read
 					// just for those.
-					if ( tmpCmd.Result == -1 )
+					if ( tmpCmd.Result == WriteCommand.ResultExecute.ERROR )
 						buf.Append( "Error[" +  tmpCmd.Exception.Message + "]" );
 
 					// Entries are joined with an HTML line break for display on a page.
