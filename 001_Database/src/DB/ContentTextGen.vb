@@ -274,13 +274,13 @@ Namespace DB
         ''' </summary>
         Public Function ExecCmd() As Object
             Try
-                Dim ODBCObject As DataSet
-                ODBCObject = New DataSet
+                Dim dsResult As DataSet
+                dsResult = New DataSet
                 dsAdapter = New OleDbDataAdapter()
                 dsAdapter.SelectCommand = objCmd
-                dsAdapter.Fill(ODBCObject)
+                dsAdapter.Fill(dsResult)
 
-                Return ODBCObject
+                Return dsResult
             Catch ex As Exception
                 Throw ex
             Finally
@@ -291,10 +291,10 @@ Namespace DB
         ''' </summary>
         Public Function GetReader() As OleDbDataReader
             Try
-                Dim ODBCReader As OleDbDataReader
-                ODBCReader = objCmd.ExecuteReader()
+                Dim drResult As OleDbDataReader
+                drResult = objCmd.ExecuteReader()
 
-                Return ODBCReader
+                Return drResult
             Catch ex As Exception
                 Throw ex
             End Try

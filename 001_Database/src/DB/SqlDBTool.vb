@@ -16,7 +16,7 @@ Public Class SqlDBTool
 
 	Private sConnection As String
 
-	Private dbOleConnection As SqlConnection
+	Private dbSqlConnection As SqlConnection
 	Private dsAdapter As SqlDataAdapter
 	Private objCmd As SqlCommand
 	Private transDB As SqlTransaction
@@ -64,25 +64,25 @@ Public Class SqlDBTool
 #Region " Connection SP "
 
 	Public Function Connect()
-		dbOleConnection = New SqlConnection
-		dbOleConnection.ConnectionString = sConnection
-		dbOleConnection.Open()
+		dbSqlConnection = New SqlConnection
+		dbSqlConnection.ConnectionString = sConnection
+		dbSqlConnection.Open()
 	End Function
 
 	''' <summary>
 	''' Uses the given string for this connection only; the stored string stays unchanged.
 	''' </summary>
 	Public Function Connect(ByVal sConnectionTmp As String)
-		dbOleConnection = New SqlConnection
-		dbOleConnection.ConnectionString = sConnectionTmp
-		dbOleConnection.Open()
+		dbSqlConnection = New SqlConnection
+		dbSqlConnection.ConnectionString = sConnectionTmp
+		dbSqlConnection.Open()
 	End Function
 
 	''' <summary>
 	''' Requires an open connection from Connect.
 	''' </summary>
 	Public Sub SetBeginTransaction()
-		transDB = dbOleConnection.BeginTransaction()
+		transDB = dbSqlConnection.BeginTransaction()
 	End Sub
 
 	''' <summary>
@@ -102,7 +102,7 @@ Public Class SqlDBTool
 	End Sub
 
 	Public Function Close()
-		dbOleConnection.Close()
+		dbSqlConnection.Close()
 	End Function
 
 #End Region
@@ -114,11 +114,11 @@ Public Class SqlDBTool
 	''' its parameters are replaced.
 	''' </summary>
 	Public Function AddCmd(ByVal sSQLstr As String)
-		objCmd = New SqlCommand(sSQLstr, dbOleConnection)
+		objCmd = New SqlCommand(sSQLstr, dbSqlConnection)
 	End Function
 
 	Public Function AddSPCmd(ByVal sSPstr As String)
-		objCmd = New SqlCommand(sSPstr, dbOleConnection)
+		objCmd = New SqlCommand(sSPstr, dbSqlConnection)
 		objCmd.CommandType = CommandType.StoredProcedure
 	End Function
 
@@ -188,7 +188,7 @@ Public Class SqlDBTool
 	''' Returns Nothing until Connect has been called.
 	''' </summary>
 	Public Function GetConnection() As SqlConnection
-		Return dbOleConnection
+		Return dbSqlConnection
 	End Function
 
 End Class
