@@ -104,15 +104,15 @@ Public Class ContentTextSQL
 	''' row comes back.
 	''' </summary>
 	Public Shared Function SQL_GET_CONTENTTEXT_BY_CHARSETID_N_MAX_VERNO_N_COMING(sInTable as String, sMaxVerField as String, sZeroVerField as String) As String
-		Dim sSQL(5) As String
-		sSQL(0) = "select * from " &  sInTable & " where (contentID = ? ) and (charsetID = ? ) and (" & _
+		Dim sSQL As String
+		sSQL = "select * from " &  sInTable & " where (contentID = ? ) and (charsetID = ? ) and (" & _
 										sZeroVerField & " = 0) and (" & _
 										sMaxVerField & " in (select max(" & sMaxVerField & ") from " & _
 										sInTable & " where (contentID = ? ) and (charsetID = ?) and (" & _
 										sZeroVerField & " = 0) and ( startTime in ( select min(startTime) from " & _
 										sInTable & " where (contentID = ? ) and (charsetID = ? ) and ( startTime > ? ) and (" & _
 										sZeroVerField & " = 0)))))"
-		Return sSQL(0)
+		Return sSQL
 	End Function
 	''' <summary>
 	''' Gives one page name per content for a charset: the newest version live at t, on sitemap
