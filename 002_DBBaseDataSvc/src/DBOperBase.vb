@@ -747,7 +747,7 @@ Public MustInherit Class DBOperBase
         Try
             cmd = DataObj.DB_Connection.CreateCommand
             cmd.CommandType = CommandType.Text
-            cmd.CommandTimeout = 480
+            cmd.CommandTimeout = c_SelTimeout
             cmd.CommandText = "Select * From " + TableName + " Where 1=0"
             If DataObj.DB_Connection.State = ConnectionState.Closed Then
                 DataObj.DB_Connection.Open()
@@ -829,7 +829,7 @@ Public MustInherit Class DBOperBase
             sKey = sKey.Substring(0, sKey.Length - 4)
             selCmd = DataObj.DB_Connection.CreateCommand
             selCmd.CommandType = CommandType.Text
-            selCmd.CommandTimeout = 120
+            selCmd.CommandTimeout = c_ExecTimeout
             selCmd.CommandText = "Select * From " + TableName + " Where " + sKey
 
             If DataObj.DB_Connection.State = ConnectionState.Closed Then

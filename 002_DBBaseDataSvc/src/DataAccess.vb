@@ -108,7 +108,7 @@ Public Class DataAccess
     Private Shared Sub InitInstance(ByVal objData As DataAccess)
         objData.DB_Connection = objData.objDataManager.GetDBConnection()
         objData.DB_Command = objData.DB_Connection.CreateCommand()
-        objData.DB_Command.CommandTimeout = 120
+        objData.DB_Command.CommandTimeout = c_ExecTimeout
         objData.mDBType = objData.objDataManager.DBType '数据库类型
         objData.mDataAccessType = objData.objDataManager.DBAccessType '获取数据库访问实现类型(传统数据库连接)
         objData.mTransactionID = ""
@@ -172,7 +172,7 @@ Public Class DataAccess
             If TestConnection(ConnectionName, Nothing) Then
                 DB_Connection = objDataManager.GetDBConnection()
                 DB_Command = DB_Connection.CreateCommand()
-                DB_Command.CommandTimeout = 120
+                DB_Command.CommandTimeout = c_ExecTimeout
                 mDBType = objDataManager.DBType '数据库类型
                 mDataAccessType = objDataManager.DBAccessType '获取数据库访问实现类型(传统数据库连接)
                 mTransactionID = ""
@@ -423,7 +423,7 @@ Public Class DataAccess
         Try
             objTmpCommand = DB_Connection.CreateCommand()
             objTmpCommand.CommandType = CommandType.Text
-            objTmpCommand.CommandTimeout = 480
+            objTmpCommand.CommandTimeout = c_SelTimeout
             objTmpCommand.CommandText = strSql
             For i As Integer = 0 To values.Length - 1
                 Dim p As Common.DbParameter = objTmpCommand.CreateParameter()
