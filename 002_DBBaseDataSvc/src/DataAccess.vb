@@ -377,7 +377,7 @@ Public Class DataAccess
     ''' </summary>
     Public Function GetServerTime(Optional ByVal dateFormat As String = "") As String
         If dateFormat.Length = 0 Then
-            dateFormat = "yyyy-MM-dd HH:mm:ss"
+            dateFormat = c_LongDateFormat
         End If
 
         Dim strReturn As String

@@ -271,7 +271,7 @@ Public Class DataResultSet
                                         ' current culture's date format.
                                         dtVal = Convert.ToDateTime(CurRow(objProp.Name))
                                         '//Avoid Date Intersection
-                                        objVal = dtVal.ToString("yyyy-MM-dd HH:mm:ss")
+                                        objVal = dtVal.ToString(c_LongDateFormat)
                                     Else
                                         objVal = CurRow(objProp.Name).ToString
                                     End If
