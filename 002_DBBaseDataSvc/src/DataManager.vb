@@ -125,7 +125,7 @@ Public Class DataManager
                                 ByVal Password As String) As Boolean
         If False = LoadConfigData() Then Return False
         If False = ReadConfigData(connectionName) Then Return False
-        If False = SetValreRio(Password) Then Return False
+        If False = SavePasswordToSys(Password) Then Return False
 
         Return True
     End Function
@@ -439,7 +439,7 @@ Public Class DataManager
         Return True
     End Function
 
-    Private Function SetValreRio(ByVal Password As String) As Boolean
+    Private Function SavePasswordToSys(ByVal Password As String) As Boolean
         Dim Connection As DbConnection = Nothing
 
         Dim strComm As String
