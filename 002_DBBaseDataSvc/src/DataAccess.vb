@@ -495,32 +495,32 @@ Public Class DataAccess
     ''' </summary>
     ''' <param name="connectstring"></param>
     Private Function GetSchemaName(ByVal connectstring As String) As String
-        Dim Rs As String
-        Dim Tmp As String = ""
+        Dim ret As String
+        Dim keyName As String = ""
         Dim Tmp1 As String = ""
         Try
 
             Select Case DBType
                 Case DataBaseType.SqlServer
-                    Tmp = "initial catalog="
+                    keyName = "initial catalog="
                 Case DataBaseType.Oracle, DataBaseType.MySql
-                    Tmp = "User ID="
+                    keyName = "User ID="
                 Case Else
                     Return ""
             End Select
 
-            Dim pa As String = Tmp.Replace(" ", "\s")
+            Dim pa As String = keyName.Replace(" ", "\s")
             Dim rx As New System.Text.RegularExpressions.Regex(pa + "[a-z]*;", System.Text.RegularExpressions.RegexOptions.ExplicitCapture Or System.Text.RegularExpressions.RegexOptions.IgnoreCase)
             Dim result As String = rx.Match(connectstring).Value
-            Dim array As String() = result.Split("="c)
-            Tmp1 = array(1).Substring(0, array(1).Length - 1)
+            Dim keyValue As String() = result.Split("="c)
+            Tmp1 = keyValue(1).Substring(0, keyValue(1).Length - 1)
 
-            Rs = Tmp1
+            ret = Tmp1
         Catch ex As Exception
-            Rs = ""
+            ret = ""
         End Try
 
-        Return Rs
+        Return ret
     End Function
 #End Region
 End Class

@@ -381,15 +381,15 @@ Public Class DataManager
         Dim comm As DbCommand
         Dim Connection As DbConnection
 
-        Dim ConnStr As String = ""
+        Dim entryConnStr As String = ""
 
         Try
             Connection = GetInitDBConnection()
-            ConnStr = String.Format(Me.ConnStr, DataSource, c_PasswordAccessUserID, c_PasswordAccessPwd)
+            entryConnStr = String.Format(ConnStr, DataSource, c_PasswordAccessUserID, c_PasswordAccessPwd)
             ' Disables pooling so the entry account's connection is not kept in a pool after it is
             ' closed.
-            ConnStr += ";pooling=false "
-            Connection.ConnectionString = ConnStr
+            entryConnStr += ";pooling=false "
+            Connection.ConnectionString = entryConnStr
             Connection.Open()
 
             comm = GetDBCommand()
@@ -420,20 +420,20 @@ Public Class DataManager
     End Function
 
     Private Function Test() As Boolean
-        Dim CommTest As DbConnection
+        Dim ConnTest As DbConnection
 
         Try
-            CommTest = GetDBConnection()
+            ConnTest = GetDBConnection()
 
-            If CommTest Is Nothing Then Return False
+            If ConnTest Is Nothing Then Return False
 
-            CommTest.Open()
+            ConnTest.Open()
         Catch ex As Exception
             mErrDes = ex.Message
 
             Return False
         Finally
-            If Not CommTest Is Nothing Then CommTest.Dispose()
+            If Not ConnTest Is Nothing Then ConnTest.Dispose()
         End Try
 
         Return True
