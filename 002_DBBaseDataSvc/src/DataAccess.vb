@@ -387,8 +387,7 @@ Public Class DataAccess
                 Dim ObjSql As New DBSqlSpecial(DBType)
                 strSql = ObjSql.SqlServerTime()
             Case Else
-                Dim Tm As DateTime = Now
-                strReturn = Tm.ToString(dateFormat) '获取服务时间
+                strReturn = Now.ToString(dateFormat) '获取服务时间
                 Return strReturn
         End Select
         Dim TmDate As DateTime '为兼容多种数据库类型
@@ -497,7 +496,6 @@ Public Class DataAccess
     Private Function GetSchemaName(ByVal connectstring As String) As String
         Dim ret As String
         Dim keyName As String = ""
-        Dim Tmp1 As String = ""
         Try
 
             Select Case DBType
@@ -513,9 +511,7 @@ Public Class DataAccess
             Dim rx As New System.Text.RegularExpressions.Regex(pa + "[a-z]*;", System.Text.RegularExpressions.RegexOptions.ExplicitCapture Or System.Text.RegularExpressions.RegexOptions.IgnoreCase)
             Dim result As String = rx.Match(connectstring).Value
             Dim keyValue As String() = result.Split("="c)
-            Tmp1 = keyValue(1).Substring(0, keyValue(1).Length - 1)
-
-            ret = Tmp1
+            ret = keyValue(1).Substring(0, keyValue(1).Length - 1)
         Catch ex As Exception
             ret = ""
         End Try
