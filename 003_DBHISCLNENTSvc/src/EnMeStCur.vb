@@ -222,9 +222,9 @@ Public Class EnMeStCur
                       ByVal Direct As Decimal, _
                       ByVal Quantity As Decimal, ByVal intFlag As DGlobal.enumInvStockType) As Boolean
         Dim StrErr As String
-        Dim Amount As Decimal = 0
+        Dim CostAmount As Decimal = 0
         Dim WholeSaleAmount As Decimal = 0
-        Dim CostPrice As Decimal = 0
+        Dim SaleAmount As Decimal = 0
         Dim RecSet As New DataResultSet
         Dim RecSetItem As New DataResultSet
         Dim StrSql As String = ""
@@ -252,14 +252,13 @@ Public Class EnMeStCur
             StrSql = "Select * From DT_Item WHERE ItemID='" & SqlText(ItemID) & "'"
 
             If DataObj.GetRs(StrSql, RecSetItem) Then
-                ' Amount is the cost amount for the quantity: Quantity × CostPrice ÷ RetailFactor,
+                ' CostAmount is the cost amount for the quantity: Quantity × CostPrice ÷ RetailFactor,
                 ' e.g. 10 × 2.5 ÷ 5 = 5. A RetailFactor of zero or blank makes the Double result
                 ' infinite or NaN, its conversion to Decimal throws, and the Catch returns False.
-                Amount = Quantity * Val(RecSetItem("CostPrice").ToString & "") / Val(RecSetItem("RetailFactor").ToString & "")
+                CostAmount = Quantity * Val(RecSetItem("CostPrice").ToString & "") / Val(RecSetItem("RetailFactor").ToString & "")
                 WholeSaleAmount = Quantity * Val(RecSetItem("WholesalesPrice").ToString & "") / Val(RecSetItem("RetailFactor").ToString & "")
-                ' Despite its name, CostPrice holds the sale amount (Quantity × SalesPrice ÷
-                ' RetailFactor), and it is what goes into Storage_S below.
-                CostPrice = Quantity * Val(RecSetItem("SalesPrice").ToString & "") / Val(RecSetItem("RetailFactor").ToString & "")
+                ' SaleAmount (Quantity × SalesPrice ÷ RetailFactor) is what goes into Storage_S below.
+                SaleAmount = Quantity * Val(RecSetItem("SalesPrice").ToString & "") / Val(RecSetItem("RetailFactor").ToString & "")
             Else
                 Return False
             End If
@@ -297,7 +296,7 @@ Public Class EnMeStCur
                 ' Update first and insert only when no row matched. Together these act as an
                 ' upsert on the key (site, item, batch).
                 StrSqlExec = "Update Me_St_Cur Set " & _
-                    "Storage_Q=Storage_Q+(" & Quantity & "),Storage_S=Storage_S+(" & CostPrice & "),Storage_C=Storage_C+(" & Amount & _
+                    "Storage_Q=Storage_Q+(" & Quantity & "),Storage_S=Storage_S+(" & SaleAmount & "),Storage_C=Storage_C+(" & CostAmount & _
                     "),Storage_W=Storage_W+(" & WholeSaleAmount & ") Where BatchCode='" & SqlText(Batch) & _
                     "' and OrgID_pl='" & SqlText(OrgID) & "'and ItemID='" & SqlText(ItemID) & "'"
 
@@ -313,7 +312,7 @@ Public Class EnMeStCur
                     ' above writes into mRecord and marks this object dirty.
                     StrSqlExec = "Insert into Me_St_Cur(OrgID_pl,ItemID,BatchCode,Storage_Q,Storage_S,Storage_W,Storage_C,InvalidDate) " & _
                     "Values ('" & SqlText(OrgID) & "','" & SqlText(ItemID) & "','" & SqlText(Batch) & "'," & Quantity & _
-                    "," & CostPrice & "," & WholeSaleAmount & "," & Amount & ",'" & SqlText(InvalidDate) & "')"
+                    "," & SaleAmount & "," & WholeSaleAmount & "," & CostAmount & ",'" & SqlText(InvalidDate) & "')"
                     If Not DataObj.ExecSql(StrSqlExec) Then
                         StrErr = DataObj.ErrDes
                         SetErr(StrErr)
@@ -342,7 +341,7 @@ Public Class EnMeStCur
                 End If
 
                 StrSqlExec = "Update Me_St_Cur Set " & _
-                    "Storage_Q=Storage_Q-(" & Quantity & "),Storage_S=Storage_S-(" & CostPrice & "),Storage_C=Storage_C-(" & Amount & _
+                    "Storage_Q=Storage_Q-(" & Quantity & "),Storage_S=Storage_S-(" & SaleAmount & "),Storage_C=Storage_C-(" & CostAmount & _
                     "),Storage_W=Storage_W-(" & WholeSaleAmount & ") Where BatchCode='" & SqlText(Batch) & _
                     "' and OrgID_pl='" & SqlText(OrgID) & "'and ItemID='" & SqlText(ItemID) & "'"
                 If Not DataObj.ExecSql(StrSqlExec) Then
@@ -357,7 +356,7 @@ Public Class EnMeStCur
                     ' with negated values, so stock can go below zero and become a negative batch.
                     StrSqlExec = "Insert into Me_St_Cur(OrgID_pl,ItemID,BatchCode,Storage_Q,Storage_S,Storage_W,Storage_C,InvalidDate) " & _
                     "Values ('" & SqlText(OrgID) & "','" & SqlText(ItemID) & "','" & SqlText(Batch) & "'," & -Quantity & _
-                    "," & -CostPrice & "," & -WholeSaleAmount & "," & -Amount & ",'" & SqlText(InvalidDate) & "')"
+                    "," & -SaleAmount & "," & -WholeSaleAmount & "," & -CostAmount & ",'" & SqlText(InvalidDate) & "')"
                     If Not DataObj.ExecSql(StrSqlExec) Then
                         StrErr = DataObj.ErrDes
                         SetErr(StrErr)

@@ -556,15 +556,13 @@ Again:
                         If iPos > 0 Then
                             strCodes = CType(rsTemp("CodeValue"), String).Substring(iPos + 1, CType(rsTemp("CodeValue"), String).Length - iPos - 2)
                             If strCodes <> "" Then
-                                ' Despite the names, strEnd holds the window's first time and
-                                ' strBeg its second.
-                                strEnd = strCodes.Substring(0, InStr(1, strCodes, ",") - 1)
-                                strBeg = strCodes.Substring(InStr(1, strCodes, ","), strCodes.Length - InStr(1, strCodes, ","))
+                                strBeg = strCodes.Substring(0, InStr(1, strCodes, ",") - 1)
+                                strEnd = strCodes.Substring(InStr(1, strCodes, ","), strCodes.Length - InStr(1, strCodes, ","))
                                 ' Times are compared as "HH:mm:ss" strings, which order correctly
                                 ' only because both sides are zero-padded 24-hour text. A match
                                 ' returns at once only if a whole-day code was already seen;
                                 ' otherwise the loop goes on and a later match replaces strOne.
-                                If strIni >= strEnd And strIni <= strBeg Then
+                                If strIni >= strBeg And strIni <= strEnd Then
                                     strOne = CType(rsTemp("CodeID"), String)
                                     If strAll <> "" Then
                                         Return strAll & strOne
@@ -572,14 +570,14 @@ Again:
                                 Else
                                     ' A second time earlier than the first marks a window that
                                     ' crosses midnight, such as "22:00:00,06:00:00".
-                                    If strBeg < strEnd Then
+                                    If strEnd < strBeg Then
 
-                                        If strIni >= strEnd And strIni <= "24:00:00" Then
+                                        If strIni >= strBeg And strIni <= "24:00:00" Then
                                             strOne = CType(rsTemp("CodeID"), String)
                                             If strAll <> "" Then
                                                 Return strAll & strOne
                                             End If
-                                        ElseIf strIni >= "00:00:00" And strIni <= strBeg Then
+                                        ElseIf strIni >= "00:00:00" And strIni <= strEnd Then
                                             ' A time after midnight inside a crossing window
                                             ' belongs to the previous day's group, so the day
                                             ' moves back by one and the search restarts. bln1
@@ -1016,7 +1014,7 @@ Again:
 
 
         Dim LocLike As String, strNowDate As String
-        Dim thisDate As String = ""
+        Dim LenWhere As String = ""
 
         ' InPatiIDLen2 replaces InPatiIDLen when the client's Org_Loc starts with HospID. Like
         ' treats ?, #, * and [ in HospID as pattern characters.
@@ -1030,64 +1028,64 @@ Again:
             End If
 
         End If
-        ' thisDate holds a length filter, not a date. Limiting Max() to one length matters because
-        ' Max on text compares characters, so "99999" sorts above "100000". For database types
-        ' other than the three listed, no filter is added.
+        ' Limiting Max() to one length matters because Max on text compares characters, so
+        ' "99999" sorts above "100000". For database types other than the three listed, no filter
+        ' is added.
         If CodeLen = "" Then
-            thisDate = ""
+            LenWhere = ""
         Else
             Select Case DA.DBType
                 Case DataBaseType.MySql
-                    thisDate = " And Length(InPatiID)=" & CodeLen
+                    LenWhere = " And Length(InPatiID)=" & CodeLen
                 Case DataBaseType.Oracle
-                    thisDate = " And Length(InPatiID)=" & CodeLen
+                    LenWhere = " And Length(InPatiID)=" & CodeLen
                 Case DataBaseType.MSSqlServer
-                    thisDate = " And Len(InPatiID)=" & CodeLen
+                    LenWhere = " And Len(InPatiID)=" & CodeLen
             End Select
         End If
 
-        Dim sendStr As String = gApp.SysConfigs("InPatiIDIssueRule").CfgValue
+        Dim IssueRule As String = gApp.SysConfigs("InPatiIDIssueRule").CfgValue
 
-        If sendStr = "0" Then
+        If IssueRule = "0" Then
             Return ""
-        ElseIf sendStr = "1" Then
+        ElseIf IssueRule = "1" Then
             ' Rule "1" ignores the length filter. Numbers are yyyyMMdd plus a serial, and the
             ' first of a day ends in "0001".
             strNowDate = DA.GetServerTime("yyyyMMdd")
             Dim strSelect = "Select Max(InPatiID) From Pai_Visit Where InPatiID Like '" & strNowDate & "%' "
-            Dim invoiceID = DA.GetScalar(strSelect)
-            If invoiceID Is Nothing Then
+            Dim MaxInPatiID = DA.GetScalar(strSelect)
+            If MaxInPatiID Is Nothing Then
                 strNewID = strNowDate + "0001"
             Else
-                strNewID = StrGetNextID(invoiceID.ToString, False)
+                strNewID = StrGetNextID(MaxInPatiID.ToString, False)
             End If
-        ElseIf sendStr = "2" Then
+        ElseIf IssueRule = "2" Then
             ' Numbers starting with "B" are never considered.
-            Dim strSelect = "Select Max(InPatiID) From Pai_Visit Where InPatiID Not Like 'B%' " & thisDate
-            Dim invoiceID = DA.GetScalar(strSelect)
-            If invoiceID Is Nothing Then
+            Dim strSelect = "Select Max(InPatiID) From Pai_Visit Where InPatiID Not Like 'B%' " & LenWhere
+            Dim MaxInPatiID = DA.GetScalar(strSelect)
+            If MaxInPatiID Is Nothing Then
                 Return gApp.SysConfigs("InPatiIDBegin").CfgValue
             Else
-                If invoiceID.ToString() = "" Then
+                If MaxInPatiID.ToString() = "" Then
                     Return gApp.SysConfigs("InPatiIDBegin").CfgValue
                 Else
                     ' A throw from StrGetNextID is reported as the CodeLen-digit numbers being
                     ' used up, and an empty string is returned.
                     Try
-                        strNewID = StrGetNextID(invoiceID.ToString(), False)
+                        strNewID = StrGetNextID(MaxInPatiID.ToString(), False)
                     Catch
                         ModPub.SetErr(CodeLen & "位住院号资源用尽,请升级编码位数")
                         Return ""
                     End Try
                 End If
             End If
-        ElseIf sendStr = "3" Then
+        ElseIf IssueRule = "3" Then
             ' Rule "3" reads every number in text order. An empty table gives InPatiIDBegin, and
             ' the method returns an empty string if the loop ends without a result.
             Dim rs As New DataResultSet()
             Dim ResCount As Integer, ResIndex As Integer
             Dim ResNext As Integer = 0
-            Dim strSelect = "Select InPatiID From Pai_Visit Where InPatiID Not Like 'B%' And  InPatiID<>'' " & thisDate & "Order By InPatiID"
+            Dim strSelect = "Select InPatiID From Pai_Visit Where InPatiID Not Like 'B%' And  InPatiID<>'' " & LenWhere & "Order By InPatiID"
 
             If DA.GetRs(strSelect, rs) Then
                 If rs.RowCount = 0 Then
