@@ -1059,7 +1059,7 @@ Public Class EnEmrInfirstpageMain
         Dim rs As New DB.Base.Data.Svc.DataResultSet
         ' Counts type-1 transfer rows seen so far. The first fills the Trans fields, the second
         ' fills the TransAgain fields, and any further ones are ignored.
-        Dim m As Integer = 0    '定义一个标请，用于标示院内是否转过科
+        Dim TransCount As Integer = 0    '定义一个标请，用于标示院内是否转过科
 
         ' Column aliases must match the names read with ItemByNameEx below. HospID comes from
         ' b.OrgID_Hosp. The discharge department and ward come from a.OrgID_Diag and a.OrgID_Loc
@@ -1236,23 +1236,23 @@ Public Class EnEmrInfirstpageMain
                             Me.OrgName_AdmitLoc = rs.ItemByNameEx("OrgName_Loc_Dest") & ""
                         End If
                         ' TransType 1 rows are transfers. Only the first two are used, as the
-                        ' counter m controls.
+                        ' counter TransCount controls.
                         If Val(rs.ItemByNameEx("TransType") & "") = 1 Then
                             ' The first transfer records department, ward, names and transfer
                             ' date.
-                            If m = 0 Then
+                            If TransCount = 0 Then
                                 Me.OrgID_TransDiag = rs.ItemByNameEx("OrgID_Dest") & ""
                                 Me.OrgID_TransLoc = rs.ItemByNameEx("OrgID_Loc_Dest") & ""
                                 Me.OrgName_TransDiag = rs.ItemByNameEx("OrgName_Dest") & ""
                                 Me.OrgName_TransLoc = rs.ItemByNameEx("OrgName_Loc_Dest") & ""
                                 Me.Date_Trans = rs.ItemByNameEx("Date_Trans") & ""
-                                m = m + 1
-                            ElseIf m = 1 Then
+                                TransCount = TransCount + 1
+                            ElseIf TransCount = 1 Then
                                 ' The second transfer records only the department ID and name. No
                                 ' ward or date is kept for it.
                                 Me.OrgID_TransAgainDiag = rs.ItemByNameEx("OrgID_Dest") & ""
                                 Me.OrgName_TransAgainDiag = rs.ItemByNameEx("OrgName_Dest") & ""
-                                m = m + 1
+                                TransCount = TransCount + 1
                             End If
                         End If
                         ' Advances to the next row. Without this call the loop would never reach

@@ -12,7 +12,7 @@ Public Class PaInnerPriceTypeApport
 
     Public Function ExecInnerBurdenCate(ByVal TotalAmount As Decimal, ByRef PatiAmount As Decimal, ByRef PayTypeAmount As Decimal, ByVal ItemID As String, ByVal TypeID As String) As Boolean Implements IInnerApport.ExecInnerBurdenCate
         Dim PriceStruct As String = "" '价表结构
-        Dim strStr As String = ""
+        Dim strIDs As String = ""
         Dim StrSQL As String = ""
         Dim ItemCateID As String = "" '物价分类ID
         Dim PriceTypeWhere As String = "" '价表ID查询条件
@@ -23,17 +23,17 @@ Public Class PaInnerPriceTypeApport
             PriceStruct = gApp.SysConfigs.Item("PatiPayTypeStructCode").CfgValue
         End If
 
-        strStr = PaPubType.StructStrToIDStr(TypeID, PriceStruct)
-        If strStr = String.Empty = False Then
-            PriceTypeWhere = PaPubType.IDStringToWhereString("DT_REL_CATE_PRICETYPE.PriceTypeID", strStr, ";"c, PaPubType.EnumIDSToWhereStrMode.IsEqual)
+        strIDs = PaPubType.StructStrToIDStr(TypeID, PriceStruct)
+        If strIDs = String.Empty = False Then
+            PriceTypeWhere = PaPubType.IDStringToWhereString("DT_REL_CATE_PRICETYPE.PriceTypeID", strIDs, ";"c, PaPubType.EnumIDSToWhereStrMode.IsEqual)
         End If
 
         ' PriceStruct is reused here for the item category structure, after the payer type
         ' condition has already been built.
         PriceStruct = PaPubType.GetItemCateStruct(ItemCateID)
-        strStr = PaPubType.StructStrToIDStr(ItemCateID, PriceStruct)
-        If strStr = String.Empty = False Then
-            ItemCateIDWhere = PaPubType.IDStringToWhereString("DT_REL_CATE_PRICETYPE.ItemCateID", strStr, ";"c, PaPubType.EnumIDSToWhereStrMode.IsEqual)
+        strIDs = PaPubType.StructStrToIDStr(ItemCateID, PriceStruct)
+        If strIDs = String.Empty = False Then
+            ItemCateIDWhere = PaPubType.IDStringToWhereString("DT_REL_CATE_PRICETYPE.ItemCateID", strIDs, ";"c, PaPubType.EnumIDSToWhereStrMode.IsEqual)
         End If
         If PriceTypeWhere = String.Empty Then
             '没有定制任何分担比例规则
@@ -98,7 +98,7 @@ Public Class PaInnerPriceTypeApport
     End Function
 
     Public Function ExecInnerBurdenItem(ByVal TotalAmount As Decimal, ByRef PatiAmount As Decimal, ByRef PayTypeAmount As Decimal, ByVal ItemID As String, ByVal TypeID As String) As Boolean Implements IInnerApport.ExecInnerBurdenItem
-        Dim strStr As String = ""
+        Dim strIDs As String = ""
         Dim StrSQL As String
         Dim PriceStruct As String = "" '价表结构
         Dim PriceTypeWhere As String = "" '价表ID查询条件
@@ -108,9 +108,9 @@ Public Class PaInnerPriceTypeApport
         If gApp.SysConfigs.ContainsKey("PatiPayTypeStructCode") Then '价表结构码
             PriceStruct = gApp.SysConfigs.Item("PatiPayTypeStructCode").CfgValue
         End If
-        strStr = PaPubType.StructStrToIDStr(TypeID, PriceStruct)
-        If strStr = String.Empty = False Then
-            PriceTypeWhere = PaPubType.IDStringToWhereString("DT_REL_ITEM_PRICETYPE.PriceTypeID", strStr, ";"c, PaPubType.EnumIDSToWhereStrMode.IsEqual)
+        strIDs = PaPubType.StructStrToIDStr(TypeID, PriceStruct)
+        If strIDs = String.Empty = False Then
+            PriceTypeWhere = PaPubType.IDStringToWhereString("DT_REL_ITEM_PRICETYPE.PriceTypeID", strIDs, ";"c, PaPubType.EnumIDSToWhereStrMode.IsEqual)
         End If
         ' Unlike the category split, the amounts are left untouched here, so the caller keeps its
         ' own values.

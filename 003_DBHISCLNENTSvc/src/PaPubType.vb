@@ -398,10 +398,10 @@ Public Class PaPubType
         Dim invTypeID As String = GetInvTypeID(InvType)
         Dim DA As DataAccess = DataAccess.NewInstance("")
         Dim SqlStr As String = "Select CodeID From Dt_Code Where CodeTypeID='010109' AND Leaf=1 AND CtrValue1='" & Replace(PayBurdenNo, "'", "''") & "' AND UpCode=(Select UpCode From Dt_Code Where CodeTypeID='010109' AND CodeID='" & invTypeID & "')"
-        Dim istr, CtrStr As String
-        istr = DA.GetScalar(SqlStr) & ""
-        If istr.Length = 0 Then istr = invTypeID
-        CtrStr = CType(gApp.DTCodes.Items("010109"), Dictionary(Of String, IDTCode))(istr).CtrValue0
+        Dim strCodeID, CtrStr As String
+        strCodeID = DA.GetScalar(SqlStr) & ""
+        If strCodeID.Length = 0 Then strCodeID = invTypeID
+        CtrStr = CType(gApp.DTCodes.Items("010109"), Dictionary(Of String, IDTCode))(strCodeID).CtrValue0
 
         Dim AllKey As New ArrayList
 
@@ -513,7 +513,7 @@ Public Class PaPubType
         Dim rsTemp As New DataResultSet, intTemp As Int32, strSql As String
         Dim iPos, ResCount As Integer, strCodes As String
         Dim strini As String, strAll As String, strOne As String, strDateStr As String
-        Dim bln1 As Boolean = False
+        Dim blnDayShifted As Boolean = False
         Dim DA As DataAccess = DataAccess.NewInstance("")
 Again:
         strAll = ""
@@ -580,12 +580,12 @@ Again:
                                         ElseIf strIni >= "00:00:00" And strIni <= strEnd Then
                                             ' A time after midnight inside a crossing window
                                             ' belongs to the previous day's group, so the day
-                                            ' moves back by one and the search restarts. bln1
-                                            ' allows only one restart; on that second pass the
-                                            ' matching row is returned.
+                                            ' moves back by one and the search restarts.
+                                            ' blnDayShifted allows only one restart; on that
+                                            ' second pass the matching row is returned.
                                             strTheDay = Format(CDate(strTheDay).AddDays(-1), "yyyy-MM-dd HH:mm:ss")
-                                            If bln1 = False Then
-                                                bln1 = True
+                                            If blnDayShifted = False Then
+                                                blnDayShifted = True
                                                 GoTo Again
                                             Else
                                                 strOne = CType(rsTemp("CodeID"), String)
@@ -615,15 +615,15 @@ Again:
     ''' </summary>
     Public Shared Function GetBackInvStrAndInvNow(ByRef strInvStr As String, ByVal strStar As String, ByVal strEnd As String, ByRef strInvNow As String) As Boolean
         '改了:开始，结束号:strInvStr，strInvNow
-        Dim S1 As String = "", S2 As String = "", strSpaceNum As Integer
+        Dim strRest As String = "", strNow As String = "", intPadLen As Integer
         Dim spl() As String, s3() As String
-        Dim kkk As String = ""
+        Dim strPiece As String = ""
         If strInvStr = "" Or strStar = "" Or strEnd = "" Then Return False
-        strSpaceNum = strStar.Length
+        intPadLen = strStar.Length
         Try
             spl = strInvStr.Split(",")
             For i = 0 To spl.Length - 1
-                kkk = ""
+                strPiece = ""
                 s3 = spl.GetValue(i).split("-")
                 ' A single number is removed only when strStar equals strEnd and equals it. This
                 ' is a text comparison, so leading zeros must match. When strStar and strEnd
@@ -631,27 +631,27 @@ Again:
                 If i = 0 And s3.Length = 1 Then
                     If strStar = strEnd Then
                         If strStar <> s3.GetValue(i) Then
-                            S2 = s3.GetValue(i).ToString.PadLeft(strSpaceNum - s3.GetValue(i).ToString.Length, "0")
-                            kkk = s3.GetValue(i).ToString.PadLeft(strSpaceNum, "0")
+                            strNow = s3.GetValue(i).ToString.PadLeft(intPadLen - s3.GetValue(i).ToString.Length, "0")
+                            strPiece = s3.GetValue(i).ToString.PadLeft(intPadLen, "0")
                         End If
                     Else
-                        S2 = s3.GetValue(i).ToString.PadLeft(strSpaceNum - s3.GetValue(i).ToString.Length, "0")
-                        kkk = s3.GetValue(i).ToString.PadLeft(strSpaceNum, "0")
+                        strNow = s3.GetValue(i).ToString.PadLeft(intPadLen - s3.GetValue(i).ToString.Length, "0")
+                        strPiece = s3.GetValue(i).ToString.PadLeft(intPadLen, "0")
                     End If
                 Else
                     If s3.Length = 1 Then
                         If strStar = strEnd Then
                             If strStar <> s3.GetValue(0) Then
-                                If kkk <> "" Then
-                                    kkk = kkk.PadLeft(strSpaceNum, "0") & "," & s3.GetValue(0).ToString.PadLeft(strSpaceNum, "0")
+                                If strPiece <> "" Then
+                                    strPiece = strPiece.PadLeft(intPadLen, "0") & "," & s3.GetValue(0).ToString.PadLeft(intPadLen, "0")
                                 Else
-                                    kkk = s3.GetValue(0).ToString.PadLeft(strSpaceNum, "0")
+                                    strPiece = s3.GetValue(0).ToString.PadLeft(intPadLen, "0")
                                 End If
                             Else
-                                kkk = ""
+                                strPiece = ""
                             End If
                         Else
-                            kkk = s3.GetValue(0).ToString.PadLeft(strSpaceNum, "0")
+                            strPiece = s3.GetValue(0).ToString.PadLeft(intPadLen, "0")
                         End If
                     Else
                         ' A range element is cut only when both strStar and strEnd fall inside it.
@@ -660,19 +660,19 @@ Again:
                         If Val(strStar) >= Convert.ToInt64(s3.GetValue(0)) And Val(strStar) <= Convert.ToInt64(s3.GetValue(1)) Then
                             If Val(strEnd) >= Convert.ToInt64(s3.GetValue(0)) And Val(strEnd) <= Convert.ToInt64(s3.GetValue(1)) Then
                                 If Val(strStar) = Convert.ToInt64(s3.GetValue(0)) And Val(strEnd) = Convert.ToInt64(s3.GetValue(1)) Then
-                                    kkk = ""
+                                    strPiece = ""
                                 ElseIf Val(strStar) = Convert.ToInt64(s3.GetValue(0)) And Val(strEnd) < Convert.ToInt64(s3.GetValue(1)) Then
                                     If Val(strEnd) + 1 = Convert.ToInt64(s3.GetValue(1)) Then
-                                        kkk = Convert.ToInt64(s3.GetValue(1)).ToString.PadLeft(strSpaceNum, "0")
+                                        strPiece = Convert.ToInt64(s3.GetValue(1)).ToString.PadLeft(intPadLen, "0")
                                     Else
-                                        kkk = (Val(strEnd) + 1).ToString.PadLeft(strSpaceNum, "0") + "-" + Convert.ToInt64(s3.GetValue(1)).ToString.PadLeft(strSpaceNum, "0")
+                                        strPiece = (Val(strEnd) + 1).ToString.PadLeft(intPadLen, "0") + "-" + Convert.ToInt64(s3.GetValue(1)).ToString.PadLeft(intPadLen, "0")
                                     End If
                                 End If
                                 If Val(strStar) > Convert.ToInt64(s3.GetValue(0)) And Val(strEnd) = Convert.ToInt64(s3.GetValue(1)) Then
                                     If Val(strStar) - 1 = Convert.ToInt64(s3.GetValue(0)) Then
-                                        kkk = Convert.ToInt64(s3.GetValue(0)).ToString.PadLeft(strSpaceNum, "0")
+                                        strPiece = Convert.ToInt64(s3.GetValue(0)).ToString.PadLeft(intPadLen, "0")
                                     Else
-                                        kkk = Convert.ToInt64(s3.GetValue(0)).ToString.PadLeft(strSpaceNum, "0") + "-" + (Val(strStar) - 1).ToString.PadLeft(strSpaceNum, "0")
+                                        strPiece = Convert.ToInt64(s3.GetValue(0)).ToString.PadLeft(intPadLen, "0") + "-" + (Val(strStar) - 1).ToString.PadLeft(intPadLen, "0")
                                     End If
                                 End If
                                 ' Removing 0010 to 0020 from "0001-0100" gives
@@ -680,55 +680,55 @@ Again:
                                 ' since a one-number piece is written without a dash.
                                 If Val(strStar) > Convert.ToInt64(s3.GetValue(0)) And Val(strEnd) < Convert.ToInt64(s3.GetValue(1)) Then
                                     If Val(strStar) - 1 = Convert.ToInt64(s3.GetValue(0)) And Val(strEnd) + 1 = Convert.ToInt64(s3.GetValue(1)) Then
-                                        kkk = Convert.ToInt64(s3.GetValue(0)).ToString.PadLeft(strSpaceNum, "0") + "," + Convert.ToInt64(s3.GetValue(1)).ToString.PadLeft(strSpaceNum, "0")
+                                        strPiece = Convert.ToInt64(s3.GetValue(0)).ToString.PadLeft(intPadLen, "0") + "," + Convert.ToInt64(s3.GetValue(1)).ToString.PadLeft(intPadLen, "0")
                                     ElseIf Val(strStar) - 1 = Convert.ToInt64(s3.GetValue(0)) And Val(strEnd) + 1 < Convert.ToInt64(s3.GetValue(1)) Then
-                                        kkk = Convert.ToInt64(s3.GetValue(0)).ToString.PadLeft(strSpaceNum, "0") _
-                                              + "," + (Val(strEnd) + 1).ToString.PadLeft(strSpaceNum, "0") _
-                                              + "-" + Convert.ToInt64(s3.GetValue(1)).ToString.PadLeft(strSpaceNum, "0")
+                                        strPiece = Convert.ToInt64(s3.GetValue(0)).ToString.PadLeft(intPadLen, "0") _
+                                              + "," + (Val(strEnd) + 1).ToString.PadLeft(intPadLen, "0") _
+                                              + "-" + Convert.ToInt64(s3.GetValue(1)).ToString.PadLeft(intPadLen, "0")
                                     End If
                                     If Val(strStar) - 1 > Convert.ToInt64(s3.GetValue(0)) And Val(strEnd) + 1 = Convert.ToInt64(s3.GetValue(1)) Then
-                                        kkk = Convert.ToInt64(s3.GetValue(0)).ToString.PadLeft(strSpaceNum, "0") _
-                                              + "-" + (Val(strStar) - 1).ToString.PadLeft(strSpaceNum, "0") _
-                                              + "," + Convert.ToInt64(s3.GetValue(1)).ToString.PadLeft(strSpaceNum, "0")
+                                        strPiece = Convert.ToInt64(s3.GetValue(0)).ToString.PadLeft(intPadLen, "0") _
+                                              + "-" + (Val(strStar) - 1).ToString.PadLeft(intPadLen, "0") _
+                                              + "," + Convert.ToInt64(s3.GetValue(1)).ToString.PadLeft(intPadLen, "0")
                                     End If
                                     If Val(strStar) - 1 > Convert.ToInt64(s3.GetValue(0)) And Val(strEnd) + 1 < Convert.ToInt64(s3.GetValue(1)) Then
-                                        kkk = Convert.ToInt64(s3.GetValue(0)).ToString.PadLeft(strSpaceNum, "0") _
-                                              + "-" + (Val(strStar) - 1).ToString.PadLeft(strSpaceNum, "0") _
-                                              + "," + (Val(strEnd) + 1).ToString.PadLeft(strSpaceNum, "0") _
-                                              + "-" + Convert.ToInt64(s3.GetValue(1)).ToString.PadLeft(strSpaceNum, "0")
+                                        strPiece = Convert.ToInt64(s3.GetValue(0)).ToString.PadLeft(intPadLen, "0") _
+                                              + "-" + (Val(strStar) - 1).ToString.PadLeft(intPadLen, "0") _
+                                              + "," + (Val(strEnd) + 1).ToString.PadLeft(intPadLen, "0") _
+                                              + "-" + Convert.ToInt64(s3.GetValue(1)).ToString.PadLeft(intPadLen, "0")
                                     End If
                                 End If
                             Else
-                                kkk = s3.GetValue(0).ToString.PadLeft(strSpaceNum, "0") + "-" + s3.GetValue(1).ToString.PadLeft(strSpaceNum, "0")
+                                strPiece = s3.GetValue(0).ToString.PadLeft(intPadLen, "0") + "-" + s3.GetValue(1).ToString.PadLeft(intPadLen, "0")
                             End If
                         Else
-                            kkk = s3.GetValue(0).ToString.PadLeft(strSpaceNum, "0") + "-" + s3.GetValue(1).ToString.PadLeft(strSpaceNum, "0")
+                            strPiece = s3.GetValue(0).ToString.PadLeft(intPadLen, "0") + "-" + s3.GetValue(1).ToString.PadLeft(intPadLen, "0")
                         End If
                     End If
                 End If
-                ' An empty S1 is replaced rather than joined, so no leading comma appears when the
-                ' first element was removed entirely.
-                If S1 = "" Then
-                    S1 = kkk
+                ' An empty strRest is replaced rather than joined, so no leading comma appears when
+                ' the first element was removed entirely.
+                If strRest = "" Then
+                    strRest = strPiece
                 Else
-                    If kkk <> "" Then
-                        S1 = S1 + "," + kkk
+                    If strPiece <> "" Then
+                        strRest = strRest + "," + strPiece
                     End If
                 End If
             Next
 
             ' Unless the first element was a kept single number, strInvNow falls back to the first
             ' number of what remains.
-            If S2 = "" AndAlso S1 <> "" Then
-                S2 = Split(Split(S1, ",")(0), "-")(0).ToString
+            If strNow = "" AndAlso strRest <> "" Then
+                strNow = Split(Split(strRest, ",")(0), "-")(0).ToString
             End If
         Catch ex As Exception
             ModPub.SetErr("取票据张数出错:" + ex.Message)
             Return False
         End Try
 
-        strInvStr = S1
-        strInvNow = S2
+        strInvStr = strRest
+        strInvNow = strNow
         Return True
     End Function
 
