@@ -264,7 +264,7 @@ Public Class EnMeStCur
             End If
 
             '------------批号不能为空，默认批号000000 --------
-            If Batch = "" Then Batch = "000000"
+            If Batch = "" Then Batch = DGlobal.DefaultBatchNo
 
             '------------方向不能为0---------------
             If Direct <> 1 And Direct <> -1 Then
@@ -275,7 +275,7 @@ Public Class EnMeStCur
             End If
 
             '-------------有效日期为空，默认设定为最大时间 -----------
-            If InvalidDate = "" Then InvalidDate = "3000-12-31 23:59:59"
+            If InvalidDate = "" Then InvalidDate = DGlobal.DefaultInValidate
 
             '-------------入库或出库存--------------
 
@@ -424,7 +424,7 @@ Public Class EnMeStCur
             End If
 
             '------------批号不能为空，默认批号000000 --------
-            If Batch = "" Then Batch = "000000"
+            If Batch = "" Then Batch = DGlobal.DefaultBatchNo
 
             '------------方向不能为0---------------
             If Direct <> 1 And Direct <> -1 Then
@@ -434,7 +434,7 @@ Public Class EnMeStCur
             End If
 
             '-------------有效日期为空，默认设定为最大时间 -----------
-            If InvalidDate = "" Then InvalidDate = "3000-12-31 23:59:59"
+            If InvalidDate = "" Then InvalidDate = DGlobal.DefaultInValidate
 
             '-------------入库或出库存--------------
             If gApp.GetClientAppData(ClientID).LocalConfigs.ContainsKey("Inv_Stock_FromPati") Then
@@ -581,7 +581,7 @@ Public Class EnMeStCur
         End If
 
         '------------批号不能为空，默认批号000000 --------
-        If Batch = "" Then Batch = "000000"
+        If Batch = "" Then Batch = DGlobal.DefaultBatchNo
 
         ' A blank batch was already turned into 000000, so in batch mode a blank reads that row.
         If IsBatchManage Then
@@ -663,7 +663,7 @@ Public Class EnMeStCur
         End If
 
         '------------批号不能为空，默认批号000000 --------
-        If Batch = "" Then Batch = "000000"
+        If Batch = "" Then Batch = DGlobal.DefaultBatchNo
 
         '------------SQL字符串------
         StrSql = "select sum(Storage_Q) from Me_St_Cur where  ItemID='" & SqlText(ItemID) _
