@@ -184,7 +184,7 @@ Public Class EnDtRegisterPlan
             ' Nothing reads as "", but IsDirty still tells Nothing from "", so setting "" over
             ' Nothing marks the record dirty.
             If mRecord.RegistID Is Nothing = False Then
-                RetStr = CType(mRecord.RegistID, String)
+                RetStr = mRecord.RegistID
             End If
             Return (RetStr)
         End Get
@@ -200,7 +200,7 @@ Public Class EnDtRegisterPlan
         Get
             Dim RetStr As String = ""
             If mRecord.DateTypeID Is Nothing = False Then
-                RetStr = CType(mRecord.DateTypeID, String)
+                RetStr = mRecord.DateTypeID
             End If
             Return (RetStr)
         End Get
@@ -248,7 +248,7 @@ Public Class EnDtRegisterPlan
         Get
             Dim RetStr As String = ""
             If mRecord.Note Is Nothing = False Then
-                RetStr = CType(mRecord.Note, String)
+                RetStr = mRecord.Note
             End If
             Return (RetStr)
         End Get
@@ -261,7 +261,7 @@ Public Class EnDtRegisterPlan
 
     Public Property ResStartNo() As Integer
         Get
-            Return (CType(mRecord.ResStartNo, Integer))
+            Return (mRecord.ResStartNo)
         End Get
 
         Set(ByVal Value As Integer)

@@ -38,8 +38,8 @@ Public Class EnMePuHd : Inherits DBOperBase
     ''' Both copies go back to defaults: strings become Nothing and numbers become zero.
     ''' </summary>
     Public Overrides Sub Clear()
-        mRecord = CType(New typMePuHd, typMePuHd)
-        mOldRecord = CType(New typMePuHd, typMePuHd)
+        mRecord = New typMePuHd
+        mOldRecord = New typMePuHd
         ResetStatus()
 
     End Sub

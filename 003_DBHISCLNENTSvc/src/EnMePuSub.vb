@@ -34,8 +34,8 @@ Public Class EnMePuSub : Inherits DBOperBase
     End Sub
 
     Public Overrides Sub Clear()
-        mRecord = CType(New typMePuSub, typMePuSub)
-        mOldRecord = CType(New typMePuSub, typMePuSub)
+        mRecord = New typMePuSub
+        mOldRecord = New typMePuSub
         ResetStatus()
 
     End Sub

@@ -1173,8 +1173,8 @@ Public Class EnMeStMonth
 	Public Function MAccSave(ByVal OrgID As String, ByVal ItemID As String, ByVal Direct As Integer, ByVal Quantity As Decimal, ByVal CostAmount As Decimal, ByVal WholeSaleAmount As Decimal, ByVal SaleAmount As Decimal) As Boolean
 		' Year and month come from the server clock, so the posting lands in the server's
 		' current month rather than the client's.
-		Dim mYear As Integer = CType(DatePart(DateInterval.Year, Convert.ToDateTime(Me.DataObj.GetServerTime(""))), Integer)
-		Dim mMonth As Integer = CType(DatePart(DateInterval.Month, Convert.ToDateTime(Me.DataObj.GetServerTime(""))), Integer)
+		Dim mYear As Integer = DatePart(DateInterval.Year, Convert.ToDateTime(Me.DataObj.GetServerTime("")))
+		Dim mMonth As Integer = DatePart(DateInterval.Month, Convert.ToDateTime(Me.DataObj.GetServerTime("")))
 		Return Me.MAccSave(OrgID, ItemID, Direct, Quantity, CostAmount, WholeSaleAmount, SaleAmount, mYear, mMonth)
 	End Function
 
@@ -1210,7 +1210,7 @@ Public Class EnMeStMonth
 			End If
 			' If all four amounts are zero there is nothing to post. The call returns True
 			' without creating a row.
-			If Quantity = CType(0, Decimal) And CostAmount = CType(0, Decimal) And WholeSaleAmount = CType(0, Decimal) And SaleAmount = CType(0, Decimal) Then Return True
+			If Quantity = 0 And CostAmount = 0 And WholeSaleAmount = 0 And SaleAmount = 0 Then Return True
 			sngYear = Year
 			sngMonth = Month
 

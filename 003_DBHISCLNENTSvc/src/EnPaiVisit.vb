@@ -159,7 +159,7 @@ Inherits DB.Base.Data.Svc.DBOperBase
          ' Zero rows and more than one row are both treated as not found, and ErrDes is left
          ' untouched in those cases. ErrDes is set only when FillObject fails.
          If RS.RowCount = 1 Then
-            If RS.FillObject(CType(Me, DB.Base.Data.Svc.DBOperBase)) Then
+            If RS.FillObject(Me) Then
                FindRecord = True
             Else
                Me.ErrDes = RS.ErrDes

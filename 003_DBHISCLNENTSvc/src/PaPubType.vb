@@ -242,8 +242,8 @@ Public Class PaPubType
     Public Shared Function GetNavPatiTypeID(ByVal enumPatiNavType As EnumNavPatiType) As String
         ' Entries follow EnumNavPatiType order and must stay in step with the enum and with
         ' GetNavPatiType.
-        Dim AryNavPatiTypeID() As Object = {"00", "01", "02", "20", "24", "22", "23", "26", "28", "30", "27", "29", "40", "42", "44", "60", "65"}
-        Return CStr(AryNavPatiTypeID(enumPatiNavType))
+        Dim AryNavPatiTypeID() As String = {"00", "01", "02", "20", "24", "22", "23", "26", "28", "30", "27", "29", "40", "42", "44", "60", "65"}
+        Return AryNavPatiTypeID(enumPatiNavType)
     End Function
 
     Public Enum EnumClinicType
@@ -401,7 +401,7 @@ Public Class PaPubType
         Dim strCodeID, CtrStr As String
         strCodeID = DA.GetScalar(SqlStr) & ""
         If strCodeID.Length = 0 Then strCodeID = invTypeID
-        CtrStr = CType(gApp.DTCodes.Items("010109"), Dictionary(Of String, IDTCode))(strCodeID).CtrValue0
+        CtrStr = gApp.DTCodes.Items("010109")(strCodeID).CtrValue0
 
         Dim AllKey As New ArrayList
 
