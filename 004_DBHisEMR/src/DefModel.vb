@@ -171,7 +171,7 @@ Public Class DefModel
         btn.Text = aEmrModel.NAME.ToString.ToLower
         btn.UseVisualStyleBackColor = True
         btn.Dock = DockStyle.Top
-        AddHandler btn.Click, AddressOf modelButtom_Click
+        AddHandler btn.Click, AddressOf modelButton_Click
         pModelList.Controls.Add(btn)
     End Sub
     Public Sub Open(ByVal currEmrTemp As CEmrTemp)
@@ -232,7 +232,7 @@ Public Class DefModel
         Next
 
     End Sub
-    Private Sub modelButtom_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub modelButton_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         ' The current text is saved into the previously selected model before the index changes,
         ' because TextSave writes to whatever mModelSelectedIndex points at.
         If EditText.TextLength > 0 Then

@@ -7,12 +7,12 @@ Public Class FrmOpenEMR
     Public ObjEnEmrPreviousRecords As New ENT.Client.EnEmrPreviousRecords
     Private EMRPatient As TdPatiMessage = Nothing
     Private ObjEnEmrTemp As ENT.Client.EnEmrTemp
-    Private Sub ListEMR_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lvEMR.DoubleClick
+    Private Sub lvEMR_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lvEMR.DoubleClick
         ObjEnEmrPreviousRecords = Me.lvEMR.SelectedItems(0).Tag
         Me.DialogResult = Windows.Forms.DialogResult.OK
     End Sub
 
-    Private Sub FrmSelectModel_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub FrmOpenEMR_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ' The tree's query parameter is the operator ID and the org ID joined by ";". It is set
         ' before Init so the tree loads with it.
         Me.tvPati.GetStringPara = Global.DB.Base.AppGlobal.Client.gApp.gOperID + ";" + HIS.AppGlobal.Client.gHisApp.LocOrgID
@@ -23,7 +23,7 @@ Public Class FrmOpenEMR
     ''' <summary>
     ''' The list is rebuilt for each selected node, and the node's NodeID is used as the patient ID.
     ''' </summary>
-    Private Sub tvEmp_NodeSelected(ByVal sender As Object, ByVal e As WinForm.Control.KFTreeNode) Handles tvPati.NodeSelected
+    Private Sub tvPati_NodeSelected(ByVal sender As Object, ByVal e As WinForm.Control.KFTreeNode) Handles tvPati.NodeSelected
         Me.lvEMR.Items.Clear()
         Dim ObjEnEmrPreviousRecordsC As New CTL.Client.EmrPreviousRecordsCollection
         ObjEnEmrPreviousRecordsC.InPatiID = e.NodeID

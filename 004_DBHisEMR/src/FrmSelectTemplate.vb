@@ -22,7 +22,7 @@ Public Class FrmSelectTemplate
         Me.DialogResult = Windows.Forms.DialogResult.OK
     End Sub
 
-    Private Sub FrmSelectModel_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub FrmSelectTemplate_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         modEMR.NewOpen = True
         Me.tvEmrType.Nodes.Clear()
         Me.ListEmrTemplate.Items.Clear()

@@ -5,7 +5,7 @@ Imports DB.HIS.EMR.ENT.Client
 Public Class FromEmr
     Dim ObjEnEmrRecordsHistory As New EnEmrRecordsHistory
     Dim ObjEnEmrPreviousRecords As EnEmrPreviousRecords
-    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlspExit.Click
+    Private Sub tlspExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlspExit.Click
         Me.Close()
     End Sub
 
@@ -35,13 +35,13 @@ Public Class FromEmr
         frm.Close()
     End Sub
 
-    Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlspOpenDefModel.Click
+    Private Sub tlspOpenDefModel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlspOpenDefModel.Click
         Dim frm As New DefModel
         frm.Show()
 
     End Sub
 
-    Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlspPrint.Click
+    Private Sub tlspPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlspPrint.Click
         Me.WinWordControl1.PrintPreview()
     End Sub
 
