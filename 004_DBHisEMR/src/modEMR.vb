@@ -130,20 +130,20 @@ Public Module modEMR
         ' The seed is taken from the current millisecond, so calls made within the same
         ' millisecond produce the same name.
         Dim ra As New Random(DateTime.Now.Millisecond)
-        Dim high As Integer
         Dim low As Integer
+        Dim high As Integer
         Dim x As Integer '临时整型数
         Dim i As Integer '计数变量
 
         '先取中数字部分
-        high = 48
-        low = 57
+        low = 48
+        high = 57
         '随机产生数字符号，加入到随机字符串中去
         i = 0
         While i < iLength
-            x = ra.Next(high, low)
+            x = ra.Next(low, high)
 
-            If (x >= high And x <= low) Then
+            If (x >= low And x <= high) Then
                 sString &= Chr(x)
                 i += 1
             End If
