@@ -46,18 +46,18 @@ Public Class DefElements
                 Dim items As String()
                 items = textElementsItems.Lines
                 Dim i As Integer = 0
-                Dim mtmp As String
+                Dim itemText As String
                 Dim node As Xml.XmlNode
                 Dim childnode As Xml.XmlNode
                 ' Every textbox line, empty ones included, becomes an item with a name child.
                 ' Lines "a" and "b" give two items in that order.
                 While i < items.Length
-                    mtmp = items(i)
+                    itemText = items(i)
                     node = myDoc.CreateNode(Xml.XmlNodeType.Element, "item", "")
                     childnode = myDoc.CreateNode(Xml.XmlNodeType.Element, "name", "")
                     node.AppendChild(childnode)
                     rt.AppendChild(node)
-                    childnode.InnerText = IIf(mtmp Is Nothing Or mtmp.Length = 0, "", mtmp.ToString)
+                    childnode.InnerText = IIf(itemText Is Nothing Or itemText.Length = 0, "", itemText.ToString)
                     i += 1
                 End While
                 ee.XML = GetByteFromXmlDoc(myDoc)
@@ -115,14 +115,14 @@ Public Class DefElements
     Private Sub tlsbNew_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tlsbNew.Click
         Dim ee As New ENT.Client.EnEmrElements
         ' '获取术语名称
-        Dim fic As New FrmInputName
-        fic.Caption = "元素名称"
-        If fic.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            ee.NAME = fic.InputName.ToString.Trim
+        Dim frm As New FrmInputName
+        frm.Caption = "元素名称"
+        If frm.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            ee.NAME = frm.InputName.ToString.Trim
         Else
             Return
         End If
-        fic.Close()
+        frm.Close()
         ''获取术语类别
         Dim str = tvElements.CurNode.Text
         Select Case str

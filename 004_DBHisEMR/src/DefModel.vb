@@ -97,7 +97,7 @@ Public Class DefModel
 
         For Each strText As String In EditText.Lines
             Dim xtextItem As XmlNode = XDoc.CreateNode(XmlNodeType.Element, "item", "")
-            Dim strtext2 As String = ""
+            Dim strPlainText As String = ""
             Dim strName As String = ""
             Dim IsName As Boolean = False
             ' An empty line runs no iterations and stays an empty item, so blank lines survive a
@@ -108,18 +108,18 @@ Public Class DefModel
                 If strText.Substring(j, 1) = "[" Then
                     IsName = True
                     Dim xt As XmlNode = XDoc.CreateNode(XmlNodeType.Element, "text", "")
-                    xt.InnerText = strtext2
+                    xt.InnerText = strPlainText
                     xtextItem.AppendChild(xt)
-                    strtext2 = ""
+                    strPlainText = ""
                 ElseIf (j = strText.Length - 1) And strText.Substring(j, 1) <> "]" Then
                     IsName = True
-                    If strtext2.Length > 0 Then
-                        strtext2 &= strText.Substring(j, 1)
+                    If strPlainText.Length > 0 Then
+                        strPlainText &= strText.Substring(j, 1)
                     Else
-                        strtext2 = strText.Substring(j, 1)
+                        strPlainText = strText.Substring(j, 1)
                     End If
                     Dim xt As XmlNode = XDoc.CreateNode(XmlNodeType.Element, "text", "")
-                    xt.InnerText = strtext2
+                    xt.InnerText = strPlainText
                     xtextItem.AppendChild(xt)
                 ElseIf strText.Substring(j, 1) = "]" Then
                     IsName = False
@@ -138,7 +138,7 @@ Public Class DefModel
                     If IsName Then
                         strName &= strText.Substring(j, 1)
                     Else
-                        strtext2 &= strText.Substring(j, 1)
+                        strPlainText &= strText.Substring(j, 1)
                     End If
                 End If
             Next
@@ -291,26 +291,26 @@ Public Class DefModel
         End If
         Try
             If Not tvElements.CurNode.IsFixNode Then
-                Dim objEnEmrModel As New ENT.Client.EnEmrElements
-                objEnEmrModel.NAME = tvElements.CurNode.Text
+                Dim objEnEmrElements As New ENT.Client.EnEmrElements
+                objEnEmrElements.NAME = tvElements.CurNode.Text
                 ' The parent node text selects the same scope mapping that NewTemp uses.
                 Select Case tvElements.CurNode.ParentNode.Text
                     Case "全院"
-                        objEnEmrModel.Type = modEMR.enumModelType.There_Asda_All
-                        objEnEmrModel.TYPE_INFOID = ""
+                        objEnEmrElements.Type = modEMR.enumModelType.There_Asda_All
+                        objEnEmrElements.TYPE_INFOID = ""
                     Case "本科"
-                        objEnEmrModel.Type = modEMR.enumModelType.There_Asda_Dept
-                        objEnEmrModel.TYPE_INFOID = modEMR.LogInfo.DeptId
+                        objEnEmrElements.Type = modEMR.enumModelType.There_Asda_Dept
+                        objEnEmrElements.TYPE_INFOID = modEMR.LogInfo.DeptId
                     Case "个人"
-                        objEnEmrModel.Type = modEMR.enumModelType.There_Asda_Psn
-                        objEnEmrModel.TYPE_INFOID = modEMR.LogInfo.EmpId
+                        objEnEmrElements.Type = modEMR.enumModelType.There_Asda_Psn
+                        objEnEmrElements.TYPE_INFOID = modEMR.LogInfo.EmpId
                 End Select
-                If objEnEmrModel.QueryData Then
+                If objEnEmrElements.QueryData Then
                     ' The caret position is captured before SelectedText replaces the selection
                     ' and moves the caret.
                     Dim pos As Integer = EditText.SelectionStart
-                    Dim len As Integer = objEnEmrModel.NAME.Length
-                    EditText.SelectedText = "[" & objEnEmrModel.NAME & "]"
+                    Dim len As Integer = objEnEmrElements.NAME.Length
+                    EditText.SelectedText = "[" & objEnEmrElements.NAME & "]"
 
                     ' Uses the same formatting as TextShow, so inserted terms and loaded terms
                     ' look alike.

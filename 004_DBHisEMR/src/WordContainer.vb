@@ -60,8 +60,8 @@ Public Class WordContainer
     ''' <summary>
     ''' Opens the file as the control's document, in the Word application started on first use.
     ''' </summary>
-    Public Sub LoadDocument(ByVal t_filename As String)
-        filename = t_filename
+    Public Sub LoadDocument(ByVal filePath As String)
+        filename = filePath
         If wd Is Nothing Then wd = New Word.ApplicationClass
         document = wd.Documents.Open(filename)
     End Sub
@@ -69,12 +69,12 @@ Public Class WordContainer
     Public Sub CloseControl()
         Try
             deactivateevents = True
-            Dim nothing1 As Object = Nothing
+            Dim noValue As Object = Nothing
 
             ' The flag is raised first so that OnClose does not cancel this close. The document is
             ' closed before its application quits.
-            Me.document.Close(nothing1, nothing1, nothing1)
-            CObj(Me.document).get_Application().Quit(nothing1, nothing1, nothing1)
+            Me.document.Close(noValue, noValue, noValue)
+            CObj(Me.document).get_Application().Quit(noValue, noValue, noValue)
             deactivateevents = False
         Catch
 
@@ -84,9 +84,9 @@ Public Class WordContainer
     ''' <summary>
     ''' Cancels every close that the control did not start itself.
     ''' </summary>
-    Private Sub OnClose(ByVal doc As Word.Document, ByRef chancel As Boolean)
+    Private Sub OnClose(ByVal doc As Word.Document, ByRef cancel As Boolean)
         If Not deactivateevents Then
-            chancel = True
+            cancel = True
         End If
     End Sub
 
@@ -103,8 +103,8 @@ Public Class WordContainer
         ' so the events it raises pass through.
         If Not deactivateevents Then
             deactivateevents = True
-            Dim nothing1 As Object = Nothing
-            doc.Close(nothing1, nothing1, nothing1)
+            Dim noValue As Object = Nothing
+            doc.Close(noValue, noValue, noValue)
             deactivateevents = False
         End If
     End Sub
