@@ -202,11 +202,11 @@ Public Class DefModel
         ' TYPE_INFOID scopes the template. It is empty for the whole hospital, the department id
         ' for a department, and the employee id for a person.
         Select Case CInt(mCurrEmrTemp.TYPE)
-            Case modEMR.enumModelType.There_Asda_All
+            Case modEMR.enumModelType.All
                 mCurrEmrTemp.TYPE_INFOID = ""
-            Case modEMR.enumModelType.There_Asda_Dept
+            Case modEMR.enumModelType.Dept
                 mCurrEmrTemp.TYPE_INFOID = modEMR.LogInfo.DeptId
-            Case modEMR.enumModelType.There_Asda_Psn
+            Case modEMR.enumModelType.Emp
                 mCurrEmrTemp.TYPE_INFOID = modEMR.LogInfo.EmpId
         End Select
 
@@ -296,13 +296,13 @@ Public Class DefModel
                 ' The parent node text selects the same scope mapping that NewTemp uses.
                 Select Case tvElements.CurNode.ParentNode.Text
                     Case "全院"
-                        objEnEmrElements.Type = modEMR.enumModelType.There_Asda_All
+                        objEnEmrElements.Type = modEMR.enumModelType.All
                         objEnEmrElements.TYPE_INFOID = ""
                     Case "本科"
-                        objEnEmrElements.Type = modEMR.enumModelType.There_Asda_Dept
+                        objEnEmrElements.Type = modEMR.enumModelType.Dept
                         objEnEmrElements.TYPE_INFOID = modEMR.LogInfo.DeptId
                     Case "个人"
-                        objEnEmrElements.Type = modEMR.enumModelType.There_Asda_Psn
+                        objEnEmrElements.Type = modEMR.enumModelType.Emp
                         objEnEmrElements.TYPE_INFOID = modEMR.LogInfo.EmpId
                 End Select
                 If objEnEmrElements.QueryData Then

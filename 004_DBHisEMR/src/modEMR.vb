@@ -16,9 +16,6 @@ Public Module modEMR
         All = 0
         Dept = 1
         Emp = 2
-        There_Asda_All = All
-        There_Asda_Dept = Dept
-        There_Asda_Psn = Emp
     End Enum
 
     Public Enum enumShowType
