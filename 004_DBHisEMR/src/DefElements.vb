@@ -57,7 +57,7 @@ Public Class DefElements
                     childnode = myDoc.CreateNode(Xml.XmlNodeType.Element, "name", "")
                     node.AppendChild(childnode)
                     rt.AppendChild(node)
-                    childnode.InnerText = IIf(itemText Is Nothing Or itemText.Length = 0, "", itemText.ToString)
+                    childnode.InnerText = IIf(itemText Is Nothing Or itemText.Length = 0, "", itemText)
                     i += 1
                 End While
                 ee.XML = GetByteFromXmlDoc(myDoc)
@@ -118,7 +118,7 @@ Public Class DefElements
         Dim frm As New FrmInputName
         frm.Caption = "元素名称"
         If frm.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            ee.NAME = frm.InputName.ToString.Trim
+            ee.NAME = frm.InputName.Trim
         Else
             Return
         End If

@@ -163,12 +163,12 @@ Public Class DefModel
         btn.FlatAppearance.BorderColor = Color.LightCyan
         btn.FlatStyle = FlatStyle.Flat
         btn.Location = New System.Drawing.Point(0, 0)
-        btn.Name = "btn" & aEmrModel.NAME.ToString.ToLower
+        btn.Name = "btn" & aEmrModel.NAME.ToLower
         ' Narrow 24px buttons stack the name one character per line. A 4-character name with a
         ' 16px line height gives (16 - 2) * 4 = 56px.
-        btn.Size = New System.Drawing.Size(24, (System.Windows.Forms.TextRenderer.MeasureText(aEmrModel.NAME.ToString.ToLower, btn.Font).Height - 2) * aEmrModel.NAME.ToString.ToLower.Length)
+        btn.Size = New System.Drawing.Size(24, (System.Windows.Forms.TextRenderer.MeasureText(aEmrModel.NAME.ToLower, btn.Font).Height - 2) * aEmrModel.NAME.ToLower.Length)
         btn.TabIndex = Me.pModelList.Controls.Count
-        btn.Text = aEmrModel.NAME.ToString.ToLower
+        btn.Text = aEmrModel.NAME.ToLower
         btn.UseVisualStyleBackColor = True
         btn.Dock = DockStyle.Top
         AddHandler btn.Click, AddressOf modelButton_Click
