@@ -23,10 +23,9 @@ Public Class DefElements
         tvElements.CurNode.NodeID.Length > 0 Then
             Dim ee = New EnEmrElements
             ee.NAME = tvElements.CurNode.Text
-            Dim str = tvElements.CurNode.ParentNode.Text
             ' The parent heading sets the scope: "0" with an empty info id, "1" with the
             ' department id, "2" with the employee id. Any other text leaves both unset.
-            Select Case str
+            Select Case tvElements.CurNode.ParentNode.Text
                 Case "全院"
                     ee.TYPE = "0"
                     ee.TYPE_INFOID = ""
@@ -78,8 +77,7 @@ Public Class DefElements
                 textElementsItems.Clear()
                 Dim ee = New EnEmrElements
                 ee.NAME = e.Text
-                Dim str = e.ParentNode.Text
-                Select Case str
+                Select Case e.ParentNode.Text
                     Case "全院"
                         ee.TYPE = "0"
                         ee.TYPE_INFOID = ""
@@ -124,8 +122,7 @@ Public Class DefElements
         End If
         frm.Close()
         ''获取术语类别
-        Dim str = tvElements.CurNode.Text
-        Select Case str
+        Select Case tvElements.CurNode.Text
             Case "全院"
                 ee.TYPE = "0"
                 ' A new phrase is saved with no items. They are added later through SaveElements.

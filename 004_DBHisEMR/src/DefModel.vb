@@ -64,7 +64,6 @@ Public Class DefModel
                             EditText.SelectionColor = Color.Blue
                             EditText.SelectionBackColor = Color.White
                             EditText.SelectionFont = New Font(EditText.SelectionFont, FontStyle.Bold)
-                            Dim strText As String = ""
                             pos += subnode.InnerText.Length + 2
                     End Select
                 Next
