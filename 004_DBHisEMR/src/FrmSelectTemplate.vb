@@ -30,7 +30,7 @@ Public Class FrmSelectTemplate
         Me.tvEmrType.Nodes.Add("科室模板")
         Me.tvEmrType.Nodes.Add("个人模板")
         ' On opening, hospital-wide templates (TYPE 0) are shown before any tree node is selected.
-        ObjEmrTempCollection.TYPE = 0
+        ObjEmrTempCollection.TYPE = modEMR.enumModelType.All
         If ObjEmrTempCollection.QueryData() Then
 
             For I As Integer = 0 To ObjEmrTempCollection.Count - 1
@@ -50,14 +50,14 @@ Public Class FrmSelectTemplate
         ' These branches match on node text, so the strings must stay identical to those added on
         ' load. Any other node falls through to personal templates.
         If tvEmrType.SelectedNode.Text = "全院病历模板" Then
-            ObjEmrTempCollection.TYPE = 0
+            ObjEmrTempCollection.TYPE = modEMR.enumModelType.All
         ElseIf tvEmrType.SelectedNode.Text = "科室模板" Then
-            ObjEmrTempCollection.TYPE = 1
+            ObjEmrTempCollection.TYPE = modEMR.enumModelType.Dept
             ' TYPE_INFOID is set only for types 1 and 2. For type 0 it keeps whatever value was
             ' last set.
             ObjEmrTempCollection.TYPE_INFOID = modEMR.LogInfo.DeptId
         Else
-            ObjEmrTempCollection.TYPE = 2
+            ObjEmrTempCollection.TYPE = modEMR.enumModelType.Emp
             ObjEmrTempCollection.TYPE_INFOID = modEMR.LogInfo.EmpId
         End If
         ' This fills rows the same way as the load handler, so keep the two in step.
