@@ -7,16 +7,16 @@ Friend Module modQuery
     ''' <summary>
     ''' Fills an entity, which must match exactly one row, or a list, which takes every row.
     ''' </summary>
-    Friend Function QueryInto(ByVal obj As DBOperBase, ByVal strSql As String, ByVal ParamArray values() As Object) As Boolean
+    Friend Function QueryInto(ByVal target As DBOperBase, ByVal strSql As String, ByVal ParamArray values() As Object) As Boolean
         Dim aRS As New DataResultSet
-        If Not obj.DataObj.GetRs(strSql, aRS, values) Then Return False
-        If TypeOf obj Is DBOperListBase Then
-            CType(obj, DBOperListBase).Items.Clear()
+        If Not target.DataObj.GetRs(strSql, aRS, values) Then Return False
+        If TypeOf target Is DBOperListBase Then
+            CType(target, DBOperListBase).Items.Clear()
         ElseIf aRS.RowCount <> 1 Then
             Return False
         End If
-        If Not aRS.FillObject(obj) Then
-            obj.ErrDes = aRS.ErrDes
+        If Not aRS.FillObject(target) Then
+            target.ErrDes = aRS.ErrDes
             Return False
         End If
         Return True
