@@ -59,25 +59,25 @@ namespace DB_RMT59
         /// </summary>
         public Device_Variables AddArhive(string SelectedPath)
         {
-            int k = 0;
-            int j = 0;
-            string s = SelectedPath + "\\DB";
-            Name = s;
+            int slash = 0;
+            int dot = 0;
+            string dbPath = SelectedPath + "\\DB";
+            Name = dbPath;
             try
             {
-                if (!Directory.Exists(s))
+                if (!Directory.Exists(dbPath))
                     return null;
-                arD = Directory.GetDirectories(s);
+                arD = Directory.GetDirectories(dbPath);
                 if (arD.Length == 0)
                     return null;
                 // The sort orders directories by name. SetInfo later reorders each item's
                 // directories by first timestamp.
                 Array.Sort(arD);
-                ArrayList arrayList = new ArrayList();
+                ArrayList penNames = new ArrayList();
                 string[] arPens;
-                ArrayList arrayList2 = new ArrayList();
+                ArrayList eventNames = new ArrayList();
                 string[] arEvts;
-                ArrayList arrayList3 = new ArrayList();
+                ArrayList relayNames = new ArrayList();
                 string[] arRels;
                 for (int i = 0; i < arD.Length; i++)
                 {
@@ -87,60 +87,60 @@ namespace DB_RMT59
                         string arPen = arPenPath;
                         // The directory part and the extension are stripped from the path.
                         // Example: "...\\01\\T1.pen" gives "T1".
-                        k = arPen.LastIndexOf("\\");
-                        j = arPen.LastIndexOf(".");
-                        if (arPen.Length > k + 1)
-                            arPen = arPen.Substring(k + 1, j - k - 1);
-                        if (arrayList.IndexOf(arPen) == -1)
-                            arrayList.Add(arPen);
+                        slash = arPen.LastIndexOf("\\");
+                        dot = arPen.LastIndexOf(".");
+                        if (arPen.Length > slash + 1)
+                            arPen = arPen.Substring(slash + 1, dot - slash - 1);
+                        if (penNames.IndexOf(arPen) == -1)
+                            penNames.Add(arPen);
                     }
                     arEvts = Directory.GetFiles(arD[i], "*" + fileextEvent);
                     foreach (string arEvtPath in arEvts)
                     {
                         string arEvt = arEvtPath;
-                        k = arEvt.LastIndexOf("\\");
-                        j = arEvt.LastIndexOf(".");
-                        if (arEvt.Length > k + 1)
-                            arEvt = arEvt.Substring(k + 1, j - k - 1);
-                        if (arrayList2.IndexOf(arEvt) == -1)
-                            arrayList2.Add(arEvt);
+                        slash = arEvt.LastIndexOf("\\");
+                        dot = arEvt.LastIndexOf(".");
+                        if (arEvt.Length > slash + 1)
+                            arEvt = arEvt.Substring(slash + 1, dot - slash - 1);
+                        if (eventNames.IndexOf(arEvt) == -1)
+                            eventNames.Add(arEvt);
                     }
                     arRels = Directory.GetFiles(arD[i], "*" + fileextRele);
                     foreach (string arRelPath in arRels)
                     {
                         string arRel = arRelPath;
-                        k = arRel.LastIndexOf("\\");
-                        j = arRel.LastIndexOf(".");
-                        if (arRel.Length > k + 1)
-                            arRel = arRel.Substring(k + 1, j - k - 1);
-                        if (arrayList3.IndexOf(arRel) == -1)
-                            arrayList3.Add(arRel);
+                        slash = arRel.LastIndexOf("\\");
+                        dot = arRel.LastIndexOf(".");
+                        if (arRel.Length > slash + 1)
+                            arRel = arRel.Substring(slash + 1, dot - slash - 1);
+                        if (relayNames.IndexOf(arRel) == -1)
+                            relayNames.Add(arRel);
                     }
                 }
-                arrayList.Sort();
-                arrayList2.Sort();
-                arrayList3.Sort();
-                if (arrayList.Count == 0 && arrayList2.Count == 0 && arrayList3.Count == 0)
+                penNames.Sort();
+                eventNames.Sort();
+                relayNames.Sort();
+                if (penNames.Count == 0 && eventNames.Count == 0 && relayNames.Count == 0)
                     return null;
                 Device_Variables device = new Device_Variables("");
-                string s2 = "";
-                string s3 = "";
-                k = SelectedPath.LastIndexOf("\\");
-                if (Name.Length > k + 1)
-                    s2 = SelectedPath.Substring(k + 1);
-                s3 = SelectedPath.Substring(0, k);
-                k = s3.LastIndexOf("\\");
-                if (s3.Length > k + 1)
-                    s3 = s3.Substring(k + 1);
-                device.Name = s3 + " - " + s2;
+                string dirName = "";
+                string parentName = "";
+                slash = SelectedPath.LastIndexOf("\\");
+                if (Name.Length > slash + 1)
+                    dirName = SelectedPath.Substring(slash + 1);
+                parentName = SelectedPath.Substring(0, slash);
+                slash = parentName.LastIndexOf("\\");
+                if (parentName.Length > slash + 1)
+                    parentName = parentName.Substring(slash + 1);
+                device.Name = parentName + " - " + dirName;
                 string pathdirpen = "";
                 string[] arUst;
                 string[] arTrd;
-                ArrayList arrayList4 = new ArrayList();
+                ArrayList setNames = new ArrayList();
                 ArrayList pentrend = new ArrayList();
                 // Set and trend names are collected from the pen's subfolder in every directory,
                 // and the pen's time data is loaded afterwards.
-                foreach (string pen in arrayList)
+                foreach (string pen in penNames)
                 {
                     Pen_Class pCl = device.AddPen(pen);
                     for (int i = 0; i < arD.Length; i++)
@@ -151,49 +151,49 @@ namespace DB_RMT59
                             arUst = Directory.GetFiles(pathdirpen, "*" + fileextUst);
                             foreach (string ustPath in arUst)
                             {
-                                string s4 = ustPath;
-                                k = s4.LastIndexOf("\\");
-                                j = s4.LastIndexOf(".");
-                                if (s4.Length > k + 1)
-                                    s4 = s4.Substring(k + 1, j - k - 1);
-                                if (arrayList4.IndexOf(s4) == -1)
-                                    arrayList4.Add(s4);
+                                string setName = ustPath;
+                                slash = setName.LastIndexOf("\\");
+                                dot = setName.LastIndexOf(".");
+                                if (setName.Length > slash + 1)
+                                    setName = setName.Substring(slash + 1, dot - slash - 1);
+                                if (setNames.IndexOf(setName) == -1)
+                                    setNames.Add(setName);
                             }
                             arTrd = Directory.GetFiles(pathdirpen, "*" + fileextTrend);
                             foreach (string trdPath in arTrd)
                             {
-                                string s5 = trdPath;
-                                k = s5.LastIndexOf("\\");
-                                j = s5.LastIndexOf(".");
-                                if (s5.Length > k + 1)
-                                    s5 = s5.Substring(k + 1, j - k - 1);
-                                if (pentrend.IndexOf(s5) == -1)
-                                    pentrend.Add(s5);
+                                string trendName = trdPath;
+                                slash = trendName.LastIndexOf("\\");
+                                dot = trendName.LastIndexOf(".");
+                                if (trendName.Length > slash + 1)
+                                    trendName = trendName.Substring(slash + 1, dot - slash - 1);
+                                if (pentrend.IndexOf(trendName) == -1)
+                                    pentrend.Add(trendName);
                             }
                         }
                     }
-                    arrayList4.Sort();
+                    setNames.Sort();
                     pentrend.Sort();
-                    foreach (string s6 in arrayList4)
-                        pCl.AddUst(s6);
-                    foreach (string s7 in pentrend)
-                        pCl.AddTrend(s7);
+                    foreach (string setName in setNames)
+                        pCl.AddUst(setName);
+                    foreach (string trendName in pentrend)
+                        pCl.AddTrend(trendName);
                     // The lists are shared across pens, so they are cleared to keep one pen's sets
                     // and trends out of the next.
-                    arrayList4.Clear();
+                    setNames.Clear();
                     pentrend.Clear();
                     SetInfo(pCl);
                 }
                 Event_Class evt = null;
-                foreach (string evt3 in arrayList2)
+                foreach (string eventName in eventNames)
                 {
-                    evt = device.AddEvent(evt3);
+                    evt = device.AddEvent(eventName);
                     SetInfo(evt);
                 }
                 Relay_Class rele = null;
-                foreach (string rele2 in arrayList3)
+                foreach (string relayName in relayNames)
                 {
-                    rele = device.AddRelay(rele2);
+                    rele = device.AddRelay(relayName);
                     SetInfo(rele);
                 }
                 return device;
