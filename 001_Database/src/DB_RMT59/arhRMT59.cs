@@ -227,7 +227,7 @@ namespace DB_RMT59
                     // record at or after it.
                     if (IndexType < -1 || IndexType > 1)
                         return false;
-                    int num = -1;
+                    int dir = -1;
                     switch (IndexType)
                     {
                         // Directories are ordered by start time, so the last directory starting at
@@ -236,7 +236,7 @@ namespace DB_RMT59
                             {
                                 for (int i = 0; i < myPen.ar_iW.Length; i++)
                                     if (myPen.ar_iW[i] != -1L && DT_index >= myPen.arDT1[i])
-                                        num = i;
+                                        dir = i;
                                 break;
                             }
                         // An exact match can only be found inside a directory whose time range
@@ -246,7 +246,7 @@ namespace DB_RMT59
                                 for (int j = 0; j < myPen.ar_iW.Length; j++)
                                     if (myPen.ar_iW[j] != -1L && DT_index >= myPen.arDT1[j] && DT_index <= myPen.arDT2[j])
                                     {
-                                        num = j;
+                                        dir = j;
                                         break;
                                     }
                                 break;
@@ -257,18 +257,18 @@ namespace DB_RMT59
                             {
                                 for (int k = myPen.ar_iW.Length - 1; k >= 0; k--)
                                     if (myPen.ar_iW[k] != -1L && DT_index <= myPen.arDT2[k])
-                                        num = k;
+                                        dir = k;
                                 break;
                             }
                     }
-                    if (num == -1)
+                    if (dir == -1)
                         return false;
-                    string s = myPen.arD[num] + "\\" + myPen.Name + fileextPen;
-                    if (!File.Exists(s))
+                    string path = myPen.arD[dir] + "\\" + myPen.Name + fileextPen;
+                    if (!File.Exists(path))
                         return false;
                     // The FileStream constructor throws rather than returning null, so the null
                     // check after it never fires.
-                    readStream = new FileStream(s, FileMode.Open, FileAccess.Read);
+                    readStream = new FileStream(path, FileMode.Open, FileAccess.Read);
                     if (readStream == null)
                         return false;
                     if (BreakFlag)
@@ -276,22 +276,22 @@ namespace DB_RMT59
                         readStream.Close();
                         return false;
                     }
-                    long num2 = 0L;
-                    long num3 = readStream.Length;
-                    myPen.iW = myPen.ar_iW[num];
+                    long low = 0L;
+                    long high = readStream.Length;
+                    myPen.iW = myPen.ar_iW[dir];
                     long iW = myPen.iW;
                     // The file is treated as a ring buffer. iW is the write position: the newest
                     // record ends just before iW, and the older records run from iW to the end of
                     // the file. The two-segment checks below are done only when more than one
                     // record lies before iW.
-                    if (iW - L_pen - num2 >= L_pen)
+                    if (iW - L_pen - low >= L_pen)
                     {
                         if (BreakFlag)
                         {
                             readStream.Close();
                             return BreakFlag;
                         }
-                        if (!GetDT(readStream, num2, out DateTime DT_index2))
+                        if (!GetDT(readStream, low, out DateTime DT_first))
                         {
                             readStream.Close();
                             return false;
@@ -301,7 +301,7 @@ namespace DB_RMT59
                             readStream.Close();
                             return BreakFlag;
                         }
-                        if (!GetDT(readStream, iW - L_pen, out DateTime DT_index3))
+                        if (!GetDT(readStream, iW - L_pen, out DateTime DT_last))
                         {
                             readStream.Close();
                             return false;
@@ -313,36 +313,36 @@ namespace DB_RMT59
                         }
                         // Later than the newest record: -1 gets the newest record, 1 gets the
                         // write position (past the data), and 0 fails.
-                        if (DT_index > DT_index3)
+                        if (DT_index > DT_last)
                         {
-                            bool flag = true;
+                            bool result = true;
                             switch (IndexType)
                             {
                                 case -1:
                                     myPen.iR = iW - L_pen;
                                     break;
                                 case 0:
-                                    flag = false;
+                                    result = false;
                                     break;
                                 default:
                                     myPen.iR = iW;
                                     break;
                             }
                             readStream.Close();
-                            myPen.iD = num;
-                            return flag;
+                            myPen.iD = dir;
+                            return result;
                         }
                         // Earlier than the record at offset 0: if the file has wrapped, the older
                         // segment from iW to the end is checked. Otherwise the time is before all
                         // the data, and the else branch handles it.
-                        if (DT_index < DT_index2 && num3 - iW >= L_pen)
+                        if (DT_index < DT_first && high - iW >= L_pen)
                         {
                             if (BreakFlag)
                             {
                                 readStream.Close();
                                 return BreakFlag;
                             }
-                            if (!GetDT(readStream, iW, out DT_index2))
+                            if (!GetDT(readStream, iW, out DT_first))
                             {
                                 readStream.Close();
                                 return false;
@@ -352,7 +352,7 @@ namespace DB_RMT59
                                 readStream.Close();
                                 return BreakFlag;
                             }
-                            if (!GetDT(readStream, num3 - L_pen, out DT_index3))
+                            if (!GetDT(readStream, high - L_pen, out DT_last))
                             {
                                 readStream.Close();
                                 return false;
@@ -364,91 +364,91 @@ namespace DB_RMT59
                             }
                             // Earlier than the oldest record: -1 has nothing before it (-1), and 1
                             // gets the oldest record, at iW.
-                            if (DT_index < DT_index2)
+                            if (DT_index < DT_first)
                             {
-                                bool flag = true;
+                                bool result = true;
                                 switch (IndexType)
                                 {
                                     case -1:
                                         myPen.iR = -1L;
                                         break;
                                     case 0:
-                                        flag = false;
+                                        result = false;
                                         break;
                                     default:
                                         myPen.iR = iW;
                                         break;
                                 }
                                 readStream.Close();
-                                myPen.iD = num;
-                                return flag;
+                                myPen.iD = dir;
+                                return result;
                             }
                             // Later than the end of the older segment, yet earlier than offset 0:
                             // the time falls in the seam, so -1 gets the last record of the file
                             // and 1 gets offset 0.
-                            if (DT_index > DT_index3)
+                            if (DT_index > DT_last)
                             {
-                                bool flag = true;
+                                bool result = true;
                                 switch (IndexType)
                                 {
                                     case -1:
-                                        myPen.iR = num3 - L_pen;
+                                        myPen.iR = high - L_pen;
                                         break;
                                     case 0:
-                                        flag = false;
+                                        result = false;
                                         break;
                                     default:
-                                        myPen.iR = num2;
+                                        myPen.iR = low;
                                         break;
                                 }
                                 readStream.Close();
-                                myPen.iD = num;
-                                return flag;
+                                myPen.iD = dir;
+                                return result;
                             }
                             // The time lies inside the older segment, so the search range becomes
                             // [iW, Length).
-                            num2 = iW;
+                            low = iW;
                         }
                         else
                         {
-                            bool flag = true;
+                            bool result = true;
                             switch (IndexType)
                             {
                                 case -1:
                                     myPen.iR = -1L;
                                     break;
                                 case 0:
-                                    flag = false;
+                                    result = false;
                                     break;
                                 default:
                                     myPen.iR = 0L;
                                     break;
                             }
                             readStream.Close();
-                            myPen.iD = num;
-                            return flag;
+                            myPen.iD = dir;
+                            return result;
                         }
                         // Otherwise the time lies inside the newer segment, so the search range
                         // becomes [0, iW).
-                        if (num2 != iW)
-                            num3 = iW;
+                        if (low != iW)
+                            high = iW;
                     }
-                    double num4 = (double)(num3 - num2);
+                    double span = (double)(high - low);
                     // The first probe is the last record of the range. When the range length is
                     // not a multiple of L_pen, 8 bytes (L_pen / 2 + 1) are added.
-                    long num5 = num3 - L_pen;
-                    if (Math.Floor(num4 / (double)L_pen) != (double)(num4 / (double)L_pen))
-                        num5 += (int)Math.Floor(L_pen / 2d) + 1;
-                    byte b = 1;
-                    byte b2 = 0;
-                    while (b != 0)
+                    long probe = high - L_pen;
+                    if (Math.Floor(span / (double)L_pen) != (double)(span / (double)L_pen))
+                        probe += (int)Math.Floor(L_pen / 2d) + 1;
+                    byte cmp = 1;
+                    byte code = 0;
+                    while (cmp != 0)
                     {
                         if (BreakFlag)
                         {
                             readStream.Close();
                             return BreakFlag;
                         }
-                        if (!GetDT(readStream, num5, L_pen, out DateTime dT, out b2))
+                        if (!GetDT(readStream, probe, L_pen, out DateTime DT_probe, out code))
                         {
                             readStream.Close();
                             return false;
@@ -458,69 +458,69 @@ namespace DB_RMT59
                             readStream.Close();
                             return BreakFlag;
                         }
-                        // b: 0 means the probe equals DT_index, 1 means the probe is later (lower
+                        // cmp: 0 means the probe equals DT_index, 1 means the probe is later (lower
                         // the upper bound), and 2 means the probe is earlier (raise the lower
                         // bound).
-                        b = ((DT_index != dT) ? ((byte)(Convert.ToByte(DT_index > dT) + 1)) : ((byte)0));
-                        switch (b)
+                        cmp = ((DT_index != DT_probe) ? ((byte)(Convert.ToByte(DT_index > DT_probe) + 1)) : ((byte)0));
+                        switch (cmp)
                         {
                             case 0:
                                 // An exact match on a record with error code 190 or 191 pulls the
-                                // upper bound down but ends the loop all the same, because b is 0.
-                                if (b2 == 190 || b2 == 191)
-                                    num3 = num5;
+                                // upper bound down but ends the loop all the same, because cmp is 0.
+                                if (code == 190 || code == 191)
+                                    high = probe;
                                 break;
                             case 1:
-                                num3 = num5;
+                                high = probe;
                                 break;
                             case 2:
-                                num2 = num5;
+                                low = probe;
                                 break;
                         }
-                        if (b != 0)
+                        if (cmp != 0)
                         {
                             // Bisection step. Example with L_pen = 15 and a range of 45 bytes: the
-                            // half is 22.5, so the probe is num2 + 22 + 8 = num2 + 30, a record
-                            // start. A 60-byte range gives num2 + 30 directly.
-                            num4 = (double)(num3 - num2);
-                            num4 /= 2d;
-                            // The loop stops once the range is under one record wide, leaving num5
-                            // on the last probe.
-                            if (Math.Abs(num4) < L_pen)
+                            // half is 22.5, so the probe is low + 22 + 8 = low + 30, a record
+                            // start. A 60-byte range gives low + 30 directly.
+                            span = (double)(high - low);
+                            span /= 2d;
+                            // The loop stops once the range is under one record wide, leaving probe
+                            // at the last offset read.
+                            if (Math.Abs(span) < L_pen)
                                 break;
-                            num5 = num2 + (long)Math.Floor(Math.Abs(num4));
-                            if (Math.Floor(num4) != num4)
-                                num5 += (int)Math.Floor(L_pen / 2d) + 1;
+                            probe = low + (long)Math.Floor(Math.Abs(span));
+                            if (Math.Floor(span) != span)
+                                probe += (int)Math.Floor(L_pen / 2d) + 1;
                         }
                     }
-                    switch (b)
+                    switch (cmp)
                     {
                         case 0:
-                            myPen.iR = num5;
+                            myPen.iR = probe;
                             break;
                         case 1:
                             // With no exact match, the last probe was later than DT_index. -1
                             // steps back one record, and an offset below 0 becomes -1, meaning no
                             // record.
                             if (IndexType == -1)
-                                num5 -= L_pen;
-                            if (num5 < 0)
-                                num5 = -1L;
-                            myPen.iR = num5;
+                                probe -= L_pen;
+                            if (probe < 0)
+                                probe = -1L;
+                            myPen.iR = probe;
                             break;
                         case 2:
                             // The last probe was earlier than DT_index, so 1 steps forward one
                             // record.
                             if (IndexType == 1)
-                                num5 += L_pen;
-                            myPen.iR = num5;
+                                probe += L_pen;
+                            myPen.iR = probe;
                             break;
                     }
                     readStream.Close();
-                    myPen.iD = num;
+                    myPen.iD = dir;
                     // Exact mode (0) succeeds only on an exact timestamp match. The other modes
                     // succeed with the nearest record found.
-                    return (byte)0 == b || IndexType != 0;
+                    return (byte)0 == cmp || IndexType != 0;
 
                 }
                 catch (Exception)
