@@ -548,7 +548,6 @@ namespace DB_RMT59
             {
                 long num = 0L;
                 long num2 = 0L;
-                long num3 = 0L;
                 DateTime dT;
                 Index = 0L;
                 try
@@ -560,12 +559,10 @@ namespace DB_RMT59
                     // A write position outside the file is recomputed by scanning the stream.
                     if (iW < 0L || iW > readStream.Length)
                     {
-                        if (!GetIndex(readStream, L_rec, out num3))
+                        if (!GetIndex(readStream, L_rec, out iW))
                             return false;
-                        iW = num3;
                     }
-                    long num4 = iW;
-                    if (num4 - L_rec - num >= (long)L_rec)
+                    if (iW - L_rec - num >= (long)L_rec)
                     {
                         if (BreakFlag)
                             return BreakFlag;
@@ -573,7 +570,7 @@ namespace DB_RMT59
                             return false;
                         if (BreakFlag)
                             return BreakFlag;
-                        if (!GetDT(readStream, num4 - L_rec, out DateTime DT_index3))
+                        if (!GetDT(readStream, iW - L_rec, out DateTime DT_index3))
                             return false;
                         if (BreakFlag)
                             return BreakFlag;
@@ -583,22 +580,22 @@ namespace DB_RMT59
                             switch (IndexType)
                             {
                                 case -1:
-                                    Index = num4 - L_rec;
+                                    Index = iW - L_rec;
                                     break;
                                 case 0:
                                     result = false;
                                     break;
                                 default:
-                                    Index = num4;
+                                    Index = iW;
                                     break;
                             }
                             return result;
                         }
-                        if (DT_index < DT_index2 && num2 - num4 >= (long)L_rec)
+                        if (DT_index < DT_index2 && num2 - iW >= (long)L_rec)
                         {
                             if (BreakFlag)
                                 return BreakFlag;
-                            if (!GetDT(readStream, num4, out DT_index2))
+                            if (!GetDT(readStream, iW, out DT_index2))
                             {
                                 // Only these two failure paths close the caller's stream; the
                                 // other returns leave it open for the caller.
@@ -626,7 +623,7 @@ namespace DB_RMT59
                                         result = false;
                                         break;
                                     default:
-                                        Index = num4;
+                                        Index = iW;
                                         break;
                                 }
                                 return result;
@@ -648,7 +645,7 @@ namespace DB_RMT59
                                 }
                                 return result;
                             }
-                            num = num4;
+                            num = iW;
                         }
                         else
                         {
@@ -667,8 +664,8 @@ namespace DB_RMT59
                             }
                             return result;
                         }
-                        if (num != num4)
-                            num2 = num4;
+                        if (num != iW)
+                            num2 = iW;
                     }
                     double num6 = (double)(num2 - num);
                     long num5 = num2 - L_rec;
