@@ -546,35 +546,35 @@ namespace DB_RMT59
         {
             lock (this)
             {
-                long num = 0L;
-                long num2 = 0L;
-                DateTime dT;
+                long low = 0L;
+                long high = 0L;
+                DateTime DT_probe;
                 Index = 0L;
                 try
                 {
                     if (IndexType < -1 || IndexType > 1)
                         return false;
-                    num = 0L;
-                    num2 = readStream.Length;
+                    low = 0L;
+                    high = readStream.Length;
                     // A write position outside the file is recomputed by scanning the stream.
                     if (iW < 0L || iW > readStream.Length)
                     {
                         if (!GetIndex(readStream, L_rec, out iW))
                             return false;
                     }
-                    if (iW - L_rec - num >= (long)L_rec)
+                    if (iW - L_rec - low >= (long)L_rec)
                     {
                         if (BreakFlag)
                             return BreakFlag;
-                        if (!GetDT(readStream, num, out DateTime DT_index2))
+                        if (!GetDT(readStream, low, out DateTime DT_first))
                             return false;
                         if (BreakFlag)
                             return BreakFlag;
-                        if (!GetDT(readStream, iW - L_rec, out DateTime DT_index3))
+                        if (!GetDT(readStream, iW - L_rec, out DateTime DT_last))
                             return false;
                         if (BreakFlag)
                             return BreakFlag;
-                        if (DT_index > DT_index3)
+                        if (DT_index > DT_last)
                         {
                             bool result = true;
                             switch (IndexType)
@@ -591,11 +591,11 @@ namespace DB_RMT59
                             }
                             return result;
                         }
-                        if (DT_index < DT_index2 && num2 - iW >= (long)L_rec)
+                        if (DT_index < DT_first && high - iW >= (long)L_rec)
                         {
                             if (BreakFlag)
                                 return BreakFlag;
-                            if (!GetDT(readStream, iW, out DT_index2))
+                            if (!GetDT(readStream, iW, out DT_first))
                             {
                                 // Only these two failure paths close the caller's stream; the
                                 // other returns leave it open for the caller.
@@ -604,14 +604,14 @@ namespace DB_RMT59
                             }
                             if (BreakFlag)
                                 return BreakFlag;
-                            if (!GetDT(readStream, num2 - L_rec, out DT_index3))
+                            if (!GetDT(readStream, high - L_rec, out DT_last))
                             {
                                 readStream.Close();
                                 return false;
                             }
                             if (BreakFlag)
                                 return BreakFlag;
-                            if (DT_index < DT_index2)
+                            if (DT_index < DT_first)
                             {
                                 bool result = true;
                                 switch (IndexType)
@@ -628,24 +628,24 @@ namespace DB_RMT59
                                 }
                                 return result;
                             }
-                            if (DT_index > DT_index3)
+                            if (DT_index > DT_last)
                             {
                                 bool result = true;
                                 switch (IndexType)
                                 {
                                     case -1:
-                                        Index = num2 - L_rec;
+                                        Index = high - L_rec;
                                         break;
                                     case 0:
                                         result = false;
                                         break;
                                     default:
-                                        Index = num;
+                                        Index = low;
                                         break;
                                 }
                                 return result;
                             }
-                            num = iW;
+                            low = iW;
                         }
                         else
                         {
@@ -664,59 +664,59 @@ namespace DB_RMT59
                             }
                             return result;
                         }
-                        if (num != iW)
-                            num2 = iW;
+                        if (low != iW)
+                            high = iW;
                     }
-                    double num6 = (double)(num2 - num);
-                    long num5 = num2 - L_rec;
-                    if (Math.Floor(num6 / L_rec) != num6 / L_rec)
-                        num5 += (int)Math.Floor((double)L_rec / 2.0) + 1;
-                    byte b = 1;
-                    byte b2 = 0;
+                    double span = (double)(high - low);
+                    long probe = high - L_rec;
+                    if (Math.Floor(span / L_rec) != span / L_rec)
+                        probe += (int)Math.Floor((double)L_rec / 2.0) + 1;
+                    byte cmp = 1;
+                    byte code = 0;
                     // Unlike SetIndex, an exact match on a record with code 190 or 191 keeps the
                     // search going, with the upper bound moved onto that record.
-                    while (b != 0 || b2 == 190 || b2 == 191)
+                    while (cmp != 0 || code == 190 || code == 191)
                     {
                         if (BreakFlag)
                             return BreakFlag;
-                        if (!GetDT(readStream, num5, L_rec, out dT, out b2))
+                        if (!GetDT(readStream, probe, L_rec, out DT_probe, out code))
                             return false;
                         if (BreakFlag)
                             return BreakFlag;
-                        b = ((DT_index != dT) ? ((byte)(Convert.ToByte(DT_index > dT) + 1)) : ((byte)0));
-                        switch (b)
+                        cmp = ((DT_index != DT_probe) ? ((byte)(Convert.ToByte(DT_index > DT_probe) + 1)) : ((byte)0));
+                        switch (cmp)
                         {
                             case 0:
-                                if (b2 == 190 || b2 == 191)
-                                    num2 = num5;
+                                if (code == 190 || code == 191)
+                                    high = probe;
                                 break;
                             case 1:
-                                num2 = num5;
+                                high = probe;
                                 break;
                             case 2:
-                                num = num5;
+                                low = probe;
                                 break;
                         }
-                        if (b != 0 || b2 == 190 || b2 == 191)
+                        if (cmp != 0 || code == 190 || code == 191)
                         {
-                            num6 = (double)(num2 - num);
-                            num6 /= 2.0;
-                            if (Math.Abs(num6) < L_rec)
+                            span = (double)(high - low);
+                            span /= 2.0;
+                            if (Math.Abs(span) < L_rec)
                                 break;
-                            num5 = num + (long)Math.Floor(Math.Abs(num6));
-                            if (Math.Floor(num6) != num6)
-                                num5 += (int)Math.Floor((double)L_rec / 2.0) + 1;
+                            probe = low + (long)Math.Floor(Math.Abs(span));
+                            if (Math.Floor(span) != span)
+                                probe += (int)Math.Floor((double)L_rec / 2.0) + 1;
                         }
                     }
-                    switch (b)
+                    switch (cmp)
                     {
                         case 0:
-                            switch (b2)
+                            switch (code)
                             {
                                 // A 190 or 191 record never becomes the result; the method returns
                                 // false for it below.
                                 default:
-                                    Index = num5;
+                                    Index = probe;
                                     break;
                                 case 190:
                                 case 191:
@@ -725,20 +725,20 @@ namespace DB_RMT59
                             break;
                         case 1:
                             if (IndexType == -1)
-                                num5 -= L_rec;
-                            if (num5 < 0)
-                                num5 = -1L;
-                            Index = num5;
+                                probe -= L_rec;
+                            if (probe < 0)
+                                probe = -1L;
+                            Index = probe;
                             break;
                         case 2:
                             if (IndexType == 1)
-                                num5 += L_rec;
-                            Index = num5;
+                                probe += L_rec;
+                            Index = probe;
                             break;
                     }
-                    if (b2 == 190 || b2 == 191)
+                    if (code == 190 || code == 191)
                         return false;
-                    return (byte)0 == b || IndexType != 0;
+                    return (byte)0 == cmp || IndexType != 0;
                 }
                 catch (Exception)
                 {
