@@ -765,14 +765,14 @@ namespace DB_RMT59
                 {
                     if (IndexType < -1 || IndexType > 1)
                         return false;
-                    int num = -1;
+                    int dir = -1;
                     switch (IndexType)
                     {
                         case -1:
                             {
                                 for (int i = 0; i < mySet.ar_iW.Length; i++)
                                     if (mySet.ar_iW[i] != -1L && DT_index >= mySet.ParentPen.arDT1[i])
-                                        num = i;
+                                        dir = i;
                                 break;
                             }
                         case 0:
@@ -780,7 +780,7 @@ namespace DB_RMT59
                                 for (int j = 0; j < mySet.ar_iW.Length; j++)
                                     if (mySet.ar_iW[j] != -1L && DT_index >= mySet.ParentPen.arDT1[j] && DT_index <= mySet.ParentPen.arDT2[j])
                                     {
-                                        num = j;
+                                        dir = j;
                                         break;
                                     }
                                 break;
@@ -789,16 +789,16 @@ namespace DB_RMT59
                             {
                                 for (int k = mySet.ar_iW.Length - 1; k >= 0; k--)
                                     if (mySet.ar_iW[k] != -1L && DT_index <= mySet.ParentPen.arDT2[k])
-                                        num = k;
+                                        dir = k;
                                 break;
                             }
                     }
-                    if (num == -1)
+                    if (dir == -1)
                         return false;
-                    string s = mySet.ParentPen.arD[num] + "\\" + mySet.ParentPen.Name + "\\" + mySet.Name + fileextUst;
-                    if (!File.Exists(s))
+                    string path = mySet.ParentPen.arD[dir] + "\\" + mySet.ParentPen.Name + "\\" + mySet.Name + fileextUst;
+                    if (!File.Exists(path))
                         return false;
-                    readStream = new FileStream(s, FileMode.Open, FileAccess.Read);
+                    readStream = new FileStream(path, FileMode.Open, FileAccess.Read);
                     if (readStream == null)
                         return false;
                     if (BreakFlag)
@@ -806,18 +806,18 @@ namespace DB_RMT59
                         readStream.Close();
                         return false;
                     }
-                    long num2 = 0L;
-                    long num3 = readStream.Length;
-                    mySet.iW = mySet.ar_iW[num];
+                    long low = 0L;
+                    long high = readStream.Length;
+                    mySet.iW = mySet.ar_iW[dir];
                     long iW = mySet.iW;
-                    if (iW - L_set - num2 >= L_set)
+                    if (iW - L_set - low >= L_set)
                     {
                         if (BreakFlag)
                         {
                             readStream.Close();
                             return BreakFlag;
                         }
-                        if (!GetDT(readStream, num2, out DateTime DT_index2))
+                        if (!GetDT(readStream, low, out DateTime DT_first))
                         {
                             readStream.Close();
                             return false;
@@ -827,7 +827,7 @@ namespace DB_RMT59
                             readStream.Close();
                             return BreakFlag;
                         }
-                        if (!GetDT(readStream, iW - L_set, out DateTime DT_index3))
+                        if (!GetDT(readStream, iW - L_set, out DateTime DT_last))
                         {
                             readStream.Close();
                             return false;
@@ -837,33 +837,33 @@ namespace DB_RMT59
                             readStream.Close();
                             return BreakFlag;
                         }
-                        if (DT_index > DT_index3)
+                        if (DT_index > DT_last)
                         {
-                            bool flag = true;
+                            bool result = true;
                             switch (IndexType)
                             {
                                 case -1:
                                     mySet.iR = iW - L_set;
                                     break;
                                 case 0:
-                                    flag = false;
+                                    result = false;
                                     break;
                                 default:
                                     mySet.iR = iW;
                                     break;
                             }
                             readStream.Close();
-                            mySet.iD = num;
-                            return flag;
+                            mySet.iD = dir;
+                            return result;
                         }
-                        if (DT_index < DT_index2 && num3 - iW >= L_set)
+                        if (DT_index < DT_first && high - iW >= L_set)
                         {
                             if (BreakFlag)
                             {
                                 readStream.Close();
                                 return BreakFlag;
                             }
-                            if (!GetDT(readStream, iW, out DT_index2))
+                            if (!GetDT(readStream, iW, out DT_first))
                             {
                                 readStream.Close();
                                 return false;
@@ -873,7 +873,7 @@ namespace DB_RMT59
                                 readStream.Close();
                                 return BreakFlag;
                             }
-                            if (!GetDT(readStream, num3 - L_set, out DT_index3))
+                            if (!GetDT(readStream, high - L_set, out DT_last))
                             {
                                 readStream.Close();
                                 return false;
@@ -883,84 +883,84 @@ namespace DB_RMT59
                                 readStream.Close();
                                 return BreakFlag;
                             }
-                            if (DT_index < DT_index2)
+                            if (DT_index < DT_first)
                             {
-                                bool flag = true;
+                                bool result = true;
                                 switch (IndexType)
                                 {
                                     case -1:
                                         mySet.iR = -1L;
                                         break;
                                     case 0:
-                                        flag = false;
+                                        result = false;
                                         break;
                                     default:
                                         mySet.iR = iW;
                                         break;
                                 }
                                 readStream.Close();
-                                mySet.iD = num;
-                                return flag;
+                                mySet.iD = dir;
+                                return result;
                             }
-                            if (DT_index > DT_index3)
+                            if (DT_index > DT_last)
                             {
-                                bool flag = true;
+                                bool result = true;
                                 switch (IndexType)
                                 {
                                     case -1:
-                                        mySet.iR = num3 - L_set;
+                                        mySet.iR = high - L_set;
                                         break;
                                     case 0:
-                                        flag = false;
+                                        result = false;
                                         break;
                                     default:
-                                        mySet.iR = num2;
+                                        mySet.iR = low;
                                         break;
                                 }
                                 readStream.Close();
-                                mySet.iD = num;
-                                return flag;
+                                mySet.iD = dir;
+                                return result;
                             }
-                            num2 = iW;
+                            low = iW;
                         }
                         else
                         {
-                            bool flag = true;
+                            bool result = true;
                             switch (IndexType)
                             {
                                 case -1:
                                     mySet.iR = -1L;
                                     break;
                                 case 0:
-                                    flag = false;
+                                    result = false;
                                     break;
                                 default:
                                     mySet.iR = 0L;
                                     break;
                             }
                             readStream.Close();
-                            mySet.iD = num;
-                            return flag;
+                            mySet.iD = dir;
+                            return result;
                         }
-                        if (num2 != iW)
-                            num3 = iW;
+                        if (low != iW)
+                            high = iW;
                     }
-                    double num4 = (double)(num3 - num2);
-                    long num5 = num3 - L_set;
+                    double span = (double)(high - low);
+                    long probe = high - L_set;
                     // L_set is 7, so the adjustment is 3 + 1 = 4. Example: a 21-byte range halves
-                    // to 10.5, and the probe is num2 + 10 + 4 = num2 + 14, the third record.
-                    if (Math.Floor(num4 / L_set) != num4 / L_set)
-                        num5 += (int)Math.Floor(3.0) + 1;
-                    byte b = 1;
-                    byte b2 = 0;
-                    while (b != 0)
+                    // to 10.5, and the probe is low + 10 + 4 = low + 14, the third record.
+                    if (Math.Floor(span / L_set) != span / L_set)
+                        probe += (int)Math.Floor(3.0) + 1;
+                    byte cmp = 1;
+                    byte code = 0;
+                    while (cmp != 0)
                     {
                         if (BreakFlag)
                         {
                             readStream.Close();
                             return BreakFlag;
                         }
-                        if (!GetDT(readStream, num5, L_set, out DateTime dT, out b2))
+                        if (!GetDT(readStream, probe, L_set, out DateTime DT_probe, out code))
                         {
                             readStream.Close();
                             return false;
@@ -970,52 +970,52 @@ namespace DB_RMT59
                             readStream.Close();
                             return BreakFlag;
                         }
-                        b = ((DT_index != dT) ? ((byte)(Convert.ToByte(DT_index > dT) + 1)) : ((byte)0));
-                        switch (b)
+                        cmp = ((DT_index != DT_probe) ? ((byte)(Convert.ToByte(DT_index > DT_probe) + 1)) : ((byte)0));
+                        switch (cmp)
                         {
                             case 0:
-                                if (b2 == 190 || b2 == 191)
-                                    num3 = num5;
+                                if (code == 190 || code == 191)
+                                    high = probe;
                                 break;
                             case 1:
-                                num3 = num5;
+                                high = probe;
                                 break;
                             case 2:
-                                num2 = num5;
+                                low = probe;
                                 break;
                         }
-                        if (b != 0)
+                        if (cmp != 0)
                         {
-                            num4 = (double)(num3 - num2);
-                            num4 /= 2d;
-                            if (Math.Abs(num4) < L_set)
+                            span = (double)(high - low);
+                            span /= 2d;
+                            if (Math.Abs(span) < L_set)
                                 break;
-                            num5 = num2 + (long)Math.Floor(Math.Abs(num4));
-                            if (Math.Floor(num4) != num4)
-                                num5 += (int)Math.Floor(3.0) + 1;
+                            probe = low + (long)Math.Floor(Math.Abs(span));
+                            if (Math.Floor(span) != span)
+                                probe += (int)Math.Floor(3.0) + 1;
                         }
                     }
-                    switch (b)
+                    switch (cmp)
                     {
                         case 0:
-                            mySet.iR = num5;
+                            mySet.iR = probe;
                             break;
                         case 1:
                             if (IndexType == -1)
-                                num5 -= L_set;
-                            if (num5 < 0)
-                                num5 = -1L;
-                            mySet.iR = num5;
+                                probe -= L_set;
+                            if (probe < 0)
+                                probe = -1L;
+                            mySet.iR = probe;
                             break;
                         case 2:
                             if (IndexType == 1)
-                                num5 += L_set;
-                            mySet.iR = num5;
+                                probe += L_set;
+                            mySet.iR = probe;
                             break;
                     }
                     readStream.Close();
-                    mySet.iD = num;
-                    return (byte)0 == b || IndexType != 0;
+                    mySet.iD = dir;
+                    return (byte)0 == cmp || IndexType != 0;
                 }
                 catch (Exception)
                 {
@@ -1044,14 +1044,14 @@ namespace DB_RMT59
                 {
                     if (IndexType < -1 || IndexType > 1)
                         return false;
-                    int num = -1;
+                    int dir = -1;
                     switch (IndexType)
                     {
                         case -1:
                             {
                                 for (int i = 0; i < mySet.ar_iW.Length; i++)
                                     if (mySet.ar_iW[i] != -1L && DT_index >= mySet.ParentPen.arDT1[i])
-                                        num = i;
+                                        dir = i;
                                 break;
                             }
                         case 0:
@@ -1059,7 +1059,7 @@ namespace DB_RMT59
                                 for (int j = 0; j < mySet.ar_iW.Length; j++)
                                     if (mySet.ar_iW[j] != -1L && DT_index >= mySet.ParentPen.arDT1[j] && DT_index <= mySet.ParentPen.arDT2[j])
                                     {
-                                        num = j;
+                                        dir = j;
                                         break;
                                     }
                                 break;
@@ -1068,16 +1068,16 @@ namespace DB_RMT59
                             {
                                 for (int k = mySet.ar_iW.Length - 1; k >= 0; k--)
                                     if (mySet.ar_iW[k] != -1L && DT_index <= mySet.ParentPen.arDT2[k])
-                                        num = k;
+                                        dir = k;
                                 break;
                             }
                     }
-                    if (num == -1)
+                    if (dir == -1)
                         return false;
-                    string s = mySet.ParentPen.arD[num] + "\\" + mySet.ParentPen.Name + "\\" + mySet.Name + fileextTrend;
-                    if (!File.Exists(s))
+                    string path = mySet.ParentPen.arD[dir] + "\\" + mySet.ParentPen.Name + "\\" + mySet.Name + fileextTrend;
+                    if (!File.Exists(path))
                         return false;
-                    readStream = new FileStream(s, FileMode.Open, FileAccess.Read);
+                    readStream = new FileStream(path, FileMode.Open, FileAccess.Read);
                     if (readStream == null)
                         return false;
                     if (BreakFlag)
@@ -1085,18 +1085,18 @@ namespace DB_RMT59
                         readStream.Close();
                         return false;
                     }
-                    long num2 = 0L;
-                    long num3 = readStream.Length;
-                    mySet.iW = mySet.ar_iW[num];
+                    long low = 0L;
+                    long high = readStream.Length;
+                    mySet.iW = mySet.ar_iW[dir];
                     long iW = mySet.iW;
-                    if (iW - L_set - num2 >= L_set)
+                    if (iW - L_set - low >= L_set)
                     {
                         if (BreakFlag)
                         {
                             readStream.Close();
                             return BreakFlag;
                         }
-                        if (!GetDT(readStream, num2, out DateTime DT_index2))
+                        if (!GetDT(readStream, low, out DateTime DT_first))
                         {
                             readStream.Close();
                             return false;
@@ -1106,7 +1106,7 @@ namespace DB_RMT59
                             readStream.Close();
                             return BreakFlag;
                         }
-                        if (!GetDT(readStream, iW - L_set, out DateTime DT_index3))
+                        if (!GetDT(readStream, iW - L_set, out DateTime DT_last))
                         {
                             readStream.Close();
                             return false;
@@ -1116,33 +1116,33 @@ namespace DB_RMT59
                             readStream.Close();
                             return BreakFlag;
                         }
-                        if (DT_index > DT_index3)
+                        if (DT_index > DT_last)
                         {
-                            bool flag = true;
+                            bool result = true;
                             switch (IndexType)
                             {
                                 case -1:
                                     mySet.iR = iW - L_set;
                                     break;
                                 case 0:
-                                    flag = false;
+                                    result = false;
                                     break;
                                 default:
                                     mySet.iR = iW;
                                     break;
                             }
                             readStream.Close();
-                            mySet.iD = num;
-                            return flag;
+                            mySet.iD = dir;
+                            return result;
                         }
-                        if (DT_index < DT_index2 && num3 - iW >= L_set)
+                        if (DT_index < DT_first && high - iW >= L_set)
                         {
                             if (BreakFlag)
                             {
                                 readStream.Close();
                                 return BreakFlag;
                             }
-                            if (!GetDT(readStream, iW, out DT_index2))
+                            if (!GetDT(readStream, iW, out DT_first))
                             {
                                 readStream.Close();
                                 return false;
@@ -1152,7 +1152,7 @@ namespace DB_RMT59
                                 readStream.Close();
                                 return BreakFlag;
                             }
-                            if (!GetDT(readStream, num3 - L_set, out DT_index3))
+                            if (!GetDT(readStream, high - L_set, out DT_last))
                             {
                                 readStream.Close();
                                 return false;
@@ -1162,82 +1162,82 @@ namespace DB_RMT59
                                 readStream.Close();
                                 return BreakFlag;
                             }
-                            if (DT_index < DT_index2)
+                            if (DT_index < DT_first)
                             {
-                                bool flag = true;
+                                bool result = true;
                                 switch (IndexType)
                                 {
                                     case -1:
                                         mySet.iR = -1L;
                                         break;
                                     case 0:
-                                        flag = false;
+                                        result = false;
                                         break;
                                     default:
                                         mySet.iR = iW;
                                         break;
                                 }
                                 readStream.Close();
-                                mySet.iD = num;
-                                return flag;
+                                mySet.iD = dir;
+                                return result;
                             }
-                            if (DT_index > DT_index3)
+                            if (DT_index > DT_last)
                             {
-                                bool flag = true;
+                                bool result = true;
                                 switch (IndexType)
                                 {
                                     case -1:
-                                        mySet.iR = num3 - L_set;
+                                        mySet.iR = high - L_set;
                                         break;
                                     case 0:
-                                        flag = false;
+                                        result = false;
                                         break;
                                     default:
-                                        mySet.iR = num2;
+                                        mySet.iR = low;
                                         break;
                                 }
                                 readStream.Close();
-                                mySet.iD = num;
-                                return flag;
+                                mySet.iD = dir;
+                                return result;
                             }
-                            num2 = iW;
+                            low = iW;
                         }
                         else
                         {
-                            bool flag = true;
+                            bool result = true;
                             switch (IndexType)
                             {
                                 case -1:
                                     mySet.iR = -1L;
                                     break;
                                 case 0:
-                                    flag = false;
+                                    result = false;
                                     break;
                                 default:
                                     mySet.iR = 0L;
                                     break;
                             }
                             readStream.Close();
-                            mySet.iD = num;
-                            return flag;
+                            mySet.iD = dir;
+                            return result;
                         }
-                        if (num2 != iW)
-                            num3 = iW;
+                        if (low != iW)
+                            high = iW;
                     }
-                    double num4 = (double)(num3 - num2);
-                    long num5 = num3 - L_set;
-                    if (Math.Floor(num4 / L_set) != num4 / L_set)
-                        num5 += (int)Math.Floor(3.0) + 1;
-                    byte b = 1;
-                    byte b2 = 0;
-                    while (b != 0)
+                    double span = (double)(high - low);
+                    long probe = high - L_set;
+                    if (Math.Floor(span / L_set) != span / L_set)
+                        probe += (int)Math.Floor(3.0) + 1;
+                    byte cmp = 1;
+                    byte code = 0;
+                    while (cmp != 0)
                     {
                         if (BreakFlag)
                         {
                             readStream.Close();
                             return BreakFlag;
                         }
-                        if (!GetDT(readStream, num5, L_set, out DateTime dT, out b2))
+                        if (!GetDT(readStream, probe, L_set, out DateTime DT_probe, out code))
                         {
                             readStream.Close();
                             return false;
@@ -1247,52 +1247,52 @@ namespace DB_RMT59
                             readStream.Close();
                             return BreakFlag;
                         }
-                        b = ((DT_index != dT) ? ((byte)(Convert.ToByte(DT_index > dT) + 1)) : ((byte)0));
-                        switch (b)
+                        cmp = ((DT_index != DT_probe) ? ((byte)(Convert.ToByte(DT_index > DT_probe) + 1)) : ((byte)0));
+                        switch (cmp)
                         {
                             case 0:
-                                if (b2 == 190 || b2 == 191)
-                                    num3 = num5;
+                                if (code == 190 || code == 191)
+                                    high = probe;
                                 break;
                             case 1:
-                                num3 = num5;
+                                high = probe;
                                 break;
                             case 2:
-                                num2 = num5;
+                                low = probe;
                                 break;
                         }
-                        if (b != 0)
+                        if (cmp != 0)
                         {
-                            num4 = (double)(num3 - num2);
-                            num4 /= 2d;
-                            if (Math.Abs(num4) < L_set)
+                            span = (double)(high - low);
+                            span /= 2d;
+                            if (Math.Abs(span) < L_set)
                                 break;
-                            num5 = num2 + (long)Math.Floor(Math.Abs(num4));
-                            if (Math.Floor(num4) != num4)
-                                num5 += (int)Math.Floor(3.0) + 1;
+                            probe = low + (long)Math.Floor(Math.Abs(span));
+                            if (Math.Floor(span) != span)
+                                probe += (int)Math.Floor(3.0) + 1;
                         }
                     }
-                    switch (b)
+                    switch (cmp)
                     {
                         case 0:
-                            mySet.iR = num5;
+                            mySet.iR = probe;
                             break;
                         case 1:
                             if (IndexType == -1)
-                                num5 -= L_set;
-                            if (num5 < 0)
-                                num5 = -1L;
-                            mySet.iR = num5;
+                                probe -= L_set;
+                            if (probe < 0)
+                                probe = -1L;
+                            mySet.iR = probe;
                             break;
                         case 2:
                             if (IndexType == 1)
-                                num5 += L_set;
-                            mySet.iR = num5;
+                                probe += L_set;
+                            mySet.iR = probe;
                             break;
                     }
                     readStream.Close();
-                    mySet.iD = num;
-                    return (byte)0 == b || IndexType != 0;
+                    mySet.iD = dir;
+                    return (byte)0 == cmp || IndexType != 0;
                 }
                 catch (Exception)
                 {
@@ -1321,14 +1321,14 @@ namespace DB_RMT59
                 {
                     if (IndexType < -1 || IndexType > 1)
                         return false;
-                    int num = -1;
+                    int dir = -1;
                     switch (IndexType)
                     {
                         case -1:
                             {
                                 for (int i = 0; i < mySet.ar_iW.Length; i++)
                                     if (mySet.ar_iW[i] != -1L && DT_index >= mySet.arDT1[i])
-                                        num = i;
+                                        dir = i;
                                 break;
                             }
                         case 0:
@@ -1336,7 +1336,7 @@ namespace DB_RMT59
                                 for (int j = 0; j < mySet.ar_iW.Length; j++)
                                     if (mySet.ar_iW[j] != -1L && DT_index >= mySet.arDT1[j] && DT_index <= mySet.arDT2[j])
                                     {
-                                        num = j;
+                                        dir = j;
                                         break;
                                     }
                                 break;
@@ -1345,16 +1345,16 @@ namespace DB_RMT59
                             {
                                 for (int k = mySet.ar_iW.Length - 1; k >= 0; k--)
                                     if (mySet.ar_iW[k] != -1L && DT_index <= mySet.arDT2[k])
-                                        num = k;
+                                        dir = k;
                                 break;
                             }
                     }
-                    if (num == -1)
+                    if (dir == -1)
                         return false;
-                    string s = mySet.arD[num] + "\\" + mySet.Name + fileextEvent;
-                    if (!File.Exists(s))
+                    string path = mySet.arD[dir] + "\\" + mySet.Name + fileextEvent;
+                    if (!File.Exists(path))
                         return false;
-                    readStream = new FileStream(s, FileMode.Open, FileAccess.Read);
+                    readStream = new FileStream(path, FileMode.Open, FileAccess.Read);
                     if (readStream == null)
                         return false;
                     if (BreakFlag)
@@ -1362,18 +1362,18 @@ namespace DB_RMT59
                         readStream.Close();
                         return false;
                     }
-                    long num2 = 0L;
-                    long num3 = readStream.Length;
-                    mySet.iW = mySet.ar_iW[num];
+                    long low = 0L;
+                    long high = readStream.Length;
+                    mySet.iW = mySet.ar_iW[dir];
                     long iW = mySet.iW;
-                    if (iW - L_set - num2 >= L_set)
+                    if (iW - L_set - low >= L_set)
                     {
                         if (BreakFlag)
                         {
                             readStream.Close();
                             return BreakFlag;
                         }
-                        if (!GetDT(readStream, num2, out DateTime DT_index2))
+                        if (!GetDT(readStream, low, out DateTime DT_first))
                         {
                             readStream.Close();
                             return false;
@@ -1383,7 +1383,7 @@ namespace DB_RMT59
                             readStream.Close();
                             return BreakFlag;
                         }
-                        if (!GetDT(readStream, iW - L_set, out DateTime DT_index3))
+                        if (!GetDT(readStream, iW - L_set, out DateTime DT_last))
                         {
                             readStream.Close();
                             return false;
@@ -1393,33 +1393,33 @@ namespace DB_RMT59
                             readStream.Close();
                             return BreakFlag;
                         }
-                        if (DT_index > DT_index3)
+                        if (DT_index > DT_last)
                         {
-                            bool flag = true;
+                            bool result = true;
                             switch (IndexType)
                             {
                                 case -1:
                                     mySet.iR = iW - L_set;
                                     break;
                                 case 0:
-                                    flag = false;
+                                    result = false;
                                     break;
                                 default:
                                     mySet.iR = iW;
                                     break;
                             }
                             readStream.Close();
-                            mySet.iD = num;
-                            return flag;
+                            mySet.iD = dir;
+                            return result;
                         }
-                        if (DT_index < DT_index2 && num3 - iW >= L_set)
+                        if (DT_index < DT_first && high - iW >= L_set)
                         {
                             if (BreakFlag)
                             {
                                 readStream.Close();
                                 return BreakFlag;
                             }
-                            if (!GetDT(readStream, iW, out DT_index2))
+                            if (!GetDT(readStream, iW, out DT_first))
                             {
                                 readStream.Close();
                                 return false;
@@ -1429,7 +1429,7 @@ namespace DB_RMT59
                                 readStream.Close();
                                 return BreakFlag;
                             }
-                            if (!GetDT(readStream, num3 - L_set, out DT_index3))
+                            if (!GetDT(readStream, high - L_set, out DT_last))
                             {
                                 readStream.Close();
                                 return false;
@@ -1439,82 +1439,82 @@ namespace DB_RMT59
                                 readStream.Close();
                                 return BreakFlag;
                             }
-                            if (DT_index < DT_index2)
+                            if (DT_index < DT_first)
                             {
-                                bool flag = true;
+                                bool result = true;
                                 switch (IndexType)
                                 {
                                     case -1:
                                         mySet.iR = -1L;
                                         break;
                                     case 0:
-                                        flag = false;
+                                        result = false;
                                         break;
                                     default:
                                         mySet.iR = iW;
                                         break;
                                 }
                                 readStream.Close();
-                                mySet.iD = num;
-                                return flag;
+                                mySet.iD = dir;
+                                return result;
                             }
-                            if (DT_index > DT_index3)
+                            if (DT_index > DT_last)
                             {
-                                bool flag = true;
+                                bool result = true;
                                 switch (IndexType)
                                 {
                                     case -1:
-                                        mySet.iR = num3 - L_set;
+                                        mySet.iR = high - L_set;
                                         break;
                                     case 0:
-                                        flag = false;
+                                        result = false;
                                         break;
                                     default:
-                                        mySet.iR = num2;
+                                        mySet.iR = low;
                                         break;
                                 }
                                 readStream.Close();
-                                mySet.iD = num;
-                                return flag;
+                                mySet.iD = dir;
+                                return result;
                             }
-                            num2 = iW;
+                            low = iW;
                         }
                         else
                         {
-                            bool flag = true;
+                            bool result = true;
                             switch (IndexType)
                             {
                                 case -1:
                                     mySet.iR = -1L;
                                     break;
                                 case 0:
-                                    flag = false;
+                                    result = false;
                                     break;
                                 default:
                                     mySet.iR = 0L;
                                     break;
                             }
                             readStream.Close();
-                            mySet.iD = num;
-                            return flag;
+                            mySet.iD = dir;
+                            return result;
                         }
-                        if (num2 != iW)
-                            num3 = iW;
+                        if (low != iW)
+                            high = iW;
                     }
-                    double num4 = (double)(num3 - num2);
-                    long num5 = num3 - L_set;
-                    if (Math.Floor(num4 / L_set) != num4 / L_set)
-                        num5 += (int)Math.Floor(3.0) + 1;
-                    byte b = 1;
-                    byte b2 = 0;
-                    while (b != 0)
+                    double span = (double)(high - low);
+                    long probe = high - L_set;
+                    if (Math.Floor(span / L_set) != span / L_set)
+                        probe += (int)Math.Floor(3.0) + 1;
+                    byte cmp = 1;
+                    byte code = 0;
+                    while (cmp != 0)
                     {
                         if (BreakFlag)
                         {
                             readStream.Close();
                             return BreakFlag;
                         }
-                        if (!GetDT(readStream, num5, L_set, out DateTime dT, out b2))
+                        if (!GetDT(readStream, probe, L_set, out DateTime DT_probe, out code))
                         {
                             readStream.Close();
                             return false;
@@ -1524,52 +1524,52 @@ namespace DB_RMT59
                             readStream.Close();
                             return BreakFlag;
                         }
-                        b = ((DT_index != dT) ? ((byte)(Convert.ToByte(DT_index > dT) + 1)) : ((byte)0));
-                        switch (b)
+                        cmp = ((DT_index != DT_probe) ? ((byte)(Convert.ToByte(DT_index > DT_probe) + 1)) : ((byte)0));
+                        switch (cmp)
                         {
                             case 0:
-                                if (b2 == 190 || b2 == 191)
-                                    num3 = num5;
+                                if (code == 190 || code == 191)
+                                    high = probe;
                                 break;
                             case 1:
-                                num3 = num5;
+                                high = probe;
                                 break;
                             case 2:
-                                num2 = num5;
+                                low = probe;
                                 break;
                         }
-                        if (b != 0)
+                        if (cmp != 0)
                         {
-                            num4 = (double)(num3 - num2);
-                            num4 /= 2d;
-                            if (Math.Abs(num4) < L_set)
+                            span = (double)(high - low);
+                            span /= 2d;
+                            if (Math.Abs(span) < L_set)
                                 break;
-                            num5 = num2 + (long)Math.Floor(Math.Abs(num4));
-                            if (Math.Floor(num4) != num4)
-                                num5 += (int)Math.Floor(3.0) + 1;
+                            probe = low + (long)Math.Floor(Math.Abs(span));
+                            if (Math.Floor(span) != span)
+                                probe += (int)Math.Floor(3.0) + 1;
                         }
                     }
-                    switch (b)
+                    switch (cmp)
                     {
                         case 0:
-                            mySet.iR = num5;
+                            mySet.iR = probe;
                             break;
                         case 1:
                             if (IndexType == -1)
-                                num5 -= L_set;
-                            if (num5 < 0)
-                                num5 = -1L;
-                            mySet.iR = num5;
+                                probe -= L_set;
+                            if (probe < 0)
+                                probe = -1L;
+                            mySet.iR = probe;
                             break;
                         case 2:
                             if (IndexType == 1)
-                                num5 += L_set;
-                            mySet.iR = num5;
+                                probe += L_set;
+                            mySet.iR = probe;
                             break;
                     }
                     readStream.Close();
-                    mySet.iD = num;
-                    return (byte)0 == b || IndexType != 0;
+                    mySet.iD = dir;
+                    return (byte)0 == cmp || IndexType != 0;
                 }
                 catch (Exception)
                 {
@@ -1598,14 +1598,14 @@ namespace DB_RMT59
                 {
                     if (IndexType < -1 || IndexType > 1)
                         return false;
-                    int num = -1;
+                    int dir = -1;
                     switch (IndexType)
                     {
                         case -1:
                             {
                                 for (int i = 0; i < mySet.ar_iW.Length; i++)
                                     if (mySet.ar_iW[i] != -1L && DT_index >= mySet.arDT1[i])
-                                        num = i;
+                                        dir = i;
                                 break;
                             }
                         case 0:
@@ -1613,7 +1613,7 @@ namespace DB_RMT59
                                 for (int j = 0; j < mySet.ar_iW.Length; j++)
                                     if (mySet.ar_iW[j] != -1L && DT_index >= mySet.arDT1[j] && DT_index <= mySet.arDT2[j])
                                     {
-                                        num = j;
+                                        dir = j;
                                         break;
                                     }
                                 break;
@@ -1622,16 +1622,16 @@ namespace DB_RMT59
                             {
                                 for (int k = mySet.ar_iW.Length - 1; k >= 0; k--)
                                     if (mySet.ar_iW[k] != -1L && DT_index <= mySet.arDT2[k])
-                                        num = k;
+                                        dir = k;
                                 break;
                             }
                     }
-                    if (num == -1)
+                    if (dir == -1)
                         return false;
-                    string s = mySet.arD[num] + "\\" + mySet.Name + fileextRele;
-                    if (!File.Exists(s))
+                    string path = mySet.arD[dir] + "\\" + mySet.Name + fileextRele;
+                    if (!File.Exists(path))
                         return false;
-                    readStream = new FileStream(s, FileMode.Open, FileAccess.Read);
+                    readStream = new FileStream(path, FileMode.Open, FileAccess.Read);
                     if (readStream == null)
                         return false;
                     if (BreakFlag)
@@ -1639,18 +1639,18 @@ namespace DB_RMT59
                         readStream.Close();
                         return false;
                     }
-                    long num2 = 0L;
-                    long num3 = readStream.Length;
-                    mySet.iW = mySet.ar_iW[num];
+                    long low = 0L;
+                    long high = readStream.Length;
+                    mySet.iW = mySet.ar_iW[dir];
                     long iW = mySet.iW;
-                    if (iW - L_set - num2 >= L_set)
+                    if (iW - L_set - low >= L_set)
                     {
                         if (BreakFlag)
                         {
                             readStream.Close();
                             return BreakFlag;
                         }
-                        if (!GetDT(readStream, num2, out DateTime DT_index2))
+                        if (!GetDT(readStream, low, out DateTime DT_first))
                         {
                             readStream.Close();
                             return false;
@@ -1660,7 +1660,7 @@ namespace DB_RMT59
                             readStream.Close();
                             return BreakFlag;
                         }
-                        if (!GetDT(readStream, iW - L_set, out DateTime DT_index3))
+                        if (!GetDT(readStream, iW - L_set, out DateTime DT_last))
                         {
                             readStream.Close();
                             return false;
@@ -1670,33 +1670,33 @@ namespace DB_RMT59
                             readStream.Close();
                             return BreakFlag;
                         }
-                        if (DT_index > DT_index3)
+                        if (DT_index > DT_last)
                         {
-                            bool flag = true;
+                            bool result = true;
                             switch (IndexType)
                             {
                                 case -1:
                                     mySet.iR = iW - L_set;
                                     break;
                                 case 0:
-                                    flag = false;
+                                    result = false;
                                     break;
                                 default:
                                     mySet.iR = iW;
                                     break;
                             }
                             readStream.Close();
-                            mySet.iD = num;
-                            return flag;
+                            mySet.iD = dir;
+                            return result;
                         }
-                        if (DT_index < DT_index2 && num3 - iW >= L_set)
+                        if (DT_index < DT_first && high - iW >= L_set)
                         {
                             if (BreakFlag)
                             {
                                 readStream.Close();
                                 return BreakFlag;
                             }
-                            if (!GetDT(readStream, iW, out DT_index2))
+                            if (!GetDT(readStream, iW, out DT_first))
                             {
                                 readStream.Close();
                                 return false;
@@ -1706,7 +1706,7 @@ namespace DB_RMT59
                                 readStream.Close();
                                 return BreakFlag;
                             }
-                            if (!GetDT(readStream, num3 - L_set, out DT_index3))
+                            if (!GetDT(readStream, high - L_set, out DT_last))
                             {
                                 readStream.Close();
                                 return false;
@@ -1716,82 +1716,82 @@ namespace DB_RMT59
                                 readStream.Close();
                                 return BreakFlag;
                             }
-                            if (DT_index < DT_index2)
+                            if (DT_index < DT_first)
                             {
-                                bool flag = true;
+                                bool result = true;
                                 switch (IndexType)
                                 {
                                     case -1:
                                         mySet.iR = -1L;
                                         break;
                                     case 0:
-                                        flag = false;
+                                        result = false;
                                         break;
                                     default:
                                         mySet.iR = iW;
                                         break;
                                 }
                                 readStream.Close();
-                                mySet.iD = num;
-                                return flag;
+                                mySet.iD = dir;
+                                return result;
                             }
-                            if (DT_index > DT_index3)
+                            if (DT_index > DT_last)
                             {
-                                bool flag = true;
+                                bool result = true;
                                 switch (IndexType)
                                 {
                                     case -1:
-                                        mySet.iR = num3 - L_set;
+                                        mySet.iR = high - L_set;
                                         break;
                                     case 0:
-                                        flag = false;
+                                        result = false;
                                         break;
                                     default:
-                                        mySet.iR = num2;
+                                        mySet.iR = low;
                                         break;
                                 }
                                 readStream.Close();
-                                mySet.iD = num;
-                                return flag;
+                                mySet.iD = dir;
+                                return result;
                             }
-                            num2 = iW;
+                            low = iW;
                         }
                         else
                         {
-                            bool flag = true;
+                            bool result = true;
                             switch (IndexType)
                             {
                                 case -1:
                                     mySet.iR = -1L;
                                     break;
                                 case 0:
-                                    flag = false;
+                                    result = false;
                                     break;
                                 default:
                                     mySet.iR = 0L;
                                     break;
                             }
                             readStream.Close();
-                            mySet.iD = num;
-                            return flag;
+                            mySet.iD = dir;
+                            return result;
                         }
-                        if (num2 != iW)
-                            num3 = iW;
+                        if (low != iW)
+                            high = iW;
                     }
-                    double num4 = (double)(num3 - num2);
-                    long num5 = num3 - L_set;
-                    if (Math.Floor(num4 / L_set) != num4 / L_set)
-                        num5 += (int)Math.Floor(3.0) + 1;
-                    byte b = 1;
-                    byte b2 = 0;
-                    while (b != 0)
+                    double span = (double)(high - low);
+                    long probe = high - L_set;
+                    if (Math.Floor(span / L_set) != span / L_set)
+                        probe += (int)Math.Floor(3.0) + 1;
+                    byte cmp = 1;
+                    byte code = 0;
+                    while (cmp != 0)
                     {
                         if (BreakFlag)
                         {
                             readStream.Close();
                             return BreakFlag;
                         }
-                        if (!GetDT(readStream, num5, L_set, out DateTime dT, out b2))
+                        if (!GetDT(readStream, probe, L_set, out DateTime DT_probe, out code))
                         {
                             readStream.Close();
                             return false;
@@ -1801,52 +1801,52 @@ namespace DB_RMT59
                             readStream.Close();
                             return BreakFlag;
                         }
-                        b = ((DT_index != dT) ? ((byte)(Convert.ToByte(DT_index > dT) + 1)) : ((byte)0));
-                        switch (b)
+                        cmp = ((DT_index != DT_probe) ? ((byte)(Convert.ToByte(DT_index > DT_probe) + 1)) : ((byte)0));
+                        switch (cmp)
                         {
                             case 0:
-                                if (b2 == 190 || b2 == 191)
-                                    num3 = num5;
+                                if (code == 190 || code == 191)
+                                    high = probe;
                                 break;
                             case 1:
-                                num3 = num5;
+                                high = probe;
                                 break;
                             case 2:
-                                num2 = num5;
+                                low = probe;
                                 break;
                         }
-                        if (b != 0)
+                        if (cmp != 0)
                         {
-                            num4 = (double)(num3 - num2);
-                            num4 /= 2d;
-                            if (Math.Abs(num4) < L_set)
+                            span = (double)(high - low);
+                            span /= 2d;
+                            if (Math.Abs(span) < L_set)
                                 break;
-                            num5 = num2 + (long)Math.Floor(Math.Abs(num4));
-                            if (Math.Floor(num4) != num4)
-                                num5 += (int)Math.Floor(3.0) + 1;
+                            probe = low + (long)Math.Floor(Math.Abs(span));
+                            if (Math.Floor(span) != span)
+                                probe += (int)Math.Floor(3.0) + 1;
                         }
                     }
-                    switch (b)
+                    switch (cmp)
                     {
                         case 0:
-                            mySet.iR = num5;
+                            mySet.iR = probe;
                             break;
                         case 1:
                             if (IndexType == -1)
-                                num5 -= L_set;
-                            if (num5 < 0)
-                                num5 = -1L;
-                            mySet.iR = num5;
+                                probe -= L_set;
+                            if (probe < 0)
+                                probe = -1L;
+                            mySet.iR = probe;
                             break;
                         case 2:
                             if (IndexType == 1)
-                                num5 += L_set;
-                            mySet.iR = num5;
+                                probe += L_set;
+                            mySet.iR = probe;
                             break;
                     }
                     readStream.Close();
-                    mySet.iD = num;
-                    return (byte)0 == b || IndexType != 0;
+                    mySet.iD = dir;
+                    return (byte)0 == cmp || IndexType != 0;
                 }
                 catch (Exception)
                 {
