@@ -1873,62 +1873,62 @@ namespace DB_RMT59
                 {
                     // The path here is built from Name, not from a per-directory entry of the pen,
                     // so only a file directly under Name is examined.
-                    string str = Name + "\\" + myPen.Name + fileextPen;
-                    if (!File.Exists(str))
+                    string path = Name + "\\" + myPen.Name + fileextPen;
+                    if (!File.Exists(path))
                         return false;
-                    readStream = new FileStream(str, FileMode.Open, FileAccess.Read);
-                    long num = 0L;
-                    long num2 = readStream.Length;
+                    readStream = new FileStream(path, FileMode.Open, FileAccess.Read);
+                    long low = 0L;
+                    long high = readStream.Length;
                     // A file shorter than one record has no write position to find, so false is
                     // returned rather than Index = 0.
-                    if (num2 - num < L_pen)
+                    if (high - low < L_pen)
                         return false;
-                    if (!GetDT(readStream, num, out DateTime DT))
+                    if (!GetDT(readStream, low, out DateTime DT))
                         return false;
-                    double num3 = (double)(num2 - num);
-                    long num4 = num2 - L_pen;
-                    if (Math.Floor(num3 / L_pen) != num3 / L_pen)
-                        num4 += (int)Math.Floor((double)L_pen / 2.0) + 1;
+                    double span = (double)(high - low);
+                    long probe = high - L_pen;
+                    if (Math.Floor(span / L_pen) != span / L_pen)
+                        probe += (int)Math.Floor((double)L_pen / 2.0) + 1;
                     // Bisection for the write position: the first record's time is the reference,
                     // and each probe after it replaces the reference and raises the lower bound.
                     byte checkResult = 1;
                     while (checkResult != 0)
                     {
-                        if (!CheckDT(readStream, num4, DT, out DateTime toCheckDT, out checkResult))
+                        if (!CheckDT(readStream, probe, DT, out DateTime toCheckDT, out checkResult))
                             return false;
                         switch (checkResult)
                         {
                             case 0:
-                                num = num4;
+                                low = probe;
                                 DT = toCheckDT;
                                 break;
                             case 1:
-                                num = num4;
+                                low = probe;
                                 DT = toCheckDT;
                                 break;
                             case 2:
-                                num2 = num4;
+                                high = probe;
                                 break;
                         }
                         // On an exact match the range is not narrowed and the loop condition ends
-                        // the search, so num4 keeps the matched offset.
+                        // the search, so probe keeps the matched offset.
                         if (checkResult == (byte)0)
                             continue;
-                        num3 = (double)(num2 - num);
-                        num3 /= 2.0;
-                        if (Math.Abs(num3) < L_pen)
+                        span = (double)(high - low);
+                        span /= 2.0;
+                        if (Math.Abs(span) < L_pen)
                             break;
-                        num4 = num + (long)Math.Floor(Math.Abs(num3));
-                        if (Math.Floor(num3) != num3)
-                            num4 += (int)Math.Floor((double)L_pen / 2.0) + 1;
+                        probe = low + (long)Math.Floor(Math.Abs(span));
+                        if (Math.Floor(span) != span)
+                            probe += (int)Math.Floor((double)L_pen / 2.0) + 1;
                     }
                     readStream.Close();
                     // When the probe was not past the boundary, the write position is taken as the
                     // record after it.
                     if (checkResult != 2)
-                        Index = num4 + L_pen;
+                        Index = probe + L_pen;
                     else
-                        Index = num4;
+                        Index = probe;
                     return true;
                 }
                 catch (Exception)
@@ -1951,56 +1951,56 @@ namespace DB_RMT59
         {
             lock (this)
             {
-                long num = 0L;
-                long num2 = 0L;
+                long low = 0L;
+                long high = 0L;
                 Index = 0L;
                 try
                 {
-                    num = 0L;
-                    num2 = readStream.Length;
+                    low = 0L;
+                    high = readStream.Length;
                     // A stream shorter than one record returns false with Index = 0.
-                    if (num2 - num < L_rec)
+                    if (high - low < L_rec)
                         return false;
-                    if (!GetDT(readStream, num, out DateTime DT))
+                    if (!GetDT(readStream, low, out DateTime DT))
                         return false;
-                    double num3 = (double)(num2 - num);
-                    long num4 = num2 - L_rec;
-                    if (Math.Floor(num3 / L_rec) != num3 / L_rec)
-                        num4 += (int)Math.Floor((double)L_rec / 2.0) + 1;
+                    double span = (double)(high - low);
+                    long probe = high - L_rec;
+                    if (Math.Floor(span / L_rec) != span / L_rec)
+                        probe += (int)Math.Floor((double)L_rec / 2.0) + 1;
                     byte checkResult = 1;
                     while (checkResult != 0)
                     {
-                        if (!CheckDT(readStream, num4, DT, out DateTime toCheckDT, out checkResult))
+                        if (!CheckDT(readStream, probe, DT, out DateTime toCheckDT, out checkResult))
                             return false;
                         switch (checkResult)
                         {
                             case 0:
-                                num = num4;
+                                low = probe;
                                 DT = toCheckDT;
                                 break;
                             case 1:
-                                num = num4;
+                                low = probe;
                                 DT = toCheckDT;
                                 break;
                             case 2:
-                                num2 = num4;
+                                high = probe;
                                 break;
                         }
                         // Unlike the pen overload, this loop also recomputes the range after an
                         // exact match. It leaves only when the range is under one record wide or
                         // the result is 0.
-                        num3 = (double)(num2 - num);
-                        num3 /= 2.0;
-                        if (Math.Abs(num3) < L_rec)
+                        span = (double)(high - low);
+                        span /= 2.0;
+                        if (Math.Abs(span) < L_rec)
                             break;
-                        num4 = num + (long)Math.Floor(Math.Abs(num3));
-                        if (Math.Floor(num3) != num3)
-                            num4 += (int)Math.Floor((double)L_rec / 2.0) + 1;
+                        probe = low + (long)Math.Floor(Math.Abs(span));
+                        if (Math.Floor(span) != span)
+                            probe += (int)Math.Floor((double)L_rec / 2.0) + 1;
                     }
                     if (checkResult != 2)
-                        Index = num4 + L_rec;
+                        Index = probe + L_rec;
                     else
-                        Index = num4;
+                        Index = probe;
                     return true;
                 }
                 catch (Exception)
