@@ -2026,21 +2026,21 @@ namespace DB_RMT59
                 try
                 {
                     long i = myPen.iD;
-                    long num = 0L;
+                    long readCount = 0L;
                     // The buffer is sized for the whole request up front. Count = 0 gives an empty
                     // buffer, and the loop does not run.
-                    byte[] array = new byte[Math.Abs(Count) * L_pen];
-                    while (i >= 0L && i < myPen.arD.Length && num < Math.Abs(Count))
+                    byte[] buf = new byte[Math.Abs(Count) * L_pen];
+                    while (i >= 0L && i < myPen.arD.Length && readCount < Math.Abs(Count))
                     {
                         // A cancel or an exhausted position returns true with whatever was
                         // collected so far, which is nothing, because decoding happens only after
                         // the loop.
                         if (BreakFlag || myPen.iR == -1)
                             return true;
-                        string text = myPen.arD[i] + "\\" + myPen.Name + fileextPen;
-                        if (File.Exists(text))
+                        string path = myPen.arD[i] + "\\" + myPen.Name + fileextPen;
+                        if (File.Exists(path))
                         {
-                            readStream = new FileStream(text, FileMode.Open, FileAccess.Read);
+                            readStream = new FileStream(path, FileMode.Open, FileAccess.Read);
                             if (readStream == null)
                             {
                                 arDB = arDB_db;
@@ -2066,9 +2066,9 @@ namespace DB_RMT59
                                 }
                                 myPen.iW = Index;
                             }
-                            long num2 = Math.Abs(Count) - num;
-                            long num3 = 0L;
-                            long num4 = 0L;
+                            long firstCount = Math.Abs(Count) - readCount;
+                            long wrapCount = 0L;
+                            long wrapPos = 0L;
                             if (Count >= 0L)
                             {
                                 // Read position before the write position: the data ends at the
@@ -2076,90 +2076,90 @@ namespace DB_RMT59
                                 // read. Example: iR = 30, iW = 75 gives 3 records.
                                 if (myPen.iR < myPen.iW)
                                 {
-                                    if (myPen.iR + (Count - 1 - num) * L_pen > myPen.iW)
-                                        num2 = (long)Math.Floor((double)((myPen.iW - myPen.iR) / L_pen));
+                                    if (myPen.iR + (Count - 1 - readCount) * L_pen > myPen.iW)
+                                        firstCount = (long)Math.Floor((double)((myPen.iW - myPen.iR) / L_pen));
                                 }
-                                else if (myPen.iR + (Count - 1 - num) * L_pen > readStream.Length)
+                                else if (myPen.iR + (Count - 1 - readCount) * L_pen > readStream.Length)
                                 {
                                     // Read position at or after the write position: read to the
                                     // end of the file, then take the remainder from offset 0, but
                                     // never past the write position.
-                                    num2 = (long)Math.Floor((double)((readStream.Length - myPen.iR) / L_pen));
-                                    num3 = Count - num - num2;
-                                    if (num3 * L_pen > myPen.iW)
-                                        num3 = (long)Math.Floor((double)(myPen.iW / L_pen));
+                                    firstCount = (long)Math.Floor((double)((readStream.Length - myPen.iR) / L_pen));
+                                    wrapCount = Count - readCount - firstCount;
+                                    if (wrapCount * L_pen > myPen.iW)
+                                        wrapCount = (long)Math.Floor((double)(myPen.iW / L_pen));
                                 }
                                 readStream.Seek(myPen.iR, SeekOrigin.Begin);
                             }
                             else
                             {
-                                long num5;
+                                long start;
                                 if (myPen.iR < myPen.iW)
                                 {
-                                    // Backward read start, computed as iR + (Count + num + 1) *
-                                    // L_pen. Example: iR = 150, Count = -3, num = 0 gives 150 - 30
+                                    // Backward read start, computed as iR + (Count + readCount + 1) *
+                                    // L_pen. Example: iR = 150, Count = -3, readCount = 0 gives 150 - 30
                                     // = 120, so records 120, 135 and 150 are read.
-                                    num5 = myPen.iR + (Count + num + 1) * L_pen;
+                                    start = myPen.iR + (Count + readCount + 1) * L_pen;
                                     // The start would fall before offset 0. The records from
                                     // offset 0 through iR are taken here, and the rest come from
                                     // the file's tail, stopping at the write position.
-                                    if (num5 < 0)
+                                    if (start < 0)
                                     {
-                                        num5 = 0L;
-                                        num2 = myPen.iR / L_pen + 1;
-                                        num3 = Math.Abs(Count + num) - num2;
-                                        if (readStream.Length - num3 * L_pen < myPen.iW)
-                                            num3 = (long)Math.Floor((double)((readStream.Length - myPen.iW) / L_pen));
-                                        num4 = readStream.Length - num3 * L_pen;
+                                        start = 0L;
+                                        firstCount = myPen.iR / L_pen + 1;
+                                        wrapCount = Math.Abs(Count + readCount) - firstCount;
+                                        if (readStream.Length - wrapCount * L_pen < myPen.iW)
+                                            wrapCount = (long)Math.Floor((double)((readStream.Length - myPen.iW) / L_pen));
+                                        wrapPos = readStream.Length - wrapCount * L_pen;
                                     }
                                 }
-                                else if (num2 * L_pen > myPen.iR - myPen.iW)
+                                else if (firstCount * L_pen > myPen.iR - myPen.iW)
                                 {
-                                    num2 = (long)Math.Floor((double)((myPen.iR - myPen.iW) / L_pen));
-                                    num5 = myPen.iW;
+                                    firstCount = (long)Math.Floor((double)((myPen.iR - myPen.iW) / L_pen));
+                                    start = myPen.iW;
                                 }
                                 else
-                                    num5 = myPen.iR - num2 * L_pen;
-                                readStream.Seek(num5, SeekOrigin.Begin);
+                                    start = myPen.iR - firstCount * L_pen;
+                                readStream.Seek(start, SeekOrigin.Begin);
                             }
                             // For a backward read the bytes go at the tail of the array, so the
                             // earlier chunk ends up before the later one. The decoded list is
                             // therefore always in file (time) order whichever way Count points.
                             if (Count >= 0)
-                                readStream.Read(array, (int)(num * L_pen), (int)(num2 * L_pen));
+                                readStream.Read(buf, (int)(readCount * L_pen), (int)(firstCount * L_pen));
                             else
-                                readStream.Read(array, (int)((Math.Abs(Count) - num - num2) * L_pen), (int)(num2 * L_pen));
+                                readStream.Read(buf, (int)((Math.Abs(Count) - readCount - firstCount) * L_pen), (int)(firstCount * L_pen));
                             // The read position moves by whole records in the direction of Count.
                             // Count / Math.Abs(Count) is +1 or -1; the division would throw for
                             // zero, hence the separate branch.
                             if (Count != 0L)
-                                myPen.iR += (Count / Math.Abs(Count)) * num2 * L_pen;
+                                myPen.iR += (Count / Math.Abs(Count)) * firstCount * L_pen;
                             else
                                 myPen.iR += L_pen;
-                            num += num2;
+                            readCount += firstCount;
                             // The wrapped part of a ring-buffer file: after reading up to one end
-                            // of the file, the rest is read from the other end. num4 is 0 for a
-                            // forward read and Length - num3 * L_pen for a backward one.
-                            if (num3 > 0L && !BreakFlag)
+                            // of the file, the rest is read from the other end. wrapPos is 0 for a
+                            // forward read and Length - wrapCount * L_pen for a backward one.
+                            if (wrapCount > 0L && !BreakFlag)
                             {
-                                readStream.Seek(num4, SeekOrigin.Begin);
+                                readStream.Seek(wrapPos, SeekOrigin.Begin);
                                 if (Count >= 0)
-                                    readStream.Read(array, (int)(num * L_pen), (int)(num3 * L_pen));
+                                    readStream.Read(buf, (int)(readCount * L_pen), (int)(wrapCount * L_pen));
                                 else
-                                    readStream.Read(array, (int)((Math.Abs(Count) - num - num3) * L_pen), (int)(num3 * L_pen));
+                                    readStream.Read(buf, (int)((Math.Abs(Count) - readCount - wrapCount) * L_pen), (int)(wrapCount * L_pen));
                                 if (Count > 0)
-                                    myPen.iR = num4 + Count / Math.Abs(Count) * num3 * L_pen;
+                                    myPen.iR = wrapPos + Count / Math.Abs(Count) * wrapCount * L_pen;
                                 if (Count < 0)
-                                    myPen.iR = readStream.Length + Count / Math.Abs(Count) * num3 * L_pen;
+                                    myPen.iR = readStream.Length + Count / Math.Abs(Count) * wrapCount * L_pen;
                                 if (Count == 0L)
-                                    myPen.iR = num4 + L_pen;
-                                num += num3;
+                                    myPen.iR = wrapPos + L_pen;
+                                readCount += wrapCount;
                             }
                         }
                         // Fewer records than asked for means the current file has run out. The
                         // next step either wraps inside the same file, or moves to the
                         // neighbouring directory in the direction of Count.
-                        if (num < Math.Abs(Count) || myPen.iR == -L_pen)
+                        if (readCount < Math.Abs(Count) || myPen.iR == -L_pen)
                         {
                             // The file is a ring (the write position is not at its end) and the
                             // read position has not yet met it, so the read continues from the
@@ -2201,16 +2201,16 @@ namespace DB_RMT59
                         }
                     }
                     readStream.Close();
-                    double num6 = 0.0;
-                    long num7;
-                    // For a backward read only the last num records of the array were filled, so
+                    double value = 0.0;
+                    long first;
+                    // For a backward read only the last readCount records of the array were filled, so
                     // decoding starts at that offset. Example: Count = -10 with 4 records found
                     // decodes array slots 6 to 9.
                     if (Count >= 0)
-                        num7 = 0L;
+                        first = 0L;
                     else
-                        num7 = Math.Abs(Count) - num;
-                    for (int j = 1; j <= num; j++)
+                        first = Math.Abs(Count) - readCount;
+                    for (int j = 1; j <= readCount; j++)
                     {
                         if (BreakFlag)
                             break;
@@ -2219,16 +2219,16 @@ namespace DB_RMT59
                         // the error code. A byte that is not a valid date part makes the
                         // constructor throw, and the outer catch then returns false with the
                         // records decoded so far.
-                        DateTime dB_dt = new DateTime(2000 + array[(num7 + j - 1) * L_pen], (int)array[(num7 + j - 1) * L_pen + 1], (int)array[(num7 + j - 1) * L_pen + 2], (int)array[(num7 + j - 1) * L_pen + 3], (int)array[(num7 + j - 1) * L_pen + 4], (int)array[(num7 + j - 1) * L_pen + 5]);
+                        DateTime dB_dt = new DateTime(2000 + buf[(first + j - 1) * L_pen], (int)buf[(first + j - 1) * L_pen + 1], (int)buf[(first + j - 1) * L_pen + 2], (int)buf[(first + j - 1) * L_pen + 3], (int)buf[(first + j - 1) * L_pen + 4], (int)buf[(first + j - 1) * L_pen + 5]);
                         unsafe
                         {
                             // The float is reinterpreted in the machine's byte order, so the file
                             // bytes are read as little-endian on x86/x64.
-                            fixed (byte* ptr = &array[(num7 + j - 1) * L_pen + 6])
-                                num6 = *(float*)ptr;
+                            fixed (byte* ptr = &buf[(first + j - 1) * L_pen + 6])
+                                value = *(float*)ptr;
                         }
-                        byte pd_error = array[(num7 + j - 1) * L_pen + 14];
-                        arDB_db.Add(new DB.PenData(dB_dt, num6, pd_error));
+                        byte pd_error = buf[(first + j - 1) * L_pen + 14];
+                        arDB_db.Add(new DB.PenData(dB_dt, value, pd_error));
                     }
                     arDB = arDB_db;
                     return true;
@@ -2259,16 +2259,16 @@ namespace DB_RMT59
                 try
                 {
                     long i = mySet.iD;
-                    long num = 0L;
-                    byte[] array = new byte[Math.Abs(Count) * L_set];
-                    while (i >= 0L && i < mySet.ParentPen.arD.Length && num < Math.Abs(Count))
+                    long readCount = 0L;
+                    byte[] buf = new byte[Math.Abs(Count) * L_set];
+                    while (i >= 0L && i < mySet.ParentPen.arD.Length && readCount < Math.Abs(Count))
                     {
                         if (BreakFlag || mySet.iR == -1L)
                             return true;
-                        string text = mySet.ParentPen.arD[i] + "\\" + mySet.ParentPen.Name + "\\" + mySet.Name + fileextUst;
-                        if (File.Exists(text))
+                        string path = mySet.ParentPen.arD[i] + "\\" + mySet.ParentPen.Name + "\\" + mySet.Name + fileextUst;
+                        if (File.Exists(path))
                         {
-                            readStream = new FileStream(text, FileMode.Open, FileAccess.Read);
+                            readStream = new FileStream(path, FileMode.Open, FileAccess.Read);
                             if (readStream == null)
                             {
                                 arDB = arDB_db;
@@ -2290,81 +2290,81 @@ namespace DB_RMT59
                                 }
                                 mySet.iW = Index;
                             }
-                            long num2 = Math.Abs(Count) - num;
-                            long num3 = 0L;
-                            long num4 = 0L;
+                            long firstCount = Math.Abs(Count) - readCount;
+                            long wrapCount = 0L;
+                            long wrapPos = 0L;
                             if (Count >= 0L)
                             {
                                 if (mySet.iR < mySet.iW)
                                 {
-                                    if (mySet.iR + (Count - 1 - num) * L_set > mySet.iW)
-                                        num2 = (long)Math.Floor((double)((mySet.iW - mySet.iR) / L_set));
+                                    if (mySet.iR + (Count - 1 - readCount) * L_set > mySet.iW)
+                                        firstCount = (long)Math.Floor((double)((mySet.iW - mySet.iR) / L_set));
                                 }
                                 else if (mySet.iR == mySet.iW && mySet.iW == readStream.Length)
                                 {
-                                    num2 = 0L;
-                                    num3 = 0L;
+                                    firstCount = 0L;
+                                    wrapCount = 0L;
                                 }
-                                else if (mySet.iR + (Count - 1 - num) * L_set > readStream.Length)
+                                else if (mySet.iR + (Count - 1 - readCount) * L_set > readStream.Length)
                                 {
-                                    num2 = (long)Math.Floor((double)((readStream.Length - mySet.iR) / L_set));
-                                    num3 = Count - num - num2;
-                                    if (num3 * L_set > mySet.iW)
-                                        num3 = (long)Math.Floor((double)(mySet.iW / L_set));
+                                    firstCount = (long)Math.Floor((double)((readStream.Length - mySet.iR) / L_set));
+                                    wrapCount = Count - readCount - firstCount;
+                                    if (wrapCount * L_set > mySet.iW)
+                                        wrapCount = (long)Math.Floor((double)(mySet.iW / L_set));
                                 }
                                 readStream.Seek(mySet.iR, SeekOrigin.Begin);
                             }
                             else
                             {
-                                long num5;
+                                long start;
                                 if (mySet.iR < mySet.iW)
                                 {
-                                    num5 = mySet.iR + (Count + num + 1) * L_set;
-                                    if (num5 < 0)
+                                    start = mySet.iR + (Count + readCount + 1) * L_set;
+                                    if (start < 0)
                                     {
-                                        num5 = 0L;
-                                        num2 = mySet.iR / L_set + 1;
-                                        num3 = Math.Abs(Count + num) - num2;
-                                        if (readStream.Length - num3 * L_set < mySet.iW)
-                                            num3 = (long)Math.Floor((double)((readStream.Length - mySet.iW) / L_set));
-                                        num4 = readStream.Length - num3 * L_set;
+                                        start = 0L;
+                                        firstCount = mySet.iR / L_set + 1;
+                                        wrapCount = Math.Abs(Count + readCount) - firstCount;
+                                        if (readStream.Length - wrapCount * L_set < mySet.iW)
+                                            wrapCount = (long)Math.Floor((double)((readStream.Length - mySet.iW) / L_set));
+                                        wrapPos = readStream.Length - wrapCount * L_set;
                                     }
                                 }
-                                else if (num2 * L_set > mySet.iR - mySet.iW)
+                                else if (firstCount * L_set > mySet.iR - mySet.iW)
                                 {
-                                    num2 = (long)Math.Floor((double)((mySet.iR - mySet.iW) / L_set));
-                                    num5 = mySet.iW;
+                                    firstCount = (long)Math.Floor((double)((mySet.iR - mySet.iW) / L_set));
+                                    start = mySet.iW;
                                 }
                                 else
-                                    num5 = mySet.iR - num2 * L_set;
-                                readStream.Seek(num5, SeekOrigin.Begin);
+                                    start = mySet.iR - firstCount * L_set;
+                                readStream.Seek(start, SeekOrigin.Begin);
                             }
                             if (Count >= 0L)
-                                readStream.Read(array, (int)(num * L_set), (int)(num2 * L_set));
+                                readStream.Read(buf, (int)(readCount * L_set), (int)(firstCount * L_set));
                             else
-                                readStream.Read(array, (int)((Math.Abs(Count) - num - num2) * L_set), (int)(num2 * L_set));
+                                readStream.Read(buf, (int)((Math.Abs(Count) - readCount - firstCount) * L_set), (int)(firstCount * L_set));
                             if (Count != 0L)
-                                mySet.iR += (Count / Math.Abs(Count)) * num2 * L_set;
+                                mySet.iR += (Count / Math.Abs(Count)) * firstCount * L_set;
                             else
                                 mySet.iR += L_set;
-                            num += num2;
-                            if (num3 > 0L && !BreakFlag)
+                            readCount += firstCount;
+                            if (wrapCount > 0L && !BreakFlag)
                             {
-                                readStream.Seek(num4, SeekOrigin.Begin);
+                                readStream.Seek(wrapPos, SeekOrigin.Begin);
                                 if (Count >= 0L)
-                                    readStream.Read(array, (int)(num * L_set), (int)(num3 * L_set));
+                                    readStream.Read(buf, (int)(readCount * L_set), (int)(wrapCount * L_set));
                                 else
-                                    readStream.Read(array, (int)((Math.Abs(Count) - num - num3) * L_set), (int)(num3 * L_set));
+                                    readStream.Read(buf, (int)((Math.Abs(Count) - readCount - wrapCount) * L_set), (int)(wrapCount * L_set));
                                 if (Count > 0L)
-                                    mySet.iR = num4 + Count / Math.Abs(Count) * num3 * L_set;
+                                    mySet.iR = wrapPos + Count / Math.Abs(Count) * wrapCount * L_set;
                                 if (Count < 0L)
-                                    mySet.iR = readStream.Length + Count / Math.Abs(Count) * num3 * L_set;
+                                    mySet.iR = readStream.Length + Count / Math.Abs(Count) * wrapCount * L_set;
                                 if (Count == 0L)
-                                    mySet.iR = num4 + L_set;
-                                num += num3;
+                                    mySet.iR = wrapPos + L_set;
+                                readCount += wrapCount;
                             }
                         }
-                        if (num < Math.Abs(Count) || mySet.iR == -L_set)
+                        if (readCount < Math.Abs(Count) || mySet.iR == -L_set)
                         {
                             if (mySet.iW != readStream.Length && mySet.iR != mySet.iW)
                             {
@@ -2398,12 +2398,12 @@ namespace DB_RMT59
                         }
                     }
                     readStream.Close();
-                    long num6;
+                    long first;
                     if (Count >= 0L)
-                        num6 = 0L;
+                        first = 0L;
                     else
-                        num6 = Math.Abs(Count) - num;
-                    for (int j = 1; j <= num; j++)
+                        first = Math.Abs(Count) - readCount;
+                    for (int j = 1; j <= readCount; j++)
                     {
                         try
                         {
@@ -2411,15 +2411,15 @@ namespace DB_RMT59
                                 break;
                             // Set, trend, event and relay records are 7 bytes: six date bytes as
                             // in pen records, then one state byte read as a boolean.
-                            DateTime dB_dt = new DateTime(2000 + array[(num6 + j - 1) * L_set], (int)array[(num6 + j - 1) * L_set + 1], (int)array[(num6 + j - 1) * L_set + 2], (int)array[(num6 + j - 1) * L_set + 3], (int)array[(num6 + j - 1) * L_set + 4], (int)array[(num6 + j - 1) * L_set + 5]);
-                            byte sd_value = array[(num6 + j - 1) * L_set + 6];
-                            // A record with a bad date is skipped and num is lowered, so the count
+                            DateTime dB_dt = new DateTime(2000 + buf[(first + j - 1) * L_set], (int)buf[(first + j - 1) * L_set + 1], (int)buf[(first + j - 1) * L_set + 2], (int)buf[(first + j - 1) * L_set + 3], (int)buf[(first + j - 1) * L_set + 4], (int)buf[(first + j - 1) * L_set + 5]);
+                            byte sd_value = buf[(first + j - 1) * L_set + 6];
+                            // A record with a bad date is skipped and readCount is lowered, so the count
                             // no longer matches the records added.
                             arDB_db.Add(new DB.SetData(dB_dt, Convert.ToBoolean(sd_value)));
                         }
                         catch (Exception)
                         {
-                            num--;
+                            readCount--;
                         }
                     }
                     arDB = arDB_db;
@@ -2451,9 +2451,9 @@ namespace DB_RMT59
                 try
                 {
                     long i = mySet.iD;
-                    long num = 0L;
-                    byte[] array = new byte[Math.Abs(Count) * L_set];
-                    while (i >= 0L && i < mySet.ParentPen.arD.Length && num < Math.Abs(Count))
+                    long readCount = 0L;
+                    byte[] buf = new byte[Math.Abs(Count) * L_set];
+                    while (i >= 0L && i < mySet.ParentPen.arD.Length && readCount < Math.Abs(Count))
                     {
                         if (BreakFlag || mySet.iR == -1L)
                             return true;
@@ -2482,81 +2482,81 @@ namespace DB_RMT59
                                 }
                                 mySet.iW = Index;
                             }
-                            long num2 = Math.Abs(Count) - num;
-                            long num3 = 0L;
-                            long num4 = 0L;
+                            long firstCount = Math.Abs(Count) - readCount;
+                            long wrapCount = 0L;
+                            long wrapPos = 0L;
                             if (Count >= 0L)
                             {
                                 if (mySet.iR < mySet.iW)
                                 {
-                                    if (mySet.iR + (Count - 1 - num) * L_set > mySet.iW)
-                                        num2 = (long)Math.Floor((double)((mySet.iW - mySet.iR) / L_set));
+                                    if (mySet.iR + (Count - 1 - readCount) * L_set > mySet.iW)
+                                        firstCount = (long)Math.Floor((double)((mySet.iW - mySet.iR) / L_set));
                                 }
                                 else if (mySet.iR == mySet.iW && mySet.iW == readStream.Length)
                                 {
-                                    num2 = 0L;
-                                    num3 = 0L;
+                                    firstCount = 0L;
+                                    wrapCount = 0L;
                                 }
-                                else if (mySet.iR + (Count - 1 - num) * L_set > readStream.Length)
+                                else if (mySet.iR + (Count - 1 - readCount) * L_set > readStream.Length)
                                 {
-                                    num2 = (long)Math.Floor((double)((readStream.Length - mySet.iR) / L_set));
-                                    num3 = Count - num - num2;
-                                    if (num3 * L_set > mySet.iW)
-                                        num3 = (long)Math.Floor((double)(mySet.iW / L_set));
+                                    firstCount = (long)Math.Floor((double)((readStream.Length - mySet.iR) / L_set));
+                                    wrapCount = Count - readCount - firstCount;
+                                    if (wrapCount * L_set > mySet.iW)
+                                        wrapCount = (long)Math.Floor((double)(mySet.iW / L_set));
                                 }
                                 readStream.Seek(mySet.iR, SeekOrigin.Begin);
                             }
                             else
                             {
-                                long num5;
+                                long start;
                                 if (mySet.iR < mySet.iW)
                                 {
-                                    num5 = mySet.iR + (Count + num + 1) * L_set;
-                                    if (num5 < 0)
+                                    start = mySet.iR + (Count + readCount + 1) * L_set;
+                                    if (start < 0)
                                     {
-                                        num5 = 0L;
-                                        num2 = mySet.iR / L_set + 1;
-                                        num3 = Math.Abs(Count + num) - num2;
-                                        if (readStream.Length - num3 * L_set < mySet.iW)
-                                            num3 = (long)Math.Floor((double)((readStream.Length - mySet.iW) / L_set));
-                                        num4 = readStream.Length - num3 * L_set;
+                                        start = 0L;
+                                        firstCount = mySet.iR / L_set + 1;
+                                        wrapCount = Math.Abs(Count + readCount) - firstCount;
+                                        if (readStream.Length - wrapCount * L_set < mySet.iW)
+                                            wrapCount = (long)Math.Floor((double)((readStream.Length - mySet.iW) / L_set));
+                                        wrapPos = readStream.Length - wrapCount * L_set;
                                     }
                                 }
-                                else if (num2 * L_set > mySet.iR - mySet.iW)
+                                else if (firstCount * L_set > mySet.iR - mySet.iW)
                                 {
-                                    num2 = (long)Math.Floor((double)((mySet.iR - mySet.iW) / L_set));
-                                    num5 = mySet.iW;
+                                    firstCount = (long)Math.Floor((double)((mySet.iR - mySet.iW) / L_set));
+                                    start = mySet.iW;
                                 }
                                 else
-                                    num5 = mySet.iR - num2 * L_set;
-                                readStream.Seek(num5, SeekOrigin.Begin);
+                                    start = mySet.iR - firstCount * L_set;
+                                readStream.Seek(start, SeekOrigin.Begin);
                             }
                             if (Count >= 0L)
-                                readStream.Read(array, (int)(num * L_set), (int)(num2 * L_set));
+                                readStream.Read(buf, (int)(readCount * L_set), (int)(firstCount * L_set));
                             else
-                                readStream.Read(array, (int)((Math.Abs(Count) - num - num2) * L_set), (int)(num2 * L_set));
+                                readStream.Read(buf, (int)((Math.Abs(Count) - readCount - firstCount) * L_set), (int)(firstCount * L_set));
                             if (Count != 0L)
-                                mySet.iR += (Count / Math.Abs(Count)) * num2 * L_set;
+                                mySet.iR += (Count / Math.Abs(Count)) * firstCount * L_set;
                             else
                                 mySet.iR += L_set;
-                            num += num2;
-                            if (num3 > 0L && !BreakFlag)
+                            readCount += firstCount;
+                            if (wrapCount > 0L && !BreakFlag)
                             {
-                                readStream.Seek(num4, SeekOrigin.Begin);
+                                readStream.Seek(wrapPos, SeekOrigin.Begin);
                                 if (Count >= 0L)
-                                    readStream.Read(array, (int)(num * L_set), (int)(num3 * L_set));
+                                    readStream.Read(buf, (int)(readCount * L_set), (int)(wrapCount * L_set));
                                 else
-                                    readStream.Read(array, (int)((Math.Abs(Count) - num - num3) * L_set), (int)(num3 * L_set));
+                                    readStream.Read(buf, (int)((Math.Abs(Count) - readCount - wrapCount) * L_set), (int)(wrapCount * L_set));
                                 if (Count > 0L)
-                                    mySet.iR = num4 + Count / Math.Abs(Count) * num3 * L_set;
+                                    mySet.iR = wrapPos + Count / Math.Abs(Count) * wrapCount * L_set;
                                 if (Count < 0L)
-                                    mySet.iR = readStream.Length + Count / Math.Abs(Count) * num3 * L_set;
+                                    mySet.iR = readStream.Length + Count / Math.Abs(Count) * wrapCount * L_set;
                                 if (Count == 0L)
-                                    mySet.iR = num4 + L_set;
-                                num += num3;
+                                    mySet.iR = wrapPos + L_set;
+                                readCount += wrapCount;
                             }
                         }
-                        if (num < Math.Abs(Count) || mySet.iR == -L_set)
+                        if (readCount < Math.Abs(Count) || mySet.iR == -L_set)
                         {
                             if (mySet.iW != readStream.Length && mySet.iR != mySet.iW)
                             {
@@ -2591,17 +2591,17 @@ namespace DB_RMT59
                     }
                     readStream.Close();
                     double num6 = 0.0;
-                    long num7;
+                    long first;
                     if (Count >= 0L)
-                        num7 = 0L;
+                        first = 0L;
                     else
-                        num7 = Math.Abs(Count) - num;
-                    for (int j = 1; j <= num; j++)
+                        first = Math.Abs(Count) - readCount;
+                    for (int j = 1; j <= readCount; j++)
                     {
                         if (BreakFlag)
                             break;
-                        DateTime dB_dt = new DateTime(2000 + array[(num7 + j - 1) * L_set], (int)array[(num7 + j - 1) * L_set + 1], (int)array[(num7 + j - 1) * L_set + 2], (int)array[(num7 + j - 1) * L_set + 3], (int)array[(num7 + j - 1) * L_set + 4], (int)array[(num7 + j - 1) * L_set + 5]);
-                        byte sd_value = array[(num7 + j - 1) * L_set + 6];
+                        DateTime dB_dt = new DateTime(2000 + buf[(first + j - 1) * L_set], (int)buf[(first + j - 1) * L_set + 1], (int)buf[(first + j - 1) * L_set + 2], (int)buf[(first + j - 1) * L_set + 3], (int)buf[(first + j - 1) * L_set + 4], (int)buf[(first + j - 1) * L_set + 5]);
+                        byte sd_value = buf[(first + j - 1) * L_set + 6];
                         arDB_db.Add(new DB.SetData(dB_dt, Convert.ToBoolean(sd_value)));
                     }
                     arDB = arDB_db;
@@ -2633,16 +2633,16 @@ namespace DB_RMT59
                 try
                 {
                     long i = mySet.iD;
-                    long num = 0L;
-                    byte[] array = new byte[Math.Abs(Count) * L_set];
-                    while (i >= 0L && i < mySet.arD.Length && num < Math.Abs(Count))
+                    long readCount = 0L;
+                    byte[] buf = new byte[Math.Abs(Count) * L_set];
+                    while (i >= 0L && i < mySet.arD.Length && readCount < Math.Abs(Count))
                     {
                         if (BreakFlag || mySet.iR == -1L)
                             return true;
-                        string text = mySet.arD[i] + "\\" + mySet.Name + fileextEvent;
-                        if (File.Exists(text))
+                        string path = mySet.arD[i] + "\\" + mySet.Name + fileextEvent;
+                        if (File.Exists(path))
                         {
-                            readStream = new FileStream(text, FileMode.Open, FileAccess.Read);
+                            readStream = new FileStream(path, FileMode.Open, FileAccess.Read);
                             if (readStream == null)
                             {
                                 arDB = arDB_db;
@@ -2664,76 +2664,76 @@ namespace DB_RMT59
                                 }
                                 mySet.iW = Index;
                             }
-                            long num2 = Math.Abs(Count) - num;
-                            long num3 = 0L;
-                            long num4 = 0L;
+                            long firstCount = Math.Abs(Count) - readCount;
+                            long wrapCount = 0L;
+                            long wrapPos = 0L;
                             if (Count >= 0L)
                             {
                                 if (mySet.iR < mySet.iW)
                                 {
-                                    if (mySet.iR + (Count - 1 - num) * L_set > mySet.iW)
-                                        num2 = (long)Math.Floor((double)((mySet.iW - mySet.iR) / L_set));
+                                    if (mySet.iR + (Count - 1 - readCount) * L_set > mySet.iW)
+                                        firstCount = (long)Math.Floor((double)((mySet.iW - mySet.iR) / L_set));
                                 }
-                                else if (mySet.iR + (Count - 1 - num) * L_set > readStream.Length)
+                                else if (mySet.iR + (Count - 1 - readCount) * L_set > readStream.Length)
                                 {
-                                    num2 = (long)Math.Floor((double)((readStream.Length - mySet.iR) / L_set));
-                                    num3 = Count - num - num2;
-                                    if (num3 * L_set > mySet.iW)
-                                        num3 = (long)Math.Floor((double)(mySet.iW / L_set));
+                                    firstCount = (long)Math.Floor((double)((readStream.Length - mySet.iR) / L_set));
+                                    wrapCount = Count - readCount - firstCount;
+                                    if (wrapCount * L_set > mySet.iW)
+                                        wrapCount = (long)Math.Floor((double)(mySet.iW / L_set));
                                 }
                                 readStream.Seek(mySet.iR, SeekOrigin.Begin);
                             }
                             else
                             {
-                                long num5;
+                                long start;
                                 if (mySet.iR < mySet.iW)
                                 {
-                                    num5 = mySet.iR + (Count + num + 1) * L_set;
-                                    if (num5 < 0)
+                                    start = mySet.iR + (Count + readCount + 1) * L_set;
+                                    if (start < 0)
                                     {
-                                        num5 = 0L;
-                                        num2 = mySet.iR / L_set + 1;
-                                        num3 = Math.Abs(Count + num) - num2;
-                                        if (readStream.Length - num3 * L_set < mySet.iW)
-                                            num3 = (long)Math.Floor((double)((readStream.Length - mySet.iW) / L_set));
-                                        num4 = readStream.Length - num3 * L_set;
+                                        start = 0L;
+                                        firstCount = mySet.iR / L_set + 1;
+                                        wrapCount = Math.Abs(Count + readCount) - firstCount;
+                                        if (readStream.Length - wrapCount * L_set < mySet.iW)
+                                            wrapCount = (long)Math.Floor((double)((readStream.Length - mySet.iW) / L_set));
+                                        wrapPos = readStream.Length - wrapCount * L_set;
                                     }
                                 }
-                                else if (num2 * L_set > mySet.iR - mySet.iW)
+                                else if (firstCount * L_set > mySet.iR - mySet.iW)
                                 {
-                                    num2 = (long)Math.Floor((double)((mySet.iR - mySet.iW) / L_set));
-                                    num5 = mySet.iW;
+                                    firstCount = (long)Math.Floor((double)((mySet.iR - mySet.iW) / L_set));
+                                    start = mySet.iW;
                                 }
                                 else
-                                    num5 = mySet.iR - num2 * L_set;
-                                readStream.Seek(num5, SeekOrigin.Begin);
+                                    start = mySet.iR - firstCount * L_set;
+                                readStream.Seek(start, SeekOrigin.Begin);
                             }
                             if (Count >= 0L)
-                                readStream.Read(array, (int)(num * L_set), (int)(num2 * L_set));
+                                readStream.Read(buf, (int)(readCount * L_set), (int)(firstCount * L_set));
                             else
-                                readStream.Read(array, (int)((Math.Abs(Count) - num - num2) * L_set), (int)(num2 * L_set));
+                                readStream.Read(buf, (int)((Math.Abs(Count) - readCount - firstCount) * L_set), (int)(firstCount * L_set));
                             if (Count != 0L)
-                                mySet.iR += (Count / Math.Abs(Count)) * num2 * L_set;
+                                mySet.iR += (Count / Math.Abs(Count)) * firstCount * L_set;
                             else
                                 mySet.iR += L_set;
-                            num += num2;
-                            if (num3 > 0L && !BreakFlag)
+                            readCount += firstCount;
+                            if (wrapCount > 0L && !BreakFlag)
                             {
-                                readStream.Seek(num4, SeekOrigin.Begin);
+                                readStream.Seek(wrapPos, SeekOrigin.Begin);
                                 if (Count >= 0L)
-                                    readStream.Read(array, (int)(num * L_set), (int)(num3 * L_set));
+                                    readStream.Read(buf, (int)(readCount * L_set), (int)(wrapCount * L_set));
                                 else
-                                    readStream.Read(array, (int)((Math.Abs(Count) - num - num3) * L_set), (int)(num3 * L_set));
+                                    readStream.Read(buf, (int)((Math.Abs(Count) - readCount - wrapCount) * L_set), (int)(wrapCount * L_set));
                                 if (Count > 0L)
-                                    mySet.iR = num4 + Count / Math.Abs(Count) * num3 * L_set;
+                                    mySet.iR = wrapPos + Count / Math.Abs(Count) * wrapCount * L_set;
                                 if (Count < 0L)
-                                    mySet.iR = readStream.Length + Count / Math.Abs(Count) * num3 * L_set;
+                                    mySet.iR = readStream.Length + Count / Math.Abs(Count) * wrapCount * L_set;
                                 if (Count == 0L)
-                                    mySet.iR = num4 + L_set;
-                                num += num3;
+                                    mySet.iR = wrapPos + L_set;
+                                readCount += wrapCount;
                             }
                         }
-                        if (num < Math.Abs(Count) || mySet.iR == -L_set)
+                        if (readCount < Math.Abs(Count) || mySet.iR == -L_set)
                         {
                             if (mySet.iW != readStream.Length && mySet.iR != mySet.iW)
                             {
@@ -2767,17 +2767,17 @@ namespace DB_RMT59
                         }
                     }
                     readStream.Close();
-                    long num6;
+                    long first;
                     if (Count >= 0L)
-                        num6 = 0L;
+                        first = 0L;
                     else
-                        num6 = Math.Abs(Count) - num;
-                    for (int j = 1; j <= num; j++)
+                        first = Math.Abs(Count) - readCount;
+                    for (int j = 1; j <= readCount; j++)
                     {
                         if (BreakFlag)
                             break;
-                        DateTime dB_dt = new DateTime(2000 + array[(num6 + j - 1) * L_set], (int)array[(num6 + j - 1) * L_set + 1], (int)array[(num6 + j - 1) * L_set + 2], (int)array[(num6 + j - 1) * L_set + 3], (int)array[(num6 + j - 1) * L_set + 4], (int)array[(num6 + j - 1) * L_set + 5]);
-                        byte sd_value = array[(num6 + j - 1) * L_set + 6];
+                        DateTime dB_dt = new DateTime(2000 + buf[(first + j - 1) * L_set], (int)buf[(first + j - 1) * L_set + 1], (int)buf[(first + j - 1) * L_set + 2], (int)buf[(first + j - 1) * L_set + 3], (int)buf[(first + j - 1) * L_set + 4], (int)buf[(first + j - 1) * L_set + 5]);
+                        byte sd_value = buf[(first + j - 1) * L_set + 6];
                         arDB_db.Add(new DB.SetData(dB_dt, Convert.ToBoolean(sd_value)));
                     }
                     arDB = arDB_db;
@@ -2809,16 +2809,16 @@ namespace DB_RMT59
                 try
                 {
                     long i = mySet.iD;
-                    long num = 0L;
-                    byte[] array = new byte[Math.Abs(Count) * L_set];
-                    while (i >= 0L && i < mySet.arD.Length && num < Math.Abs(Count))
+                    long readCount = 0L;
+                    byte[] buf = new byte[Math.Abs(Count) * L_set];
+                    while (i >= 0L && i < mySet.arD.Length && readCount < Math.Abs(Count))
                     {
                         if (BreakFlag || mySet.iR == -1L)
                             return true;
-                        string text = mySet.arD[i] + "\\" + mySet.Name + fileextRele;
-                        if (File.Exists(text))
+                        string path = mySet.arD[i] + "\\" + mySet.Name + fileextRele;
+                        if (File.Exists(path))
                         {
-                            readStream = new FileStream(text, FileMode.Open, FileAccess.Read);
+                            readStream = new FileStream(path, FileMode.Open, FileAccess.Read);
                             if (readStream == null)
                             {
                                 arDB = arDB_db;
@@ -2840,76 +2840,76 @@ namespace DB_RMT59
                                 }
                                 mySet.iW = Index;
                             }
-                            long num2 = Math.Abs(Count) - num;
-                            long num3 = 0L;
-                            long num4 = 0L;
+                            long firstCount = Math.Abs(Count) - readCount;
+                            long wrapCount = 0L;
+                            long wrapPos = 0L;
                             if (Count >= 0L)
                             {
                                 if (mySet.iR < mySet.iW)
                                 {
-                                    if (mySet.iR + (Count - 1 - num) * L_set > mySet.iW)
-                                        num2 = (long)Math.Floor((double)((mySet.iW - mySet.iR) / L_set));
+                                    if (mySet.iR + (Count - 1 - readCount) * L_set > mySet.iW)
+                                        firstCount = (long)Math.Floor((double)((mySet.iW - mySet.iR) / L_set));
                                 }
-                                else if (mySet.iR + (Count - 1 - num) * L_set > readStream.Length)
+                                else if (mySet.iR + (Count - 1 - readCount) * L_set > readStream.Length)
                                 {
-                                    num2 = (long)Math.Floor((double)((readStream.Length - mySet.iR) / L_set));
-                                    num3 = Count - num - num2;
-                                    if (num3 * L_set > mySet.iW)
-                                        num3 = (long)Math.Floor((double)(mySet.iW / L_set));
+                                    firstCount = (long)Math.Floor((double)((readStream.Length - mySet.iR) / L_set));
+                                    wrapCount = Count - readCount - firstCount;
+                                    if (wrapCount * L_set > mySet.iW)
+                                        wrapCount = (long)Math.Floor((double)(mySet.iW / L_set));
                                 }
                                 readStream.Seek(mySet.iR, SeekOrigin.Begin);
                             }
                             else
                             {
-                                long num5;
+                                long start;
                                 if (mySet.iR < mySet.iW)
                                 {
-                                    num5 = mySet.iR + (Count + num + 1) * L_set;
-                                    if (num5 < 0)
+                                    start = mySet.iR + (Count + readCount + 1) * L_set;
+                                    if (start < 0)
                                     {
-                                        num5 = 0L;
-                                        num2 = mySet.iR / L_set + 1;
-                                        num3 = Math.Abs(Count + num) - num2;
-                                        if (readStream.Length - num3 * L_set < mySet.iW)
-                                            num3 = (long)Math.Floor((double)((readStream.Length - mySet.iW) / L_set));
-                                        num4 = readStream.Length - num3 * L_set;
+                                        start = 0L;
+                                        firstCount = mySet.iR / L_set + 1;
+                                        wrapCount = Math.Abs(Count + readCount) - firstCount;
+                                        if (readStream.Length - wrapCount * L_set < mySet.iW)
+                                            wrapCount = (long)Math.Floor((double)((readStream.Length - mySet.iW) / L_set));
+                                        wrapPos = readStream.Length - wrapCount * L_set;
                                     }
                                 }
-                                else if (num2 * L_set > mySet.iR - mySet.iW)
+                                else if (firstCount * L_set > mySet.iR - mySet.iW)
                                 {
-                                    num2 = (long)Math.Floor((double)((mySet.iR - mySet.iW) / L_set));
-                                    num5 = mySet.iW;
+                                    firstCount = (long)Math.Floor((double)((mySet.iR - mySet.iW) / L_set));
+                                    start = mySet.iW;
                                 }
                                 else
-                                    num5 = mySet.iR - num2 * L_set;
-                                readStream.Seek(num5, SeekOrigin.Begin);
+                                    start = mySet.iR - firstCount * L_set;
+                                readStream.Seek(start, SeekOrigin.Begin);
                             }
                             if (Count >= 0L)
-                                readStream.Read(array, (int)(num * L_set), (int)(num2 * L_set));
+                                readStream.Read(buf, (int)(readCount * L_set), (int)(firstCount * L_set));
                             else
-                                readStream.Read(array, (int)((Math.Abs(Count) - num - num2) * L_set), (int)(num2 * L_set));
+                                readStream.Read(buf, (int)((Math.Abs(Count) - readCount - firstCount) * L_set), (int)(firstCount * L_set));
                             if (Count != 0L)
-                                mySet.iR += (Count / Math.Abs(Count)) * num2 * L_set;
+                                mySet.iR += (Count / Math.Abs(Count)) * firstCount * L_set;
                             else
                                 mySet.iR += L_set;
-                            num += num2;
-                            if (num3 > 0L && !BreakFlag)
+                            readCount += firstCount;
+                            if (wrapCount > 0L && !BreakFlag)
                             {
-                                readStream.Seek(num4, SeekOrigin.Begin);
+                                readStream.Seek(wrapPos, SeekOrigin.Begin);
                                 if (Count >= 0L)
-                                    readStream.Read(array, (int)(num * L_set), (int)(num3 * L_set));
+                                    readStream.Read(buf, (int)(readCount * L_set), (int)(wrapCount * L_set));
                                 else
-                                    readStream.Read(array, (int)((Math.Abs(Count) - num - num3) * L_set), (int)(num3 * L_set));
+                                    readStream.Read(buf, (int)((Math.Abs(Count) - readCount - wrapCount) * L_set), (int)(wrapCount * L_set));
                                 if (Count > 0L)
-                                    mySet.iR = num4 + Count / Math.Abs(Count) * num3 * L_set;
+                                    mySet.iR = wrapPos + Count / Math.Abs(Count) * wrapCount * L_set;
                                 if (Count < 0L)
-                                    mySet.iR = readStream.Length + Count / Math.Abs(Count) * num3 * L_set;
+                                    mySet.iR = readStream.Length + Count / Math.Abs(Count) * wrapCount * L_set;
                                 if (Count == 0L)
-                                    mySet.iR = num4 + L_set;
-                                num += num3;
+                                    mySet.iR = wrapPos + L_set;
+                                readCount += wrapCount;
                             }
                         }
-                        if (num < Math.Abs(Count) || mySet.iR == -L_set)
+                        if (readCount < Math.Abs(Count) || mySet.iR == -L_set)
                         {
                             if (mySet.iW != readStream.Length && mySet.iR != mySet.iW)
                             {
@@ -2943,17 +2943,17 @@ namespace DB_RMT59
                         }
                     }
                     readStream.Close();
-                    long num6;
+                    long first;
                     if (Count >= 0L)
-                        num6 = 0L;
+                        first = 0L;
                     else
-                        num6 = Math.Abs(Count) - num;
-                    for (int j = 1; j <= num; j++)
+                        first = Math.Abs(Count) - readCount;
+                    for (int j = 1; j <= readCount; j++)
                     {
                         if (BreakFlag)
                             break;
-                        DateTime dB_dt = new DateTime(2000 + array[(num6 + j - 1) * L_set], (int)array[(num6 + j - 1) * L_set + 1], (int)array[(num6 + j - 1) * L_set + 2], (int)array[(num6 + j - 1) * L_set + 3], (int)array[(num6 + j - 1) * L_set + 4], (int)array[(num6 + j - 1) * L_set + 5]);
-                        byte sd_value = array[(num6 + j - 1) * L_set + 6];
+                        DateTime dB_dt = new DateTime(2000 + buf[(first + j - 1) * L_set], (int)buf[(first + j - 1) * L_set + 1], (int)buf[(first + j - 1) * L_set + 2], (int)buf[(first + j - 1) * L_set + 3], (int)buf[(first + j - 1) * L_set + 4], (int)buf[(first + j - 1) * L_set + 5]);
+                        byte sd_value = buf[(first + j - 1) * L_set + 6];
                         arDB_db.Add(new DB.SetData(dB_dt, Convert.ToBoolean(sd_value)));
                     }
                     arDB = arDB_db;
