@@ -2590,7 +2590,6 @@ namespace DB_RMT59
                         }
                     }
                     readStream.Close();
-                    double num6 = 0.0;
                     long first;
                     if (Count >= 0L)
                         first = 0L;
