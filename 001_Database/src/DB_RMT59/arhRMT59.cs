@@ -2984,8 +2984,8 @@ namespace DB_RMT59
                 StreamReader streamReader = new StreamReader(readStream);
                 try
                 {
-                    string text;
-                    while ((text = streamReader.ReadLine()) != null)
+                    string line;
+                    while ((line = streamReader.ReadLine()) != null)
                     {
                         if (BreakFlag)
                         {
@@ -2994,19 +2994,19 @@ namespace DB_RMT59
                         }
                         // Entries are two lines each: a "{name}" header followed by a value line.
                         // A non-matching header skips its value line.
-                        if (text.IndexOf("{" + sName + "}") == 0)
+                        if (line.IndexOf("{" + sName + "}") == 0)
                         {
-                            text = streamReader.ReadLine();
+                            line = streamReader.ReadLine();
                             break;
                         }
                         streamReader.ReadLine();
                     }
                     // The trimmed value line becomes strRazm. A missing name returns false with an
                     // empty string.
-                    if (text != null)
-                        strRazm = text.Trim();
+                    if (line != null)
+                        strRazm = line.Trim();
                     streamReader?.Close();
-                    return !(null == text);
+                    return !(null == line);
                 }
                 catch (Exception)
                 {
@@ -3034,8 +3034,8 @@ namespace DB_RMT59
                 StreamReader streamReader = new StreamReader(readStream);
                 try
                 {
-                    string text;
-                    while ((text = streamReader.ReadLine()) != null)
+                    string line;
+                    while ((line = streamReader.ReadLine()) != null)
                     {
                         if (BreakFlag)
                         {
@@ -3044,11 +3044,11 @@ namespace DB_RMT59
                         }
                         // Set entries are six lines: a "{pen|set}" header, Value, Gister, Type
                         // (hex), Major (hex) and TimeOut. Non-matching entries skip five lines.
-                        if (text.IndexOf("{" + sParentName + "|" + sName + "}") == 0)
+                        if (line.IndexOf("{" + sParentName + "|" + sName + "}") == 0)
                         {
-                            text = streamReader.ReadLine();
-                            byte[] array = new byte[4];
-                            for (int i = 0; i < array.Length; i++)
+                            line = streamReader.ReadLine();
+                            byte[] bytes = new byte[4];
+                            for (int i = 0; i < bytes.Length; i++)
                             {
                                 if (BreakFlag)
                                 {
@@ -3059,18 +3059,18 @@ namespace DB_RMT59
                                 // Each four-byte number is written as four three-digit decimal
                                 // byte values. Example: "000000128063" becomes bytes 0, 0, 128,
                                 // 63.
-                                string s = text.Substring(i * 3, 3);
-                                array[i] = Convert.ToByte(s);
+                                string digits = line.Substring(i * 3, 3);
+                                bytes[i] = Convert.ToByte(digits);
                             }
                             unsafe
                             {
                                 // The bytes are reinterpreted in machine byte order, giving a
                                 // little-endian float on x86/x64.
-                                fixed (byte* numPtr = &array[0])
-                                    Value = *(float*)numPtr;
+                                fixed (byte* ptr = &bytes[0])
+                                    Value = *(float*)ptr;
                             }
-                            text = streamReader.ReadLine();
-                            for (int i = 0; i < array.Length; i++)
+                            line = streamReader.ReadLine();
+                            for (int i = 0; i < bytes.Length; i++)
                             {
                                 if (BreakFlag)
                                 {
@@ -3078,23 +3078,23 @@ namespace DB_RMT59
                                     readStream.Close();
                                     return BreakFlag;
                                 }
-                                string s = text.Substring(i * 3, 3);
-                                array[i] = Convert.ToByte(s);
+                                string digits = line.Substring(i * 3, 3);
+                                bytes[i] = Convert.ToByte(digits);
                             }
                             unsafe
                             {
-                                fixed (byte* numPtr = &array[0])
-                                    Gister = *(float*)numPtr;
+                                fixed (byte* ptr = &bytes[0])
+                                    Gister = *(float*)ptr;
                             }
-                            text = streamReader.ReadLine();
-                            text = text.Trim();
+                            line = streamReader.ReadLine();
+                            line = line.Trim();
                             // Type and Major are hex text, for example "1F" is 31.
-                            Type = Convert.ToByte(text, 16);
-                            text = streamReader.ReadLine();
-                            text = text.Trim();
-                            Major = Convert.ToByte(text, 16);
-                            text = streamReader.ReadLine();
-                            for (int i = 0; i < array.Length; i++)
+                            Type = Convert.ToByte(line, 16);
+                            line = streamReader.ReadLine();
+                            line = line.Trim();
+                            Major = Convert.ToByte(line, 16);
+                            line = streamReader.ReadLine();
+                            for (int i = 0; i < bytes.Length; i++)
                             {
                                 if (BreakFlag)
                                 {
@@ -3102,13 +3102,13 @@ namespace DB_RMT59
                                     readStream.Close();
                                     return BreakFlag;
                                 }
-                                string s = text.Substring(i * 3, 3);
-                                array[i] = Convert.ToByte(s);
+                                string digits = line.Substring(i * 3, 3);
+                                bytes[i] = Convert.ToByte(digits);
                             }
                             unsafe
                             {
-                                fixed (byte* numPtr = &array[0])
-                                    TimeOut = *(int*)numPtr;
+                                fixed (byte* ptr = &bytes[0])
+                                    TimeOut = *(int*)ptr;
                             }
                             break;
                         }
@@ -3118,7 +3118,7 @@ namespace DB_RMT59
                             streamReader.ReadLine();
                     }
                     streamReader?.Close();
-                    return !(null == text);
+                    return !(null == line);
                 }
                 catch (Exception)
                 {
@@ -3144,8 +3144,8 @@ namespace DB_RMT59
                 StreamReader streamReader = new StreamReader(readStream);
                 try
                 {
-                    string text;
-                    while ((text = streamReader.ReadLine()) != null)
+                    string line;
+                    while ((line = streamReader.ReadLine()) != null)
                     {
                         if (BreakFlag)
                         {
@@ -3154,11 +3154,11 @@ namespace DB_RMT59
                         }
                         // Trend entries are four lines: a "{pen|trend}" header, Value as four
                         // decimal bytes, Type in hex, and TimeTrend as four decimal bytes.
-                        if (text.IndexOf("{" + sParentName + "|" + sName + "}") == 0)
+                        if (line.IndexOf("{" + sParentName + "|" + sName + "}") == 0)
                         {
-                            text = streamReader.ReadLine();
-                            byte[] array = new byte[4];
-                            for (int i = 0; i < array.Length; i++)
+                            line = streamReader.ReadLine();
+                            byte[] bytes = new byte[4];
+                            for (int i = 0; i < bytes.Length; i++)
                             {
                                 if (BreakFlag)
                                 {
@@ -3166,19 +3166,19 @@ namespace DB_RMT59
                                     readStream.Close();
                                     return BreakFlag;
                                 }
-                                string s = text.Substring(i * 3, 3);
-                                array[i] = Convert.ToByte(s);
+                                string digits = line.Substring(i * 3, 3);
+                                bytes[i] = Convert.ToByte(digits);
                             }
                             unsafe
                             {
-                                fixed (byte* numPtr = &array[0])
-                                    Value = *(float*)numPtr;
+                                fixed (byte* ptr = &bytes[0])
+                                    Value = *(float*)ptr;
                             }
-                            text = streamReader.ReadLine();
-                            text = text.Trim();
-                            Type = Convert.ToByte(text, 16);
-                            text = streamReader.ReadLine();
-                            for (int i = 0; i < array.Length; i++)
+                            line = streamReader.ReadLine();
+                            line = line.Trim();
+                            Type = Convert.ToByte(line, 16);
+                            line = streamReader.ReadLine();
+                            for (int i = 0; i < bytes.Length; i++)
                             {
                                 if (BreakFlag)
                                 {
@@ -3186,13 +3186,13 @@ namespace DB_RMT59
                                     readStream.Close();
                                     return BreakFlag;
                                 }
-                                string s = text.Substring(i * 3, 3);
-                                array[i] = Convert.ToByte(s);
+                                string digits = line.Substring(i * 3, 3);
+                                bytes[i] = Convert.ToByte(digits);
                             }
                             unsafe
                             {
-                                fixed (byte* numPtr = &array[0])
-                                    TimeTrend = *(int*)numPtr;
+                                fixed (byte* ptr = &bytes[0])
+                                    TimeTrend = *(int*)ptr;
                             }
                             break;
                         }
@@ -3201,7 +3201,7 @@ namespace DB_RMT59
                             streamReader.ReadLine();
                     }
                     streamReader?.Close();
-                    return !(null == text);
+                    return !(null == line);
                 }
                 catch (Exception)
                 {
