@@ -3250,10 +3250,10 @@ namespace DB_RMT59
                 {
                     if (!Next)
                     {
-                        long num = -1L;
-                        long num2 = -1L;
-                        long iS = -1L;
-                        long num3 = -1L;
+                        long startPos = -1L;
+                        long endPos = -1L;
+                        long startDir = -1L;
+                        long endDir = -1L;
                         // A start time inside the archive is placed with GetIndex mode 1, which
                         // gives the first record at or after DT_start.
                         if (DT_start != DateTime.MinValue && DT_start > myPen.StartTime)
@@ -3263,14 +3263,14 @@ namespace DB_RMT59
                             {
                                 if (DT_start <= myPen.arDT2[i])
                                 {
-                                    string s = myPen.arD[i] + "\\" + myPen.Name + fileextPen;
-                                    if (File.Exists(s))
+                                    string path = myPen.arD[i] + "\\" + myPen.Name + fileextPen;
+                                    if (File.Exists(path))
                                     {
-                                        readStream = new FileStream(s, FileMode.Open, FileAccess.Read);
-                                        if (GetIndex(readStream, DT_start, 1, myPen.ar_iW[i], L_pen, out num))
+                                        readStream = new FileStream(path, FileMode.Open, FileAccess.Read);
+                                        if (GetIndex(readStream, DT_start, 1, myPen.ar_iW[i], L_pen, out startPos))
                                         {
                                             readStream.Close();
-                                            iS = i;
+                                            startDir = i;
                                             break;
                                         }
                                         readStream?.Close();
@@ -3294,15 +3294,15 @@ namespace DB_RMT59
                             {
                                 if (myPen.ar_iW[j] == -1L)
                                     continue;
-                                string s = myPen.arD[j] + "\\" + myPen.Name + fileextPen;
-                                if (File.Exists(s))
+                                string path = myPen.arD[j] + "\\" + myPen.Name + fileextPen;
+                                if (File.Exists(path))
                                 {
-                                    FileInfo fileInfo = new FileInfo(s);
+                                    FileInfo fileInfo = new FileInfo(path);
                                     if (myPen.ar_iW[j] != fileInfo.Length)
-                                        num = myPen.ar_iW[j];
+                                        startPos = myPen.ar_iW[j];
                                     else
-                                        num = 0L;
-                                    iS = j;
+                                        startPos = 0L;
+                                    startDir = j;
                                     break;
                                 }
                             }
@@ -3315,15 +3315,15 @@ namespace DB_RMT59
                             {
                                 if (myPen.ar_iW[k] == -1L)
                                     continue;
-                                string s = myPen.arD[k] + "\\" + myPen.Name + fileextPen;
-                                if (File.Exists(s))
+                                string path = myPen.arD[k] + "\\" + myPen.Name + fileextPen;
+                                if (File.Exists(path))
                                 {
-                                    FileInfo fileInfo = new FileInfo(s);
+                                    FileInfo fileInfo = new FileInfo(path);
                                     if (myPen.ar_iW[k] != fileInfo.Length)
-                                        num2 = myPen.ar_iW[k];
+                                        endPos = myPen.ar_iW[k];
                                     else
-                                        num2 = 0L;
-                                    num3 = k;
+                                        endPos = 0L;
+                                    endDir = k;
                                     break;
                                 }
                             }
@@ -3335,17 +3335,17 @@ namespace DB_RMT59
                             {
                                 if (DT_finish >= myPen.arDT1[i] && DT_finish <= myPen.arDT2[i])
                                 {
-                                    string s = myPen.arD[i] + "\\" + myPen.Name + fileextPen;
-                                    if (File.Exists(s))
+                                    string path = myPen.arD[i] + "\\" + myPen.Name + fileextPen;
+                                    if (File.Exists(path))
                                     {
-                                        readStream = new FileStream(s, FileMode.Open, FileAccess.Read);
-                                        if (GetIndex(readStream, DT_finish, -1, myPen.ar_iW[i], L_pen, out num2))
+                                        readStream = new FileStream(path, FileMode.Open, FileAccess.Read);
+                                        if (GetIndex(readStream, DT_finish, -1, myPen.ar_iW[i], L_pen, out endPos))
                                         {
                                             readStream.Close();
                                             // The end offset is moved just past the last record at
                                             // or before DT_finish.
-                                            num2 += L_pen;
-                                            num3 = i;
+                                            endPos += L_pen;
+                                            endDir = i;
                                             break;
                                         }
                                         readStream?.Close();
@@ -3363,16 +3363,16 @@ namespace DB_RMT59
                         // 6000 = 10 percent.
                         if ((DT_start == DateTime.MinValue || DT_start >= myPen.StartTime) && (DT_finish == DateTime.MinValue || DT_finish <= myPen.EndTime))
                             SearchSize = myPen.PointCount * L_pen;
-                        else if (iS == num3)
-                            if (num <= num2)
-                                SearchSize = num2 - num;
+                        else if (startDir == endDir)
+                            if (startPos <= endPos)
+                                SearchSize = endPos - startPos;
                             else
                             {
-                                string s = myPen.arD[iS] + "\\" + myPen.Name + fileextPen;
-                                if (File.Exists(s))
+                                string path = myPen.arD[startDir] + "\\" + myPen.Name + fileextPen;
+                                if (File.Exists(path))
                                 {
-                                    FileInfo fileInfo = new FileInfo(s);
-                                    SearchSize = fileInfo.Length - num + num2;
+                                    FileInfo fileInfo = new FileInfo(path);
+                                    SearchSize = fileInfo.Length - startPos + endPos;
                                 }
                             }
                         else
@@ -3381,90 +3381,90 @@ namespace DB_RMT59
                             // The range spans several files. The first file counts from the start
                             // to its write position (wrapping if needed), the last file counts up
                             // to the end offset, and files in between count in full.
-                            for (int k = (int)iS; k <= num3; k++)
+                            for (int k = (int)startDir; k <= endDir; k++)
                             {
-                                if (k == iS)
-                                    if (num < myPen.ar_iW[k])
-                                        SearchSize += myPen.ar_iW[k] - num;
+                                if (k == startDir)
+                                    if (startPos < myPen.ar_iW[k])
+                                        SearchSize += myPen.ar_iW[k] - startPos;
                                     else
                                     {
-                                        string s = myPen.arD[k] + "\\" + myPen.Name + fileextPen;
-                                        if (File.Exists(s))
+                                        string path = myPen.arD[k] + "\\" + myPen.Name + fileextPen;
+                                        if (File.Exists(path))
                                         {
-                                            FileInfo fileInfo = new FileInfo(s);
-                                            SearchSize += fileInfo.Length - num + myPen.ar_iW[k];
+                                            FileInfo fileInfo = new FileInfo(path);
+                                            SearchSize += fileInfo.Length - startPos + myPen.ar_iW[k];
                                         }
                                     }
-                                if (k == num3)
-                                    if (num2 > myPen.ar_iW[k])
-                                        SearchSize += num2 - myPen.ar_iW[k];
+                                if (k == endDir)
+                                    if (endPos > myPen.ar_iW[k])
+                                        SearchSize += endPos - myPen.ar_iW[k];
                                     else
                                     {
-                                        string s = myPen.arD[k] + "\\" + myPen.Name + fileextPen;
-                                        if (File.Exists(s))
+                                        string path = myPen.arD[k] + "\\" + myPen.Name + fileextPen;
+                                        if (File.Exists(path))
                                         {
-                                            FileInfo fileInfo = new FileInfo(s);
-                                            SearchSize += fileInfo.Length - myPen.ar_iW[k] + num2;
+                                            FileInfo fileInfo = new FileInfo(path);
+                                            SearchSize += fileInfo.Length - myPen.ar_iW[k] + endPos;
                                         }
                                     }
-                                if (k != iS && k != num3)
+                                if (k != startDir && k != endDir)
                                 {
-                                    string s = myPen.arD[k] + "\\" + myPen.Name + fileextPen;
-                                    if (File.Exists(s))
+                                    string path = myPen.arD[k] + "\\" + myPen.Name + fileextPen;
+                                    if (File.Exists(path))
                                     {
-                                        FileInfo fileInfo = new FileInfo(s);
+                                        FileInfo fileInfo = new FileInfo(path);
                                         SearchSize += fileInfo.Length;
                                     }
                                 }
                             }
                         }
-                        myPen.iDS = iS;
-                        myPen.iS = num;
+                        myPen.iDS = startDir;
+                        myPen.iS = startPos;
                     }
                     // double.MinValue as the upper value bound means no upper bound.
                     if (Value_finish == double.MinValue)
                         Value_finish = double.MaxValue;
-                    bool flag = false;
+                    bool found = false;
                     if (BreakFlag)
                         return BreakFlag;
-                    byte[] array = new byte[L_pen];
-                    while (!flag)
+                    byte[] rec = new byte[L_pen];
+                    while (!found)
                     {
-                        string s = myPen.arD[myPen.iDS] + "\\" + myPen.Name + fileextPen;
-                        if (File.Exists(s))
+                        string path = myPen.arD[myPen.iDS] + "\\" + myPen.Name + fileextPen;
+                        if (File.Exists(path))
                         {
-                            readStream = new FileStream(s, FileMode.Open, FileAccess.Read);
+                            readStream = new FileStream(path, FileMode.Open, FileAccess.Read);
                             readStream.Seek(myPen.iS, SeekOrigin.Begin);
-                            while (!flag)
+                            while (!found)
                             {
                                 if (BreakFlag)
                                 {
                                     readStream.Close();
                                     return BreakFlag;
                                 }
-                                readStream.Read(array, 0, array.Length);
-                                DateTime value_DT = new DateTime(2000 + array[0], (int)array[1], (int)array[2], (int)array[3], (int)array[4], (int)array[5]);
+                                readStream.Read(rec, 0, rec.Length);
+                                DateTime value_DT = new DateTime(2000 + rec[0], (int)rec[1], (int)rec[2], (int)rec[3], (int)rec[4], (int)rec[5]);
                                 if (DT_finish != DateTime.MinValue && value_DT > DT_finish)
                                 {
                                     readStream.Close();
                                     myPen.ParentDevice.CopyValue = 100;
                                     return false;
                                 }
-                                double num4;
+                                double value;
                                 unsafe
                                 {
-                                    fixed (byte* numPtr = &array[6])
-                                        num4 = *(float*)numPtr;
+                                    fixed (byte* ptr = &rec[6])
+                                        value = *(float*)ptr;
                                 }
-                                if (num4 >= Value_start && num4 <= Value_finish)
+                                if (value >= Value_start && value <= Value_finish)
                                 {
-                                    byte b = array[14];
-                                    if ((b == Err && Err == (byte)0) || (b > 0 && Err == 1 && b != 190 && b != 191))
+                                    byte code = rec[14];
+                                    if ((code == Err && Err == (byte)0) || (code > 0 && Err == 1 && code != 190 && code != 191))
                                     {
                                         PD.DT = value_DT;
-                                        PD.Value = num4;
-                                        PD.Error = b;
-                                        flag = true;
+                                        PD.Value = value;
+                                        PD.Error = code;
+                                        found = true;
                                     }
                                 }
                                 SearchCount++;
@@ -3479,7 +3479,7 @@ namespace DB_RMT59
                                     break;
                             }
                             readStream.Close();
-                            if (!flag)
+                            if (!found)
                             {
                                 // No hit in this file: the search moves to the next directory,
                                 // starting at its oldest record. After the last directory the
@@ -3507,9 +3507,9 @@ namespace DB_RMT59
                     }
                     // Progress is set to 100 when the search ends without a hit, so a progress
                     // display can finish.
-                    if (!flag)
+                    if (!found)
                         myPen.ParentDevice.CopyValue = 100;
-                    return flag;
+                    return found;
                 }
                 catch (Exception)
                 {
