@@ -3643,9 +3643,9 @@ namespace DB_RMT59
         {
             lock (this)
             {
-                DateTime dateTime = DateTime.MinValue;
-                DateTime dateTime2 = DateTime.MinValue;
-                long num = 0L;
+                DateTime startTime = DateTime.MinValue;
+                DateTime endTime = DateTime.MinValue;
+                long pointCount = 0L;
                 FileStream readStream = null;
                 try
                 {
@@ -3655,22 +3655,22 @@ namespace DB_RMT59
                         return false;
                     if (arD.Length == 0)
                         return false;
-                    long num2 = 0L;
-                    DateTime dateTime3 = DateTime.MinValue;
-                    long[] array = new long[arD.Length];
-                    DateTime[] array2 = new DateTime[arD.Length];
-                    DateTime[] array3 = new DateTime[arD.Length];
-                    DateTime dateTime4 = DateTime.MinValue;
-                    int num3 = 0;
+                    long count = 0L;
+                    DateTime lastDT = DateTime.MinValue;
+                    long[] dir_iW = new long[arD.Length];
+                    DateTime[] dirDT1 = new DateTime[arD.Length];
+                    DateTime[] dirDT2 = new DateTime[arD.Length];
+                    DateTime firstDT = DateTime.MinValue;
+                    int dirCount = 0;
                     for (int i = 0; i < arD.Length; i++)
                     {
-                        array[i] = -1L;
-                        array2[i] = DateTime.MinValue;
-                        array3[i] = DateTime.MinValue;
-                        string text = arD[i] + "\\" + myPen.Name + fileextPen;
-                        if (File.Exists(text))
+                        dir_iW[i] = -1L;
+                        dirDT1[i] = DateTime.MinValue;
+                        dirDT2[i] = DateTime.MinValue;
+                        string path = arD[i] + "\\" + myPen.Name + fileextPen;
+                        if (File.Exists(path))
                         {
-                            readStream = new FileStream(text, FileMode.Open, FileAccess.Read);
+                            readStream = new FileStream(path, FileMode.Open, FileAccess.Read);
                             // A file shorter than one record, or one whose write position cannot
                             // be found, leaves this directory marked -1, with no time range.
                             if (readStream != null && readStream.Length >= L_pen && GetIndex(readStream, L_pen, out long Index))
@@ -3678,86 +3678,86 @@ namespace DB_RMT59
                                 myPen.iW = Index;
                                 if (BreakFlag)
                                     return BreakFlag;
-                                long num4;
-                                long num5;
+                                long firstPos;
+                                long lastPos;
                                 // When the write position is at the file end, the file has not
                                 // wrapped: the oldest record is at 0 and the newest is the last
                                 // one. Otherwise the oldest is at iW and the newest just before
                                 // it.
                                 if (myPen.iW == readStream.Length || myPen.iW == readStream.Length)
                                 {
-                                    num4 = 0L;
-                                    num5 = readStream.Length - L_pen;
+                                    firstPos = 0L;
+                                    lastPos = readStream.Length - L_pen;
                                 }
                                 else
                                 {
-                                    num4 = myPen.iW;
-                                    num5 = myPen.iW - L_pen;
+                                    firstPos = myPen.iW;
+                                    lastPos = myPen.iW - L_pen;
                                 }
-                                bool flag = GetDT(readStream, num4, out dateTime4);
-                                if (flag)
-                                    flag = GetDT(readStream, num5, out dateTime3);
-                                if (flag)
-                                    num2 = (long)Math.Floor((double)(readStream.Length / L_pen));
-                                if (flag)
+                                bool ok = GetDT(readStream, firstPos, out firstDT);
+                                if (ok)
+                                    ok = GetDT(readStream, lastPos, out lastDT);
+                                if (ok)
+                                    count = (long)Math.Floor((double)(readStream.Length / L_pen));
+                                if (ok)
                                 {
-                                    if (dateTime == DateTime.MinValue || dateTime > dateTime4)
-                                        dateTime = dateTime4;
-                                    if (dateTime2 == DateTime.MinValue || dateTime2 < dateTime3)
-                                        dateTime2 = dateTime3;
-                                    num += num2;
-                                    array[i] = Index;
-                                    array2[i] = dateTime4;
-                                    array3[i] = dateTime3;
-                                    num3++;
+                                    if (startTime == DateTime.MinValue || startTime > firstDT)
+                                        startTime = firstDT;
+                                    if (endTime == DateTime.MinValue || endTime < lastDT)
+                                        endTime = lastDT;
+                                    pointCount += count;
+                                    dir_iW[i] = Index;
+                                    dirDT1[i] = firstDT;
+                                    dirDT2[i] = lastDT;
+                                    dirCount++;
                                 }
                             }
                             readStream?.Close();
                         }
                     }
-                    ArrayList arrayList = new ArrayList();
-                    ArrayList arrayList2 = new ArrayList();
-                    ArrayList arrayList3 = new ArrayList();
+                    ArrayList pending = new ArrayList();
+                    ArrayList allDT1 = new ArrayList();
+                    ArrayList order = new ArrayList();
                     for (int i = 0; i < arD.Length; i++)
                     {
-                        if (array[i] != -1L)
-                            arrayList.Add(array2[i]);
-                        arrayList2.Add(array2[i]);
+                        if (dir_iW[i] != -1L)
+                            pending.Add(dirDT1[i]);
+                        allDT1.Add(dirDT1[i]);
                     }
-                    num2 = 0L;
+                    count = 0L;
                     // Directories that have data are ordered by their first timestamp, through
-                    // repeated minimum selection. arrayList3 collects their original indexes, and
+                    // repeated minimum selection. order collects their original indexes, and
                     // directories without data are left out.
-                    while (arrayList.Count > 0)
+                    while (pending.Count > 0)
                     {
-                        DateTime dateTime5 = DateTime.MaxValue;
-                        for (int j = 0; j < arrayList.Count; j++)
-                            if ((DateTime)arrayList[j] < dateTime5)
-                                dateTime5 = (DateTime)arrayList[j];
-                        arrayList3.Add(arrayList2.IndexOf(dateTime5));
-                        num2 += 1L;
-                        arrayList.Remove(dateTime5);
+                        DateTime earliest = DateTime.MaxValue;
+                        for (int j = 0; j < pending.Count; j++)
+                            if ((DateTime)pending[j] < earliest)
+                                earliest = (DateTime)pending[j];
+                        order.Add(allDT1.IndexOf(earliest));
+                        count += 1L;
+                        pending.Remove(earliest);
                     }
-                    arrayList.Clear();
-                    arrayList.TrimToSize();
-                    arrayList2.Clear();
-                    arrayList2.TrimToSize();
+                    pending.Clear();
+                    pending.TrimToSize();
+                    allDT1.Clear();
+                    allDT1.TrimToSize();
                     // arD, arDT1, arDT2 and ar_iW are rebuilt in matching order, so any index into
                     // one is valid for the others.
-                    myPen.arD = new string[arrayList3.Count];
-                    myPen.arDT1 = new DateTime[arrayList3.Count];
-                    myPen.arDT2 = new DateTime[arrayList3.Count];
-                    myPen.ar_iW = new long[arrayList3.Count];
-                    for (int i = 0; i < arrayList3.Count; i++)
+                    myPen.arD = new string[order.Count];
+                    myPen.arDT1 = new DateTime[order.Count];
+                    myPen.arDT2 = new DateTime[order.Count];
+                    myPen.ar_iW = new long[order.Count];
+                    for (int i = 0; i < order.Count; i++)
                     {
-                        myPen.arD[i] = arD[(int)arrayList3[i]];
-                        myPen.arDT1[i] = array2[(int)arrayList3[i]];
-                        myPen.arDT2[i] = array3[(int)arrayList3[i]];
-                        myPen.ar_iW[i] = array[(int)arrayList3[i]];
+                        myPen.arD[i] = arD[(int)order[i]];
+                        myPen.arDT1[i] = dirDT1[(int)order[i]];
+                        myPen.arDT2[i] = dirDT2[(int)order[i]];
+                        myPen.ar_iW[i] = dir_iW[(int)order[i]];
                     }
-                    myPen.StartTime = dateTime;
-                    myPen.EndTime = dateTime2;
-                    myPen.PointCount = num;
+                    myPen.StartTime = startTime;
+                    myPen.EndTime = endTime;
+                    myPen.PointCount = pointCount;
                     // Settings files are searched from the newest directory back, so the most
                     // recent description wins.
                     for (int j = myPen.arD.Length - 1; j >= 0; j--)
@@ -3786,13 +3786,13 @@ namespace DB_RMT59
                             if (File.Exists(s))
                             {
                                 readStream = new FileStream(s, FileMode.Open, FileAccess.Read);
-                                if (ReadSets(readStream, ((Ust_Class)myPen.Ust[k]).Name, ((Ust_Class)myPen.Ust[k]).ParentPen.Name, out float Value, out float Gister, out byte Type, out byte Major, out int num5))
+                                if (ReadSets(readStream, ((Ust_Class)myPen.Ust[k]).Name, ((Ust_Class)myPen.Ust[k]).ParentPen.Name, out float Value, out float Gister, out byte Type, out byte Major, out int TimeOut))
                                 {
                                     ((Ust_Class)myPen.Ust[k]).Value = Value;
                                     ((Ust_Class)myPen.Ust[k]).Gister = Gister;
                                     ((Ust_Class)myPen.Ust[k]).Type = Type;
                                     ((Ust_Class)myPen.Ust[k]).Major = Major;
-                                    ((Ust_Class)myPen.Ust[k]).TimeOut = num5;
+                                    ((Ust_Class)myPen.Ust[k]).TimeOut = TimeOut;
                                     readStream.Close();
                                     break;
                                 }
@@ -3809,11 +3809,11 @@ namespace DB_RMT59
                             if (File.Exists(s))
                             {
                                 readStream = new FileStream(s, FileMode.Open, FileAccess.Read);
-                                if (ReadSets(readStream, ((Trend_Class)myPen.Trend[l]).Name, ((Trend_Class)myPen.Trend[l]).ParentPen.Name, out float Value, out byte Type, out int num5))
+                                if (ReadSets(readStream, ((Trend_Class)myPen.Trend[l]).Name, ((Trend_Class)myPen.Trend[l]).ParentPen.Name, out float Value, out byte Type, out int TimeTrend))
                                 {
                                     ((Trend_Class)myPen.Trend[l]).Value = Value;
                                     ((Trend_Class)myPen.Trend[l]).Type = Type;
-                                    ((Trend_Class)myPen.Trend[l]).TimeTrend = num5;
+                                    ((Trend_Class)myPen.Trend[l]).TimeTrend = TimeTrend;
                                     readStream.Close();
                                     break;
                                 }
@@ -3867,9 +3867,9 @@ namespace DB_RMT59
         {
             lock (this)
             {
-                DateTime dateTime = DateTime.MinValue;
-                DateTime dateTime2 = DateTime.MinValue;
-                long num = 0L;
+                DateTime startTime = DateTime.MinValue;
+                DateTime endTime = DateTime.MinValue;
+                long pointCount = 0L;
                 FileStream readStream = null;
                 try
                 {
@@ -3877,94 +3877,94 @@ namespace DB_RMT59
                         return false;
                     if (arD.Length == 0)
                         return false;
-                    long num2 = 0L;
-                    DateTime dateTime3 = DateTime.MinValue;
-                    long[] array = new long[arD.Length];
-                    DateTime[] array2 = new DateTime[arD.Length];
-                    DateTime[] array3 = new DateTime[arD.Length];
-                    DateTime dateTime4 = DateTime.MinValue;
-                    int num3 = 0;
+                    long count = 0L;
+                    DateTime lastDT = DateTime.MinValue;
+                    long[] dir_iW = new long[arD.Length];
+                    DateTime[] dirDT1 = new DateTime[arD.Length];
+                    DateTime[] dirDT2 = new DateTime[arD.Length];
+                    DateTime firstDT = DateTime.MinValue;
+                    int dirCount = 0;
                     for (int i = 0; i < arD.Length; i++)
                     {
-                        array[i] = -1L;
-                        array2[i] = DateTime.MinValue;
-                        array3[i] = DateTime.MinValue;
-                        string text = arD[i] + "\\" + myEvent.Name + fileextEvent;
-                        if (File.Exists(text))
+                        dir_iW[i] = -1L;
+                        dirDT1[i] = DateTime.MinValue;
+                        dirDT2[i] = DateTime.MinValue;
+                        string path = arD[i] + "\\" + myEvent.Name + fileextEvent;
+                        if (File.Exists(path))
                         {
-                            readStream = new FileStream(text, FileMode.Open, FileAccess.Read);
+                            readStream = new FileStream(path, FileMode.Open, FileAccess.Read);
                             if (readStream != null && readStream.Length >= L_set && GetIndex(readStream, L_set, out long Index))
                             {
                                 myEvent.iW = Index;
                                 if (BreakFlag)
                                     return BreakFlag;
-                                long num4;
-                                long num5;
+                                long firstPos;
+                                long lastPos;
                                 if (myEvent.iW == readStream.Length || myEvent.iW == readStream.Length)
                                 {
-                                    num4 = 0L;
-                                    num5 = readStream.Length - L_set;
+                                    firstPos = 0L;
+                                    lastPos = readStream.Length - L_set;
                                 }
                                 else
                                 {
-                                    num4 = myEvent.iW;
-                                    num5 = myEvent.iW - L_set;
+                                    firstPos = myEvent.iW;
+                                    lastPos = myEvent.iW - L_set;
                                 }
-                                bool flag = GetDT(readStream, num4, out dateTime4);
-                                if (flag)
-                                    flag = GetDT(readStream, num5, out dateTime3);
-                                if (flag)
-                                    num2 = (long)Math.Floor((double)(readStream.Length / L_set));
-                                if (flag)
+                                bool ok = GetDT(readStream, firstPos, out firstDT);
+                                if (ok)
+                                    ok = GetDT(readStream, lastPos, out lastDT);
+                                if (ok)
+                                    count = (long)Math.Floor((double)(readStream.Length / L_set));
+                                if (ok)
                                 {
-                                    if (dateTime == DateTime.MinValue || dateTime > dateTime4)
-                                        dateTime = dateTime4;
-                                    if (dateTime2 == DateTime.MinValue || dateTime2 < dateTime3)
-                                        dateTime2 = dateTime3;
-                                    num += num2;
-                                    array[i] = Index;
-                                    array2[i] = dateTime4;
-                                    array3[i] = dateTime3;
-                                    num3++;
+                                    if (startTime == DateTime.MinValue || startTime > firstDT)
+                                        startTime = firstDT;
+                                    if (endTime == DateTime.MinValue || endTime < lastDT)
+                                        endTime = lastDT;
+                                    pointCount += count;
+                                    dir_iW[i] = Index;
+                                    dirDT1[i] = firstDT;
+                                    dirDT2[i] = lastDT;
+                                    dirCount++;
                                 }
                             }
                             readStream?.Close();
                         }
                     }
-                    ArrayList arrayList = new ArrayList();
-                    ArrayList arrayList2 = new ArrayList();
-                    ArrayList arrayList3 = new ArrayList();
+                    ArrayList pending = new ArrayList();
+                    ArrayList allDT1 = new ArrayList();
+                    ArrayList order = new ArrayList();
                     for (int i = 0; i < arD.Length; i++)
                     {
-                        if (array[i] != -1L)
-                            arrayList.Add(array2[i]);
-                        arrayList2.Add(array2[i]);
+                        if (dir_iW[i] != -1L)
+                            pending.Add(dirDT1[i]);
+                        allDT1.Add(dirDT1[i]);
                     }
-                    num2 = 0L;
-                    while (arrayList.Count > 0)
+                    count = 0L;
+                    while (pending.Count > 0)
                     {
-                        DateTime dateTime5 = DateTime.MaxValue;
-                        for (int j = 0; j < arrayList.Count; j++)
-                            if ((DateTime)arrayList[j] < dateTime5)
-                                dateTime5 = (DateTime)arrayList[j];
-                        arrayList3.Add(arrayList2.IndexOf(dateTime5));
-                        num2 += 1L;
-                        arrayList.Remove(dateTime5);
+                        DateTime earliest = DateTime.MaxValue;
+                        for (int j = 0; j < pending.Count; j++)
+                            if ((DateTime)pending[j] < earliest)
+                                earliest = (DateTime)pending[j];
+                        order.Add(allDT1.IndexOf(earliest));
+                        count += 1L;
+                        pending.Remove(earliest);
                     }
-                    arrayList.Clear();
-                    arrayList.TrimToSize();
-                    arrayList2.Clear();
-                    arrayList2.TrimToSize();
-                    myEvent.arD = new string[arrayList3.Count];
-                    myEvent.arDT1 = new DateTime[arrayList3.Count];
-                    myEvent.arDT2 = new DateTime[arrayList3.Count];
-                    myEvent.ar_iW = new long[arrayList3.Count];
-                    for (int i = 0; i < arrayList3.Count; i++)
+                    pending.Clear();
+                    pending.TrimToSize();
+                    allDT1.Clear();
+                    allDT1.TrimToSize();
+                    myEvent.arD = new string[order.Count];
+                    myEvent.arDT1 = new DateTime[order.Count];
+                    myEvent.arDT2 = new DateTime[order.Count];
+                    myEvent.ar_iW = new long[order.Count];
+                    for (int i = 0; i < order.Count; i++)
                     {
-                        myEvent.arD[i] = arD[(int)arrayList3[i]];
-                        myEvent.arDT1[i] = array2[(int)arrayList3[i]];
-                        myEvent.arDT2[i] = array3[(int)arrayList3[i]];
-                        myEvent.ar_iW[i] = array[(int)arrayList3[i]];
+                        myEvent.arD[i] = arD[(int)order[i]];
+                        myEvent.arDT1[i] = dirDT1[(int)order[i]];
+                        myEvent.arDT2[i] = dirDT2[(int)order[i]];
+                        myEvent.ar_iW[i] = dir_iW[(int)order[i]];
                     }
                     return true;
                 }
@@ -3985,9 +3985,9 @@ namespace DB_RMT59
         {
             lock (this)
             {
-                DateTime dateTime = DateTime.MinValue;
-                DateTime dateTime2 = DateTime.MinValue;
-                long num = 0L;
+                DateTime startTime = DateTime.MinValue;
+                DateTime endTime = DateTime.MinValue;
+                long pointCount = 0L;
                 FileStream readStream = null;
                 try
                 {
@@ -3995,94 +3995,94 @@ namespace DB_RMT59
                         return false;
                     if (arD.Length == 0)
                         return false;
-                    long num2 = 0L;
-                    DateTime dateTime3 = DateTime.MinValue;
-                    long[] array = new long[arD.Length];
-                    DateTime[] array2 = new DateTime[arD.Length];
-                    DateTime[] array3 = new DateTime[arD.Length];
-                    DateTime dateTime4 = DateTime.MinValue;
-                    int num3 = 0;
+                    long count = 0L;
+                    DateTime lastDT = DateTime.MinValue;
+                    long[] dir_iW = new long[arD.Length];
+                    DateTime[] dirDT1 = new DateTime[arD.Length];
+                    DateTime[] dirDT2 = new DateTime[arD.Length];
+                    DateTime firstDT = DateTime.MinValue;
+                    int dirCount = 0;
                     for (int i = 0; i < arD.Length; i++)
                     {
-                        array[i] = -1L;
-                        array2[i] = DateTime.MinValue;
-                        array3[i] = DateTime.MinValue;
-                        string text = arD[i] + "\\" + myRele.Name + fileextRele;
-                        if (File.Exists(text))
+                        dir_iW[i] = -1L;
+                        dirDT1[i] = DateTime.MinValue;
+                        dirDT2[i] = DateTime.MinValue;
+                        string path = arD[i] + "\\" + myRele.Name + fileextRele;
+                        if (File.Exists(path))
                         {
-                            readStream = new FileStream(text, FileMode.Open, FileAccess.Read);
+                            readStream = new FileStream(path, FileMode.Open, FileAccess.Read);
                             if (readStream != null && readStream.Length >= L_set && GetIndex(readStream, L_set, out long Index))
                             {
                                 myRele.iW = Index;
                                 if (BreakFlag)
                                     return BreakFlag;
-                                long num4;
-                                long num5;
+                                long firstPos;
+                                long lastPos;
                                 if (myRele.iW == readStream.Length || myRele.iW == readStream.Length)
                                 {
-                                    num4 = 0L;
-                                    num5 = readStream.Length - L_set;
+                                    firstPos = 0L;
+                                    lastPos = readStream.Length - L_set;
                                 }
                                 else
                                 {
-                                    num4 = myRele.iW;
-                                    num5 = myRele.iW - L_set;
+                                    firstPos = myRele.iW;
+                                    lastPos = myRele.iW - L_set;
                                 }
-                                bool flag = GetDT(readStream, num4, out dateTime4);
-                                if (flag)
-                                    flag = GetDT(readStream, num5, out dateTime3);
-                                if (flag)
-                                    num2 = (long)Math.Floor((double)(readStream.Length / L_set));
-                                if (flag)
+                                bool ok = GetDT(readStream, firstPos, out firstDT);
+                                if (ok)
+                                    ok = GetDT(readStream, lastPos, out lastDT);
+                                if (ok)
+                                    count = (long)Math.Floor((double)(readStream.Length / L_set));
+                                if (ok)
                                 {
-                                    if (dateTime == DateTime.MinValue || dateTime > dateTime4)
-                                        dateTime = dateTime4;
-                                    if (dateTime2 == DateTime.MinValue || dateTime2 < dateTime3)
-                                        dateTime2 = dateTime3;
-                                    num += num2;
-                                    array[i] = Index;
-                                    array2[i] = dateTime4;
-                                    array3[i] = dateTime3;
-                                    num3++;
+                                    if (startTime == DateTime.MinValue || startTime > firstDT)
+                                        startTime = firstDT;
+                                    if (endTime == DateTime.MinValue || endTime < lastDT)
+                                        endTime = lastDT;
+                                    pointCount += count;
+                                    dir_iW[i] = Index;
+                                    dirDT1[i] = firstDT;
+                                    dirDT2[i] = lastDT;
+                                    dirCount++;
                                 }
                             }
                             readStream?.Close();
                         }
                     }
-                    ArrayList arrayList = new ArrayList();
-                    ArrayList arrayList2 = new ArrayList();
-                    ArrayList arrayList3 = new ArrayList();
+                    ArrayList pending = new ArrayList();
+                    ArrayList allDT1 = new ArrayList();
+                    ArrayList order = new ArrayList();
                     for (int i = 0; i < arD.Length; i++)
                     {
-                        if (array[i] != -1L)
-                            arrayList.Add(array2[i]);
-                        arrayList2.Add(array2[i]);
+                        if (dir_iW[i] != -1L)
+                            pending.Add(dirDT1[i]);
+                        allDT1.Add(dirDT1[i]);
                     }
-                    num2 = 0L;
-                    while (arrayList.Count > 0)
+                    count = 0L;
+                    while (pending.Count > 0)
                     {
-                        DateTime dateTime5 = DateTime.MaxValue;
-                        for (int j = 0; j < arrayList.Count; j++)
-                            if ((DateTime)arrayList[j] < dateTime5)
-                                dateTime5 = (DateTime)arrayList[j];
-                        arrayList3.Add(arrayList2.IndexOf(dateTime5));
-                        num2 += 1L;
-                        arrayList.Remove(dateTime5);
+                        DateTime earliest = DateTime.MaxValue;
+                        for (int j = 0; j < pending.Count; j++)
+                            if ((DateTime)pending[j] < earliest)
+                                earliest = (DateTime)pending[j];
+                        order.Add(allDT1.IndexOf(earliest));
+                        count += 1L;
+                        pending.Remove(earliest);
                     }
-                    arrayList.Clear();
-                    arrayList.TrimToSize();
-                    arrayList2.Clear();
-                    arrayList2.TrimToSize();
-                    myRele.arD = new string[arrayList3.Count];
-                    myRele.arDT1 = new DateTime[arrayList3.Count];
-                    myRele.arDT2 = new DateTime[arrayList3.Count];
-                    myRele.ar_iW = new long[arrayList3.Count];
-                    for (int i = 0; i < arrayList3.Count; i++)
+                    pending.Clear();
+                    pending.TrimToSize();
+                    allDT1.Clear();
+                    allDT1.TrimToSize();
+                    myRele.arD = new string[order.Count];
+                    myRele.arDT1 = new DateTime[order.Count];
+                    myRele.arDT2 = new DateTime[order.Count];
+                    myRele.ar_iW = new long[order.Count];
+                    for (int i = 0; i < order.Count; i++)
                     {
-                        myRele.arD[i] = arD[(int)arrayList3[i]];
-                        myRele.arDT1[i] = array2[(int)arrayList3[i]];
-                        myRele.arDT2[i] = array3[(int)arrayList3[i]];
-                        myRele.ar_iW[i] = array[(int)arrayList3[i]];
+                        myRele.arD[i] = arD[(int)order[i]];
+                        myRele.arDT1[i] = dirDT1[(int)order[i]];
+                        myRele.arDT2[i] = dirDT2[(int)order[i]];
+                        myRele.ar_iW[i] = dir_iW[(int)order[i]];
                     }
                     return true;
                 }
