@@ -3541,9 +3541,9 @@ namespace DB_RMT59
                     FileInfo[] files = directoryInfo.GetFiles();
                     for (int i = 0; i < files.Length; i++)
                         Size += files[i].Length;
-                    foreach (DirectoryInfo directoryInfo2 in directoryInfo.GetDirectories())
+                    foreach (DirectoryInfo subDir in directoryInfo.GetDirectories())
                     {
-                        files = directoryInfo2.GetFiles();
+                        files = subDir.GetFiles();
                         for (int i = 0; i < files.Length; i++)
                             Size += files[i].Length;
                     }
@@ -3580,9 +3580,9 @@ namespace DB_RMT59
                     FileInfo[] files = directoryInfo.GetFiles();
                     for (int i = 0; i < files.Length; i++)
                         Size += files[i].Length;
-                    foreach (DirectoryInfo directoryInfo2 in directoryInfo.GetDirectories())
+                    foreach (DirectoryInfo subDir in directoryInfo.GetDirectories())
                     {
-                        files = directoryInfo2.GetFiles();
+                        files = subDir.GetFiles();
                         for (int i = 0; i < files.Length; i++)
                             Size += files[i].Length;
                     }
@@ -4109,7 +4109,7 @@ namespace DB_RMT59
                 if (DTmax < DTmin)
                     return 0u;
                 FileStream readStream = null;
-                uint num = 0u;
+                uint count = 0u;
                 try
                 {
                     for (int i = 0; i < myPen.ar_iW.Length; i++)
@@ -4119,7 +4119,7 @@ namespace DB_RMT59
                         {
                             string path = myPen.arD[i] + "\\" + myPen.Name + fileextPen;
                             if (File.Exists(path))
-                                num += (uint)Math.Floor((double)(new FileInfo(path).Length / L_pen));
+                                count += (uint)Math.Floor((double)(new FileInfo(path).Length / L_pen));
                         }
                         // The directory starts inside the interval but ends after it, so the
                         // records up to DTmax count, following the ring from the write position.
@@ -4132,11 +4132,11 @@ namespace DB_RMT59
                                 if (GetIndex(readStream, DTmax, -1, myPen.ar_iW[i], L_pen, out long Index))
                                     if (myPen.ar_iW[i] != -1)
                                         if (Index >= myPen.ar_iW[i])
-                                            num += (uint)Math.Floor((double)((Index - myPen.ar_iW[i] + L_pen) / L_pen));
+                                            count += (uint)Math.Floor((double)((Index - myPen.ar_iW[i] + L_pen) / L_pen));
                                         else
-                                            num += (uint)Math.Floor((double)((readStream.Length - myPen.ar_iW[i] + Index + L_pen) / L_pen));
+                                            count += (uint)Math.Floor((double)((readStream.Length - myPen.ar_iW[i] + Index + L_pen) / L_pen));
                                     else
-                                        num += (uint)Math.Floor((double)((Index + L_pen) / L_pen));
+                                        count += (uint)Math.Floor((double)((Index + L_pen) / L_pen));
                                 readStream.Close();
                             }
                         }
@@ -4151,11 +4151,11 @@ namespace DB_RMT59
                                 if (GetIndex(readStream, DTmin, 1, myPen.ar_iW[i], L_pen, out long Index))
                                     if (myPen.ar_iW[i] != -1)
                                         if (Index >= myPen.ar_iW[i])
-                                            num += (uint)Math.Floor((double)((readStream.Length - Index + myPen.ar_iW[i]) / L_pen));
+                                            count += (uint)Math.Floor((double)((readStream.Length - Index + myPen.ar_iW[i]) / L_pen));
                                         else
-                                            num += (uint)Math.Floor((double)((myPen.ar_iW[i] - Index) / L_pen));
+                                            count += (uint)Math.Floor((double)((myPen.ar_iW[i] - Index) / L_pen));
                                     else
-                                        num += (uint)Math.Floor((double)((readStream.Length - Index) / L_pen));
+                                        count += (uint)Math.Floor((double)((readStream.Length - Index) / L_pen));
                                 readStream.Close();
                             }
                         }
@@ -4170,16 +4170,16 @@ namespace DB_RMT59
                                 if (GetIndex(readStream, DTmin, 1, myPen.ar_iW[i], L_pen, out long Index2) && GetIndex(readStream, DTmax, -1, myPen.ar_iW[i], L_pen, out long Index))
                                     if (myPen.ar_iW[i] != -1)
                                         if (Index >= Index2)
-                                            num += (uint)Math.Floor((double)((Index - Index2) / L_pen));
+                                            count += (uint)Math.Floor((double)((Index - Index2) / L_pen));
                                         else
-                                            num += (uint)Math.Floor((double)((readStream.Length - Index2 + Index) / L_pen));
+                                            count += (uint)Math.Floor((double)((readStream.Length - Index2 + Index) / L_pen));
                                     else
-                                        num += (uint)Math.Floor((double)((Index - Index2) / L_pen));
+                                        count += (uint)Math.Floor((double)((Index - Index2) / L_pen));
                                 readStream.Close();
                             }
                         }
                     }
-                    return num;
+                    return count;
                 }
                 catch (Exception)
                 {
@@ -4200,32 +4200,32 @@ namespace DB_RMT59
 		/// <returns></returns>
         private bool CheckDT(FileStream readStream, long k, DateTime DT, out byte r)
         {
-            byte[] array;
+            byte[] stamp;
             lock (this)
             {
                 r = 0;
                 try
                 {
                     readStream.Seek(k, SeekOrigin.Begin);
-                    array = new byte[6];
-                    readStream.Read(array, 0, array.Length);
+                    stamp = new byte[6];
+                    readStream.Read(stamp, 0, stamp.Length);
                     // The record date is compared field by field, from year to minute. r = 2 means
                     // DT is later than the record, r = 1 means it is earlier, and 0 means the
                     // fields are equal.
-                    if (2000 + array[0] != DT.Year)
-                        r = (byte)(Convert.ToByte(DT.Year > 2000 + array[0]) + 1);
-                    if (array[1] != DT.Month && r == 0)
-                        r = (byte)(Convert.ToByte(DT.Month > array[1]) + 1);
-                    if (array[2] != DT.Day && r == 0)
-                        r = (byte)(Convert.ToByte(DT.Day > array[2]) + 1);
-                    if (array[3] != DT.Hour && r == 0)
-                        r = (byte)(Convert.ToByte(DT.Hour > array[3]) + 1);
-                    if (array[4] != DT.Minute && r == 0)
-                        r = (byte)(Convert.ToByte(DT.Minute > array[4]) + 1);
+                    if (2000 + stamp[0] != DT.Year)
+                        r = (byte)(Convert.ToByte(DT.Year > 2000 + stamp[0]) + 1);
+                    if (stamp[1] != DT.Month && r == 0)
+                        r = (byte)(Convert.ToByte(DT.Month > stamp[1]) + 1);
+                    if (stamp[2] != DT.Day && r == 0)
+                        r = (byte)(Convert.ToByte(DT.Day > stamp[2]) + 1);
+                    if (stamp[3] != DT.Hour && r == 0)
+                        r = (byte)(Convert.ToByte(DT.Hour > stamp[3]) + 1);
+                    if (stamp[4] != DT.Minute && r == 0)
+                        r = (byte)(Convert.ToByte(DT.Minute > stamp[4]) + 1);
                     // The seconds comparison does not depend on r, so a seconds difference
                     // overrides the result of the higher fields.
-                    if (array[5] != DT.Second)
-                        r = (byte)(Convert.ToByte(DT.Second > array[5]) + 1);
+                    if (stamp[5] != DT.Second)
+                        r = (byte)(Convert.ToByte(DT.Second > stamp[5]) + 1);
                     return true;
                 }
                 catch (Exception)
