@@ -3782,10 +3782,10 @@ namespace DB_RMT59
                         ((Ust_Class)myPen.Ust[k]).ar_iW = new long[myPen.arD.Length];
                         for (int ii = myPen.arD.Length - 1; ii >= 0; ii--)
                         {
-                            string s = myPen.arD[ii] + "\\" + filenameUst;
-                            if (File.Exists(s))
+                            string path = myPen.arD[ii] + "\\" + filenameUst;
+                            if (File.Exists(path))
                             {
-                                readStream = new FileStream(s, FileMode.Open, FileAccess.Read);
+                                readStream = new FileStream(path, FileMode.Open, FileAccess.Read);
                                 if (ReadSets(readStream, ((Ust_Class)myPen.Ust[k]).Name, ((Ust_Class)myPen.Ust[k]).ParentPen.Name, out float Value, out float Gister, out byte Type, out byte Major, out int TimeOut))
                                 {
                                     ((Ust_Class)myPen.Ust[k]).Value = Value;
@@ -3805,10 +3805,10 @@ namespace DB_RMT59
                         ((Trend_Class)myPen.Trend[l]).ar_iW = new long[myPen.arD.Length];
                         for (int ii = myPen.arD.Length - 1; ii >= 0; ii--)
                         {
-                            string s = myPen.arD[ii] + "\\" + filenameTrend;
-                            if (File.Exists(s))
+                            string path = myPen.arD[ii] + "\\" + filenameTrend;
+                            if (File.Exists(path))
                             {
-                                readStream = new FileStream(s, FileMode.Open, FileAccess.Read);
+                                readStream = new FileStream(path, FileMode.Open, FileAccess.Read);
                                 if (ReadSets(readStream, ((Trend_Class)myPen.Trend[l]).Name, ((Trend_Class)myPen.Trend[l]).ParentPen.Name, out float Value, out byte Type, out int TimeTrend))
                                 {
                                     ((Trend_Class)myPen.Trend[l]).Value = Value;
@@ -3826,10 +3826,10 @@ namespace DB_RMT59
                         for (int ii = 0; ii < myPen.Ust.Count; ii++)
                         {
                             ((Ust_Class)myPen.Ust[ii]).ar_iW[m] = -1L;
-                            string s = myPen.arD[m] + "\\" + myPen.Name + "\\" + ((Ust_Class)myPen.Ust[ii]).Name + fileextUst;
-                            if (File.Exists(s))
+                            string path = myPen.arD[m] + "\\" + myPen.Name + "\\" + ((Ust_Class)myPen.Ust[ii]).Name + fileextUst;
+                            if (File.Exists(path))
                             {
-                                readStream = new FileStream(s, FileMode.Open, FileAccess.Read);
+                                readStream = new FileStream(path, FileMode.Open, FileAccess.Read);
                                 if (readStream != null && readStream.Length >= L_set && GetIndex(readStream, L_set, out long Index))
                                     ((Ust_Class)myPen.Ust[ii]).ar_iW[m] = Index;
                                 readStream?.Close();
@@ -3838,10 +3838,10 @@ namespace DB_RMT59
                         for (int ii = 0; ii < myPen.Trend.Count; ii++)
                         {
                             ((Trend_Class)myPen.Trend[ii]).ar_iW[m] = -1L;
-                            string s = myPen.arD[m] + "\\" + myPen.Name + "\\" + ((Trend_Class)myPen.Trend[ii]).Name + fileextTrend;
-                            if (File.Exists(s))
+                            string path = myPen.arD[m] + "\\" + myPen.Name + "\\" + ((Trend_Class)myPen.Trend[ii]).Name + fileextTrend;
+                            if (File.Exists(path))
                             {
-                                readStream = new FileStream(s, FileMode.Open, FileAccess.Read);
+                                readStream = new FileStream(path, FileMode.Open, FileAccess.Read);
                                 if (readStream != null && readStream.Length >= L_set && GetIndex(readStream, L_set, out long Index))
                                     ((Trend_Class)myPen.Trend[ii]).ar_iW[m] = Index;
                                 readStream?.Close();
