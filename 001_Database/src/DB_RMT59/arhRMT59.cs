@@ -433,11 +433,11 @@ namespace DB_RMT59
                         if (low != iW)
                             high = iW;
                     }
-                    double span = (double)(high - low);
+                    double span = high - low;
                     // The first probe is the last record of the range. When the range length is
                     // not a multiple of L_pen, 8 bytes (L_pen / 2 + 1) are added.
                     long probe = high - L_pen;
-                    if (Math.Floor(span / (double)L_pen) != (double)(span / (double)L_pen))
+                    if (Math.Floor(span / L_pen) != span / L_pen)
                         probe += (int)Math.Floor(L_pen / 2d) + 1;
                     byte cmp = 1;
                     byte code = 0;
@@ -482,7 +482,7 @@ namespace DB_RMT59
                             // Bisection step. Example with L_pen = 15 and a range of 45 bytes: the
                             // half is 22.5, so the probe is low + 22 + 8 = low + 30, a record
                             // start. A 60-byte range gives low + 30 directly.
-                            span = (double)(high - low);
+                            span = high - low;
                             span /= 2d;
                             // The loop stops once the range is under one record wide, leaving probe
                             // at the last offset read.
@@ -520,7 +520,7 @@ namespace DB_RMT59
                     myPen.iD = dir;
                     // Exact mode (0) succeeds only on an exact timestamp match. The other modes
                     // succeed with the nearest record found.
-                    return (byte)0 == cmp || IndexType != 0;
+                    return cmp == 0 || IndexType != 0;
 
                 }
                 catch (Exception)
@@ -562,7 +562,7 @@ namespace DB_RMT59
                         if (!GetIndex(readStream, L_rec, out iW))
                             return false;
                     }
-                    if (iW - L_rec - low >= (long)L_rec)
+                    if (iW - L_rec - low >= L_rec)
                     {
                         if (BreakFlag)
                             return BreakFlag;
@@ -591,7 +591,7 @@ namespace DB_RMT59
                             }
                             return result;
                         }
-                        if (DT_index < DT_first && high - iW >= (long)L_rec)
+                        if (DT_index < DT_first && high - iW >= L_rec)
                         {
                             if (BreakFlag)
                                 return BreakFlag;
@@ -667,10 +667,10 @@ namespace DB_RMT59
                         if (low != iW)
                             high = iW;
                     }
-                    double span = (double)(high - low);
+                    double span = high - low;
                     long probe = high - L_rec;
                     if (Math.Floor(span / L_rec) != span / L_rec)
-                        probe += (int)Math.Floor((double)L_rec / 2.0) + 1;
+                        probe += (int)Math.Floor(L_rec / 2.0) + 1;
                     byte cmp = 1;
                     byte code = 0;
                     // Unlike SetIndex, an exact match on a record with code 190 or 191 keeps the
@@ -699,13 +699,13 @@ namespace DB_RMT59
                         }
                         if (cmp != 0 || code == 190 || code == 191)
                         {
-                            span = (double)(high - low);
+                            span = high - low;
                             span /= 2.0;
                             if (Math.Abs(span) < L_rec)
                                 break;
                             probe = low + (long)Math.Floor(Math.Abs(span));
                             if (Math.Floor(span) != span)
-                                probe += (int)Math.Floor((double)L_rec / 2.0) + 1;
+                                probe += (int)Math.Floor(L_rec / 2.0) + 1;
                         }
                     }
                     switch (cmp)
@@ -738,7 +738,7 @@ namespace DB_RMT59
                     }
                     if (code == 190 || code == 191)
                         return false;
-                    return (byte)0 == cmp || IndexType != 0;
+                    return cmp == 0 || IndexType != 0;
                 }
                 catch (Exception)
                 {
@@ -945,7 +945,7 @@ namespace DB_RMT59
                         if (low != iW)
                             high = iW;
                     }
-                    double span = (double)(high - low);
+                    double span = high - low;
                     long probe = high - L_set;
                     // L_set is 7, so the adjustment is 3 + 1 = 4. Example: a 21-byte range halves
                     // to 10.5, and the probe is low + 10 + 4 = low + 14, the third record.
@@ -986,7 +986,7 @@ namespace DB_RMT59
                         }
                         if (cmp != 0)
                         {
-                            span = (double)(high - low);
+                            span = high - low;
                             span /= 2d;
                             if (Math.Abs(span) < L_set)
                                 break;
@@ -1015,7 +1015,7 @@ namespace DB_RMT59
                     }
                     readStream.Close();
                     mySet.iD = dir;
-                    return (byte)0 == cmp || IndexType != 0;
+                    return cmp == 0 || IndexType != 0;
                 }
                 catch (Exception)
                 {
@@ -1224,7 +1224,7 @@ namespace DB_RMT59
                         if (low != iW)
                             high = iW;
                     }
-                    double span = (double)(high - low);
+                    double span = high - low;
                     long probe = high - L_set;
                     if (Math.Floor(span / L_set) != span / L_set)
                         probe += (int)Math.Floor(3.0) + 1;
@@ -1263,7 +1263,7 @@ namespace DB_RMT59
                         }
                         if (cmp != 0)
                         {
-                            span = (double)(high - low);
+                            span = high - low;
                             span /= 2d;
                             if (Math.Abs(span) < L_set)
                                 break;
@@ -1292,7 +1292,7 @@ namespace DB_RMT59
                     }
                     readStream.Close();
                     mySet.iD = dir;
-                    return (byte)0 == cmp || IndexType != 0;
+                    return cmp == 0 || IndexType != 0;
                 }
                 catch (Exception)
                 {
@@ -1501,7 +1501,7 @@ namespace DB_RMT59
                         if (low != iW)
                             high = iW;
                     }
-                    double span = (double)(high - low);
+                    double span = high - low;
                     long probe = high - L_set;
                     if (Math.Floor(span / L_set) != span / L_set)
                         probe += (int)Math.Floor(3.0) + 1;
@@ -1540,7 +1540,7 @@ namespace DB_RMT59
                         }
                         if (cmp != 0)
                         {
-                            span = (double)(high - low);
+                            span = high - low;
                             span /= 2d;
                             if (Math.Abs(span) < L_set)
                                 break;
@@ -1569,7 +1569,7 @@ namespace DB_RMT59
                     }
                     readStream.Close();
                     mySet.iD = dir;
-                    return (byte)0 == cmp || IndexType != 0;
+                    return cmp == 0 || IndexType != 0;
                 }
                 catch (Exception)
                 {
@@ -1778,7 +1778,7 @@ namespace DB_RMT59
                         if (low != iW)
                             high = iW;
                     }
-                    double span = (double)(high - low);
+                    double span = high - low;
                     long probe = high - L_set;
                     if (Math.Floor(span / L_set) != span / L_set)
                         probe += (int)Math.Floor(3.0) + 1;
@@ -1817,7 +1817,7 @@ namespace DB_RMT59
                         }
                         if (cmp != 0)
                         {
-                            span = (double)(high - low);
+                            span = high - low;
                             span /= 2d;
                             if (Math.Abs(span) < L_set)
                                 break;
@@ -1846,7 +1846,7 @@ namespace DB_RMT59
                     }
                     readStream.Close();
                     mySet.iD = dir;
-                    return (byte)0 == cmp || IndexType != 0;
+                    return cmp == 0 || IndexType != 0;
                 }
                 catch (Exception)
                 {
@@ -1885,10 +1885,10 @@ namespace DB_RMT59
                         return false;
                     if (!GetDT(readStream, low, out DateTime DT))
                         return false;
-                    double span = (double)(high - low);
+                    double span = high - low;
                     long probe = high - L_pen;
                     if (Math.Floor(span / L_pen) != span / L_pen)
-                        probe += (int)Math.Floor((double)L_pen / 2.0) + 1;
+                        probe += (int)Math.Floor(L_pen / 2.0) + 1;
                     // Bisection for the write position: the first record's time is the reference,
                     // and each probe after it replaces the reference and raises the lower bound.
                     byte checkResult = 1;
@@ -1914,13 +1914,13 @@ namespace DB_RMT59
                         // the search, so probe keeps the matched offset.
                         if (checkResult == (byte)0)
                             continue;
-                        span = (double)(high - low);
+                        span = high - low;
                         span /= 2.0;
                         if (Math.Abs(span) < L_pen)
                             break;
                         probe = low + (long)Math.Floor(Math.Abs(span));
                         if (Math.Floor(span) != span)
-                            probe += (int)Math.Floor((double)L_pen / 2.0) + 1;
+                            probe += (int)Math.Floor(L_pen / 2.0) + 1;
                     }
                     readStream.Close();
                     // When the probe was not past the boundary, the write position is taken as the
@@ -1963,10 +1963,10 @@ namespace DB_RMT59
                         return false;
                     if (!GetDT(readStream, low, out DateTime DT))
                         return false;
-                    double span = (double)(high - low);
+                    double span = high - low;
                     long probe = high - L_rec;
                     if (Math.Floor(span / L_rec) != span / L_rec)
-                        probe += (int)Math.Floor((double)L_rec / 2.0) + 1;
+                        probe += (int)Math.Floor(L_rec / 2.0) + 1;
                     byte checkResult = 1;
                     while (checkResult != 0)
                     {
@@ -1989,13 +1989,13 @@ namespace DB_RMT59
                         // Unlike the pen overload, this loop also recomputes the range after an
                         // exact match. It leaves only when the range is under one record wide or
                         // the result is 0.
-                        span = (double)(high - low);
+                        span = high - low;
                         span /= 2.0;
                         if (Math.Abs(span) < L_rec)
                             break;
                         probe = low + (long)Math.Floor(Math.Abs(span));
                         if (Math.Floor(span) != span)
-                            probe += (int)Math.Floor((double)L_rec / 2.0) + 1;
+                            probe += (int)Math.Floor(L_rec / 2.0) + 1;
                     }
                     if (checkResult != 2)
                         Index = probe + L_rec;
@@ -2219,7 +2219,7 @@ namespace DB_RMT59
                         // the error code. A byte that is not a valid date part makes the
                         // constructor throw, and the outer catch then returns false with the
                         // records decoded so far.
-                        DateTime dB_dt = new DateTime(2000 + buf[(first + j - 1) * L_pen], (int)buf[(first + j - 1) * L_pen + 1], (int)buf[(first + j - 1) * L_pen + 2], (int)buf[(first + j - 1) * L_pen + 3], (int)buf[(first + j - 1) * L_pen + 4], (int)buf[(first + j - 1) * L_pen + 5]);
+                        DateTime dB_dt = new DateTime(2000 + buf[(first + j - 1) * L_pen], buf[(first + j - 1) * L_pen + 1], buf[(first + j - 1) * L_pen + 2], buf[(first + j - 1) * L_pen + 3], buf[(first + j - 1) * L_pen + 4], buf[(first + j - 1) * L_pen + 5]);
                         unsafe
                         {
                             // The float is reinterpreted in the machine's byte order, so the file
@@ -2411,7 +2411,7 @@ namespace DB_RMT59
                                 break;
                             // Set, trend, event and relay records are 7 bytes: six date bytes as
                             // in pen records, then one state byte read as a boolean.
-                            DateTime dB_dt = new DateTime(2000 + buf[(first + j - 1) * L_set], (int)buf[(first + j - 1) * L_set + 1], (int)buf[(first + j - 1) * L_set + 2], (int)buf[(first + j - 1) * L_set + 3], (int)buf[(first + j - 1) * L_set + 4], (int)buf[(first + j - 1) * L_set + 5]);
+                            DateTime dB_dt = new DateTime(2000 + buf[(first + j - 1) * L_set], buf[(first + j - 1) * L_set + 1], buf[(first + j - 1) * L_set + 2], buf[(first + j - 1) * L_set + 3], buf[(first + j - 1) * L_set + 4], buf[(first + j - 1) * L_set + 5]);
                             byte sd_value = buf[(first + j - 1) * L_set + 6];
                             // A record with a bad date is skipped and readCount is lowered, so the count
                             // no longer matches the records added.
@@ -2599,7 +2599,7 @@ namespace DB_RMT59
                     {
                         if (BreakFlag)
                             break;
-                        DateTime dB_dt = new DateTime(2000 + buf[(first + j - 1) * L_set], (int)buf[(first + j - 1) * L_set + 1], (int)buf[(first + j - 1) * L_set + 2], (int)buf[(first + j - 1) * L_set + 3], (int)buf[(first + j - 1) * L_set + 4], (int)buf[(first + j - 1) * L_set + 5]);
+                        DateTime dB_dt = new DateTime(2000 + buf[(first + j - 1) * L_set], buf[(first + j - 1) * L_set + 1], buf[(first + j - 1) * L_set + 2], buf[(first + j - 1) * L_set + 3], buf[(first + j - 1) * L_set + 4], buf[(first + j - 1) * L_set + 5]);
                         byte sd_value = buf[(first + j - 1) * L_set + 6];
                         arDB_db.Add(new DB.SetData(dB_dt, Convert.ToBoolean(sd_value)));
                     }
@@ -2775,7 +2775,7 @@ namespace DB_RMT59
                     {
                         if (BreakFlag)
                             break;
-                        DateTime dB_dt = new DateTime(2000 + buf[(first + j - 1) * L_set], (int)buf[(first + j - 1) * L_set + 1], (int)buf[(first + j - 1) * L_set + 2], (int)buf[(first + j - 1) * L_set + 3], (int)buf[(first + j - 1) * L_set + 4], (int)buf[(first + j - 1) * L_set + 5]);
+                        DateTime dB_dt = new DateTime(2000 + buf[(first + j - 1) * L_set], buf[(first + j - 1) * L_set + 1], buf[(first + j - 1) * L_set + 2], buf[(first + j - 1) * L_set + 3], buf[(first + j - 1) * L_set + 4], buf[(first + j - 1) * L_set + 5]);
                         byte sd_value = buf[(first + j - 1) * L_set + 6];
                         arDB_db.Add(new DB.SetData(dB_dt, Convert.ToBoolean(sd_value)));
                     }
@@ -2951,7 +2951,7 @@ namespace DB_RMT59
                     {
                         if (BreakFlag)
                             break;
-                        DateTime dB_dt = new DateTime(2000 + buf[(first + j - 1) * L_set], (int)buf[(first + j - 1) * L_set + 1], (int)buf[(first + j - 1) * L_set + 2], (int)buf[(first + j - 1) * L_set + 3], (int)buf[(first + j - 1) * L_set + 4], (int)buf[(first + j - 1) * L_set + 5]);
+                        DateTime dB_dt = new DateTime(2000 + buf[(first + j - 1) * L_set], buf[(first + j - 1) * L_set + 1], buf[(first + j - 1) * L_set + 2], buf[(first + j - 1) * L_set + 3], buf[(first + j - 1) * L_set + 4], buf[(first + j - 1) * L_set + 5]);
                         byte sd_value = buf[(first + j - 1) * L_set + 6];
                         arDB_db.Add(new DB.SetData(dB_dt, Convert.ToBoolean(sd_value)));
                     }
@@ -3443,7 +3443,7 @@ namespace DB_RMT59
                                     return BreakFlag;
                                 }
                                 readStream.Read(rec, 0, rec.Length);
-                                DateTime value_DT = new DateTime(2000 + rec[0], (int)rec[1], (int)rec[2], (int)rec[3], (int)rec[4], (int)rec[5]);
+                                DateTime value_DT = new DateTime(2000 + rec[0], rec[1], rec[2], rec[3], rec[4], rec[5]);
                                 if (DT_finish != DateTime.MinValue && value_DT > DT_finish)
                                 {
                                     readStream.Close();
@@ -3459,7 +3459,7 @@ namespace DB_RMT59
                                 if (value >= Value_start && value <= Value_finish)
                                 {
                                     byte code = rec[14];
-                                    if ((code == Err && Err == (byte)0) || (code > 0 && Err == 1 && code != 190 && code != 191))
+                                    if ((code == Err && Err == 0) || (code > 0 && Err == 1 && code != 190 && code != 191))
                                     {
                                         PD.DT = value_DT;
                                         PD.Value = value;
