@@ -950,7 +950,7 @@ namespace DB_RMT59
                     // L_set is 7, so the adjustment is 3 + 1 = 4. Example: a 21-byte range halves
                     // to 10.5, and the probe is low + 10 + 4 = low + 14, the third record.
                     if (Math.Floor(span / L_set) != span / L_set)
-                        probe += (int)Math.Floor(3.0) + 1;
+                        probe += (int)Math.Floor(L_set / 2d) + 1;
                     byte cmp = 1;
                     byte code = 0;
                     while (cmp != 0)
@@ -992,7 +992,7 @@ namespace DB_RMT59
                                 break;
                             probe = low + (long)Math.Floor(Math.Abs(span));
                             if (Math.Floor(span) != span)
-                                probe += (int)Math.Floor(3.0) + 1;
+                                probe += (int)Math.Floor(L_set / 2d) + 1;
                         }
                     }
                     switch (cmp)
@@ -1227,7 +1227,7 @@ namespace DB_RMT59
                     double span = high - low;
                     long probe = high - L_set;
                     if (Math.Floor(span / L_set) != span / L_set)
-                        probe += (int)Math.Floor(3.0) + 1;
+                        probe += (int)Math.Floor(L_set / 2d) + 1;
                     byte cmp = 1;
                     byte code = 0;
                     while (cmp != 0)
@@ -1269,7 +1269,7 @@ namespace DB_RMT59
                                 break;
                             probe = low + (long)Math.Floor(Math.Abs(span));
                             if (Math.Floor(span) != span)
-                                probe += (int)Math.Floor(3.0) + 1;
+                                probe += (int)Math.Floor(L_set / 2d) + 1;
                         }
                     }
                     switch (cmp)
@@ -1504,7 +1504,7 @@ namespace DB_RMT59
                     double span = high - low;
                     long probe = high - L_set;
                     if (Math.Floor(span / L_set) != span / L_set)
-                        probe += (int)Math.Floor(3.0) + 1;
+                        probe += (int)Math.Floor(L_set / 2d) + 1;
                     byte cmp = 1;
                     byte code = 0;
                     while (cmp != 0)
@@ -1546,7 +1546,7 @@ namespace DB_RMT59
                                 break;
                             probe = low + (long)Math.Floor(Math.Abs(span));
                             if (Math.Floor(span) != span)
-                                probe += (int)Math.Floor(3.0) + 1;
+                                probe += (int)Math.Floor(L_set / 2d) + 1;
                         }
                     }
                     switch (cmp)
@@ -1781,7 +1781,7 @@ namespace DB_RMT59
                     double span = high - low;
                     long probe = high - L_set;
                     if (Math.Floor(span / L_set) != span / L_set)
-                        probe += (int)Math.Floor(3.0) + 1;
+                        probe += (int)Math.Floor(L_set / 2d) + 1;
                     byte cmp = 1;
                     byte code = 0;
                     while (cmp != 0)
@@ -1823,7 +1823,7 @@ namespace DB_RMT59
                                 break;
                             probe = low + (long)Math.Floor(Math.Abs(span));
                             if (Math.Floor(span) != span)
-                                probe += (int)Math.Floor(3.0) + 1;
+                                probe += (int)Math.Floor(L_set / 2d) + 1;
                         }
                     }
                     switch (cmp)
