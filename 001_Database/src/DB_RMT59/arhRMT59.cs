@@ -2077,17 +2077,17 @@ namespace DB_RMT59
                                 if (myPen.iR < myPen.iW)
                                 {
                                     if (myPen.iR + (Count - 1 - readCount) * L_pen > myPen.iW)
-                                        firstCount = (long)Math.Floor((double)((myPen.iW - myPen.iR) / L_pen));
+                                        firstCount = (myPen.iW - myPen.iR) / L_pen;
                                 }
                                 else if (myPen.iR + (Count - 1 - readCount) * L_pen > readStream.Length)
                                 {
                                     // Read position at or after the write position: read to the
                                     // end of the file, then take the remainder from offset 0, but
                                     // never past the write position.
-                                    firstCount = (long)Math.Floor((double)((readStream.Length - myPen.iR) / L_pen));
+                                    firstCount = (readStream.Length - myPen.iR) / L_pen;
                                     wrapCount = Count - readCount - firstCount;
                                     if (wrapCount * L_pen > myPen.iW)
-                                        wrapCount = (long)Math.Floor((double)(myPen.iW / L_pen));
+                                        wrapCount = myPen.iW / L_pen;
                                 }
                                 readStream.Seek(myPen.iR, SeekOrigin.Begin);
                             }
@@ -2109,13 +2109,13 @@ namespace DB_RMT59
                                         firstCount = myPen.iR / L_pen + 1;
                                         wrapCount = Math.Abs(Count + readCount) - firstCount;
                                         if (readStream.Length - wrapCount * L_pen < myPen.iW)
-                                            wrapCount = (long)Math.Floor((double)((readStream.Length - myPen.iW) / L_pen));
+                                            wrapCount = (readStream.Length - myPen.iW) / L_pen;
                                         wrapPos = readStream.Length - wrapCount * L_pen;
                                     }
                                 }
                                 else if (firstCount * L_pen > myPen.iR - myPen.iW)
                                 {
-                                    firstCount = (long)Math.Floor((double)((myPen.iR - myPen.iW) / L_pen));
+                                    firstCount = (myPen.iR - myPen.iW) / L_pen;
                                     start = myPen.iW;
                                 }
                                 else
@@ -2298,7 +2298,7 @@ namespace DB_RMT59
                                 if (mySet.iR < mySet.iW)
                                 {
                                     if (mySet.iR + (Count - 1 - readCount) * L_set > mySet.iW)
-                                        firstCount = (long)Math.Floor((double)((mySet.iW - mySet.iR) / L_set));
+                                        firstCount = (mySet.iW - mySet.iR) / L_set;
                                 }
                                 else if (mySet.iR == mySet.iW && mySet.iW == readStream.Length)
                                 {
@@ -2307,10 +2307,10 @@ namespace DB_RMT59
                                 }
                                 else if (mySet.iR + (Count - 1 - readCount) * L_set > readStream.Length)
                                 {
-                                    firstCount = (long)Math.Floor((double)((readStream.Length - mySet.iR) / L_set));
+                                    firstCount = (readStream.Length - mySet.iR) / L_set;
                                     wrapCount = Count - readCount - firstCount;
                                     if (wrapCount * L_set > mySet.iW)
-                                        wrapCount = (long)Math.Floor((double)(mySet.iW / L_set));
+                                        wrapCount = mySet.iW / L_set;
                                 }
                                 readStream.Seek(mySet.iR, SeekOrigin.Begin);
                             }
@@ -2326,13 +2326,13 @@ namespace DB_RMT59
                                         firstCount = mySet.iR / L_set + 1;
                                         wrapCount = Math.Abs(Count + readCount) - firstCount;
                                         if (readStream.Length - wrapCount * L_set < mySet.iW)
-                                            wrapCount = (long)Math.Floor((double)((readStream.Length - mySet.iW) / L_set));
+                                            wrapCount = (readStream.Length - mySet.iW) / L_set;
                                         wrapPos = readStream.Length - wrapCount * L_set;
                                     }
                                 }
                                 else if (firstCount * L_set > mySet.iR - mySet.iW)
                                 {
-                                    firstCount = (long)Math.Floor((double)((mySet.iR - mySet.iW) / L_set));
+                                    firstCount = (mySet.iR - mySet.iW) / L_set;
                                     start = mySet.iW;
                                 }
                                 else
@@ -2490,7 +2490,7 @@ namespace DB_RMT59
                                 if (mySet.iR < mySet.iW)
                                 {
                                     if (mySet.iR + (Count - 1 - readCount) * L_set > mySet.iW)
-                                        firstCount = (long)Math.Floor((double)((mySet.iW - mySet.iR) / L_set));
+                                        firstCount = (mySet.iW - mySet.iR) / L_set;
                                 }
                                 else if (mySet.iR == mySet.iW && mySet.iW == readStream.Length)
                                 {
@@ -2499,10 +2499,10 @@ namespace DB_RMT59
                                 }
                                 else if (mySet.iR + (Count - 1 - readCount) * L_set > readStream.Length)
                                 {
-                                    firstCount = (long)Math.Floor((double)((readStream.Length - mySet.iR) / L_set));
+                                    firstCount = (readStream.Length - mySet.iR) / L_set;
                                     wrapCount = Count - readCount - firstCount;
                                     if (wrapCount * L_set > mySet.iW)
-                                        wrapCount = (long)Math.Floor((double)(mySet.iW / L_set));
+                                        wrapCount = mySet.iW / L_set;
                                 }
                                 readStream.Seek(mySet.iR, SeekOrigin.Begin);
                             }
@@ -2518,13 +2518,13 @@ namespace DB_RMT59
                                         firstCount = mySet.iR / L_set + 1;
                                         wrapCount = Math.Abs(Count + readCount) - firstCount;
                                         if (readStream.Length - wrapCount * L_set < mySet.iW)
-                                            wrapCount = (long)Math.Floor((double)((readStream.Length - mySet.iW) / L_set));
+                                            wrapCount = (readStream.Length - mySet.iW) / L_set;
                                         wrapPos = readStream.Length - wrapCount * L_set;
                                     }
                                 }
                                 else if (firstCount * L_set > mySet.iR - mySet.iW)
                                 {
-                                    firstCount = (long)Math.Floor((double)((mySet.iR - mySet.iW) / L_set));
+                                    firstCount = (mySet.iR - mySet.iW) / L_set;
                                     start = mySet.iW;
                                 }
                                 else
@@ -2671,14 +2671,14 @@ namespace DB_RMT59
                                 if (mySet.iR < mySet.iW)
                                 {
                                     if (mySet.iR + (Count - 1 - readCount) * L_set > mySet.iW)
-                                        firstCount = (long)Math.Floor((double)((mySet.iW - mySet.iR) / L_set));
+                                        firstCount = (mySet.iW - mySet.iR) / L_set;
                                 }
                                 else if (mySet.iR + (Count - 1 - readCount) * L_set > readStream.Length)
                                 {
-                                    firstCount = (long)Math.Floor((double)((readStream.Length - mySet.iR) / L_set));
+                                    firstCount = (readStream.Length - mySet.iR) / L_set;
                                     wrapCount = Count - readCount - firstCount;
                                     if (wrapCount * L_set > mySet.iW)
-                                        wrapCount = (long)Math.Floor((double)(mySet.iW / L_set));
+                                        wrapCount = mySet.iW / L_set;
                                 }
                                 readStream.Seek(mySet.iR, SeekOrigin.Begin);
                             }
@@ -2694,13 +2694,13 @@ namespace DB_RMT59
                                         firstCount = mySet.iR / L_set + 1;
                                         wrapCount = Math.Abs(Count + readCount) - firstCount;
                                         if (readStream.Length - wrapCount * L_set < mySet.iW)
-                                            wrapCount = (long)Math.Floor((double)((readStream.Length - mySet.iW) / L_set));
+                                            wrapCount = (readStream.Length - mySet.iW) / L_set;
                                         wrapPos = readStream.Length - wrapCount * L_set;
                                     }
                                 }
                                 else if (firstCount * L_set > mySet.iR - mySet.iW)
                                 {
-                                    firstCount = (long)Math.Floor((double)((mySet.iR - mySet.iW) / L_set));
+                                    firstCount = (mySet.iR - mySet.iW) / L_set;
                                     start = mySet.iW;
                                 }
                                 else
@@ -2847,14 +2847,14 @@ namespace DB_RMT59
                                 if (mySet.iR < mySet.iW)
                                 {
                                     if (mySet.iR + (Count - 1 - readCount) * L_set > mySet.iW)
-                                        firstCount = (long)Math.Floor((double)((mySet.iW - mySet.iR) / L_set));
+                                        firstCount = (mySet.iW - mySet.iR) / L_set;
                                 }
                                 else if (mySet.iR + (Count - 1 - readCount) * L_set > readStream.Length)
                                 {
-                                    firstCount = (long)Math.Floor((double)((readStream.Length - mySet.iR) / L_set));
+                                    firstCount = (readStream.Length - mySet.iR) / L_set;
                                     wrapCount = Count - readCount - firstCount;
                                     if (wrapCount * L_set > mySet.iW)
-                                        wrapCount = (long)Math.Floor((double)(mySet.iW / L_set));
+                                        wrapCount = mySet.iW / L_set;
                                 }
                                 readStream.Seek(mySet.iR, SeekOrigin.Begin);
                             }
@@ -2870,13 +2870,13 @@ namespace DB_RMT59
                                         firstCount = mySet.iR / L_set + 1;
                                         wrapCount = Math.Abs(Count + readCount) - firstCount;
                                         if (readStream.Length - wrapCount * L_set < mySet.iW)
-                                            wrapCount = (long)Math.Floor((double)((readStream.Length - mySet.iW) / L_set));
+                                            wrapCount = (readStream.Length - mySet.iW) / L_set;
                                         wrapPos = readStream.Length - wrapCount * L_set;
                                     }
                                 }
                                 else if (firstCount * L_set > mySet.iR - mySet.iW)
                                 {
-                                    firstCount = (long)Math.Floor((double)((mySet.iR - mySet.iW) / L_set));
+                                    firstCount = (mySet.iR - mySet.iW) / L_set;
                                     start = mySet.iW;
                                 }
                                 else
@@ -3698,7 +3698,7 @@ namespace DB_RMT59
                                 if (ok)
                                     ok = GetDT(readStream, lastPos, out lastDT);
                                 if (ok)
-                                    count = (long)Math.Floor((double)(readStream.Length / L_pen));
+                                    count = readStream.Length / L_pen;
                                 if (ok)
                                 {
                                     if (startTime == DateTime.MinValue || startTime > firstDT)
@@ -3914,7 +3914,7 @@ namespace DB_RMT59
                                 if (ok)
                                     ok = GetDT(readStream, lastPos, out lastDT);
                                 if (ok)
-                                    count = (long)Math.Floor((double)(readStream.Length / L_set));
+                                    count = readStream.Length / L_set;
                                 if (ok)
                                 {
                                     if (startTime == DateTime.MinValue || startTime > firstDT)
@@ -4032,7 +4032,7 @@ namespace DB_RMT59
                                 if (ok)
                                     ok = GetDT(readStream, lastPos, out lastDT);
                                 if (ok)
-                                    count = (long)Math.Floor((double)(readStream.Length / L_set));
+                                    count = readStream.Length / L_set;
                                 if (ok)
                                 {
                                     if (startTime == DateTime.MinValue || startTime > firstDT)
