@@ -3006,7 +3006,7 @@ namespace DB_RMT59
                     if (line != null)
                         strRazm = line.Trim();
                     streamReader?.Close();
-                    return !(null == line);
+                    return line != null;
                 }
                 catch (Exception)
                 {
@@ -3118,7 +3118,7 @@ namespace DB_RMT59
                             streamReader.ReadLine();
                     }
                     streamReader?.Close();
-                    return !(null == line);
+                    return line != null;
                 }
                 catch (Exception)
                 {
@@ -3201,7 +3201,7 @@ namespace DB_RMT59
                             streamReader.ReadLine();
                     }
                     streamReader?.Close();
-                    return !(null == line);
+                    return line != null;
                 }
                 catch (Exception)
                 {
