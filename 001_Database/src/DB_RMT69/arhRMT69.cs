@@ -55,24 +55,24 @@ namespace DB_RMT69
 		/// </summary>
 		public DBTree.Device_Variables AddArhive(string SelectedPath)
 		{
-			int i = 0;
-			string s = SelectedPath + @"\DB"; Name = s;
+			int slash = 0;
+			string dbPath = SelectedPath + @"\DB"; Name = dbPath;
 			try
 			{
-				if (!Directory.Exists(s)) return null;
-				arD = Directory.GetDirectories(s);
+				if (!Directory.Exists(dbPath)) return null;
+				arD = Directory.GetDirectories(dbPath);
 				if (arD.Length == 0) return null;
 				Array.Sort(arD);
 				DBTree.Device_Variables myDevice = new DBTree.Device_Variables("111");
-				string s3 = ""; string s2 = "";
+				string dirName = ""; string parentName = "";
 				// The device name is made of the last two path parts. "C:\data\plant\rec1" gives
 				// "plant - rec1".
-				i = SelectedPath.LastIndexOf(@"\");
-				if (Name.Length > i + 1) s3 = SelectedPath.Substring(i + 1);
-				s2 = SelectedPath.Substring(0, i);
-				i = s2.LastIndexOf(@"\");
-				if (s2.Length > i + 1) s2 = s2.Substring(i + 1);
-				myDevice.Name = s2 + " - " + s3;
+				slash = SelectedPath.LastIndexOf(@"\");
+				if (Name.Length > slash + 1) dirName = SelectedPath.Substring(slash + 1);
+				parentName = SelectedPath.Substring(0, slash);
+				slash = parentName.LastIndexOf(@"\");
+				if (parentName.Length > slash + 1) parentName = parentName.Substring(slash + 1);
+				myDevice.Name = parentName + " - " + dirName;
 				DBTree.Pen_Class myPen = null;
 				for (int j = 0; j < ChanCount; j++) myPen = myDevice.AddPen("Канал " + Convert.ToString(j + 1));
 				for (int j = 0; j < TrendCount; j++) myPen = myDevice.AddPen("Тренд " + Convert.ToString(j + 1));
