@@ -208,10 +208,10 @@ namespace DB_RMT69
 
 					if (j == -1 || t == -1) return false;
 
-					string s4 = myPen.arD[j] + @"\" + arFN[t];
-					if (!File.Exists(s4)) return false;
+					string path = myPen.arD[j] + @"\" + arFN[t];
+					if (!File.Exists(path)) return false;
 
-					readStream = new FileStream(s4, FileMode.Open, FileAccess.Read);
+					readStream = new FileStream(path, FileMode.Open, FileAccess.Read);
 					if (readStream == null) return false;
 					if (BreakFlag)
 					{
@@ -524,10 +524,10 @@ namespace DB_RMT69
 
 					if (j == -1 || t == -1) return false;
 
-					string s4 = myPen.arD[j] + @"\" + arFN[t];
-					if (!File.Exists(s4)) return false;
+					string path = myPen.arD[j] + @"\" + arFN[t];
+					if (!File.Exists(path)) return false;
 
-					readStream = new FileStream(s4, FileMode.Open, FileAccess.Read);
+					readStream = new FileStream(path, FileMode.Open, FileAccess.Read);
 					if (readStream == null) return false;
 					if (BreakFlag)
 					{
@@ -612,10 +612,10 @@ namespace DB_RMT69
 
 					if (j == -1 || t == -1) return false;
 
-					string s4 = myPen.arD[j] + @"\" + arFN[t];
-					if (!File.Exists(s4)) return false;
+					string path = myPen.arD[j] + @"\" + arFN[t];
+					if (!File.Exists(path)) return false;
 
-					readStream = new FileStream(s4, FileMode.Open, FileAccess.Read);
+					readStream = new FileStream(path, FileMode.Open, FileAccess.Read);
 					if (readStream == null) return false;
 					if (BreakFlag)
 					{
@@ -731,10 +731,10 @@ namespace DB_RMT69
 					if (Count < 0) SearchDT = DateTime.MaxValue;
 					if (myPen.iR >= 0 && myPen.iW >= 0 && myPen.iW < arFN.Length)
 					{
-						string s = arD[t] + @"\" + arFN[myPen.iW];
-						if (File.Exists(s))
+						string path = arD[t] + @"\" + arFN[myPen.iW];
+						if (File.Exists(path))
 						{
-							readStream = new FileStream(s, FileMode.Open, FileAccess.Read);
+							readStream = new FileStream(path, FileMode.Open, FileAccess.Read);
 							if (readStream != null)
 							{
 								if (myPen.iR <= readStream.Length)
@@ -760,14 +760,14 @@ namespace DB_RMT69
 
 							if (myPen.iW < 0 || myPen.iW >= arFN.Length) return false;
 
-							string s = arD[t] + @"\" + arFN[myPen.iW];
+							string path = arD[t] + @"\" + arFN[myPen.iW];
 
 							// Forward pass: reads files in time order. Within a directory the two
 							// files can take turns, and the switch logic below decides which file
 							// or which next directory holds the records right after SearchDT.
-							if (File.Exists(s) && SearchDT < arDT2[myPen.iW][t])
+							if (File.Exists(path) && SearchDT < arDT2[myPen.iW][t])
 							{
-								readStream = new FileStream(s, FileMode.Open, FileAccess.Read);
+								readStream = new FileStream(path, FileMode.Open, FileAccess.Read);
 								if (readStream == null) { arDB = arDB_local; return false; }
 
 								if (myPen.iR > readStream.Length || myPen.iR < 0)
@@ -930,13 +930,13 @@ namespace DB_RMT69
 
 							if (myPen.iW < 0 || myPen.iW >= arFN.Length) return false;
 
-							string s = arD[t] + @"\" + arFN[myPen.iW];
+							string path = arD[t] + @"\" + arFN[myPen.iW];
 
 							// Backward pass: a file is used only if it has records before SearchDT
 							// and ends after arDT0, the end of the preceding directory.
-							if (File.Exists(s) && SearchDT > arDT1[myPen.iW][t] && arDT0[t] < arDT2[myPen.iW][t])
+							if (File.Exists(path) && SearchDT > arDT1[myPen.iW][t] && arDT0[t] < arDT2[myPen.iW][t])
 							{
-								readStream = new FileStream(s, FileMode.Open, FileAccess.Read);
+								readStream = new FileStream(path, FileMode.Open, FileAccess.Read);
 								if (readStream == null) { arDB = arDB_local; return false; }
 
 								if (myPen.iR > readStream.Length || myPen.iR < 0)
@@ -1247,10 +1247,10 @@ namespace DB_RMT69
 					if (Count < 0) SearchDT = DateTime.MaxValue;
 					if (myPen.iR >= 0 && myPen.iW >= 0 && myPen.iW < arFN.Length)
 					{
-						string s = arD[t] + @"\" + arFN[myPen.iW];
-						if (File.Exists(s))
+						string path = arD[t] + @"\" + arFN[myPen.iW];
+						if (File.Exists(path))
 						{
-							readStream = new FileStream(s, FileMode.Open, FileAccess.Read);
+							readStream = new FileStream(path, FileMode.Open, FileAccess.Read);
 							if (readStream != null)
 							{
 								if (myPen.iR <= readStream.Length)
@@ -1276,11 +1276,11 @@ namespace DB_RMT69
 
 							if (myPen.iW < 0 || myPen.iW >= arFN.Length) return false;
 
-							string s = arD[t] + @"\" + arFN[myPen.iW];
+							string path = arD[t] + @"\" + arFN[myPen.iW];
 
-							if (File.Exists(s) && SearchDT < arDT2[myPen.iW][t])
+							if (File.Exists(path) && SearchDT < arDT2[myPen.iW][t])
 							{
-								readStream = new FileStream(s, FileMode.Open, FileAccess.Read);
+								readStream = new FileStream(path, FileMode.Open, FileAccess.Read);
 								if (readStream == null) { arDB = arDB_local; return false; }
 
 								if (myPen.iR > readStream.Length || myPen.iR < 0)
@@ -1420,11 +1420,11 @@ namespace DB_RMT69
 
 							if (myPen.iW < 0 || myPen.iW >= arFN.Length) return false;
 
-							string s = arD[t] + @"\" + arFN[myPen.iW];
+							string path = arD[t] + @"\" + arFN[myPen.iW];
 
-							if (File.Exists(s) && SearchDT > arDT1[myPen.iW][t] && arDT0[t] < arDT2[myPen.iW][t])
+							if (File.Exists(path) && SearchDT > arDT1[myPen.iW][t] && arDT0[t] < arDT2[myPen.iW][t])
 							{
-								readStream = new FileStream(s, FileMode.Open, FileAccess.Read);
+								readStream = new FileStream(path, FileMode.Open, FileAccess.Read);
 								if (readStream == null) { arDB = arDB_local; return false; }
 
 								if (myPen.iR > readStream.Length || myPen.iR < 0)
@@ -1702,10 +1702,10 @@ namespace DB_RMT69
 					if (Count < 0) SearchDT = DateTime.MaxValue;
 					if (myPen.iR >= 0 && myPen.iW >= 0 && myPen.iW < arFN.Length)
 					{
-						string s = arD[t] + @"\" + arFN[myPen.iW];
-						if (File.Exists(s))
+						string path = arD[t] + @"\" + arFN[myPen.iW];
+						if (File.Exists(path))
 						{
-							readStream = new FileStream(s, FileMode.Open, FileAccess.Read);
+							readStream = new FileStream(path, FileMode.Open, FileAccess.Read);
 							if (readStream != null)
 							{
 								if (myPen.iR <= readStream.Length)
@@ -1731,11 +1731,11 @@ namespace DB_RMT69
 
 							if (myPen.iW < 0 || myPen.iW >= arFN.Length) return false;
 
-							string s = arD[t] + @"\" + arFN[myPen.iW];
+							string path = arD[t] + @"\" + arFN[myPen.iW];
 
-							if (File.Exists(s) && SearchDT < arDT2[myPen.iW][t])
+							if (File.Exists(path) && SearchDT < arDT2[myPen.iW][t])
 							{
-								readStream = new FileStream(s, FileMode.Open, FileAccess.Read);
+								readStream = new FileStream(path, FileMode.Open, FileAccess.Read);
 								if (readStream == null) { arDB = arDB_local; return false; }
 
 								if (myPen.iR > readStream.Length || myPen.iR < 0)
@@ -1875,11 +1875,11 @@ namespace DB_RMT69
 
 							if (myPen.iW < 0 || myPen.iW >= arFN.Length) return false;
 
-							string s = arD[t] + @"\" + arFN[myPen.iW];
+							string path = arD[t] + @"\" + arFN[myPen.iW];
 
-							if (File.Exists(s) && SearchDT > arDT1[myPen.iW][t] && arDT0[t] < arDT2[myPen.iW][t])
+							if (File.Exists(path) && SearchDT > arDT1[myPen.iW][t] && arDT0[t] < arDT2[myPen.iW][t])
 							{
-								readStream = new FileStream(s, FileMode.Open, FileAccess.Read);
+								readStream = new FileStream(path, FileMode.Open, FileAccess.Read);
 								if (readStream == null) { arDB = arDB_local; return false; }
 
 								if (myPen.iR > readStream.Length || myPen.iR < 0)
@@ -2185,11 +2185,11 @@ namespace DB_RMT69
 									//Если нашли в данном файле (i_T+j) необходимую дату (гдето между ними)
 									if (DT_start <= arDT2[j][i1])
 									{
-										string s4 = arD[i1] + @"\" + arFN[j];
-										if (File.Exists(s4))
+										string path = arD[i1] + @"\" + arFN[j];
+										if (File.Exists(path))
 										{
 											//А тут ищем точный Индекс для DT_start
-											readStream = new FileStream(s4, FileMode.Open, FileAccess.Read);
+											readStream = new FileStream(path, FileMode.Open, FileAccess.Read);
 											if (GetIndex(readStream, DT_start, 1, ar_iW[j][i1], out iSS))
 											{
 												readStream.Close();
@@ -2215,8 +2215,8 @@ namespace DB_RMT69
 								for (int m = arFN.Length - 1; m >= 0; m--)
 									if (ar_iW[m][j] >= 0 && ar_iW[m][j] != -1)
 									{
-										string s4 = arD[j] + @"\" + arFN[m];
-										if (File.Exists(s4))
+										string path = arD[j] + @"\" + arFN[m];
+										if (File.Exists(path))
 										{
 											iSS = L_title; iSS1 = j; sS = m;
 											break;
@@ -2238,8 +2238,8 @@ namespace DB_RMT69
 									if (ar_iW[j][i2] >= 0)
 										if (ar_iW[j][i2] != -1)
 										{
-											string s4 = arD[i2] + @"\" + arFN[j];
-											if (File.Exists(s4))
+											string path = arD[i2] + @"\" + arFN[j];
+											if (File.Exists(path))
 											{
 												iFF = ar_iW[j][i2]; iFF1 = i2; sF = j;
 												break;
@@ -2261,10 +2261,10 @@ namespace DB_RMT69
 									if (ar_iW[j][i2] >= 0)
 										if (DT_finish >= myPen.arDT1[i2] && DT_finish <= myPen.arDT2[i2])
 										{
-											string s4 = arD[i2] + @"\" + arFN[j];
-											if (File.Exists(s4))
+											string path = arD[i2] + @"\" + arFN[j];
+											if (File.Exists(path))
 											{
-												readStream = new FileStream(s4, FileMode.Open, FileAccess.Read);
+												readStream = new FileStream(path, FileMode.Open, FileAccess.Read);
 												if (GetIndex(readStream, DT_finish, -1, ar_iW[j][i2], out iFF))
 												{
 													readStream.Close();
@@ -2334,10 +2334,10 @@ namespace DB_RMT69
 					byte rc = (byte)(Convert.ToByte(myPen.Name.Substring(6, myPen.Name.Length - 6)) - 1 + tt1);
 					while (br == false)
 					{
-						string s4 = myPen.arD[iDS] + @"\" + arFN[iT];
-						if (File.Exists(s4))
+						string path = myPen.arD[iDS] + @"\" + arFN[iT];
+						if (File.Exists(path))
 						{
-							readStream = new FileStream(s4, FileMode.Open, FileAccess.Read);
+							readStream = new FileStream(path, FileMode.Open, FileAccess.Read);
 							readStream.Seek(iS, SeekOrigin.Begin);
 							// Ends this file after its cached newest-record offset.
 							while (br == false && iS <= ar_iW[iT][iDS])
@@ -2458,8 +2458,8 @@ namespace DB_RMT69
 				try
 				{
 					// Both branches use sName as given.
-					string s; if (Old) s = sName; else s = sName;
-					DirectoryInfo di = new DirectoryInfo(s);
+					string path; if (Old) path = sName; else path = sName;
+					DirectoryInfo di = new DirectoryInfo(path);
 					if (!di.Exists) return true;
 					FileInfo[] files = di.GetFiles();
 					for (int i = 0; i < files.Length; i++)
@@ -2539,12 +2539,12 @@ namespace DB_RMT69
 							arDT1_t1[t][i] = DateTime.MaxValue;
 							arDT2_t1[t][i] = DateTime.MinValue;
 							//Корневой файл
-							string s4 = ar1[i] + @"\" + arFN[t];
+							string path = ar1[i] + @"\" + arFN[t];
 
 							//Если файл существует, то ищем Мин и Макс
-							if (File.Exists(s4))
+							if (File.Exists(path))
 							{
-								readStream = new FileStream(s4, FileMode.Open, FileAccess.Read);
+								readStream = new FileStream(path, FileMode.Open, FileAccess.Read);
 								//Согласно задания новая версия rmt файл не создает если нет хоть одной записи
 								if (readStream != null && readStream.Length >= L_KS * L_page)
 								{
@@ -2662,10 +2662,10 @@ namespace DB_RMT69
 								{
 									case 0:
 										{
-											string s4 = this.arD[i] + @"\" + arFN[t];
-											if (File.Exists(s4) && DT < arDT2[t][i])
+											string path = this.arD[i] + @"\" + arFN[t];
+											if (File.Exists(path) && DT < arDT2[t][i])
 											{
-												readStream = new FileStream(s4, FileMode.Open, FileAccess.Read);
+												readStream = new FileStream(path, FileMode.Open, FileAccess.Read);
 												if (GetIndex(readStream, DT, 1, ar_iW[t][i], out PointByteOffset))
 												{
 													PointSizeCount = ar_iW[t][i];
@@ -2689,10 +2689,10 @@ namespace DB_RMT69
 										}
 									case 1:
 										{
-											string s4 = this.arD[i] + @"\" + arFN[t];
-											if (File.Exists(s4) && DT < arDT2[t][i])
+											string path = this.arD[i] + @"\" + arFN[t];
+											if (File.Exists(path) && DT < arDT2[t][i])
 											{
-												readStream = new FileStream(s4, FileMode.Open, FileAccess.Read);
+												readStream = new FileStream(path, FileMode.Open, FileAccess.Read);
 												if (readStream != null)
 												{
 													// File 1 is counted in two parts: the stretch before
@@ -2766,10 +2766,10 @@ namespace DB_RMT69
 									{
 										case 0:
 											{
-												string s4 = arD[i] + @"\" + arFN[j];
-												if (File.Exists(s4))
+												string path = arD[i] + @"\" + arFN[j];
+												if (File.Exists(path))
 												{
-													readStream = new FileStream(s4, FileMode.Open, FileAccess.Read);
+													readStream = new FileStream(path, FileMode.Open, FileAccess.Read);
 													if (readStream != null)
 													{
 														//DT попадает на границу интервала
@@ -2805,10 +2805,10 @@ namespace DB_RMT69
 											}
 										case 1:
 											{
-												string s4 = arD[i] + @"\" + arFN[j];
-												if (File.Exists(s4))
+												string path = arD[i] + @"\" + arFN[j];
+												if (File.Exists(path))
 												{
-													readStream = new FileStream(s4, FileMode.Open, FileAccess.Read);
+													readStream = new FileStream(path, FileMode.Open, FileAccess.Read);
 													if (readStream != null)
 													{
 														PointByteOffset1 = 0;
