@@ -154,14 +154,14 @@ namespace DB_RMT69
 								// For -1 the loop stops at the first file whose range contains the
 								// time. A file that ended before it is remembered and replaced by
 								// a later one, so the last file ending before the time wins.
-								bool f = false;
-								while (d < arD.Length && !f)
+								bool found = false;
+								while (d < arD.Length && !found)
 								{
 									for (int i1 = 0; i1 < arFN.Length; i1++)
 										if (ar_iW[i1][d] != -1)
 										if (DT_index <= arDT2[i1][d] && DT_index >= arDT1[i1][d])
 										{
-											j = d; t = i1; f = true;
+											j = d; t = i1; found = true;
 											break;
 										}
 										else if (DT_index > arDT2[i1][d])
@@ -2324,7 +2324,7 @@ namespace DB_RMT69
 					}
 					// MinValue as the upper bound means no upper bound.
 					if (Value_finish == double.MinValue) Value_finish = double.MaxValue;
-					bool br = false;
+					bool found = false;
 					if (BreakFlag) return BreakFlag;
 					byte[] arRec = new byte[61];
 					byte[] farr = new byte[4];
@@ -2332,7 +2332,7 @@ namespace DB_RMT69
 					if (myPen.Name.Substring(0, 5) == "Канал") tt1 = 0;
 					else tt1 = ChanCount;
 					byte rc = (byte)(Convert.ToByte(myPen.Name.Substring(6, myPen.Name.Length - 6)) - 1 + tt1);
-					while (br == false)
+					while (found == false)
 					{
 						string path = myPen.arD[iDS] + @"\" + arFN[iT];
 						if (File.Exists(path))
@@ -2340,7 +2340,7 @@ namespace DB_RMT69
 							readStream = new FileStream(path, FileMode.Open, FileAccess.Read);
 							readStream.Seek(iS, SeekOrigin.Begin);
 							// Ends this file after its cached newest-record offset.
-							while (br == false && iS <= ar_iW[iT][iDS])
+							while (found == false && iS <= ar_iW[iT][iDS])
 							{
 								if (BreakFlag)
 								{
@@ -2363,7 +2363,7 @@ namespace DB_RMT69
 								{
 									byte r = 0x00;
 									if (r == Err && Err == 0 || r > 0 && Err == 1)
-									{ PD.DT = DT; PD.Value = val; PD.Error = r; br = true; }
+									{ PD.DT = DT; PD.Value = val; PD.Error = r; found = true; }
 								}
 								SearchCount++;
 								if (SearchSize != 0) myPen.ParentDevice.CopyValue = (byte)Math.Round((Double)(100 * (Math.Floor((Double)SearchCount / 8) * L_page +
@@ -2380,7 +2380,7 @@ namespace DB_RMT69
 							}
 							readStream.Close();
 
-							if (br == false)
+							if (found == false)
 							{
 								//по кругу либо 0, 1, 2, ... max - INDEX_TABLE; 0, 2, 4, ... max - INDEX_TABLE; 1, 3, 5, ... max - INDEX_TABLE
 								if (iT == 1) iT = 0;
@@ -2406,8 +2406,8 @@ namespace DB_RMT69
 							}
 						}
 					}
-					if (!br) myPen.ParentDevice.CopyValue = 100;
-					return br;
+					if (!found) myPen.ParentDevice.CopyValue = 100;
+					return found;
 				}
 				catch (Exception)
 				{
