@@ -258,9 +258,7 @@ namespace DB_RMT69
 					//Если iW не содержит индекс, то узнаем его
 					if (iW < 0 || iW > readStream.Length)
 					{
-						long iWW;
-						if (!GetIndex(readStream, out iWW)) return false;
-						iW = iWW;
+						if (!GetIndex(readStream, out iW)) return false;
 					}
 					DateTime DT1, DT2;
 
