@@ -2324,7 +2324,7 @@ namespace DB_RMT69
 					if (Value_finish == double.MinValue) Value_finish = double.MaxValue;
 					bool found = false;
 					if (BreakFlag) return BreakFlag;
-					byte[] arRec = new byte[61];
+					byte[] arRec = new byte[L_rec];
 					byte[] farr = new byte[4];
 					int tt1;
 					if (myPen.Name.Substring(0, 5) == "Канал") tt1 = 0;
