@@ -2929,7 +2929,7 @@ namespace DB_RMT69
 		/// </summary>
 		private bool GetCS(FileStream readStream, long k, out bool CS)
 		{
-			long summ, trans; byte[] arD;
+			long summ, trans; byte[] page;
 			lock (this)
 			{
 				CS = false;
@@ -2937,12 +2937,12 @@ namespace DB_RMT69
 				{
 					summ = 0;
 					readStream.Seek(k, SeekOrigin.Begin);
-					arD = new byte[L_page];
-					readStream.Read(arD, 0, arD.Length);
+					page = new byte[L_page];
+					readStream.Read(page, 0, page.Length);
 					for (long j = 0; j < 8; j++)
 						for (long i = 0; i < L_rec; i++)
-							summ += arD[L_rec * j + i];
-					trans = arD[511] * 256 * 256 + arD[510] * 256 + arD[509];
+							summ += page[L_rec * j + i];
+					trans = page[511] * 256 * 256 + page[510] * 256 + page[509];
 					if (summ == trans) CS = true;
 					return true;
 				}
