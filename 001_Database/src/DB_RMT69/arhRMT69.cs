@@ -2516,9 +2516,9 @@ namespace DB_RMT69
 				FileStream readStream = null;
 				try
 				{
-					string[] ar1;
-					ar1 = arD;
-					if (ar1.Length == 0) return false;
+					string[] arD_t1;
+					arD_t1 = arD;
+					if (arD_t1.Length == 0) return false;
 
 					DateTime[][] arDT1_t1 = new DateTime[arFN.Length][];
 					DateTime[][] arDT2_t1 = new DateTime[arFN.Length][];
@@ -2526,18 +2526,18 @@ namespace DB_RMT69
 					//Шаг 2 - Ищем минимальные и максимальные даты
 					for (byte t = 0; t < arFN.Length; t++)
 					{
-						arDT1_t1[t] = new DateTime[ar1.Length];
-						arDT2_t1[t] = new DateTime[ar1.Length];
-						ar_iW_t1[t] = new long[ar1.Length];
+						arDT1_t1[t] = new DateTime[arD_t1.Length];
+						arDT2_t1[t] = new DateTime[arD_t1.Length];
+						ar_iW_t1[t] = new long[arD_t1.Length];
 
-						for (int i = 0; i < ar1.Length; i++)
+						for (int i = 0; i < arD_t1.Length; i++)
 						{
 							//Дабы запросы не отложились в Background, то будет сразу помечено что трубы просто нет
 							ar_iW_t1[t][i] = -1;
 							arDT1_t1[t][i] = DateTime.MaxValue;
 							arDT2_t1[t][i] = DateTime.MinValue;
 							//Корневой файл
-							string path = ar1[i] + @"\" + arFN[t];
+							string path = arD_t1[i] + @"\" + arFN[t];
 
 							//Если файл существует, то ищем Мин и Макс
 							if (File.Exists(path))
@@ -2575,9 +2575,9 @@ namespace DB_RMT69
 						}
 					}
 					//Шаг 3 - Необходимо взять соответствующие файлы и разупорядочить их в в массиве согласно требуемой схемы 
-					DateTime[] arDT1_t2 = new DateTime[ar1.Length]; //min
+					DateTime[] arDT1_t2 = new DateTime[arD_t1.Length]; //min
 					//ищем минимальный из минимальных
-					for (int i = 0; i < ar1.Length; i++)
+					for (int i = 0; i < arD_t1.Length; i++)
 					{
 						if (arDT1_t1[0][i] <= arDT1_t1[1][i]) arDT1_t2[i] = arDT1_t1[0][i];
 						else arDT1_t2[i] = arDT1_t1[1][i];
@@ -2588,7 +2588,7 @@ namespace DB_RMT69
 					long min_index = -1;
 					DT_start = DateTime.MaxValue;
 					//Сперва добаляем в очередь каталоги которые содержатдаты из малых файлов (если такие есть)
-					for (int i = 0; i < ar1.Length; i++)
+					for (int i = 0; i < arD_t1.Length; i++)
 					{
 						// Only directories with at least one usable file are ordered. Directories
 						// without one are dropped from arD and all cached arrays.
@@ -2629,7 +2629,7 @@ namespace DB_RMT69
 						for (int j = 0; j < arDTIndexMin.Count; j++)
 						{
 							//Стартовый каталог = первому найденному, который обязательно содержит большие файлы
-							if (t == 0) arD[j] = ar1[(long)arDTIndexMin[j]];
+							if (t == 0) arD[j] = arD_t1[(long)arDTIndexMin[j]];
 							//Перепись разупорядоченных дат и индексов и числа итераций в массив
 							arDT1[t][j] = arDT1_t1[t][(long)arDTIndexMin[j]];
 							arDT2[t][j] = arDT2_t1[t][(long)arDTIndexMin[j]];
