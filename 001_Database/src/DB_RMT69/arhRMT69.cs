@@ -272,7 +272,7 @@ namespace DB_RMT69
 					// file length (a position past every record), and 0 fails.
 					if (DT_index > DT2)
 					{
-						bool b = true;
+						bool result = true;
 						switch (IndexType)
 						{
 							case -1:
@@ -280,17 +280,17 @@ namespace DB_RMT69
 								break;
 							case 0:
 								//не определенно
-								b = false;
+								result = false;
 								break;
 							case 1:
 								Index = readStream.Length;
 								break;
 						}
-						return b;
+						return result;
 					}
 					else if (DT_index < DT1)
 					{
-						bool b = true;
+						bool result = true;
 						switch (IndexType)
 						{
 							case -1:
@@ -298,13 +298,13 @@ namespace DB_RMT69
 								break;
 							case 0:
 								//не определенно
-								b = false;
+								result = false;
 								break;
 							case 1:
 								Index = L_title;
 								break;
 						}
-						return b;
+						return result;
 					}
 
 					//динамическими шагами в промежутке от iF2 до iF3, идем по весу страниц
