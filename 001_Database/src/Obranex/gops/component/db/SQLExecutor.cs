@@ -207,11 +207,11 @@ namespace obranex.gops.component.db
 			if(!checkConnection())
 				return	null;
 			GBase.Data.GBaseClient.GBaseCommand	cmd	=	CreateSQLCommand(sSQL,"MyFuncID",spa);
-			GBase.Data.GBaseClient.GBaseDataReader	da	=	cmd.ExecuteReader();
+			GBase.Data.GBaseClient.GBaseDataReader	reader	=	cmd.ExecuteReader();
 			// This detaches the caller's parameter objects from the command once the reader
 			// exists, so the same array can be passed to another command.
 			cmd.Parameters.Clear();
-			return	da;
+			return	reader;
 		}
 		//执行查询，返回GBaseDataReader
 		public GBase.Data.GBaseClient.GBaseDataReader ExecuteQueryCommand(GBase.Data.GBaseClient.GBaseCommand	cmd)
