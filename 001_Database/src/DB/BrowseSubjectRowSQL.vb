@@ -9,14 +9,14 @@ Public Class BrowseSubjectRowSQL
     Public Shared SQL_GET_BrowseSubject_BY_BrowseSubjectRowID As String = " SELECT b1.BrowseSubjectRowID AS BrowseSubjectRowID_EN , b1. BrowseSubjectID AS BrowseSubjectID_EN, B1.sortingNum AS sortingNum_EN, B1.CellContent1 AS CellContent1_EN , B1.Field1 AS Field1_EN, B1.SelectTable1 AS SelectTable1_EN, B1.SelectCriteria1 AS SelectCriteria1_EN, B1.isBold1 AS isBold1_EN, " & _
                                                                         " B1.CellContent2 AS CellContent2_EN , B1.Field2 AS Field2_EN, B1.SelectTable2 AS SelectTable2_EN, B1.SelectCriteria2 AS SelectCriteria2_EN, B1.isBold2 AS isBold2_EN, " & _
                                                                         " B1.CellContent3 AS CellContent3_EN , B1.Field3 AS Field3_EN, B1.SelectTable3 AS SelectTable3_EN, B1.SelectCriteria3 AS SelectCriteria3_EN, B1.isBold3 AS isBold3_EN, " & _
-                                                                         " B1.span as Span as Span_EN, " & _
+                                                                         " B1.span as Span_EN, " & _
                                                                          " B1.SQLFiled1  as SQLFiled1_EN, " & _
                                                                          " B1.SQLFiled2  as SQLFiled2_EN, " & _
                                                                          " B1.SQLFiled3  as SQLFiled3_EN, " & _
                                                                          " B2.CellContent1 AS CellContent1_CH , B2.Field1 AS Field1_CH, B2.SelectTable1 AS SelectTable1_CH, B2.SelectCriteria1 AS SelectCriteria1_CH, B2.isBold1 AS isBold1_CH," & _
                                                                         " B2.CellContent2 AS CellContent2_CH , B2.Field2 AS Field2_CH, B2.SelectTable2 AS SelectTable2_CH, B2.SelectCriteria2 AS SelectCriteria2_CH, B2.isBold2 AS isBold2_CH, " & _
                                                                         " B2.CellContent3 AS CellContent3_CH , B2.Field3 AS Field3_CH, B2.SelectTable3 AS SelectTable3_CH, B2.SelectCriteria3 AS SelectCriteria3_CH, B2.isBold3 AS isBold3_CH,  " & _
-                                                                        " B2.span as Span as Span_CH, " & _
+                                                                        " B2.span as Span_CH, " & _
                                                                         " B2.SQLFiled1 as SQLFiled1_CH, " & _
                                                                         " B2.SQLFiled2  as SQLFiled2_CH, " & _
                                                                         " B2.SQLFiled3  as SQLFiled3_CH " & _
