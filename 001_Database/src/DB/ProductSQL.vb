@@ -9,13 +9,13 @@ Namespace DB
 Public Class ProductSQL
 
   Public Shared SQL_GET_PRODUCT As String = _
-      "select P1.ProductID, P1.Productcode,P1.Producttitle as englishtitle,Producttype,Frequency,Since,keywords,HTMLContentpage,P2.Producttitle as chinesetitlefrom tb_Product P1,(select Productcode,Producttitle from tb_Product where Characterset =@CharactersetChinese ) P2where P1.Productcode=P2.Productcode and P1.Characterset=@CharactersetEnglish and P1.ProductID=@ProductID"
+      "select P1.Product_ID as ProductID, P1.Product_Code as Productcode,P1.Product_Title as englishtitle,Product_Type_ID as Producttype,Product_Freq_ID as Frequency,Since,Keyword as keywords,Content_Page as HTMLContentpage,P2.Product_Title as chinesetitle from tb_Product P1,(select Product_Code,Product_Title from tb_Product where Char_Set =@CharactersetChinese ) P2 where P1.Product_Code=P2.Product_Code and P1.Char_Set=@CharactersetEnglish and P1.Product_ID=@ProductID"
 
   Public Shared SQL_GET_PRODUCT_ALL As String = _
-       "select P1.ProductID, P1.Productcode,P1.Producttitle as englishtitle,Producttype,Frequency,Since,keywords,HTMLContentpage,P2.Producttitle as chinesetitlefrom tb_Product P1,(select Productcode,Producttitle from tb_Product where Characterset =@CharactersetChinese ) P2where P1.Productcode=P2.Productcode and P1.Characterset=@CharactersetEnglish "
+       "select P1.Product_ID as ProductID, P1.Product_Code as Productcode,P1.Product_Title as englishtitle,Product_Type_ID as Producttype,Product_Freq_ID as Frequency,Since,Keyword as keywords,Content_Page as HTMLContentpage,P2.Product_Title as chinesetitle from tb_Product P1,(select Product_Code,Product_Title from tb_Product where Char_Set =@CharactersetChinese ) P2 where P1.Product_Code=P2.Product_Code and P1.Char_Set=@CharactersetEnglish "
 
   Public Shared SQL_GET_PRODUCT_BY_TYPE As String = _
-       "select P1.ProductID, P1.Productcode,P1.Producttitle as englishtitle,Producttype,Frequency,Since,keywords,HTMLContentpage,P2.Producttitle as chinesetitlefrom tb_Product P1,(select Productcode,Producttitle from tb_Product where Characterset =@CharactersetChinese ) P2where P1.Productcode=P2.Productcode and P1.Characterset=@CharactersetEnglish and P1.Producttype=@Producttype"
+       "select P1.Product_ID as ProductID, P1.Product_Code as Productcode,P1.Product_Title as englishtitle,Product_Type_ID as Producttype,Product_Freq_ID as Frequency,Since,Keyword as keywords,Content_Page as HTMLContentpage,P2.Product_Title as chinesetitle from tb_Product P1,(select Product_Code,Product_Title from tb_Product where Char_Set =@CharactersetChinese ) P2 where P1.Product_Code=P2.Product_Code and P1.Char_Set=@CharactersetEnglish and P1.Product_Type_ID=@Producttype"
 
   ''' <summary>
   ''' Returns both row IDs, Product_EID for English and Product_CID for Chinese, so a caller can
@@ -28,16 +28,16 @@ Public Class ProductSQL
        & "where p1.Product_Code =p2.Product_Code and p1.Char_Set =@Char_Set_English and p1.Product_Code =@Product_Code"
 
   Public Shared SQL_GET_PRODUCT_BY_TITLE As String = _
-       "select P1.ProductID, P1.Productcode,P1.Producttitle as englishtitle,Producttype,Frequency,Since,keywords,HTMLContentpage,P2.Producttitle as chinesetitlefrom tb_Product P1,(select Productcode,Producttitle from tb_Product where Characterset =@CharactersetChinese ) P2where P1.Productcode=P2.Productcode and P1.Characterset=@CharactersetEnglish and P1.Producttitle=@Producttitle"
+       "select P1.Product_ID as ProductID, P1.Product_Code as Productcode,P1.Product_Title as englishtitle,Product_Type_ID as Producttype,Product_Freq_ID as Frequency,Since,Keyword as keywords,Content_Page as HTMLContentpage,P2.Product_Title as chinesetitle from tb_Product P1,(select Product_Code,Product_Title from tb_Product where Char_Set =@CharactersetChinese ) P2 where P1.Product_Code=P2.Product_Code and P1.Char_Set=@CharactersetEnglish and P1.Product_Title=@Producttitle"
 
   Public Shared SQL_GET_PRODUCT_BY_FREQUENCY As String = _
-    "select P1.ProductID, P1.Productcode,P1.Producttitle as englishtitle,Producttype,Frequency,Since,keywords,HTMLContentpage,P2.Producttitle as chinesetitlefrom tb_Product P1,(select Productcode,Producttitle from tb_Product where Characterset =@CharactersetChinese ) P2where P1.Productcode=P2.Productcode and P1.Characterset=@CharactersetEnglish and P1.Frequency=@Frequency"
+    "select P1.Product_ID as ProductID, P1.Product_Code as Productcode,P1.Product_Title as englishtitle,Product_Type_ID as Producttype,Product_Freq_ID as Frequency,Since,Keyword as keywords,Content_Page as HTMLContentpage,P2.Product_Title as chinesetitle from tb_Product P1,(select Product_Code,Product_Title from tb_Product where Char_Set =@CharactersetChinese ) P2 where P1.Product_Code=P2.Product_Code and P1.Char_Set=@CharactersetEnglish and P1.Product_Freq_ID=@Frequency"
 
   Public Shared SQL_GET_PRODUCT_BY_SINCE As String = _
-    "select P1.ProductID, P1.Productcode,P1.Producttitle as englishtitle,Producttype,Frequency,Since,keywords,HTMLContentpage,P2.Producttitle as chinesetitlefrom tb_Product P1,(select Productcode,Producttitle from tb_Product where Characterset =@CharactersetChinese ) P2where P1.Productcode=P2.Productcode and P1.Characterset=@CharactersetEnglish and P1.Since=@Since"
+    "select P1.Product_ID as ProductID, P1.Product_Code as Productcode,P1.Product_Title as englishtitle,Product_Type_ID as Producttype,Product_Freq_ID as Frequency,Since,Keyword as keywords,Content_Page as HTMLContentpage,P2.Product_Title as chinesetitle from tb_Product P1,(select Product_Code,Product_Title from tb_Product where Char_Set =@CharactersetChinese ) P2 where P1.Product_Code=P2.Product_Code and P1.Char_Set=@CharactersetEnglish and P1.Since=@Since"
 
   Public Shared SQL_GET_PRODUCT_BY_KEYWORDS As String = _
-    "select P1.ProductID, P1.Productcode,P1.Producttitle as englishtitle,Producttype,Frequency,Since,keywords,HTMLContentpage,P2.Producttitle as chinesetitlefrom tb_Product P1,(select Productcode,Producttitle from tb_Product where Characterset =@CharactersetChinese ) P2where P1.Productcode=P2.Productcode and P1.Characterset=@CharactersetEnglish and P1.Keywords=@Keywords"
+    "select P1.Product_ID as ProductID, P1.Product_Code as Productcode,P1.Product_Title as englishtitle,Product_Type_ID as Producttype,Product_Freq_ID as Frequency,Since,Keyword as keywords,Content_Page as HTMLContentpage,P2.Product_Title as chinesetitle from tb_Product P1,(select Product_Code,Product_Title from tb_Product where Char_Set =@CharactersetChinese ) P2 where P1.Product_Code=P2.Product_Code and P1.Char_Set=@CharactersetEnglish and P1.Keyword=@Keywords"
 
   Public Shared SQL_GET_PRODUCT_BY_CODE_N_TYPE As String = _
     "select Product_ID, p1.Product_Code,P1.Product_Title  as Product_English_Title,Product_Type_ID,Product_Freq_ID, Since ,Keyword,Content_Page,P2.Product_Title  as Product_Chinese_Title from tb_Product P1,(select Product_Code,Product_Title from tb_Product where Char_Set =@Char_Set_Chinese ) P2 where P1.Product_Code=P2.Product_Code and P1.Char_Set=@Char_Set_English and P1.Product_Code=@Product_Code AND P1.Product_Type_ID=@Product_Type_ID "
