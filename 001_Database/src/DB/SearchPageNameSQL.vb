@@ -7,7 +7,7 @@ Public Class SearchPageNameSQL
   ''' Returns every column of matching tb_ContentTextCurrent rows.
   ''' </summary>
   Public Shared GET_CONTENTID As Object = _
-    "select * from tb_ContentTextCurrent where pageName like '% ? %' "
+    "select * from tb_ContentTextCurrent where pageName like '%' + ? + '%' "
 
 
 End Class
