@@ -13,12 +13,12 @@ Namespace DB
    " SE.CellContent1 AS CellContent1_EN,SE.Field1 AS Field1_EN,SE.SelectTable1 AS SelectTable1_EN,SE.SelectCriteria1 AS SelectCriteria1_EN,SE.isBold1 AS isBold1_EN,SE.SQLFiled1 as SQLFiled1_EN, " & _
    " SE.CellContent2 AS CellContent2_EN,SE.Field2 AS Field2_EN,SE.SelectTable2 AS SelectTable2_EN,SE.SelectCriteria2 AS SelectCriteria2_EN,SE.isBold2 AS isBold2_EN, SE.SQLFiled2 as SQLFiled2_EN, " & _
    " SE.CellContent3 AS CellContent3_EN,SE.Field3 AS Field3_EN,SE.SelectTable3 AS SelectTable3_EN,SE.SelectCriteria3 AS SelectCriteria3_EN,SE.isBold3 AS isBold3_EN, SE.SQLFiled3 as SQLFiled3_EN, " & _
-   " SE.CellContent4 AS CellContent4_EN,SE.SelectField4 AS SelectField4_EN,SE.SelectTable4 AS SelectTable4_EN,SE.SelectCriteria4 AS SelectCriteria3_EN,SE.isBold4 AS isBold4_EN, SE.SQLFiled4 as SQLFiled4_EN," & _
+   " SE.CellContent4 AS CellContent4_EN,SE.SelectField4 AS SelectField4_EN,SE.SelectTable4 AS SelectTable4_EN,SE.SelectCriteria4 AS SelectCriteria4_EN,SE.isBold4 AS isBold4_EN, SE.SQLFiled4 as SQLFiled4_EN," & _
    " SC.CellContent1 AS CellContent1_CH,SC.Field1 AS Field1_CH,SC.SelectTable1 AS SelectTable1_CH,SC.SelectCriteria1 AS SelectCriteria1_CH,SC.isBold1 AS isBold1_CH,SC.SQLFiled1 as SQLFiled1_CH, " & _
    " SC.CellContent2 AS CellContent2_CH,SC.Field2 AS Field2_CH,SC.SelectTable2 AS SelectTable2_CH,SC.SelectCriteria2 AS SelectCriteria2_CH,SC.isBold2 AS isBold2_CH, SC.SQLFiled2 as SQLFiled2_CH, " & _
    " SC.CellContent3 AS CellContent3_CH,SC.Field3 AS Field3_CH,SC.SelectTable3 AS SelectTable3_CH,SC.SelectCriteria3 AS SelectCriteria3_CH,SC.isBold3 AS isBold3_CH, " & _
    " SC.SQLFiled3 as SQLFiled3_CH, " & _
-   " SC.CellContent4 AS CellContent4_CH,SC.SelectField4 AS SelectField4_CH,SC.SelectTable4 AS SelectTable4_CH,SC.SelectCriteria4 AS SelectCriteria3_CH,SC.isBold4 AS isBold4_CH, SC.SQLFiled4 as SQLFiled4_CH, SE.span as span" & _
+   " SC.CellContent4 AS CellContent4_CH,SC.SelectField4 AS SelectField4_CH,SC.SelectTable4 AS SelectTable4_CH,SC.SelectCriteria4 AS SelectCriteria4_CH,SC.isBold4 AS isBold4_CH, SC.SQLFiled4 as SQLFiled4_CH, SE.span as span" & _
    " FROM tb_SubjectLatestGridRow SE " & _
    " INNER JOIN (SELECT * FROM tb_SubjectLatestGridRow WHERE charset=@charset_CH) SC ON SC.SubjectGridRowID=SE.SubjectGridRowID " & _
    " where SE.SubjectLSGridID =@SubjectLSGridID and SE.charset =@charset_EN " & _
@@ -36,14 +36,14 @@ Namespace DB
                 " SE.SQLFiled2 as SQLFiled2_EN, " & _
                 " SE.CellContent3 AS CellContent3_EN,SE.Field3 AS Field3_EN,SE.SelectTable3 AS SelectTable3_EN,SE.SelectCriteria3 AS SelectCriteria3_EN,SE.isBold3 AS isBold3_EN," & _
                 " SE.SQLFiled3 as SQLFiled3_EN," & _
-                " SE.CellContent4 AS CellContent4_EN,SE.SelectField4 AS SelectField4_EN,SE.SelectTable4 AS SelectTable4_EN,SE.SelectCriteria4 AS SelectCriteria3_EN,SE.isBold4 AS isBold4_EN," & _
+                " SE.CellContent4 AS CellContent4_EN,SE.SelectField4 AS SelectField4_EN,SE.SelectTable4 AS SelectTable4_EN,SE.SelectCriteria4 AS SelectCriteria4_EN,SE.isBold4 AS isBold4_EN," & _
                 " SE.SQLFiled4 as SQLFiled4_EN," & _
                 " SC.CellContent1 AS CellContent1_CH,SC.Field1 AS Field1_CH,SC.SelectTable1 AS SelectTable1_CH,SC.SelectCriteria1 AS SelectCriteria1_CH,SC.isBold1 AS isBold1_CH," & _
                 " SC.SQLFiled1 as SQLFiled1_CH," & _
                 " SC.CellContent2 AS CellContent2_CH,SC.Field2 AS Field2_CH,SC.SelectTable2 AS SelectTable2_CH,SC.SelectCriteria2 AS SelectCriteria2_CH,SC.isBold2 AS isBold2_CH,SC.SQLFiled2 as SQLFiled2_CH,  " & _
                 " SC.CellContent3 AS CellContent3_CH,SC.Field3 AS Field3_CH,SC.SelectTable3 AS SelectTable3_CH,SC.SelectCriteria3 AS SelectCriteria3_CH,SC.isBold3 AS isBold3_CH, " & _
                 " SC.SQLFiled3 as SQLFiled3_CH, " & _
-                " SC.CellContent4 AS CellContent4_CH,SC.SelectField4 AS SelectField4_CH,SC.SelectTable4 AS SelectTable4_CH,SC.SelectCriteria4 AS SelectCriteria3_CH,SC.isBold4 AS isBold4_CH," & _
+                " SC.CellContent4 AS CellContent4_CH,SC.SelectField4 AS SelectField4_CH,SC.SelectTable4 AS SelectTable4_CH,SC.SelectCriteria4 AS SelectCriteria4_CH,SC.isBold4 AS isBold4_CH," & _
                 "SC.SQLFiled4 as SQLFiled4_CH, " & _
                 " SE.Span as Span_EN,SC.Span as Span_CH" & _
                 " FROM tb_SubjectLatestGridRow SE " & _
