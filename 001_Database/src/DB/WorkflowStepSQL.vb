@@ -65,7 +65,7 @@ Namespace DB
         Public Shared SQL_ADD_WORKFLOW As String = "insert into tb_workflow (workflowname) values (?)SELECT @@IDENTITY AS 'WID' "
         Public Shared SQL_DELETE_WORKFLOW As String = "delete from tb_workflow where workflowid= ?"
         ' checking is the workflow has been used by articles
-        Public Shared SQL_CHECK_STATUS As String = "select * from tb_ContentTask, tb_UtilityTask  where (tb_ContentTask.WorkflowID = ? and tb_ContentTask.status = ?)  or (tb_UtilityTask.WorkflowID = ? and tb_UtilityTask.status = ? ) "
+        Public Shared SQL_CHECK_STATUS As String = "select WorkflowID, status from tb_ContentTask  where (tb_ContentTask.WorkflowID = ? and tb_ContentTask.status = ?)  union all select WorkflowID, status from tb_UtilityTask where (tb_UtilityTask.WorkflowID = ? and tb_UtilityTask.status = ? ) "
         ''' <summary>
         ''' Returns one row holding the count for the given workflow and status, or 0 when no task
         ''' matches. The utility table is counted by the next statement.
