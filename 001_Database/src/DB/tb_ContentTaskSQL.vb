@@ -7,7 +7,7 @@ Public Class ContentTaskSQL
 	Public Shared SQL_GET_CONTENTTASK  = "select * from tb_ContentTask where taskID = ? "
 	Public Shared SQL_GET_CONTENTTASK_ALL = "select * from tb_ContentTask"
 	Public Shared SQL_GET_CONTENTTASK_BY_STATUS = "select * from tb_ContentTask where status = ?"
-	Public Shared SQL_GET_CONTENTTASK_ALL_ORDERBY_LASTMODIFIEDTIME = "select * from tb_ContentTask order by maxLastModifiedTime desc"
+	Public Shared SQL_GET_CONTENTTASK_ALL_ORDERBY_LASTMODIFIEDTIME = "select * from tb_ContentTask order by lastModifiedTime desc"
 	Public Shared SQL_GET_CONTENTTASK_BY_CONTENTTEXTID = "select * from tb_ContentTask where contentTextID = ? and contentTextType = ? "
 	Public Shared SQL_GET_CONTENTTASK_BY_CONTENTID_N_CHARSETID = "select * from tb_ContentTask where contentID = ? and charsetID = ? "
 	''' <summary>
