@@ -422,7 +422,7 @@ Public MustInherit Class DBOperBase
     ''' <remarks>不递归调用子对象！！！</remarks>
     Public Sub ResetStatus() Implements IDBOperBase.ResetStatus
         IsNew = True
-        IsDirty = False
+        m_Status.mIsDirty = False
         IsDeleted = False
         IsDBInput = False
     End Sub
