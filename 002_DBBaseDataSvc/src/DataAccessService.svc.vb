@@ -71,7 +71,6 @@ Public Class DataAccessService
         For Each strsql As String In SqlList
             Try
                 If Not DataObj.ExecSql(strsql) Then
-                    DataObj.RollBackTransaction(TransID)
                     Throw New FaultException(DataObj.ErrDes)
                 End If
             Catch ex As Exception
