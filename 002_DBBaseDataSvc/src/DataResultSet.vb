@@ -242,6 +242,7 @@ Public Class DataResultSet
             End If
 
             For Each objProp In props
+                objVal = Nothing
                 ' Only public instance properties that have a setter and a matching column name
                 ' are filled; other columns are ignored.
                 If InnerDataSet.Tables(0).Columns.Contains(objProp.Name) Then
@@ -257,6 +258,8 @@ Public Class DataResultSet
                                     objVal = Convert.ToDecimal(0)
                                 Case "System.Double"
                                     objVal = Convert.ToDouble(0)
+                                Case "System.DateTime", "System.Boolean", "System.Int16", "System.Byte"
+                                    objVal = Activator.CreateInstance(objProp.PropertyType)
                                 Case Else
                                     ' For any other property type, a database null is passed as
                                     ' Integer 0.
