@@ -44,17 +44,24 @@ Public Class TBFieldCollection
         If MapFields.Length = 0 Then Exit Sub
         If Me.Fields.Count = 0 Then Exit Sub
         If MapType = FieldMapType.IsMap Then
-            '保留映射表的字段 
+            '所列字段属于映射表，不写入本表
             For Each tmpStr As String In MapFields
-                If Fields.ContainsKey(tmpStr.ToUpper) Then Fields.Item(tmpStr.ToUpper).IsMaped = CBool(MapType)
+                If Fields.ContainsKey(tmpStr.ToUpper) Then Fields.Item(tmpStr.ToUpper).IsMaped = True
             Next
         Else
-            'y要求wp要的字段不是操作表的字段名   将其全部改为 Unmaped字段
+            '所列之外的字段都不写入本表（字段名不分大小写）
             For Each field As TBField In Fields.Values
-                If Array.IndexOf(MapFields, field.FieldName) < 0 Then field.IsMaped = True
+                If Not ContainsIgnoreCase(MapFields, field.FieldName) Then field.IsMaped = True
             Next
         End If
     End Sub
+
+    Private Function ContainsIgnoreCase(ByVal Names() As String, ByVal Name As String) As Boolean
+        For Each s As String In Names
+            If String.Compare(s, Name, True) = 0 Then Return True
+        Next
+        Return False
+    End Function
 
     Public Function GetInsertSql() As String
         If Fields.Count = 0 Then Return ""
@@ -113,6 +120,7 @@ Public Class TBFieldCollection
                 End Select
             End If
         Next
+        If mstrFields.EndsWith("(") Then Return ""
         Dim mstrSql As String = mstrFields.Substring(0, mstrFields.Length - 1) & mstrValues.Substring(0, mstrValues.Length - 1) & ")"
         Return mstrSql
     End Function
