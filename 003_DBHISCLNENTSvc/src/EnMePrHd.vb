@@ -275,7 +275,7 @@ Public Class EnMePrHd
             End If
             ' CDate throws on text it cannot read, and the Catch below turns that into False
             ' with the exception message in ErrDes.
-            CurDate = Format(CDate(CurDate), "")
+            CurDate = CDate(CurDate).ToString("yyyy-MM-dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture)
             ' Writes straight to the table without running Validate, so the not-before-today
             ' rule is not applied. mRecord and mOldRecord keep the old AdjustDate until the
             ' record is queried again.
