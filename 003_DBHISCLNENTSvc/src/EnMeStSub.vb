@@ -340,6 +340,7 @@ Public Class EnMeStSub
 	Public Function SelectDataFrom(ByVal strInOutID As String) As DataResultSet
 		Dim sSQL As String = ""
 		Dim rsSub As New DataResultSet
+		Me.ErrDes = ""
 		Try
 			' The three dialects differ only in how a null ITEMSPEC becomes ''. For any other
 			' DBType sSQL stays empty.
@@ -363,12 +364,14 @@ Public Class EnMeStSub
 				" WHERE InOutID='" & Replace(strInOutID, "'", "''") & "' Order By RowNo"
 			End If
 			If Not Me.DataObj.GetRs(sSQL, rsSub) Then
+				Me.ErrDes = Me.DataObj.ErrDes
 				Exit Try
 			End If
 		Catch ex As Exception
+			Me.ErrDes = ex.Message
 		End Try
-		' Query and connection errors are swallowed, so an empty result can mean either no
-		' lines or a failure.
+		' A failed query still returns an empty result, but with ErrDes set, so the caller can
+		' tell it from a document with no lines.
 		Return rsSub
 	End Function
 	'////////////////////Data Method/////////////////////
