@@ -597,11 +597,11 @@ Public Class EnCmoOrd
         Dim strErr As String
         Try
             sysTime = VB.Now.ToString("yyyy-MM-dd HH:mm:ss")
-            datePart = CDate(sysTime).Year.ToString.Substring(2, 2) & CDate(sysTime).Month.ToString & CDate(sysTime).Day.ToString & CDate(sysTime).Hour & CDate(sysTime).Minute & CDate(sysTime).Second
-            ' Rnd() returns a value in [0, 1), so this gives 1 to 1000 inclusive, written as one
-            ' to four digits with no padding.
+            datePart = CDate(sysTime).ToString("yyMMddHHmmss")
+            ' Rnd() returns a value in [0, 1), so this gives 1 to 1000 inclusive, written as
+            ' four digits with leading zeros.
             iRndCode = Int((1000 * Rnd()) + 1)
-            rndCode = iRndCode.ToString
+            rndCode = iRndCode.ToString("0000")
         Catch err As Exception
             strErr = ""
             Return strErr
@@ -615,8 +615,8 @@ Public Class EnCmoOrd
     ''' number. It starts at "处方1" when none exist yet.
     ''' </summary>
     Public Function GetDrugOrderGrpName(ByVal serialNo As String) As String
-        ' If the query throws, the empty Catch leaves this initial value as the result.
-        Dim grpName As String = "'"
+        ' If the query throws, the Catch sets ErrDes and the result is empty.
+        Dim grpName As String = ""
         Dim dtSet As New DataResultSet
         Dim sql As String
         Try
@@ -640,6 +640,8 @@ Public Class EnCmoOrd
                 grpName = "处方1"
             End If
         Catch err As Exception
+            Me.ErrDes = err.Message
+            grpName = ""
         End Try
         Return grpName
     End Function
