@@ -80,6 +80,8 @@ End Sub
 
             Return True
         Catch ex As Exception
+            Me.ErrDes = ex.Message
+            Return False
         End Try
     End Function
 Public Overrides Sub Clear()
