@@ -138,10 +138,10 @@ Public Structure typDtRegister
             End If
 
             ' The same type, organisation and employee may appear on only one active category.
-            strSQL = "SELECT * FROM " & TableName & " WHERE RegistTypeID = '" & SqlText(RegistTypeID.Trim().ToString()) & "' And OrgID = '" & SqlText(OrgID.Trim().ToString()) & "' AND EmpID = '" & SqlText(EmpID.Trim().ToString()) & "' AND RegistID <> '" & SqlText(RegistID.Trim()) & "' AND PauseFlag = 0 "
+            strSQL = "SELECT * FROM " & TableName & " WHERE RegistTypeID = '" & SqlText(RegistTypeID.Trim().ToString()) & "' And OrgID = '" & SqlText((OrgID & "").Trim().ToString()) & "' AND EmpID = '" & SqlText((EmpID & "").Trim().ToString()) & "' AND RegistID <> '" & SqlText(RegistID.Trim()) & "' AND PauseFlag = 0 "
             If DataObj.GetRs(strSQL, rsTemp) Then
                 If Not rsTemp Is Nothing And rsTemp.RowCount > 0 Then
-                    ErrDes = "挂号类别重复　号型名称=" & RegistName.Trim().ToString() & "机构=" & OrgName.Trim().ToString() & "人员为" & EmpName.Trim()
+                    ErrDes = "挂号类别重复　号型名称=" & RegistName.Trim().ToString() & "机构=" & (OrgName & "").Trim().ToString() & "人员为" & (EmpName & "").Trim()
                     Return False
                 End If
             End If
