@@ -1051,8 +1051,8 @@ Public Class EnEmrInfirstpageMain
     ''' <summary>
     ''' Fills the front page from visit, patient and transfer tables for the SerialNo already set on
     ''' this object. Every value goes through the property setters, so IsDirty ends up reflecting
-    ''' differences from mOldRecord. No Backup is taken here. Returns False with ErrDes set when the
-    ''' first query fails or finds no row.
+    ''' differences from mOldRecord. No Backup is taken here. Returns False with ErrDes set when either
+    ''' query fails or the first finds no row.
     ''' </summary>
     Function SelectData() As Boolean
         Dim Strsql As String
@@ -1222,8 +1222,8 @@ Public Class EnEmrInfirstpageMain
             ' the rows would swap the Trans and TransAgain fields.
             Strsql = "select * from pai_transorgandbed where serialno='" & Replace(Me.SerialNo, "'", "''") & "' ORDER BY RowNo"
             rs = New DB.Base.Data.Svc.DataResultSet
-            ' If this query fails, the function still returns True without setting ErrDes. The
-            ' admission and transfer fields then keep whatever values they held before.
+            ' If this query fails, the function returns False with ErrDes taken from the data
+            ' layer.
             If Me.DataObj.GetRs(Strsql, rs) Then
                 If rs.RowCount > 0 Then
                     Do While Not rs.EOF
@@ -1261,6 +1261,9 @@ Public Class EnEmrInfirstpageMain
                     Loop
                 End If
 
+            Else
+                ErrDes = DataObj.ErrDes
+                Return False
             End If
 
         Else
@@ -1270,7 +1273,7 @@ Public Class EnEmrInfirstpageMain
             Return False
         End If
 
-        ' Reached after the visit row is loaded, whether or not the transfer query succeeded.
+        ' Reached after the visit row is loaded and the transfer query succeeded.
         Return True
     End Function
 
