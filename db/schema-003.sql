@@ -530,7 +530,7 @@ CREATE TABLE IF NOT EXISTS Fi_Inv_Store (
   LeftCount INT DEFAULT 0 NOT NULL,
   InvStr VARCHAR(1000),
   InvNow VARCHAR(100),
-  PRIMARY KEY (InvTypeID, EmpID_Inv, LeftCount)
+  PRIMARY KEY (InvTypeID, EmpID_Inv)
 );
 
 CREATE TABLE IF NOT EXISTS Fi_Pai_Inv_Split (

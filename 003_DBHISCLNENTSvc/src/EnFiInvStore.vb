@@ -24,12 +24,11 @@ Inherits DBOperBase
 
 		TableName = "Fi_Inv_Store"
 
-		' LeftCount is part of the three-column key. All three values must be set before
-		' QueryData, and a different LeftCount identifies a different row.
-		ReDim PKAry(2)
+		' InvTypeID and EmpID_Inv form the two-column key. Both values must be set before
+		' QueryData.
+		ReDim PKAry(1)
 		PKAry(0) = "InvTypeID"
 		PKAry(1) = "EmpID_Inv"
-		PKAry(2) = "LeftCount"
 
 		ReDim SelFieldAry(2)
 		SelFieldAry(0) = "InvTypeID"
@@ -47,8 +46,7 @@ Inherits DBOperBase
 		Return True
 	End Function
 	Public Overrides Sub Clear()
-		' After Clear, LeftCount is 0, so a query made without setting it looks for the row whose
-		' count is 0.
+		' After Clear, LeftCount is 0.
 		mRecord = CType(Nothing, typFiInvStore)
 		mOldRecord = CType(Nothing, typFiInvStore)
 		ResetStatus()
@@ -56,9 +54,8 @@ Inherits DBOperBase
 	Public Overrides Function QueryData() As Boolean
 		Dim sql As String
 		Dim rs As New DataResultSet
-		' Both string keys have their quotes doubled. LeftCount is numeric and goes in unquoted
-		' through CStr, e.g. LeftCount=25.
-		sql = "Select * From " & TableName & " Where " & PKAry(0) & "='" & Replace(InvTypeID, "'", "''") & "' and " & PKAry(1) & "='" & Replace(EmpID_Inv, "'", "''") & "' and " & PKAry(2) & "=" & CStr(LeftCount)
+		' Both string keys have their quotes doubled.
+		sql = "Select * From " & TableName & " Where " & PKAry(0) & "='" & Replace(InvTypeID, "'", "''") & "' and " & PKAry(1) & "='" & Replace(EmpID_Inv, "'", "''") & "'"
 		If DataObj.GetRs(sql, rs) = False Then
 			Return False
 		End If
