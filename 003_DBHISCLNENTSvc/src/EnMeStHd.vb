@@ -528,9 +528,16 @@ Public Class EnMeStHd
 		' the same text. The year must have four digits for Substring(2, 2).
 		GenTime = CDate(strDate).Year.ToString.Substring(2, 2) & CDate(strDate).Month.ToString & CDate(strDate).Day.ToString & CDate(strDate).Hour & CDate(strDate).Minute & CDate(strDate).Second
 		GenKey = strOrgID + "-" + strInvPropID + "-"
-		' Rnd lies in [0, 1), so the suffix is 1 to 100000, also unpadded. It is not looked up in
-		' the table.
-		Return GenKey + GenTime + CInt(Int(100000 * Rnd() + 1)).ToString
+		' Rnd lies in [0, 1), so the suffix is 1 to 100000, also unpadded. A candidate already in
+		' the table is drawn again.
+		Dim sNewID As String
+		Dim ds As DataResultSet
+		Do
+			sNewID = GenKey + GenTime + CInt(Int(100000 * Rnd() + 1)).ToString
+			ds = New DataResultSet
+			If DataObj.GetRs("Select InOutID From Me_St_Hd Where InOutID='" & Replace(sNewID, "'", "''") & "'", ds) = False Then Exit Do
+		Loop While ds.RowCount > 0
+		Return sNewID
 	End Function
 	''' <summary>
 	''' This overload takes an existing InOutID, not an organisation, even though it has the same
