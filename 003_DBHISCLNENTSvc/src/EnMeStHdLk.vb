@@ -200,7 +200,10 @@ Public Class EnMeStHdLk
             If (rs.RowCount <> 1) Then
                 Return False
             Else
-                rs.FillObject(Me)
+                If Not rs.FillObject(Me) Then
+                    Me.ErrDes = rs.ErrDes
+                    Return False
+                End If
                 ' The loaded values become the baseline, so the entity starts clean and not new.
                 Me.Backup()
                 Me.ResetStatus()
