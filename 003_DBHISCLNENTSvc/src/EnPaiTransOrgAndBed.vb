@@ -127,6 +127,8 @@ Imports DB.HIS.AppGlobal.Svc
                         ErrDes = rsTmp.ErrDes
                         BRecord = False
                     End If
+                Case Else
+                    BRecord = False
             End Select
         Else
             BRecord = False
@@ -152,6 +154,8 @@ Imports DB.HIS.AppGlobal.Svc
                         ErrDes = rsTmp.ErrDes
                         BRecord = False
                     End If
+                Case Else
+                    BRecord = False
             End Select
         Else
             BRecord = False
