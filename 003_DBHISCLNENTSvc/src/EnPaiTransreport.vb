@@ -21,8 +21,8 @@ Imports DB.His.AppGlobal.Svc
     Public Sub New()
         MyBase.New()
         TableName = "Pai_Transreport"
-        ' QueryData reads PKAry(0) and PKAry(1) by position, so the first two entries must stay
-        ' Date_TransRep and TransRepTypeID.
+        ' QueryData reads PKAry(0), PKAry(1) and PKAry(2) by position, so the entries must stay
+        ' Date_TransRep, TransRepTypeID and OrgID_TransRep in that order.
         PKAry = New String(2) {"Date_TransRep", "TransRepTypeID", "OrgID_TransRep"}
         'SelFieldAry    Eg: CodeID,CodeDes
         SelFieldAry = New String(2) {"Date_TransRep", "TransRepTypeID", "OrgID_TransRep"}
@@ -54,11 +54,12 @@ Imports DB.His.AppGlobal.Svc
         End If
         Dim ds As New DataResultSet
         Dim aSql As String
-        ' The date and type values have their single quotes doubled before going into the
-        ' literals.
+        ' The date, type and department values have their single quotes doubled before going
+        ' into the literals.
         aSql = "Select * From " & TableName & " Where " & PKAry(0) & _
            "='" & Replace(Date_TransRep, "'", "''") & "' and " & PKAry(1) & _
-           "='" & Replace(TransRepTypeID, "'", "''") & "'"
+           "='" & Replace(TransRepTypeID, "'", "''") & "' and " & PKAry(2) & _
+           "='" & Replace(OrgID_TransRep, "'", "''") & "'"
         If DataObj.GetRs(aSql, ds) = True Then
             ' No matching row, or more than one, returns False. ErrDes is set only when the fill
             ' fails.
