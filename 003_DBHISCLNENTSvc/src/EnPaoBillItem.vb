@@ -99,9 +99,8 @@ Public Class EnPaoBillItem
 
     Public Overrides Function Validate() As Boolean
 
-        ' A line is rejected when its custom category is Nothing or is exactly a single quote
-        ' character. An empty string passes this check.
-        If IsNothing(CustItemID) OrElse CustItemID = "'" Then
+        ' A line is rejected when its custom category is Nothing or is an empty string.
+        If IsNothing(CustItemID) OrElse CustItemID = "" Then
             ErrDes = "项目 " & ItemName & " 所属自定义分类为空!"
             Return False
         End If
