@@ -294,9 +294,8 @@ Public Class EnPaoOrdExec
 			If Convert.IsDBNull(o) = True Then
 				strMaxRowNo = 1
 			Else
-				' Convert.ToInt16 throws OverflowException when the current maximum is above
-				' 32767.
-				strMaxRowNo = Convert.ToInt16(o) + 1
+				' Convert.ToInt32 matches the 32-bit RowNo column.
+				strMaxRowNo = Convert.ToInt32(o) + 1
 			End If
 			Return strMaxRowNo.ToString
 		Else
