@@ -756,12 +756,12 @@ Public Class EnPaoVisit : Inherits DBOperBase
     End Property
 
     ''' <summary>
-    ''' Returns True only when BookID holds a nonzero number. Nothing and "0" count as not
+    ''' Returns True only when BookID holds a nonzero number. Nothing, "" and "0" count as not
     ''' booked. The comparison is numeric, so "00" also counts as not booked.
     ''' </summary>
     Public ReadOnly Property BlnIsBookVisit As Boolean
         Get
-            If IsNothing(BookID) Then Return False
+            If String.IsNullOrEmpty(BookID) Then Return False
             If BookID = 0 Then
                 Return False
             Else
