@@ -1621,6 +1621,7 @@ CREATE TABLE IF NOT EXISTS Pai_Transreport_List (
   OrgID_TransRep VARCHAR(100) NOT NULL,
   OrgName_TransRep VARCHAR(100),
   EmpID_Input VARCHAR(100),
+  PatiPayTypeID VARCHAR(100),
   InPatiID VARCHAR(100),
   BedName VARCHAR(100),
   PatiName VARCHAR(100),

@@ -355,6 +355,7 @@ Public Class EnPaiTransreportList : Inherits DBOperBase
             .AddField("OrgID_TransRep", IIf(IsNothing(mRecord.OrgID_TransRep), "", mRecord.OrgID_TransRep), "", mOldRecord.OrgID_TransRep, FieldDefaultConversion.None, SelectStyle.Normal, Nothing)
             .AddField("OrgName_TransRep", IIf(IsNothing(mRecord.OrgName_TransRep), "", mRecord.OrgName_TransRep), "", mOldRecord.OrgName_TransRep, FieldDefaultConversion.None, SelectStyle.Normal, Nothing)
             .AddField("EmpID_Input", IIf(IsNothing(mRecord.EmpID_Input), "", mRecord.EmpID_Input), "", mOldRecord.EmpID_Input, FieldDefaultConversion.None, SelectStyle.Normal, Nothing)
+            .AddField("PatiPayTypeID", IIf(IsNothing(mRecord.PatiPayTypeID), "", mRecord.PatiPayTypeID), "", mOldRecord.PatiPayTypeID, FieldDefaultConversion.None, SelectStyle.Normal, Nothing)
             .AddField("InPatiID", IIf(IsNothing(mRecord.InPatiID), "", mRecord.InPatiID), "", mOldRecord.InPatiID, FieldDefaultConversion.None, SelectStyle.Normal, Nothing)
             .AddField("BedName", IIf(IsNothing(mRecord.BedName), "", mRecord.BedName), "", mOldRecord.BedName, FieldDefaultConversion.None, SelectStyle.Normal, Nothing)
             .AddField("PatiName", IIf(IsNothing(mRecord.PatiName), "", mRecord.PatiName), "", mOldRecord.PatiName, FieldDefaultConversion.None, SelectStyle.Normal, Nothing)
