@@ -718,7 +718,11 @@ Public Class EqPaiPaInfo
         mInStatusID = ""
         mAdmitStatusID = ""
         mOpName = ""
+        mOpDate = ""
         mDayLeftFlag = 0
+        mTendGradeID = ""
+        mIllnessStatusID = ""
+        mNutritionID = ""
         mDiagID_Visit = ""
         mDiagName_Visit = ""
         mInNo_Hosp = 0
