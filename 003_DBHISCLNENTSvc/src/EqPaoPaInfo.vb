@@ -610,6 +610,10 @@ Public Class EqPaoPaInfo
         Me.mVisitType = 0
         ' ''''需要串行化的属性全部用@@修饰为成员
         Me.mEmBedID = ""
+        Me.mBedName = ""
+        Me.mDate_Admit = ""
+        Me.mSum_Deposit = 0
+        Me.mSum_Fee = 0
 
         Me.mDiseaseID_Visit = ""
         Me.mDiseaseName_Visit = ""
