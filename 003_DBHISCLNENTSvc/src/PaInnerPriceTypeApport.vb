@@ -50,7 +50,7 @@ Public Class PaInnerPriceTypeApport
             Return True
         End If
         ' Only the first row is read, so this sort order decides which matching rule wins.
-        StrSQL = "SELECT Value_Own,Value_PriceType,PriceContiNote FROM DT_REL_CATE_PRICETYPE  WHERE " & ItemCateIDWhere & " And " & PriceTypeWhere & " Order by PriceTypeID,ItemCateID Desc"
+        StrSQL = "SELECT Value_Own,Value_PriceType,PriceContiNote FROM DT_REL_CATE_PRICETYPE  WHERE " & ItemCateIDWhere & " And " & PriceTypeWhere & " Order by PriceTypeID Desc,ItemCateID Desc"
         If DataObj.GetRs(StrSQL, DRs) Then
             If DRs.RowCount > 0 Then '存在这样的规则
                 ' PriceContiNote rules: empty or "0" always applies; a plain number applies only
