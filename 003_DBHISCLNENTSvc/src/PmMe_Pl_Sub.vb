@@ -79,7 +79,7 @@
 
         ' Only this check trims. A value made only of spaces fails here but would pass the three
         ' checks above.
-        If OrgID_InOut.Trim = "" Then
+        If OrgID_InOut Is Nothing OrElse OrgID_InOut.Trim = "" Then
             ErrDes = "服务部门为空！"
             Return False
         End If
