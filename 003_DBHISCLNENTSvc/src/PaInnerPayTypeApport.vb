@@ -63,10 +63,9 @@ Public Class PaInnerPayTypeApport
             Return True
         End If
 
-        ' Desc applies to ItemCateID only, and only row 0 is read, so this ordering decides which
-        ' matching rule wins.
+        ' Only row 0 is read, so this ordering decides which matching rule wins.
         ItemPayTypeSQL = "SELECT Value_Own,Value_PayType,PayContiNote FROM DT_REL_CATE_PAYTYPE  WHERE " _
-                            & ItemCateWhereStr & " And " & PayTypeWhereStr & " Order by PatiPayTypeID,ItemCateID Desc"
+                            & ItemCateWhereStr & " And " & PayTypeWhereStr & " Order by PatiPayTypeID Desc,ItemCateID Desc"
 
         If DataObj.GetRs(ItemPayTypeSQL, BurdenItemPayTypeRSObj) Then
             If BurdenItemPayTypeRSObj.RowCount > 0 Then
