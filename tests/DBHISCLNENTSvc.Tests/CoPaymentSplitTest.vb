@@ -61,4 +61,14 @@ Public Class CoPaymentSplitTest
         SetSysConfig("PatiPayTypeStructCode", Nothing)
         Assert.Equal(New Decimal() {100D, 0D}, Split(apport, True, 100D, "P305"))
     End Sub
+
+    <Fact>
+    Public Sub CategoryRuleOfTheOwnTypeWinsOverItsParent()
+        Setup()
+        Exec("INSERT INTO DT_REL_CATE_PAYTYPE (PatiPayTypeID, ItemCateID, Value_Own, Value_PayType, PayContiNote) VALUES ('S3', 'Q301', 0.9, 0.1, ''), ('S305', 'Q301', 0.2, 0.8, '')",
+             "INSERT INTO DT_REL_CATE_PRICETYPE (PriceTypeID, ItemCateID, Value_Own, Value_PriceType, PriceContiNote) VALUES ('P3', 'Q301', 0.9, 0.1, ''), ('P305', 'Q301', 0.5, 0.5, '')")
+        Assert.Equal(New Decimal() {40D, 160D}, Split(New PaInnerPayTypeApport, True, 200D, "S305"))
+        Assert.Equal(New Decimal() {100D, 100D}, Split(New PaInnerPriceTypeApport, True, 200D, "P305"))
+        SetSysConfig("PatiPayTypeStructCode", Nothing)
+    End Sub
 End Class

@@ -54,4 +54,9 @@ Public Class DocumentNumberTest
         Assert.Equal(prefix & "042", foot.GetMaxFootID("T3EMP"))
         Exec("DELETE FROM Fi_Fo_Emp WHERE FootID LIKE 'T3EMP%'")
     End Sub
+
+    <Fact>
+    Public Sub OrderIDTimeAndRandomPartsAreZeroPadded()
+        Assert.Equal("T3OP".Length + 16, WithClient(New EnCmoOrd).GetNewOrderID().Length)
+    End Sub
 End Class
