@@ -291,10 +291,7 @@ Namespace DB
         ''' </summary>
         Public Function GetReader() As OleDbDataReader
             Try
-                Dim drResult As OleDbDataReader
-                drResult = objCmd.ExecuteReader()
-
-                Return drResult
+                Return objCmd.ExecuteReader()
             Catch ex As Exception
                 Throw ex
             End Try
