@@ -94,7 +94,7 @@ namespace Starts.Mitetor.DB
 					}
 					catch ( Exception e)
 					{
-						this.Error( e, "GetCommandSQLText" );
+						this.Error( e, FUNC_NAME );
 						val = "<CAST_ERROR>";
 					}
 
