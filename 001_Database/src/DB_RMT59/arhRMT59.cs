@@ -3765,9 +3765,9 @@ namespace DB_RMT59
                         if (File.Exists(myPen.arD[j] + "\\" + filenamePen))
                         {
                             readStream = new FileStream(myPen.arD[j] + "\\" + filenamePen, FileMode.Open, FileAccess.Read);
-                            if (ReadSets(readStream, myPen.Name, out string strin))
+                            if (ReadSets(readStream, myPen.Name, out string strRazm))
                             {
-                                myPen.StrRazm = strin;
+                                myPen.StrRazm = strRazm;
                                 readStream.Close();
                                 break;
                             }
