@@ -3217,7 +3217,7 @@ namespace DB_RMT59
 		/// Поиск значения параметра строго между DT и между значениями дробей
 		/// (необеходимо, чтобы выполнялись условия
 		///		myPen.iD > 0
-		///		mayPen.iS = 0 || mayPen.iS = myPen.ar_iW[myPen.iD]
+		///		myPen.iS = 0 || myPen.iS = myPen.ar_iW[myPen.iD]
 		///	)
 		/// </summary>
 		/// <param name="myPen">Параметр, в котором будет производиться поиск</param>
