@@ -37,7 +37,7 @@ namespace Starts.Mitetor.DB
 			// NGCHAR_LIST is placed inside a character class, so each character (quote or
 			// semicolon) matches alone; a null target throws.
 			Regex regex = new Regex( "[" + NGCHAR_LIST + "]" );
-			if( regex.IsMatch( targetString ) == true ) return true; else return false;
+			return regex.IsMatch( targetString );
 		}
 
 		/// <summary>
