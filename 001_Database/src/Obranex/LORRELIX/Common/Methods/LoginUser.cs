@@ -17,9 +17,9 @@ namespace Obranex.LORRELIX.Common.Methods
         public static string serverIP = "";
         public static int protoNum = 0;
         /// <summary>
-        /// Resolves two directory levels above the application base directory, so the config is
-        /// expected in a sibling "dbconfig" folder of the install root rather than beside the
-        /// executable.
+        /// The base directory ends with a separator, so the first GetParent only drops it and the
+        /// second gives the folder above the executable's: the config is expected in a "dbconfig"
+        /// folder beside the executable's folder, not inside it.
         /// </summary>
         public static readonly string configName =Directory.GetParent(Directory.GetParent(AppDomain.CurrentDomain.BaseDirectory.ToString()).FullName).FullName + @"\dbconfig\tz.config";
         public static string passwordEncode = "<password-encode-key>";
