@@ -21,7 +21,7 @@ namespace Obranex.LORRELIX.Common.Methods
         /// second gives the folder above the executable's: the config is expected in a "dbconfig"
         /// folder beside the executable's folder, not inside it.
         /// </summary>
-        public static readonly string configName =Directory.GetParent(Directory.GetParent(AppDomain.CurrentDomain.BaseDirectory.ToString()).FullName).FullName + @"\dbconfig\tz.config";
+        public static readonly string configName =Directory.GetParent(Directory.GetParent(AppDomain.CurrentDomain.BaseDirectory).FullName).FullName + @"\dbconfig\tz.config";
         public static string passwordEncode = "<password-encode-key>";
 
         public static void InitLoginInfo()
