@@ -31,12 +31,12 @@ namespace Starts.Mitetor.DB
 
 			try
 			{
-				System.Object count = this.GetScalar( cmd );
+				System.Object value = this.GetScalar( cmd );
 
 				int ret;
 				// DBNull and no row both map to -1, so a real value of -1 cannot be told apart
 				// from "no value".
-				if ( ( count == System.DBNull.Value ) || ( count==null ) )
+				if ( ( value == System.DBNull.Value ) || ( value==null ) )
 				{
 					ret = -1;
 				}
@@ -44,7 +44,7 @@ namespace Starts.Mitetor.DB
 				{
 					// Parsing goes through the text form, so a decimal such as "3.5" or a value
 					// beyond int range throws FormatException or OverflowException.
-					ret = int.Parse(  count.ToString()  );
+					ret = int.Parse(  value.ToString()  );
 				}
 				return ret;
 			}
@@ -70,11 +70,11 @@ namespace Starts.Mitetor.DB
 
 			try
 			{
-				System.Object count = this.GetScalar( cmd );
+				System.Object value = this.GetScalar( cmd );
 
 				int ret;
 				//値取得できなかった場合
-				if ( ( count == System.DBNull.Value ) || ( count==null ) )
+				if ( ( value == System.DBNull.Value ) || ( value==null ) )
 				{
 					// The caller chooses the sentinel returned when no row or a NULL value comes
 					// back.
@@ -82,7 +82,7 @@ namespace Starts.Mitetor.DB
 				}
 				else
 				{
-					ret = int.Parse(  count.ToString()  );
+					ret = int.Parse(  value.ToString()  );
 				}
 				return ret;
 			}
@@ -106,10 +106,10 @@ namespace Starts.Mitetor.DB
 
 			try
 			{
-				System.Object buf = this.GetScalar( cmd );
+				System.Object value = this.GetScalar( cmd );
 
 				string ret;
-				if ( ( buf == System.DBNull.Value ) || ( buf==null ) )
+				if ( ( value == System.DBNull.Value ) || ( value==null ) )
 				{
 					// NULL and no row both come back as an empty string, the same as a stored
 					// empty string.
@@ -117,7 +117,7 @@ namespace Starts.Mitetor.DB
 				}
 				else
 				{
-					ret = buf.ToString();
+					ret = value.ToString();
 				}
 
 
