@@ -84,19 +84,19 @@ Public Class TBFieldCollection
                                     mstrValues &= "null,"
                             End Select
                         Else
-                            Dim strsq As String = field.FieldValue.ToString()
-                            If strsq.Contains("'") Then
+                            Dim strVal As String = field.FieldValue.ToString()
+                            If strVal.Contains("'") Then
                                 '单引号 不能加密 解密 替换字符串
                                 Select Case gDataOper.DBType
                                     Case DataBaseType.Oracle, DataBaseType.DB2
-                                        strsq = strsq.Replace("'", "'||Chr(39)||'")
+                                        strVal = strVal.Replace("'", "'||Chr(39)||'")
                                     Case DataBaseType.SQLServer
-                                        strsq = strsq.Replace("'", "'+Char(39)+'")
+                                        strVal = strVal.Replace("'", "'+Char(39)+'")
                                     Case Else
-                                        strsq = strsq.Replace("'", "''")
+                                        strVal = strVal.Replace("'", "''")
                                 End Select
                             End If
-                            mstrValues &= "'" & strsq & "',"
+                            mstrValues &= "'" & strVal & "',"
                         End If
                     Case "Boolean"
                         If CBool(field.FieldValue) Then
@@ -152,19 +152,19 @@ Public Class TBFieldCollection
                                     mstrFields &= "null,"
                             End Select
                         Else
-                            Dim strsq As String = field.FieldValue.ToString()
-                            If strsq.Contains("'") Then
+                            Dim strVal As String = field.FieldValue.ToString()
+                            If strVal.Contains("'") Then
                                 '单引号 不能加密 解密 替换字符串
                                 Select Case gDataOper.DBType
                                     Case DataBaseType.Oracle, DataBaseType.DB2
-                                        strsq = strsq.Replace("'", "'||Chr(39)||'")
+                                        strVal = strVal.Replace("'", "'||Chr(39)||'")
                                     Case DataBaseType.SQLServer
-                                        strsq = strsq.Replace("'", "'+Char(39)+'")
+                                        strVal = strVal.Replace("'", "'+Char(39)+'")
                                     Case Else
-                                        strsq = strsq.Replace("'", "''")
+                                        strVal = strVal.Replace("'", "''")
                                 End Select
                             End If
-                            mstrFields &= "'" & strsq & "',"
+                            mstrFields &= "'" & strVal & "',"
                         End If
                     Case "Boolean"
                         If CBool(field.FieldValue) Then
