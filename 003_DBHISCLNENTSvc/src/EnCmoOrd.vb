@@ -591,20 +591,17 @@ Public Class EnCmoOrd
         Return Me.GetOperDateTimeString()
     End Function
     Public Function GetOperDateTimeString() As String
-        Dim sysTime, datePart As String
+        Dim datePart As String
         Dim rndCode As String
         Dim iRndCode As Integer
-        Dim strErr As String
         Try
-            sysTime = VB.Now.ToString("yyyy-MM-dd HH:mm:ss")
-            datePart = CDate(sysTime).ToString("yyMMddHHmmss")
+            datePart = VB.Now.ToString("yyMMddHHmmss")
             ' Rnd() returns a value in [0, 1), so this gives 1 to 1000 inclusive, written as
             ' four digits with leading zeros.
             iRndCode = Int((1000 * Rnd()) + 1)
             rndCode = iRndCode.ToString("0000")
         Catch err As Exception
-            strErr = ""
-            Return strErr
+            Return ""
         End Try
         ' The ID is the operator ID, then the date part, then the random part. Its time comes from
         ' the local clock (VB.Now), while SyncDataBeforeSave takes OrdDate from the server.
