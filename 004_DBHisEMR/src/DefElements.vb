@@ -23,17 +23,17 @@ Public Class DefElements
         tvElements.CurNode.NodeID.Length > 0 Then
             Dim ee = New EnEmrElements
             ee.NAME = tvElements.CurNode.Text
-            ' The parent heading sets the scope: "0" with an empty info id, "1" with the
-            ' department id, "2" with the employee id. Any other text leaves both unset.
+            ' The parent heading sets the scope: All with an empty info id, Dept with the
+            ' department id, Emp with the employee id. Any other text leaves both unset.
             Select Case tvElements.CurNode.ParentNode.Text
                 Case "全院"
-                    ee.TYPE = "0"
+                    ee.TYPE = modEMR.enumModelType.All
                     ee.TYPE_INFOID = ""
                 Case "本科"
-                    ee.TYPE = "1"
+                    ee.TYPE = modEMR.enumModelType.Dept
                     ee.TYPE_INFOID = modEMR.LogInfo.DeptId
                 Case "个人"
-                    ee.TYPE = "2"
+                    ee.TYPE = modEMR.enumModelType.Emp
                     ee.TYPE_INFOID = modEMR.LogInfo.EmpId
             End Select
             If ee.QueryData() Then
@@ -79,13 +79,13 @@ Public Class DefElements
                 ee.NAME = e.Text
                 Select Case e.ParentNode.Text
                     Case "全院"
-                        ee.TYPE = "0"
+                        ee.TYPE = modEMR.enumModelType.All
                         ee.TYPE_INFOID = ""
                     Case "本科"
-                        ee.TYPE = "1"
+                        ee.TYPE = modEMR.enumModelType.Dept
                         ee.TYPE_INFOID = modEMR.LogInfo.DeptId
                     Case "个人"
-                        ee.TYPE = "2"
+                        ee.TYPE = modEMR.enumModelType.Emp
                         ee.TYPE_INFOID = modEMR.LogInfo.EmpId
                 End Select
                 If ee.QueryData() Then
@@ -124,15 +124,15 @@ Public Class DefElements
         ''获取术语类别
         Select Case tvElements.CurNode.Text
             Case "全院"
-                ee.TYPE = "0"
+                ee.TYPE = modEMR.enumModelType.All
                 ' A new phrase is saved with no items. They are added later through SaveElements.
                 ee.Save()
             Case "本科"
-                ee.TYPE = "1"
+                ee.TYPE = modEMR.enumModelType.Dept
                 ee.TYPE_INFOID = gHisApp.LocOrgID
                 ee.Save()
             Case "个人"
-                ee.TYPE = "2"
+                ee.TYPE = modEMR.enumModelType.Emp
                 ee.TYPE_INFOID = gApp.gOperID
                 ee.Save()
         End Select
