@@ -9,8 +9,6 @@ Imports modEMR
 ''' stored as XML bytes.
 ''' </summary>
 Public Class DefElements
-    Private elements As EmrElementsCollection
-    Dim mRules As modEMR.enumModelType
 
 
     ''' <summary>

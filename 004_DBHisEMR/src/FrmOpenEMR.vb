@@ -5,7 +5,6 @@ Imports DB.Base
 ''' </summary>
 Public Class FrmOpenEMR
     Public ObjEnEmrPreviousRecords As New ENT.Client.EnEmrPreviousRecords
-    Private EMRPatient As TdPatiMessage = Nothing
     Private ObjEnEmrTemp As ENT.Client.EnEmrTemp
     Private Sub lvEMR_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lvEMR.DoubleClick
         ObjEnEmrPreviousRecords = Me.lvEMR.SelectedItems(0).Tag
