@@ -535,7 +535,7 @@ Public Class EnMeStHd
 		Do
 			sNewID = GenKey + GenTime + CInt(Int(100000 * Rnd() + 1)).ToString
 			ds = New DataResultSet
-			If DataObj.GetRs("Select InOutID From Me_St_Hd Where InOutID='" & Replace(sNewID, "'", "''") & "'", ds) = False Then Exit Do
+			If DataObj.GetRs("Select InOutID From Me_St_Hd Where InOutID=" & DataObj.ParamName(0), ds, sNewID) = False Then Exit Do
 		Loop While ds.RowCount > 0
 		Return sNewID
 	End Function
