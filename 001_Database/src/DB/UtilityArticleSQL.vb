@@ -54,10 +54,10 @@ Public Class UtilityArticleSQL
   Public Shared SQL_UPDATE_ARTICLE_WORKFLOW As String = "update tb_UtilityArticleWorkflow set workflowID = ? where ID = ?"
 
   ''' <summary>
-  ''' The inner select is compared with =, so a typeID must have at most one workflow row or the
-  ''' statement fails. When there is no row, the count is 0.
+  ''' The inner select is matched with in, so the tasks of every workflow row of the typeID count.
+  ''' When there is no row, the count is 0.
   ''' </summary>
-  Public Shared SQL_GET_NUM_ARTICLE_WORKFLOW_LOCKED As String = "select count(*) from tb_UtilityTask where utilityCode = ? and status = ? and workflowID = (select workflowID from tb_UtilityArticleWorkflow where typeID = ?)"
+  Public Shared SQL_GET_NUM_ARTICLE_WORKFLOW_LOCKED As String = "select count(*) from tb_UtilityTask where utilityCode = ? and status = ? and workflowID in (select workflowID from tb_UtilityArticleWorkflow where typeID = ?)"
 
   Public Shared SQL_GET_NUM_ARTICLE_LOCKED As String = "select count(*) from tb_UtilityTask where UID = ? and utilityCode = ? and status = ?"
 
