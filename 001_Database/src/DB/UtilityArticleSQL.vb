@@ -116,7 +116,7 @@ Public Class UtilityArticleSQL
   Public Shared SQL_GET_ARTICLE_LATEST_BY_PRODUCTCD As String = "select top 1 * from (select top 1 * from tb_UCArticle t1 where UID in (select distinct UID from tb_ucarticle where product_cd = ?) and charsetID = ? and (verNo in (Select Max(verNo) from tb_UCArticle where UID = t1.UID and charsetID = t1.charsetID and verNo<>verNoBase)) AND (verNo <> verNoBase) and (vernobuild in (Select Max(vernobuild) from tb_UCArticle where UID = t1.UID and charsetID = t1.charsetID and verno=t1.verno and verNo<>verNoBase)) and ArticleEffectiveDate <= (select update_time from tb_common where name='publish_date') and ArticleExpiryDate >= (select update_time from tb_common where name='publish_date') order by ArticleReleaseDate desc, usubid desc ) as tb_tmp where ArticleEffectiveDate <= (select update_time from tb_common where name='publish_date') and ArticleExpiryDate >= (select update_time from tb_common where name='publish_date')"
 
   ' for Quick Find
-  Public Shared SQL_GET_ARTICLE_LATEST_BY_UID As String = "select top 1 * from tb_UCArticle t1 where UID = ? and charsetID = ? and (verNo in (Select Max(verNo) from tb_UCArticle where UID = t1.UID and charsetID = t1.charsetID)) AND (verNo <> verNoBase) order by ArticleReleaseDate desc, usubid desc"
+  Public Shared SQL_GET_ARTICLE_LATEST_BY_UID As String = "select top 1 * from tb_UCArticle t1 where UID = ? and charsetID = ? and (verNo in (Select Max(verNo) from tb_UCArticle where UID = t1.UID and charsetID = t1.charsetID and verNo<>verNoBase)) AND (verNo <> verNoBase) order by ArticleReleaseDate desc, usubid desc"
   ''' <summary>
   ''' The working copy is the highest verno regardless of verNoBase, vernobuild or publish window.
   ''' </summary>
