@@ -67,8 +67,8 @@ namespace Obranex.LORRELIX.Common.Methods
                 gcsb.Server = dataSource;
                 gcsb.Database = initialCatalog;
                 gcsb.Port = 5459;
-                gcsb.UserID = "root";
-                gcsb.Password = "<password>";
+                gcsb.UserID = LoadXml(configName, "User ID");
+                gcsb.Password = LoadXml(configName, "Password");
                 gcsb.CharacterSet = "utf8";
                 // Pooling with a cap of 10 means an eleventh concurrent open connection waits for
                 // one to be returned to the pool.
@@ -79,7 +79,7 @@ namespace Obranex.LORRELIX.Common.Methods
         }
 
         /// <summary>
-        /// Reloads and reparses the file on every call, so InitLoginInfo parses it seven times; any
+        /// Reloads and reparses the file on every call, so InitLoginInfo parses it nine times; any
         /// load or parse failure yields "".
         /// </summary>
         public static string LoadXml(string strFileName, string configKey)
