@@ -60,7 +60,7 @@ namespace Database
         {get{return _developmentAssessmentUnitPrice;}set{_developmentAssessmentUnitPrice=value;}}private decimal _developmentAssessmentAmount =eroStandComm.DefaultValue.DefaultValueForDecimal;[DataMember] public decimal DevelopmentAssessmentAmount
         {get{return _developmentAssessmentAmount;}set{_developmentAssessmentAmount=value;}}private int _insuranceFundCount =eroStandComm.DefaultValue.DefaultValueForInt;[DataMember] public int InsuranceFundCount
         {get{return _insuranceFundCount;}set{_insuranceFundCount=value;}}private decimal _insuranceFundUnitPrice =eroStandComm.DefaultValue.DefaultValueForDecimal;[DataMember] public decimal InsuranceFundUnitPrice
-        {get{return _insuranceFundUnitPrice;}set{_insuranceFundUnitPrice=value;}}private int _insuranceFundAmount =eroStandComm.DefaultValue.DefaultValueForInt;[DataMember] public int InsuranceFundAmount
+        {get{return _insuranceFundUnitPrice;}set{_insuranceFundUnitPrice=value;}}private decimal _insuranceFundAmount =eroStandComm.DefaultValue.DefaultValueForDecimal;[DataMember] public decimal InsuranceFundAmount
         {get{return _insuranceFundAmount;}set{_insuranceFundAmount=value;}}private int _submittedCount =eroStandComm.DefaultValue.DefaultValueForInt;[DataMember] public int SubmittedCount
         {get{return _submittedCount;}set{_submittedCount=value;}}private decimal _submittedUnitPrice =eroStandComm.DefaultValue.DefaultValueForDecimal;[DataMember] public decimal SubmittedUnitPrice
         {get{return _submittedUnitPrice;}set{_submittedUnitPrice=value;}}private decimal _submittedAmount =eroStandComm.DefaultValue.DefaultValueForDecimal;[DataMember] public decimal SubmittedAmount
