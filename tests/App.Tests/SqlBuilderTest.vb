@@ -73,6 +73,12 @@ Public Class SqlBuilderTest
     End Sub
 
     <Fact>
+    Public Sub ArticleByTypeWithACategoryListKeepsTheLatestBuildOnly()
+        ' without filters, the category-list overload gives the integer overload's statement, latest-build condition included
+        Assert.Equal(UtilityArticleSQL.SQL_GET_ALL_ARTICLE_BY_TYPE(0, 0, 0, 0), UtilityArticleSQL.SQL_GET_ALL_ARTICLE_BY_TYPE(0, "", 0, 0))
+    End Sub
+
+    <Fact>
     Public Sub PressReleaseSqlPicksVersionsInTheColumnGiven()
         Assert.Equal("select * from tb_UtilityPressRelease where (UID = ? ) and (charsetID = ? ) and ( startTime <= ? ) and ( expireTime >= ? ) and (verNoBase in (select max(verNoBase) from tb_UtilityPressRelease where (UID = ? ) and (charsetID = ?) and ( startTime <= ? ) and ( expireTime >= ? )))",
                      UtilityPressReleaseSQL.SQL_GET_PRESSRELEASE_BY_CHARSETID_N_MAX_VERNO_N_TIME("verNoBase"))
