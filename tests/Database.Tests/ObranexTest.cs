@@ -152,6 +152,25 @@ namespace Database.Tests
 		}
 
 		[Fact]
+		public void AccountComesFromTzConfig()
+		{
+			string saved = File.ReadAllText( LoginUser.configName );
+			try
+			{
+				LoginUser.InitLoginInfo();
+				Assert.Contains( "User ID=root", LoginUser.connectionString );
+
+				LoginUser.SaveConfig( "User ID", "clinic" );
+				LoginUser.InitLoginInfo();
+				Assert.Contains( "User ID=clinic", LoginUser.connectionString );
+			}
+			finally
+			{
+				File.WriteAllText( LoginUser.configName, saved );
+			}
+		}
+
+		[Fact]
 		public void UnreadableFileGivesEmptyValue()
 		{
 			Assert.Equal( "", LoginUser.LoadXml( LoginUser.configName + ".missing", "Data Source" ) );

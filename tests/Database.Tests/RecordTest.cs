@@ -78,5 +78,16 @@ namespace Database.Tests
 			Assert.Equal( "L1", back.LogId );
 			Assert.Equal( "李四", back.OperatorName );
 		}
+
+		[Fact]
+		public void SummaryKeepsTheCentsOfTheInsuranceFundAmount()
+		{
+			var serializer = new DataContractSerializer( typeof( ReportSummary2 ) );
+			string xml = "<ReportSummary2 xmlns=\"http://schemas.datacontract.org/2004/07/Database\"><InsuranceFundAmount>24.50</InsuranceFundAmount></ReportSummary2>";
+
+			var back = (ReportSummary2)serializer.ReadObject( new MemoryStream( System.Text.Encoding.UTF8.GetBytes( xml ) ) );
+
+			Assert.Equal( 24.50m, back.InsuranceFundAmount );
+		}
 	}
 }
