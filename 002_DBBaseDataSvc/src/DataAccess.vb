@@ -11,7 +11,7 @@ Public Class DataAccess
     Public DB_Connection As Common.DbConnection  '连接对象
     Public DB_Command As Common.DbCommand       '命令对象
    
-    Private Shared gDataManager As DataManager '数据管理类
+    Private Shared gDataManager As DataManager '数据管理类(appSettings 中 ConnectionName 的连接)
     Private objDataManager As DataManager    '数据连接管理
     Private tranScope As TransactionScope    '事务作用域支持
     Private objDbTransaction As Common.DbTransaction
@@ -142,11 +142,13 @@ Public Class DataAccess
         End If
 
         Try
-            If gDataManager Is Nothing Then
+            If gDataManager Is Nothing OrElse TmpConnectionName <> KFAppConfig.AppSetting("ConnectionName") Then
                 If objData.TestConnection(TmpConnectionName, Nothing) Then
                     InitInstance(objData)
-                    gDataManager = New DataManager
-                    gDataManager.CloneMe(objData.objDataManager)
+                    If TmpConnectionName = KFAppConfig.AppSetting("ConnectionName") Then
+                        gDataManager = New DataManager
+                        gDataManager.CloneMe(objData.objDataManager)
+                    End If
                 Else
                     SetErr(gErr.ErrDes)
                     Return Nothing
