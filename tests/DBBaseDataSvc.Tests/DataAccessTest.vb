@@ -1,3 +1,4 @@
+Imports System.Reflection
 Imports Xunit
 
 'DataManagerTest swaps ModPub's config file path, so the tests run one at a time
@@ -9,6 +10,32 @@ Public Class DataAccessTest
         Dim objData As DataAccess = DataAccess.NewInstance("")
         Assert.NotNull(objData)
         Assert.Equal(Now.ToString("yyyy-MM-dd"), objData.GetServerTime("yyyy-MM-dd"))
+    End Sub
+
+    <Fact>
+    Public Sub NewInstanceConnectsToTheNamedConnection()
+        Assert.Equal("127.0.0.1", DataAccess.NewInstance("").DataSource)
+
+        '第二个连接名 T002 与 HIS 相同，只是地址写作 localhost
+        Dim cfg As New DataConnectionConfig
+        cfg.DBType.ReadXml(DBTypeFile)
+        cfg.DataConnection.ReadXml(DataConnectionFile)
+        cfg.DataConnection.AddDataConnectionRow("T002", cfg.DBType(0), "Client", "localhost", cfg.DataConnection(0).UserID, "0", "", "")
+        Dim tmpFile As String = IO.Path.Combine(IO.Path.GetTempPath(), "t002_DataConnection.xml")
+        cfg.DataConnection.WriteXml(tmpFile)
+        Dim fileField As FieldInfo = GetType(DataAccess).Assembly.GetType("DB.Base.Data.Svc.ModPub").GetField("mDataConnectionFile", BindingFlags.NonPublic Or BindingFlags.Static)
+        Dim realFile As Object = fileField.GetValue(Nothing)
+        fileField.SetValue(Nothing, tmpFile)
+        Try
+            Dim objData As DataAccess = DataAccess.NewInstance("T002")
+            Assert.NotNull(objData)
+            Assert.Equal("localhost", objData.DataSource)
+            Assert.Equal(Now.ToString("yyyy-MM-dd"), objData.GetServerTime("yyyy-MM-dd"))
+            Assert.Equal("127.0.0.1", DataAccess.NewInstance("").DataSource)
+        Finally
+            fileField.SetValue(Nothing, realFile)
+            IO.File.Delete(tmpFile)
+        End Try
     End Sub
 
     <Fact>
