@@ -413,7 +413,7 @@ Public Class EnMeStCur
             If OrgID = "" Then
                 StrErr = "库存机构不能为空!"
                 SetErr(StrErr)
-                Return True
+                Return False
             End If
 
             '------------项目不能为空 ---------------
