@@ -1085,7 +1085,7 @@ Again:
             Dim rs As New DataResultSet()
             Dim ResCount As Integer, ResIndex As Integer
             Dim ResNext As Integer = 0
-            Dim strSelect = "Select InPatiID From Pai_Visit Where InPatiID Not Like 'B%' And  InPatiID<>'' " & LenWhere & "Order By InPatiID"
+            Dim strSelect = "Select InPatiID From Pai_Visit Where InPatiID Not Like 'B%' And  InPatiID<>'' " & LenWhere & " Order By InPatiID"
 
             If DA.GetRs(strSelect, rs) Then
                 If rs.RowCount = 0 Then
