@@ -1083,7 +1083,7 @@ Again:
             ' Rule "3" reads every number in text order. An empty table gives InPatiIDBegin, and
             ' the method returns an empty string if the loop ends without a result.
             Dim rs As New DataResultSet()
-            Dim ResCount As Integer, ResIndex As Integer
+            Dim ResCount As Integer, ResIndex As Integer, ResWidth As Integer
             Dim ResNext As Integer = 0
             Dim strSelect = "Select InPatiID From Pai_Visit Where InPatiID Not Like 'B%' And  InPatiID<>'' " & LenWhere & " Order By InPatiID"
 
@@ -1094,13 +1094,15 @@ Again:
                 ResIndex = 0
                 ResCount = rs.RowCount
                 For ResNext = ResIndex To ResCount - 1
-                    If (CInt(Val(rs(ResCount - 1, "InPatiID"))) + 1 - CInt(Val(rs(ResIndex, "InPatiID"))) / (ResCount + 1 - ResIndex)) <> 1 Then
-                        ResCount = Round(CDbl(ResCount / 2), 2, 1)
-                        If ResCount - ResIndex = 2 Then
+                    ' Rows ResIndex to ResCount - 1 hold a gap when their numbers span more values than
+                    ' there are rows: halve the block then, else go on with the next block of that size.
+                    If ((CLng(Val(rs(ResCount - 1, "InPatiID"))) + 1 - CLng(Val(rs(ResIndex, "InPatiID")))) / (ResCount - ResIndex)) > 1 Then
+                        ResCount = ResIndex + Round(CDbl((ResCount - ResIndex) / 2), 0, 1)
+                        If ResCount - ResIndex = 1 Then
                             Return StrGetNextID(rs(ResIndex, "InPatiID"), False)
                         End If
                     Else
-                        If ResNext = 0 Then
+                        If ResCount = rs.RowCount Then
                             Try
                                 strNewID = StrGetNextID(rs(ResCount - 1, "InPatiID"), False)
                             Catch
@@ -1109,8 +1111,9 @@ Again:
                             End Try
                             Return strNewID
                         Else
-                            ResIndex = ResCount
-                            ResCount = ResCount * 2
+                            ResWidth = ResCount - ResIndex
+                            ResIndex = ResCount - 1
+                            ResCount = Math.Min(ResIndex + ResWidth, rs.RowCount)
                         End If
                     End If
                 Next
