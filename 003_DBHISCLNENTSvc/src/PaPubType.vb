@@ -1368,11 +1368,12 @@ Again:
         If strCardID.Length <> 15 And strCardID.Length <> 18 Then Return False
 
         If strCardID.Length = 15 Then
-            ' 15-character numbers hold six date digits from position 7. 18-character ones hold
-            ' eight, read as year, month and day and reordered to month/day/year.
+            ' 15-character numbers hold six date digits from position 7, the year in two (19yy).
+            ' 18-character ones hold eight. Both are read as year, month and day and reordered to
+            ' month/day/year.
             strTmp = Mid(strCardID, 7, 6)
             Try
-                BirthDay = CDate("#" & Mid(strTmp, 1, 2) & "/" & Mid(strTmp, 3, 2) & "/" & Mid(strTmp, 5, 2) & "#")
+                BirthDay = CDate("#" & Mid(strTmp, 3, 2) & "/" & Mid(strTmp, 5, 2) & "/19" & Mid(strTmp, 1, 2) & "#")
             Catch ex As Exception
                 Return False
             End Try
