@@ -403,15 +403,15 @@ Public Class EqPatiInfoBase
             Return mSexName
         End Get
         Set(ByVal value As String)
-            ' A name other than the two listed sets SexID to "0". The name itself is stored as
-            ' given, so a later read returns it unchanged only while SexID stays "0".
+            ' A name other than the two listed clears SexID. The name itself is stored as given,
+            ' so a later read returns it unchanged while SexID stays "".
             Select Case value
                 Case "男"
                     SexID = "0"
                 Case "女"
                     SexID = "1"
                 Case Else
-                    SexID = "0"
+                    SexID = ""
             End Select
             ' SexID is set before the name is stored. The getter rebuilds the name from SexID, so
             ' a read straight after setting "男" or "女" returns the same text.
