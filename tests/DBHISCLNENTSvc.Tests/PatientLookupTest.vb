@@ -84,4 +84,12 @@ Public Class PatientLookupTest
         Assert.Equal("T3OUT1", q.OutPatiID)
         Assert.False(Pao().QueryDataByOutPatiID("T3NONE"))
     End Sub
+
+    <Fact>
+    Public Sub UnlistedSexNameStaysAsGiven()
+        Dim q As New EqPaoPaInfo
+        q.PatiNote = "张三,未知"
+        Assert.Equal("未知", q.SexName)
+        Assert.Equal("", q.SexID)
+    End Sub
 End Class

@@ -64,6 +64,24 @@ Public Class PatientNumberTest
     End Sub
 
     <Fact>
+    Public Sub InPatiIDRule3TakesTheFirstFreeNumber()
+        SetClient("T3IP", "T3OP")
+        SetSysConfig("InPatiIDLen", "9")
+        SetSysConfig("InPatiIDIssueRule", "3")
+        Exec("DELETE FROM Pai_Visit WHERE SerialNo LIKE 'T3IP%'",
+             "INSERT INTO Pai_Visit (SerialNo, InPatiID) VALUES ('T3IP1', '930000001'), ('T3IP3', '930000002'), ('T3IP4', '930000003'), ('T3IP5', '930000005')")
+        Assert.Equal("930000004", PaPubType.GetNewInPatiID("T3IP"))
+        Exec("INSERT INTO Pai_Visit (SerialNo, InPatiID) VALUES ('T3IP2', '930000001'), ('T3IP6', '930000004')")
+        Assert.Equal("930000006", PaPubType.GetNewInPatiID("T3IP"))
+        SetSysConfig("InPatiIDLen", "10")
+        Exec("INSERT INTO Pai_Visit (SerialNo, InPatiID) VALUES ('T3IP7', '9300000001'), ('T3IP8', '9300000003')")
+        Assert.Equal("9300000002", PaPubType.GetNewInPatiID("T3IP"))
+        Exec("DELETE FROM Pai_Visit WHERE SerialNo LIKE 'T3IP%'")
+        SetSysConfig("InPatiIDLen", Nothing)
+        SetSysConfig("InPatiIDIssueRule", Nothing)
+    End Sub
+
+    <Fact>
     Public Sub InPatiIDFromTranCounters()
         SetClient("T3SN", "T3OP", "OrgID_Hosp", "T3H1")
         SetSysConfig("HospID", "T3H2")
@@ -131,6 +149,8 @@ Public Class PatientNumberTest
         Assert.False(PaPubType.ValidateIDCard("1101011990", birth))
         Assert.True(PaPubType.ValidateIDCard("110101851123123", birth))
         Assert.Equal(New Date(1985, 11, 23), birth)
+        Assert.True(PaPubType.ValidateIDCard("110101250315123", birth))
+        Assert.Equal(New Date(1925, 3, 15), birth)
         Assert.True(PaPubType.ValidatePostalCode("100080"))
         Assert.False(PaPubType.ValidatePostalCode("10008A"))
         Assert.False(PaPubType.ValidatePostalCode("1000801"))

@@ -43,6 +43,13 @@ Public Class PharmacyStockTest
     End Sub
 
     <Fact>
+    Public Sub EmptySiteFails()
+        Dim st As EnMeStCur = NewStock()
+        Assert.False(st.StorageSave("", "T3ST01", "B1", 1, 10D, 50D, 60D, 70D))
+        Assert.False(st.StorageSaveFromPati("", "T3ST02", "B1", 1, 10D, DGlobal.enumInvStockType.enumOther))
+    End Sub
+
+    <Fact>
     Public Sub StorageFromPatiTakesAmountsFromItemPrices()
         Dim st As EnMeStCur = NewStock()
         Exec("INSERT INTO DT_ITEM (ItemID, CostPrice, WholesalesPrice, SalesPrice, RetailFactor) VALUES ('T3ST02', 2.5, 3, 4, 5)")
