@@ -71,9 +71,9 @@ Public Module modEMR
     Public Function GetByteFromXmlDoc(ByVal xmlDoc As XmlDocument) As Byte()
         Dim xmlStream As MemoryStream = New MemoryStream
         xmlDoc.Save(xmlStream)
-        ' GetBuffer returns the stream's whole internal array, which can be longer than the saved
-        ' XML. Bytes past xmlStream.Length are zero.
-        Return xmlStream.GetBuffer()
+        ' ToArray returns the saved XML alone, xmlStream.Length bytes, without the unused rest of
+        ' the stream's internal array.
+        Return xmlStream.ToArray()
     End Function
 #End Region
 
