@@ -259,8 +259,14 @@ Public Class DefModel
         If mCurrEmrTemp.IsDirty Or mCurrEmrTemp.IsNew Then
             Select Case MessageBox.Show("是否保存新的修改", "保存更新", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
                 Case Windows.Forms.DialogResult.Yes
-                    mCurrEmrTemp.Save()
-                    Me.Close()
+                    ' As in tlsbSave_Click: the editor goes into the selected model first, and a
+                    ' failed save keeps the window open.
+                    TextSave()
+                    If mCurrEmrTemp.Save Then
+                        Me.Close()
+                    Else
+                        MessageBox.Show("数据保存失败,Msg:" & mCurrEmrTemp.ErrDes)
+                    End If
                 Case Windows.Forms.DialogResult.Cancel
                 Case Windows.Forms.DialogResult.No
                     Me.Close()
