@@ -182,11 +182,12 @@ Public Class DefModel
         Me.Show()
     End Sub
     Public Sub NewTemp()
-        mCurrEmrTemp = New CEmrTemp
+        ' The current template stays until the dialog is confirmed.
 
 
         Dim frm As New FrmTempInfo
         If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
+            mCurrEmrTemp = New CEmrTemp
             mCurrEmrTemp.EMR_T_NAME = frm.TempName
             mCurrEmrTemp.TYPE = CStr(frm.TempType)
             mCurrEmrTemp.objEnEmrTemp.DOC_PATH = GetServerFilePath_EmrTemp(frm.TempPath, CInt(mCurrEmrTemp.TYPE))
@@ -278,12 +279,14 @@ Public Class DefModel
 
     
     Private Sub tlsbNewTemp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlsbNewTemp.Click
+        ' A cancelled dialog leaves the current template, its buttons and the editor as they are.
         ' Clearing the buttons restarts TabIndex at 0. Clearing the editor stops the old text from
         ' being saved into the new template on the next section switch.
-        Me.pModelList.Controls.Clear()
-        EditText.Clear()
+        Dim oldTemp As CEmrTemp = mCurrEmrTemp
         NewTemp()
-        If mCurrEmrTemp IsNot Nothing Then
+        If mCurrEmrTemp IsNot oldTemp Then
+            Me.pModelList.Controls.Clear()
+            EditText.Clear()
             Open(mCurrEmrTemp)
         End If
     End Sub
