@@ -68,17 +68,19 @@ Public Class FromEmr
 
     ''' <summary>
     ''' Order matters. SaveAs must write the edited content to the temporary file before its bytes
-    ''' are read back into DOC. Any exception is caught here and nothing is shown to the user.
+    ''' are read back into DOC. A failure is shown to the user, and a record that fails to save
+    ''' gets no history row.
     ''' </summary>
     Private Sub tlspSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlspSave.Click
         Try
             WinWordControl1.SaveAs(modEMR.TempFilePath)
 
             '保存文档到EnEmrPreviousRecords表
-            ' DOC receives the file bytes through the ByRef parameter. The return value is not
-            ' checked.
-            GetByteFromDoc(ObjEnEmrPreviousRecords.DOC, modEMR.TempFilePath)
-            ObjEnEmrPreviousRecords.Save()
+            ' DOC receives the file bytes through the ByRef parameter.
+            If Not GetByteFromDoc(ObjEnEmrPreviousRecords.DOC, modEMR.TempFilePath) OrElse Not ObjEnEmrPreviousRecords.Save() Then
+                MessageBox.Show("数据保存失败,Msg:" & ObjEnEmrPreviousRecords.ErrDes)
+                Exit Sub
+            End If
 
             ObjEnEmrRecordsHistory.Clear()
 
@@ -98,9 +100,11 @@ Public Class FromEmr
             ' Stored as text in the current culture's date format.
             ObjEnEmrRecordsHistory.MODIFY_DATETIME = Now.ToString
 
-            ObjEnEmrRecordsHistory.Save()
+            If Not ObjEnEmrRecordsHistory.Save() Then
+                MessageBox.Show("数据保存失败,Msg:" & ObjEnEmrRecordsHistory.ErrDes)
+            End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
