@@ -92,9 +92,10 @@ Public Class DefElements
                         Dim rt = myDoc.GetElementsByTagName("item")
                         For Each nd As Xml.XmlNode In rt
                             ' Reads the first child of each item, the name written by
-                            ' SaveElements, and puts one item on each line.
+                            ' SaveElements, and puts one item on each line, with no line break
+                            ' after the last, so that saving again gives the same items.
                             textElementsItems.AppendText(nd.FirstChild.InnerText)
-                            textElementsItems.AppendText(vbCrLf)
+                            If nd IsNot rt(rt.Count - 1) Then textElementsItems.AppendText(vbCrLf)
                         Next
                     End If
                 End If
