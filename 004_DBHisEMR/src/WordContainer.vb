@@ -72,9 +72,10 @@ Public Class WordContainer
             Dim noValue As Object = Nothing
 
             ' The flag is raised first so that OnClose does not cancel this close. The document is
-            ' closed before its application quits.
+            ' closed before its application quits, and LoadDocument starts Word again next time.
             Me.document.Close(noValue, noValue, noValue)
-            CObj(Me.document).get_Application().Quit(noValue, noValue, noValue)
+            wd.Quit(noValue, noValue, noValue)
+            wd = Nothing
             deactivateevents = False
         Catch
 
