@@ -257,7 +257,8 @@ Public Class DefModel
     
     
     Private Sub tlsbExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlsbExit.Click
-        If mCurrEmrTemp.IsDirty Or mCurrEmrTemp.IsNew Then
+        ' No template is open until New or Open, and then there is nothing to save.
+        If mCurrEmrTemp IsNot Nothing AndAlso (mCurrEmrTemp.IsDirty Or mCurrEmrTemp.IsNew) Then
             Select Case MessageBox.Show("是否保存新的修改", "保存更新", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
                 Case Windows.Forms.DialogResult.Yes
                     ' As in tlsbSave_Click: the editor goes into the selected model first, and a
