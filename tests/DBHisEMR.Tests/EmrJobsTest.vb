@@ -1,4 +1,5 @@
 Imports System.Text
+Imports System.Text.RegularExpressions
 Imports DB.His.EMR
 Imports DB.His.EMR.ENT.Client
 Imports DB.WinForm.Control
@@ -206,6 +207,116 @@ Public Class EmrJobsTest
         Next
     End Sub
 
+    ''' <summary>DefModel from the main window, with a new department template made by New.</summary>
+    Private Function NewTemplate(ByVal name As String) As DefModel
+        Click(Main, "tlspOpenDefModel")
+        Dim dm As DefModel = Application.OpenForms.OfType(Of DefModel)().Single()
+        OnDialog(Of FrmTempInfo)(
+            Sub(f)
+                Ctl(Of TextBox)(f, "txtTempName").Text = name
+                Ctl(Of RadioButton)(f, "rbDept").Checked = True
+                Ctl(Of TextBox)(f, "txtTempPath").Text = GetType(DefModel).Assembly.Location
+                Ctl(Of Button)(f, "btnOK").PerformClick()
+            End Sub)
+        Click(dm, "tlsbNewTemp")
+        Check()
+        Return dm
+    End Function
+
+    ''' <summary>The stored text of section 主诉 of the department template named name.</summary>
+    Private Function StoredSection(ByVal name As String) As String
+        Return Encoding.UTF8.GetString(CType(Rows("Select m.XML From Emr_Model m Join Emr_Temp t On t.EMR_T_ID=m.EMR_T_ID Where t.EMR_T_NAME=@p0 And t.TYPE_INFOID=@p1 And m.NAME=@p2", name, Dept, "主诉")(0)("XML"), Byte()))
+    End Function
+
+    <Fact>
+    Public Sub DefModelExitAnsweredYesSavesTheSectionBeingEdited()
+        Dim name As String = "模版" & Emp
+        Dim dm As DefModel = NewTemplate(name)
+        Ctl(Of Panel)(dm, "pModelList").Controls.Cast(Of Button)().Single(Function(b) b.Text = "主诉").PerformClick()
+        Ctl(Of RichTextBox)(dm, "EditText").Text = "咳嗽两周"
+
+        OnMessageBox(DialogResult.Yes)
+        Click(dm, "tlsbExit")
+        Check()
+        Assert.True(dm.IsDisposed)
+        Assert.Contains("咳嗽两周", StoredSection(name))
+    End Sub
+
+    <Fact>
+    Public Sub DefModelNewCancelledKeepsTheTemplateBeingEdited()
+        Dim name As String = "模版" & Emp
+        Dim dm As DefModel = NewTemplate(name)
+        Dim sections As Panel = Ctl(Of Panel)(dm, "pModelList")
+        sections.Controls.Cast(Of Button)().Single(Function(b) b.Text = "主诉").PerformClick()
+        Dim edit As RichTextBox = Ctl(Of RichTextBox)(dm, "EditText")
+        edit.Text = "咳嗽两周"
+
+        OnDialog(Of FrmTempInfo)(Sub(f) Ctl(Of Button)(f, "btnNO").PerformClick())
+        Click(dm, "tlsbNewTemp")
+        Check()
+        Assert.Equal(5, sections.Controls.Count)
+        Assert.Equal("咳嗽两周", edit.Text)
+
+        OnMessageBox(DialogResult.OK)
+        Click(dm, "tlsbSave")
+        Check()
+        Assert.Contains("咳嗽两周", StoredSection(name))
+    End Sub
+
+    <Fact>
+    Public Sub DefModelExitsWithNoTemplateOpen()
+        Click(Main, "tlspOpenDefModel")
+        Dim dm As DefModel = Application.OpenForms.OfType(Of DefModel)().Single()
+        Click(dm, "tlsbExit")
+        Assert.True(dm.IsDisposed)
+    End Sub
+
+    ''' <summary>DefElements: the personal term name is shown, set to edit unless that is Nothing, and saved. Returns what was shown.</summary>
+    Private Function SaveTerm(ByVal name As String, ByVal edit As String) As String
+        Dim shown As String = Nothing
+        OnDialog(Of DefElements)(
+            Sub(de)
+                Ctl(Of KFTreeView)(de, "tvElements").SelectNode(name)
+                Dim items As RichTextBox = Ctl(Of RichTextBox)(de, "textElementsItems")
+                shown = items.Text
+                If edit IsNot Nothing Then items.Text = edit
+                Click(de, "tlsbSave")
+                de.Close()
+            End Sub)
+        Click(Main, "tlsbElements")
+        Check()
+        Return shown
+    End Function
+
+    Private Function AddTerm(ByVal name As String) As String
+        Dim term As New EnEmrElements
+        term.NAME = name
+        term.TYPE = "2"
+        term.TYPE_INFOID = Emp
+        Assert.True(term.Save(), term.ErrDes)
+        Return name
+    End Function
+
+    Private Function StoredTerm(ByVal name As String) As String
+        Return Encoding.UTF8.GetString(CType(Rows("Select XML From Emr_Elements Where NAME=@p0 And TYPE_INFOID=@p1", name, Emp)(0)("XML"), Byte()))
+    End Function
+
+    <Fact>
+    Public Sub DefElementsSavesAShownTermWithTheSameItems()
+        Dim name As String = AddTerm("体征" & Emp)
+        SaveTerm(name, "体温正常" & vbLf & "血压正常")
+        SaveTerm(name, Nothing)
+        Assert.Equal("体温正常" & vbLf & "血压正常", SaveTerm(name, Nothing).Replace(vbCrLf, vbLf))
+        Assert.Equal(2, Regex.Matches(StoredTerm(name), "<item>").Count)
+    End Sub
+
+    <Fact>
+    Public Sub DefElementsStoresTheItemsAsTheXmlAlone()
+        Dim name As String = AddTerm("体征" & Emp)
+        SaveTerm(name, "体温正常")
+        Assert.EndsWith("</type>", StoredTerm(name), StringComparison.Ordinal)
+    End Sub
+
     <Fact>
     Public Sub DefElementsAddsATermWithItemsAndShowsThemAgain()
         Dim name As String = "查体" & Emp
@@ -233,6 +344,6 @@ Public Class EmrJobsTest
             End Sub)
         Click(Main, "tlsbElements")
         Check()
-        Assert.Equal("体温正常" & vbLf & "血压正常" & vbLf, shown.Replace(vbCrLf, vbLf))
+        Assert.Equal("体温正常" & vbLf & "血压正常", shown.Replace(vbCrLf, vbLf))
     End Sub
 End Class
