@@ -510,10 +510,10 @@ Public Class DataAccess
             End Select
 
             Dim pa As String = keyName.Replace(" ", "\s")
-            Dim rx As New System.Text.RegularExpressions.Regex(pa + "[a-z]*;", System.Text.RegularExpressions.RegexOptions.ExplicitCapture Or System.Text.RegularExpressions.RegexOptions.IgnoreCase)
+            Dim rx As New System.Text.RegularExpressions.Regex(pa + "[^;]*", System.Text.RegularExpressions.RegexOptions.ExplicitCapture Or System.Text.RegularExpressions.RegexOptions.IgnoreCase)
             Dim result As String = rx.Match(connectstring).Value
             Dim keyValue As String() = result.Split("="c)
-            ret = keyValue(1).Substring(0, keyValue(1).Length - 1)
+            ret = keyValue(1)
         Catch ex As Exception
             ret = ""
         End Try
