@@ -39,6 +39,26 @@ Public Class DataAccessTest
     End Sub
 
     <Fact>
+    Public Sub SchemaNameIsReadWhenUserIDIsTheLastKey()
+        Dim cfg As New DataConnectionConfig
+        cfg.DBType.ReadXml(DBTypeFile)
+        cfg.DBType(0).ConnStrClient = "Server={0};Password={2};Database=his;User ID={1}"
+        Dim tmpFile As String = IO.Path.Combine(IO.Path.GetTempPath(), "t002_DBType.xml")
+        cfg.DBType.WriteXml(tmpFile)
+        Dim fileField As FieldInfo = GetType(DataAccess).Assembly.GetType("DB.Base.Data.Svc.ModPub").GetField("mDBTypeFile", BindingFlags.NonPublic Or BindingFlags.Static)
+        Dim realFile As Object = fileField.GetValue(Nothing)
+        fileField.SetValue(Nothing, tmpFile)
+        Try
+            Dim objData As DataAccess = DataAccess.NewInstance("")
+            Assert.True(objData.InitConnection(""), objData.ErrDes)
+            Assert.Equal("his", objData.SchemaName)
+        Finally
+            fileField.SetValue(Nothing, realFile)
+            IO.File.Delete(tmpFile)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub TransactionRollsBackAndCommits()
         Dim objData As DataAccess = DataAccess.NewInstance("")
         Const countSql As String = "select count(*) from dbentry where UserID = 't002_tx'"
