@@ -391,7 +391,7 @@ Public Class EnMeStCur
     ''' <summary>
     ''' Adds (Direct = 1) or subtracts (Direct = -1) the quantity and the three caller-supplied
     ''' amounts on the row for this site, item and batch. A blank batch becomes 000000, and a blank
-    ''' InvalidDate becomes a far-future date.
+    ''' InvalidDate keeps an existing row's expiry and gives a new row a far-future date.
     ''' </summary>
     Public Function StorageSave(ByVal OrgID As String, _
                       ByVal ItemID As String, _
@@ -433,8 +433,12 @@ Public Class EnMeStCur
                 Return False
             End If
 
-            '-------------有效日期为空，默认设定为最大时间 -----------
-            If InvalidDate = "" Then InvalidDate = DGlobal.DefaultInValidate
+            '-------------有效日期为空，默认设定为最大时间(已有批次保留其有效日期) -----------
+            Dim strSetDate As String = "'" & SqlText(InvalidDate) & "'"
+            If InvalidDate = "" Then
+                InvalidDate = DGlobal.DefaultInValidate
+                strSetDate = "InvalidDate"
+            End If
 
             '-------------入库或出库存--------------
             If gApp.GetClientAppData(ClientID).LocalConfigs.ContainsKey("Inv_Stock_FromPati") Then
@@ -447,12 +451,12 @@ Public Class EnMeStCur
 
             If Direct = 1 Then
 
-                ' Both directions overwrite InvalidDate. A call made without a date therefore
-                ' resets the row's expiry to the far-future default.
+                ' Both directions write a given InvalidDate; a call made without a date keeps the
+                ' row's expiry.
                 strSql = "Update Me_St_Cur Set " & _
                     "Storage_Q=Storage_Q+(" & Quantity & "),Storage_S=Storage_S+(" & SaleAmount & "),Storage_C=Storage_C+(" & CostAmount & _
-                    "),Storage_W=Storage_W+(" & WholeSaleAmount & "),InvalidDate='" & SqlText(InvalidDate) & _
-                    "' Where BatchCode='" & SqlText(Batch) & _
+                    "),Storage_W=Storage_W+(" & WholeSaleAmount & "),InvalidDate=" & strSetDate & _
+                    " Where BatchCode='" & SqlText(Batch) & _
                     "' and OrgID_pl='" & SqlText(OrgID) & "'and ItemID='" & SqlText(ItemID) & "'"
                 If Not DataObj.ExecSql(strSql) Then
                     StrErr = DataObj.ErrDes
@@ -478,8 +482,8 @@ Public Class EnMeStCur
 
                 strSql = "Update Me_St_Cur Set " & _
                     "Storage_Q=Storage_Q-(" & Quantity & "),Storage_S=Storage_S-(" & SaleAmount & "),Storage_C=Storage_C-(" & CostAmount & _
-                    "),Storage_W=Storage_W-(" & WholeSaleAmount & "),InvalidDate='" & SqlText(InvalidDate) & _
-                    "' Where BatchCode='" & SqlText(Batch) & _
+                    "),Storage_W=Storage_W-(" & WholeSaleAmount & "),InvalidDate=" & strSetDate & _
+                    " Where BatchCode='" & SqlText(Batch) & _
                     "' and OrgID_pl='" & SqlText(OrgID) & "'and ItemID='" & SqlText(ItemID) & "'"
                 If Not DataObj.ExecSql(strSql) Then
                     StrErr = DataObj.ErrDes
@@ -518,8 +522,8 @@ Public Class EnMeStCur
                          ByVal CostAmount As Decimal, _
                          ByVal WholeSaleAmount As Decimal, _
                          ByVal SaleAmount As Decimal) As Boolean
-        ' Same as the full overload with no expiry date, so the row's InvalidDate is set to the
-        ' far-future default.
+        ' Same as the full overload with no expiry date, so an existing row keeps its InvalidDate
+        ' and a new row gets the far-future default.
         Return StorageSave(OrgID, ItemID, Batch, Direct, Quantity, CostAmount, WholeSaleAmount, SaleAmount, "")
     End Function
 
