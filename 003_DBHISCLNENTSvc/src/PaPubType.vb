@@ -896,6 +896,9 @@ Again:
                             If Val(strEnd) < Convert.ToInt64(invoiceArr.GetValue(1)) And Val(strStar) < Convert.ToInt64(invoiceArr.GetValue(0)) And Val(strEnd) > Convert.ToInt64(invoiceArr.GetValue(0)) Then
                                 Throw New Exception("输入的结束号已领用过!")
                             End If
+                            If Val(strStar) < Convert.ToInt64(invoiceArr.GetValue(0)) And Val(strEnd) > Convert.ToInt64(invoiceArr.GetValue(1)) Then
+                                Throw New Exception("输入的号已领用过!")
+                            End If
                         End If
                     Else
                         bliReturn = True
