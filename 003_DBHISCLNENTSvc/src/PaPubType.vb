@@ -866,6 +866,9 @@ Again:
                             If Val(strEnd) = Convert.ToInt64(invoiceArr.GetValue(0)) Then
                                 Throw New Exception("输入的结束号已领用过!")
                             End If
+                            If Val(strStar) < Convert.ToInt64(invoiceArr.GetValue(0)) And Val(strEnd) > Convert.ToInt64(invoiceArr.GetValue(0)) Then
+                                Throw New Exception("输入的号已领用过!")
+                            End If
                         End If
                     Else
                         bliReturn = True
