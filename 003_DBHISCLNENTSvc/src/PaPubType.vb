@@ -177,8 +177,7 @@ Public Class PaPubType
     End Function
 
     ''' <summary>
-    ''' An ID with no branch, "0101" included, reaches End Function and returns the default 0,
-    ''' eiPayCash.
+    ''' An ID with no branch reaches End Function and returns the default 0, eiPayCash.
     ''' </summary>
     Public Shared Function GetPayMode(ByVal PayModeID As String) As enumPayMode
 
@@ -186,6 +185,7 @@ Public Class PaPubType
         If PayModeID = "0100" Then Return enumPayMode.eiPayCheck
         If PayModeID = "0002" Then Return enumPayMode.eiPayBankCard
         If PayModeID = "0200" Then Return enumPayMode.eiPayHospCard
+        If PayModeID = "0101" Then Return enumPayMode.eiPOCheck
 
     End Function
 
