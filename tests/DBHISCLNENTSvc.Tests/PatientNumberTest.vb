@@ -136,8 +136,15 @@ Public Class PatientNumberTest
         Assert.True(PaPubType.ValiInInvStrRule("0100-0200", "0300", "0400"))
         Assert.False(PaPubType.ValiInInvStrRule("0100-0200", "0150", "0250"))
         Assert.False(PaPubType.ValiInInvStrRule("0100-0200", "0050", "0150"))
+        Assert.False(PaPubType.ValiInInvStrRule("0100-0200", "0050", "0250"))
+        Assert.False(PaPubType.ValiInInvStrRule("0150", "0100", "0200"))
         Assert.True(PaPubType.ValiBackInvStrRule("0100-0200", "0120", "0130"))
         Assert.False(PaPubType.ValiBackInvStrRule("0100-0200", "0150", "0250"))
+    End Sub
+
+    <Fact>
+    Public Sub PayModeCodeReadsBack()
+        Assert.Equal(PaPubType.enumPayMode.eiPOCheck, PaPubType.GetPayMode(PaPubType.GetPayModeID(PaPubType.enumPayMode.eiPOCheck)))
     End Sub
 
     <Fact>

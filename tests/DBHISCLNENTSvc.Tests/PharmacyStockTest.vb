@@ -36,6 +36,15 @@ Public Class PharmacyStockTest
     End Sub
 
     <Fact>
+    Public Sub StorageWithoutDateKeepsBatchExpiry()
+        Dim st As EnMeStCur = NewStock()
+        Assert.True(st.StorageSave("T3O1", "T3ST01", "B1", 1, 10D, 0D, 0D, 0D, "2030-06-30"))
+        Assert.True(st.StorageSave("T3O1", "T3ST01", "B1", 1, 5D, 0D, 0D, 0D))
+        Assert.True(st.StorageSave("T3O1", "T3ST01", "B1", -1, 2D, 0D, 0D, 0D))
+        Assert.Equal("2030-06-30", st.GetBatchQuantsAry("T3O1", "T3ST01")(0).InValidDate)
+    End Sub
+
+    <Fact>
     Public Sub IssueThatWritesNothingFails()
         Dim st As EnMeStCur = NewStock()
         Assert.False(st.StorageSave("T3O1", "T3ST" & New String("9"c, 100), "B1", -1, 1D, 0D, 0D, 0D))
