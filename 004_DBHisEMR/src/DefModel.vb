@@ -176,9 +176,10 @@ Public Class DefModel
     Public Sub Open(ByVal currEmrTemp As CEmrTemp)
         mCurrEmrTemp = currEmrTemp
         FillView()
-        ' The first section is selected by default, and -1 is used when the template has no
-        ' sections.
+        ' The first section is selected by default and shown in the editor, and -1 is used when
+        ' the template has no sections.
         mModelSelectedIndex = IIf(currEmrTemp.objEmrModelCollection.Count > 0, 0, -1)
+        If mModelSelectedIndex = 0 Then TextShow(currEmrTemp.objEmrModelCollection.Item(0))
         Me.Show()
     End Sub
     Public Sub NewTemp()

@@ -201,7 +201,7 @@ Public Class EmrJobsTest
             Click(dm2, "tlsbOpen")
             Check()
             Assert.Equal(5, sections2.Controls.Count)
-            Assert.Equal("", edit2.Text)
+            Assert.Equal("患者自述[" & term.NAME & "]三天", edit2.Text)
             sections2.Controls.Cast(Of Button)().Single(Function(b) b.Text = "主诉").PerformClick()
             Assert.Equal("患者自述[" & term.NAME & "]三天", edit2.Text)
         Next
