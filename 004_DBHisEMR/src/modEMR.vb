@@ -83,9 +83,9 @@ Public Module modEMR
     ''' Close deletes it.
     ''' </summary>
     Public Function GetDocFromByte(ByVal DocByte As Byte()) As String
-        ' With four digits the path looks like "/tmp/3071.doc", in the user's temporary folder. Only
-        ' digits are used, so names can repeat, and FileMode.Create then overwrites the existing file.
-        Dim FileTempPath As String = IO.Path.Combine(IO.Path.GetTempPath(), MakeRandomString(4) & ".doc")
+        ' The name is a new GUID, such as "/tmp/3f2504e04f8911d39a0c0305e82c3301.doc" in the user's
+        ' temporary folder, so no other document's file is overwritten by FileMode.Create.
+        Dim FileTempPath As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".doc")
         Dim fsWrite As FileStream = New FileStream(FileTempPath, FileMode.Create)
         Dim bw As BinaryWriter = New BinaryWriter(fsWrite)
         bw.Write(DocByte)
@@ -124,9 +124,8 @@ Public Module modEMR
     ''' <remarks></remarks>
     Public Function MakeRandomString(ByVal iLength As Integer) As String
         Dim sString As String = Nothing
-        ' The seed is taken from the current millisecond, so calls made within the same
-        ' millisecond produce the same name.
-        Dim ra As New Random(DateTime.Now.Millisecond)
+        ' The seed is taken from a new GUID, so calls made within the same millisecond differ too.
+        Dim ra As New Random(Guid.NewGuid().GetHashCode())
         Dim low As Integer
         Dim high As Integer
         Dim x As Integer '临时整型数
