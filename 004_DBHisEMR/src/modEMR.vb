@@ -150,7 +150,13 @@ Public Module modEMR
 
 #Region "上传文件"
     Public Function UpLoadToServer(ByVal clientFilePath As String, ByVal serverFilePath As String, ByVal isCoverage As Boolean) As Boolean
-
+        ' An existing server file is replaced only when isCoverage is True.
+        Try
+            File.Copy(clientFilePath, serverFilePath, isCoverage)
+        Catch ex As Exception
+            Return False
+        End Try
+        Return True
     End Function
     ''' <summary>
     ''' 上传文件
@@ -162,8 +168,10 @@ Public Module modEMR
     Public Function UpLoadToServer(ByVal clientFilePath As String, ByVal serverFilePath As String) As Boolean
         If File.Exists(serverFilePath) Then
             If (MessageBox.Show("文件已经存在，是否覆盖？", "提示", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes) Then
-                UpLoadToServer(clientFilePath, serverFilePath, True)
+                Return UpLoadToServer(clientFilePath, serverFilePath, True)
             End If
+        Else
+            Return UpLoadToServer(clientFilePath, serverFilePath, False)
         End If
     End Function
 #End Region
