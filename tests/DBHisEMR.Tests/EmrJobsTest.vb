@@ -264,6 +264,65 @@ Public Class EmrJobsTest
     End Sub
 
     <Fact>
+    Public Sub DefModelOpenShowsTheFirstSectionSoAnEditThereKeepsItsText()
+        Dim name As String = "模版" & Emp
+        Dim dm As DefModel = NewTemplate(name)
+        Dim sections As Panel = Ctl(Of Panel)(dm, "pModelList")
+        Dim edit As RichTextBox = Ctl(Of RichTextBox)(dm, "EditText")
+        sections.Controls.Cast(Of Button)().Single(Function(b) b.TabIndex = 0).PerformClick()
+        edit.Text = "咳嗽两周"
+        OnMessageBox(DialogResult.OK)
+        Click(dm, "tlsbSave")
+        Check()
+
+        OnDialog(Of FrmSelectTemplate)(
+            Sub(f)
+                Dim types As TreeView = Ctl(Of TreeView)(f, "tvEmrType")
+                types.SelectedNode = types.Nodes(1)
+                Dim lv As ListView = Ctl(Of ListView)(f, "ListEmrTemplate")
+                lv.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = name).Selected = True
+                Raise(lv, "OnDoubleClick", EventArgs.Empty)
+            End Sub)
+        Click(dm, "tlsbOpen")
+        Check()
+        edit.AppendText("，三天")
+        sections.Controls.Cast(Of Button)().Single(Function(b) b.TabIndex = 1).PerformClick()
+        OnMessageBox(DialogResult.OK)
+        Click(dm, "tlsbSave")
+        Check()
+        Assert.Contains("咳嗽两周，三天", StoredSection(name))
+    End Sub
+
+    <Fact>
+    Public Sub DocumentsWrittenTogetherGetTheirOwnTempFiles()
+        Dim paths As String() = {GetDocFromByte({1}), GetDocFromByte({2})}
+        Try
+            Assert.Equal({1}, File.ReadAllBytes(paths(0)))
+            Assert.NotEqual(MakeRandomString(8), MakeRandomString(8))
+        Finally
+            File.Delete(paths(0))
+            File.Delete(paths(1))
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub UpLoadToServerCopiesTheFileAndOverwritesItWhenConfirmed()
+        Dim client As String = Path.GetTempFileName(), server As String = client & ".srv"
+        Try
+            File.WriteAllText(client, "一")
+            Assert.True(UpLoadToServer(client, server))
+            File.WriteAllText(client, "二")
+            OnMessageBox(DialogResult.Yes)
+            Assert.True(UpLoadToServer(client, server))
+            Check()
+            Assert.Equal("二", File.ReadAllText(server))
+        Finally
+            File.Delete(client)
+            File.Delete(server)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub DefModelExitsWithNoTemplateOpen()
         Click(Main, "tlspOpenDefModel")
         Dim dm As DefModel = Application.OpenForms.OfType(Of DefModel)().Single()
